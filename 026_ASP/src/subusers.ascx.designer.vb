@@ -1,0 +1,66 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace ASP
+<System.Runtime.CompilerServices.CompilerGlobalScope()>
+Public Class interface_base_usercontrols_subusers_ascx
+    Inherits Global.Web.Base.SubUsers1
+
+    Private Shared __initialized As Boolean
+    Private Shared __stringResource As Object
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        Me.AppRelativeVirtualPath = "~/Interface/Base/UserControls/SubUsers.ascx"
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource()
+            __initialized = True
+        End If
+    End Sub
+
+    Protected ReadOnly Property Profile As System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    Protected ReadOnly Property ApplicationInstance As Global.ASP.global_asax
+        Get
+            Return CType(Me.Context.ApplicationInstance, Global.ASP.global_asax)
+        End Get
+    End Property
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlGridUsers() As Global.ASP.interface_base_usercontrols_grid_grid_ascx
+        Dim grid As New Global.ASP.interface_base_usercontrols_grid_grid_ascx()
+        Me.GridUsers = grid
+        grid.InitializeAsUserControl(Me.Page)
+        grid.ID = "GridUsers"
+        grid.DataSourceClass = "TCAdmin.SDK.Objects.User"
+        grid.AddNewUrl = "CreateSubUser.aspx"
+        grid.OnRowClickUrl = "~/Interface/Base/EditSubUser.aspx?userid={0}"
+        Return grid
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_subusers_ascx)
+        Dim grid As Global.ASP.interface_base_usercontrols_grid_grid_ascx = __BuildControlGridUsers()
+        Dim parser As System.Web.UI.IParserAccessor = __ctrl
+        parser.AddParsedSubObject(grid)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Me.SetStringResourcePointer(__stringResource, 0)
+        __BuildControlTree(Me)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,34 @@
+Option Strict On
+Option Explicit On
+
+Namespace ASP
+Partial Public Class public_filesystem_streamconsole_aspx
+
+    '''<summary>
+    '''Profile property.
+    '''</summary>
+    Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    '''<summary>
+    '''SupportAutoEvents property.
+    '''</summary>
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return false
+        End Get
+    End Property
+
+    '''<summary>
+    '''ApplicationInstance property.
+    '''</summary>
+    Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+        Get
+            Return CType(Me.Context.ApplicationInstance, Global.global_asax)
+        End Get
+    End Property
+End Class
+End Namespace

@@ -1,0 +1,44 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace ASP
+Partial Public Class interface_geotracking_usercontrols_livetracking_ascx
+
+    '''<summary>
+    '''Profile property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile,System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    '''<summary>
+    '''SupportAutoEvents property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return false
+        End Get
+    End Property
+
+    '''<summary>
+    '''ApplicationInstance property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected ReadOnly Property ApplicationInstance() As Global_asax
+        Get
+            Return CType(Me.Context.ApplicationInstance,Global_asax)
+        End Get
+    End Property
+End Class
+End Namespace

@@ -1,0 +1,98 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Web.UI
+
+Namespace ASP
+<System.Runtime.CompilerServices.CompilerGlobalScope()>
+Public Class interface_support_supportticket_aspx
+    Inherits Global.Web.Support.SupportTicket
+    Implements System.Web.SessionState.IRequiresSessionState, System.Web.SessionState.IReadOnlySessionState
+
+    Private Shared __initialized As Boolean
+    Private Shared __fileDependencies As Object
+
+    <DebuggerNonUserCode()>
+    Public Sub New()
+        Me.AppRelativeVirtualPath = "~/Interface/Support/SupportTicket.aspx"
+        If Not __initialized Then
+            Dim dependencies(6) As String
+            dependencies(0) = "~/Interface/Support/SupportTicket.aspx"
+            dependencies(1) = "~/App_Themes_Code/Default/Main.master"
+            dependencies(2) = "~/Interface/Base/UserControls/SessionInformation.ascx"
+            dependencies(3) = "~/Interface/Base/UserControls/ObjectSelection/AdvancedDropDownList.ascx"
+            dependencies(4) = "~/Interface/Base/UserControls/ObjectSelection/Users.ascx"
+            dependencies(5) = "~/Interface/Base/UserControls/TabToolBar.ascx"
+            dependencies(6) = "~/Interface/Support/UserControls/SupportTicketDetails.ascx"
+            __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+            __initialized = True
+        End If
+        Me.Server.ScriptTimeout = 30000000
+    End Sub
+
+    Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    Protected ReadOnly Property ApplicationInstance() As global_asax
+        Get
+            Return CType(Me.Context.ApplicationInstance, global_asax)
+        End Get
+    End Property
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlSupportTicketDetails1() As interface_support_usercontrols_supportticketdetails_ascx
+        Dim ctrl As New interface_support_usercontrols_supportticketdetails_ascx()
+        SupportTicketDetails1 = ctrl
+        ctrl.InitializeAsUserControl(Me.Page)
+        ctrl.ID = "SupportTicketDetails1"
+        Return ctrl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControlContent1(ByVal __ctrl As Control)
+        Dim details As interface_support_usercontrols_supportticketdetails_ascx
+        Dim parser As IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
+        details = __BuildControlSupportTicketDetails1()
+        parser.AddParsedSubObject(details)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Private Sub __BuildControlTree(ByVal __ctrl As interface_support_supportticket_aspx)
+        __ctrl.Title = ""
+        __ctrl.MasterPageFile = "~/App_Themes_Code/Default/Main.master"
+        __ctrl.PageId = 6
+        __ctrl.ViewStateEncryptionMode = ViewStateEncryptionMode.Always
+        __ctrl.MaintainScrollPositionOnPostBack = True
+        Me.InitializeCulture()
+        Me.AddContentTemplate("ContentPlaceHolderMain", New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControlContent1)))
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        __BuildControlTree(Me)
+        Me.AddWrappedFileDependencies(__fileDependencies)
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Public Overrides Function GetTypeHashCode() As Integer
+        Return -1079857845
+    End Function
+
+    <DebuggerNonUserCode()>
+    Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
+        MyBase.ProcessRequest(context)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,33 @@
+Option Strict On
+Option Explicit On
+
+
+Imports Web.Base
+Namespace Global.ASP
+Partial Public Class interface_base_edituserrole_aspx
+
+    '''<summary>
+    '''Profile property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected Shadows ReadOnly Property Profile() As Global.System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, Global.System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    '''<summary>
+    '''ApplicationInstance property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected Shadows ReadOnly Property ApplicationInstance() As Global.global_asax
+        Get
+            Return CType(MyBase.ApplicationInstance, Global.global_asax)
+        End Get
+    End Property
+End Class
+End Namespace

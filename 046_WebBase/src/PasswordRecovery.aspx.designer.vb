@@ -1,0 +1,100 @@
+Option Strict On
+Option Explicit On
+
+
+Imports Web.Base
+Namespace Global.ASP
+    <System.Runtime.CompilerServices.CompilerGlobalScope()>
+    Public Class interface_base_passwordrecovery_aspx
+        Inherits Global.Web.Base.PasswordRecovery
+        Implements System.Web.SessionState.IRequiresSessionState, System.Web.SessionState.IReadOnlySessionState
+
+        Private Shared __initialized As Boolean
+        Private Shared __stringResource As Object
+        Private Shared __fileDependencies As Object
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Sub New()
+            MyBase.New()
+            Me.AppRelativeVirtualPath = "~/Interface/Base/PasswordRecovery.aspx"
+            If Not __initialized Then
+                __stringResource = Me.ReadStringResource()
+                Dim dependencies() As String = New String(2) {}
+                dependencies(0) = "~/Interface/Base/PasswordRecovery.aspx"
+                dependencies(1) = "~/App_Themes_Code/Default/Login.master"
+                dependencies(2) = "~/Interface/Base/UserControls/PasswordRecovery.ascx"
+                __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                __initialized = True
+            End If
+            Me.Server.ScriptTimeout = 30000000
+        End Sub
+
+        Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+            Get
+                Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected ReadOnly Property ApplicationInstance() As global_asax
+            Get
+                Return CType(Me.Context.ApplicationInstance, global_asax)
+            End Get
+        End Property
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlPasswordRecovery1() As interface_base_usercontrols_passwordrecovery_ascx
+            Dim __ctrl As interface_base_usercontrols_passwordrecovery_ascx = New interface_base_usercontrols_passwordrecovery_ascx()
+            Me.PasswordRecovery1 = __ctrl
+            __ctrl.InitializeAsUserControl(Me.Page)
+            __ctrl.ID = "PasswordRecovery1"
+            Return __ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlContent1(ByVal __ctrl As System.Web.UI.Control)
+            Dim __ctrl1 As interface_base_usercontrols_passwordrecovery_ascx
+            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    " & vbCrLf & "    "))
+            __ctrl1 = Me.__BuildControlPasswordRecovery1()
+            __parser.AddParsedSubObject(__ctrl1)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    " & vbCrLf))
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As interface_base_passwordrecovery_aspx)
+            __ctrl.Title = "Password Recovery"
+            __ctrl.MasterPageFile = "~/App_Themes_Code/Default/Login.master"
+            __ctrl.ViewStateEncryptionMode = System.Web.UI.ViewStateEncryptionMode.Always
+            __ctrl.MaintainScrollPositionOnPostBack = True
+            Me.InitializeCulture()
+            Me.AddContentTemplate("ContentPlaceHolderMain", New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControlContent1)))
+            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf))
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            Me.SetStringResourcePointer(__stringResource, 0)
+            Me.__BuildControlTree(Me)
+            Me.AddWrappedFileDependencies(__fileDependencies)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Overrides Function GetTypeHashCode() As Integer
+            Return 1990911567
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
+            MyBase.ProcessRequest(context)
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,113 @@
+Option Strict On
+Option Explicit On
+
+
+Imports Web.Base
+Namespace Global.ASP
+<Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
+Public Class interface_base_securitysettings_aspx
+    Inherits Global.Web.Base.SecuritySettings
+    Implements Global.System.Web.SessionState.IRequiresSessionState, Global.System.Web.SessionState.IReadOnlySessionState
+
+    Private Shared __initialized As Boolean
+    Private Shared __stringResource As Object
+    Private Shared __fileDependencies As Object
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        Me.AppRelativeVirtualPath = "~/Interface/Base/SecuritySettings.aspx"
+        If Not __initialized Then
+            __stringResource = Me.ReadStringResource()
+            Dim dependencies(4) As String
+            dependencies(0) = "~/Interface/Base/SecuritySettings.aspx"
+            dependencies(1) = "~/App_Themes_Code/Default/Main.master"
+            dependencies(2) = "~/Interface/Base/UserControls/SessionInformation.ascx"
+            dependencies(3) = "~/Interface/Base/UserControls/SecuritySettings.ascx"
+            dependencies(4) = "~/Interface/Base/UserControls/TabToolBar.ascx"
+            __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+            __initialized = True
+        End If
+        Me.Server.ScriptTimeout = 30000000
+    End Sub
+
+    '''<summary>
+    '''Profile property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected ReadOnly Property Profile() As Global.System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, Global.System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    '''<summary>
+    '''ApplicationInstance property.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated property.
+    '''</remarks>
+    Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
+        Get
+            Return CType(Context.ApplicationInstance, Global.ASP.global_asax)
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlSecuritySettings1() As Global.ASP.interface_base_usercontrols_securitysettings_ascx
+        Dim settingsControl As New Global.ASP.interface_base_usercontrols_securitysettings_ascx()
+        SecuritySettings1 = CType(settingsControl, Global.Web.Base.SecuritySettings1)
+        settingsControl.InitializeAsUserControl(Me.Page)
+        settingsControl.ID = "SecuritySettings1"
+        Return settingsControl
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControlContent1(ByVal __ctrl As Global.System.Web.UI.Control)
+        Dim settingsControl As Global.ASP.interface_base_usercontrols_securitysettings_ascx
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    "))
+        settingsControl = Me.__BuildControlSecuritySettings1()
+        parser.AddParsedSubObject(settingsControl)
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControlTree(ByVal __ctrl As interface_base_securitysettings_aspx)
+        __ctrl.Title = ""
+        __ctrl.MasterPageFile = "~/App_Themes_Code/Default/Main.master"
+        __ctrl.PageId = 55
+        __ctrl.ViewStateEncryptionMode = Global.System.Web.UI.ViewStateEncryptionMode.Always
+        __ctrl.MaintainScrollPositionOnPostBack = True
+        Me.InitializeCulture()
+        Me.AddContentTemplate("ContentPlaceHolderMain", New Global.System.Web.UI.CompiledTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControlContent1)))
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf))
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Me.SetStringResourcePointer(__stringResource, 0)
+        Me.__BuildControlTree(Me)
+        Me.AddWrappedFileDependencies(__fileDependencies)
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Public Overrides Function GetTypeHashCode() As Integer
+        Return 1297325673
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCode()>
+    Public Overrides Sub ProcessRequest(ByVal context As Global.System.Web.HttpContext)
+        MyBase.ProcessRequest(context)
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,101 @@
+Imports Web.Base
+Namespace Global.ASP
+
+    <System.Runtime.CompilerServices.CompilerGlobalScope()>
+    Public Class interface_base_users_aspx
+        Inherits Global.Web.Base.Users
+        Implements System.Web.SessionState.IRequiresSessionState, System.Web.SessionState.IReadOnlySessionState
+
+        Private Shared __initialized As Boolean
+
+        Private Shared __stringResource As Object
+
+        Private Shared __fileDependencies As Object
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Sub New()
+            MyBase.New()
+            Me.AppRelativeVirtualPath = "~/Interface/Base/Users.aspx"
+            If Not interface_base_users_aspx.__initialized Then
+                interface_base_users_aspx.__stringResource = Me.ReadStringResource()
+                Dim dependencies(5) As String
+                dependencies(0) = "~/Interface/Base/Users.aspx"
+                dependencies(1) = "~/App_Themes_Code/Default/Main.master"
+                dependencies(2) = "~/Interface/Base/UserControls/SessionInformation.ascx"
+                dependencies(3) = "~/Interface/Base/UserControls/Grid/Grid.ascx"
+                dependencies(4) = "~/Interface/Base/UserControls/TabToolBar.ascx"
+                dependencies(5) = "~/Interface/Base/UserControls/Users.ascx"
+                interface_base_users_aspx.__fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+                interface_base_users_aspx.__initialized = True
+            End If
+            Me.Server.ScriptTimeout = 30000000
+        End Sub
+
+        Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
+            Get
+                Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
+            Get
+                Return CType(Me.Context.ApplicationInstance, Global.ASP.global_asax)
+            End Get
+        End Property
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlUsers1() As Global.ASP.interface_base_usercontrols_users_ascx
+            Dim __ctrl As Global.ASP.interface_base_usercontrols_users_ascx = New Global.ASP.interface_base_usercontrols_users_ascx()
+            Me.Users1 = __ctrl
+            __ctrl.InitializeAsUserControl(Me.Page)
+            __ctrl.ID = "Users1"
+            Return __ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlContent1(ByVal __ctrl As System.Web.UI.Control)
+            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    "))
+            Dim __ctrl1 As Global.ASP.interface_base_usercontrols_users_ascx = Me.__BuildControlUsers1()
+            __parser.AddParsedSubObject(__ctrl1)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf))
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As interface_base_users_aspx)
+            __ctrl.Title = ""
+            __ctrl.MasterPageFile = "~/App_Themes_Code/Default/Main.master"
+            CType(__ctrl, Global.TCAdmin.SDK.Web.UI.Page).PageId = 3
+            __ctrl.ViewStateEncryptionMode = System.Web.UI.ViewStateEncryptionMode.Always
+            __ctrl.MaintainScrollPositionOnPostBack = True
+            Me.InitializeCulture()
+            Me.AddContentTemplate("ContentPlaceHolderMain", New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControlContent1)))
+            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf))
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            Me.SetStringResourcePointer(interface_base_users_aspx.__stringResource, 0)
+            Me.__BuildControlTree(Me)
+            Me.AddWrappedFileDependencies(interface_base_users_aspx.__fileDependencies)
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Overrides Function GetTypeHashCode() As Integer
+            Return -987063068
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
+            MyBase.ProcessRequest(context)
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,142 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Web.UI
+Imports System.Web.UI.HtmlControls
+
+Namespace ASP
+    <System.Runtime.CompilerServices.CompilerGlobalScope()>
+    Public Class interface_base_usercontrols_dynamicforms_formviewer_multiselectlist_ascx
+        Inherits Global.Web.Base.MultiSelectList
+
+        Private Shared __initialized As Boolean
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Public Sub New()
+            MyBase.New()
+            Me.AppRelativeVirtualPath = "~/Interface/Base/UserControls/DynamicForms/FormViewer/MultiSelectList.ascx"
+            If Not __initialized Then
+                __initialized = True
+            End If
+        End Sub
+
+        Protected ReadOnly Property Profile As System.Web.Profile.DefaultProfile
+            Get
+                Return CType(Me.Context.Profile, System.Web.Profile.DefaultProfile)
+            End Get
+        End Property
+
+        Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Protected ReadOnly Property ApplicationInstance As global_asax
+            Get
+                Return CType(Me.Context.ApplicationInstance, global_asax)
+            End Get
+        End Property
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlCheckBoxSelected() As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim ctrl As New Global.TCAdmin.SDK.Web.UI.CheckBox()
+            Me.CheckBoxSelected = ctrl
+            ctrl.SkinID = "CheckBox"
+            ctrl.ApplyStyleSheetSkin(Me.Page)
+            ctrl.ID = "CheckBoxSelected"
+            Return ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlTDSelected() As HtmlTableCell
+            Dim cell As New HtmlTableCell("td")
+            Me.TDSelected = cell
+            CType(cell, IAttributeAccessor).SetAttribute("class", "Centered")
+            cell.ID = "TDSelected"
+            Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim parser As IParserAccessor = cell
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
+            checkBox = __BuildControlCheckBoxSelected()
+            parser.AddParsedSubObject(checkBox)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
+            Return cell
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlLabelMultiSelectList() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
+            Me.LabelMultiSelectList = ctrl
+            ctrl.SkinID = "Label"
+            ctrl.ApplyStyleSheetSkin(Me.Page)
+            ctrl.ID = "LabelMultiSelectList"
+            Return ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlTDLabel() As HtmlTableCell
+            Dim cell As New HtmlTableCell("td")
+            Me.TDLabel = cell
+            CType(cell, IAttributeAccessor).SetAttribute("class", "FieldName Top")
+            cell.ID = "TDLabel"
+            Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelMultiSelectList()
+            Dim parser As IParserAccessor = cell
+            parser.AddParsedSubObject(label)
+            cell.SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderTDLabel))
+            Return cell
+        End Function
+
+        Private Sub __RenderTDLabel(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
+            __w.Write(vbCrLf & "            <label for=""")
+            __w.Write(Me.RadListBox1.ClientID)
+            __w.Write(""">")
+            parameterContainer.Controls(0).RenderControl(__w)
+            __w.Write("</label>" & vbCrLf & "        ")
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControlRadListBox1() As Global.Telerik.Web.UI.RadListBox
+            Dim ctrl As New Global.Telerik.Web.UI.RadListBox()
+            Me.RadListBox1 = ctrl
+            ctrl.SkinID = "RadListBox"
+            ctrl.ApplyStyleSheetSkin(Me.Page)
+            ctrl.ID = "RadListBox1"
+            ctrl.CheckBoxes = True
+            Return ctrl
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_dynamicforms_formviewer_multiselectlist_ascx)
+            Dim selectedCell As HtmlTableCell = __BuildControlTDSelected()
+            Dim labelCell As HtmlTableCell
+            Dim listBox As Global.Telerik.Web.UI.RadListBox
+            Dim parser As IParserAccessor = __ctrl
+            parser.AddParsedSubObject(selectedCell)
+            labelCell = __BuildControlTDLabel()
+            parser.AddParsedSubObject(labelCell)
+            listBox = __BuildControlRadListBox1()
+            parser.AddParsedSubObject(listBox)
+            __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control1))
+        End Sub
+
+        Private Sub __Render__control1(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
+            If Me.CanDisplay Then
+                __w.Write(vbCrLf & "    <tr>" & vbCrLf & "        ")
+                If Me.EnableSelection Then
+                    parameterContainer.Controls(0).RenderControl(__w)
+                    __w.Write(vbCrLf & "        ")
+                End If
+                parameterContainer.Controls(1).RenderControl(__w)
+                __w.Write(vbCrLf & "        <td class=""FieldValue"">" & vbCrLf & "            <div class=""TCAdmin_MultiSelectContainer"">" & vbCrLf & "            ")
+                parameterContainer.Controls(2).RenderControl(__w)
+                __w.Write(vbCrLf & "            </div>" & vbCrLf & "        </td>" & vbCrLf & "    </tr>" & vbCrLf)
+            End If
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Protected Overrides Sub FrameworkInitialize()
+            MyBase.FrameworkInitialize()
+            __BuildControlTree(Me)
+        End Sub
+    End Class
+End Namespace
