@@ -1,5 +1,5 @@
 <%@ Control language="VB" AutoEventWireup="false" Inherits="Web.Base.ItemSourceEditItem" %>
-<%@ Import Namespace="SolneZa.SDK.Web" %>
+<%@ Import Namespace="TCAdmin.SDK.Web" %>
 <%@ Import Namespace="Telerik.Web.UI" %>
 <%@ Import Namespace="Web.Base" %>
 

@@ -43,8 +43,8 @@ Namespace ASP
         End Property
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelValue() As SolneZa.SDK.Web.UI.Label
-            Dim control As New SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelValue() As TCAdmin.SDK.Web.UI.Label
+            Dim control As New TCAdmin.SDK.Web.UI.Label()
             ' The field is set before anything else so code in Web.Base.ItemSourceEditItem can
             ' reach the instance through it. Every builder below follows the same pattern.
             LabelValue = control
@@ -61,8 +61,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxValue() As SolneZa.SDK.Web.UI.TextBox
-            Dim control As New SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxValue() As TCAdmin.SDK.Web.UI.TextBox
+            Dim control As New TCAdmin.SDK.Web.UI.TextBox()
             TextBoxValue = control
             control.SkinID = "TextBox"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -74,8 +74,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelDisplayText() As SolneZa.SDK.Web.UI.Label
-            Dim control As New SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelDisplayText() As TCAdmin.SDK.Web.UI.Label
+            Dim control As New TCAdmin.SDK.Web.UI.Label()
             LabelDisplayText = control
             control.SkinID = "Label"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -86,8 +86,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxDisplayText() As SolneZa.SDK.Web.UI.TextBox
-            Dim control As New SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxDisplayText() As TCAdmin.SDK.Web.UI.TextBox
+            Dim control As New TCAdmin.SDK.Web.UI.TextBox()
             TextBoxDisplayText = control
             control.SkinID = "TextBox"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -96,8 +96,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCheckBoxExclusive() As SolneZa.SDK.Web.UI.CheckBox
-            Dim control As New SolneZa.SDK.Web.UI.CheckBox()
+        Private Function __BuildControlCheckBoxExclusive() As TCAdmin.SDK.Web.UI.CheckBox
+            Dim control As New TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxExclusive = control
             control.SkinID = "CheckBox"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -108,8 +108,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCheckBoxSelected() As SolneZa.SDK.Web.UI.CheckBox
-            Dim control As New SolneZa.SDK.Web.UI.CheckBox()
+        Private Function __BuildControlCheckBoxSelected() As TCAdmin.SDK.Web.UI.CheckBox
+            Dim control As New TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxSelected = control
             control.SkinID = "CheckBox"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -119,8 +119,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlButtonApply() As SolneZa.SDK.Web.UI.Button
-            Dim control As New SolneZa.SDK.Web.UI.Button()
+        Private Function __BuildControlButtonApply() As TCAdmin.SDK.Web.UI.Button
+            Dim control As New TCAdmin.SDK.Web.UI.Button()
             ButtonApply = control
             control.SkinID = "OKButton"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -135,8 +135,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlButtonDelete() As SolneZa.SDK.Web.UI.Button
-            Dim control As New SolneZa.SDK.Web.UI.Button()
+        Private Function __BuildControlButtonDelete() As TCAdmin.SDK.Web.UI.Button
+            Dim control As New TCAdmin.SDK.Web.UI.Button()
             ButtonDelete = control
             control.SkinID = "DeleteButton"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -148,8 +148,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlButtonCancel() As SolneZa.SDK.Web.UI.Button
-            Dim control As New SolneZa.SDK.Web.UI.Button()
+        Private Function __BuildControlButtonCancel() As TCAdmin.SDK.Web.UI.Button
+            Dim control As New TCAdmin.SDK.Web.UI.Button()
             ButtonCancel = control
             control.SkinID = "CancelButton"
             control.ApplyStyleSheetSkin(Me.Page)
@@ -162,12 +162,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_dynamicforms_formbuilder_common_itemsourceedititem_ascx)
-            Dim labelValueControl As SolneZa.SDK.Web.UI.Label
-            Dim textBoxValueControl As SolneZa.SDK.Web.UI.TextBox
-            Dim labelDisplayTextControl As SolneZa.SDK.Web.UI.Label
-            Dim textBoxDisplayTextControl As SolneZa.SDK.Web.UI.TextBox
-            Dim checkBoxExclusiveControl, checkBoxSelectedControl As SolneZa.SDK.Web.UI.CheckBox
-            Dim buttonApplyControl, buttonDeleteControl, buttonCancelControl As SolneZa.SDK.Web.UI.Button
+            Dim labelValueControl As TCAdmin.SDK.Web.UI.Label
+            Dim textBoxValueControl As TCAdmin.SDK.Web.UI.TextBox
+            Dim labelDisplayTextControl As TCAdmin.SDK.Web.UI.Label
+            Dim textBoxDisplayTextControl As TCAdmin.SDK.Web.UI.TextBox
+            Dim checkBoxExclusiveControl, checkBoxSelectedControl As TCAdmin.SDK.Web.UI.CheckBox
+            Dim buttonApplyControl, buttonDeleteControl, buttonCancelControl As TCAdmin.SDK.Web.UI.Button
             Dim parser As System.Web.UI.IParserAccessor = __ctrl
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "<table class=""Table GridEditItem"" cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "    <tr>" & vbCrLf & "        <td class=""FieldName Top"">"))
             labelValueControl = __BuildControlLabelValue()

@@ -53,7 +53,7 @@ Namespace ASP
         ''' </summary>
         Protected ReadOnly Property ApplicationInstance() As global_asax
             Get
-                Return CType(Context.ApplicationInstance, Global.global_asax)
+                Return CType(Context.ApplicationInstance, Global.ASP.global_asax)
             End Get
         End Property
 

@@ -11,13 +11,13 @@ Public Class global_asax
         System.Runtime.Remoting.RemotingConfiguration.Configure(Server.MapPath("~/Web.config"), True)
 
         SyncLock Application
-            Dim t As Type = Type.GetType("SolneZa.SDK.Security.Encryption, SolneZa.SDK")
+            Dim t As Type = Type.GetType("TCAdmin.SDK.Security.Encryption, TCAdmin.SDK")
             t.InvokeMember("EncryptString128Bit", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public, Nothing, Nothing, New Object() {System.Guid.NewGuid().ToString})
 
-            t = Type.GetType("SolneZa.SDK.Utility, SolneZa.SDK")
+            t = Type.GetType("TCAdmin.SDK.Utility, TCAdmin.SDK")
             Dim isDebug As Boolean = t.InvokeMember("IsDebugEnabled", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public, Nothing, Nothing, Nothing)
             If isDebug AndAlso Environment.OSVersion.Platform = PlatformID.Win32NT Then
-                Dim t2 As Type = Type.GetType("SolneZa.SDK.CpuMonitor, SolneZa.SDK")
+                Dim t2 As Type = Type.GetType("TCAdmin.SDK.CpuMonitor, TCAdmin.SDK")
                 t2.InvokeMember("StartWebInstance", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public, Nothing, Nothing, Nothing)
             End If
         End SyncLock
@@ -27,7 +27,7 @@ Public Class global_asax
         ' Fires when the application is ended
 
         If Not Application("__CpuMonitor") Is Nothing Then
-            Dim t As Type = Type.GetType("SolneZa.SDK.CpuMonitor, SolneZa.SDK")
+            Dim t As Type = Type.GetType("TCAdmin.SDK.CpuMonitor, TCAdmin.SDK")
             t.InvokeMember("Stop", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Public, Nothing, Application("__CpuMonitor"), Nothing)
             Application("__CpuMonitor") = Nothing
             Application.Remove("__CpuMonitor")
@@ -44,11 +44,11 @@ Public Class global_asax
 
         Try
             If Not Application("__CpuMonitor") Is Nothing Then
-                Dim t As Type = Type.GetType("SolneZa.SDK.CpuMonitor, SolneZa.SDK")
+                Dim t As Type = Type.GetType("TCAdmin.SDK.CpuMonitor, TCAdmin.SDK")
                 Dim usage As Double = t.InvokeMember("LastCpuUsage", Reflection.BindingFlags.GetProperty, Nothing, Application("__CpuMonitor"), Nothing)
 
-                Dim logMgr As Type = Type.GetType("SolneZa.SDK.LogManager, SolneZa.SDK")
-                Dim logtypes As Type = Type.GetType("SolneZa.Interfaces.Logging.LogType, SolneZa.Interfaces")
+                Dim logMgr As Type = Type.GetType("TCAdmin.SDK.LogManager, TCAdmin.SDK")
+                Dim logtypes As Type = Type.GetType("TCAdmin.Interfaces.Logging.LogType, TCAdmin.Interfaces")
 
                 Dim url As String = Request.RawUrl
                 Dim formData As String = String.Empty
@@ -142,11 +142,11 @@ Public Class global_asax
 
         Try
             If Not Application("__CpuMonitor") Is Nothing Then
-                Dim t As Type = Type.GetType("SolneZa.SDK.CpuMonitor, SolneZa.SDK")
+                Dim t As Type = Type.GetType("TCAdmin.SDK.CpuMonitor, TCAdmin.SDK")
                 Dim usage As Double = t.InvokeMember("LastCpuUsage", Reflection.BindingFlags.GetProperty, Nothing, Application("__CpuMonitor"), Nothing)
 
-                Dim logMgr As Type = Type.GetType("SolneZa.SDK.LogManager, SolneZa.SDK")
-                Dim logtypes As Type = Type.GetType("SolneZa.Interfaces.Logging.LogType, SolneZa.Interfaces")
+                Dim logMgr As Type = Type.GetType("TCAdmin.SDK.LogManager, TCAdmin.SDK")
+                Dim logtypes As Type = Type.GetType("TCAdmin.Interfaces.Logging.LogType, TCAdmin.Interfaces")
 
                 Dim url As String = Request.RawUrl
                 Dim formData As String = String.Empty
@@ -209,7 +209,7 @@ Public Class global_asax
     End Sub
 
     Private Sub RegisterUnhandledExceptionHandler()
-        Dim mngr As Type = Type.GetType("SolneZa.SDK.UnhandledExceptionManager, SolneZa.SDK")
+        Dim mngr As Type = Type.GetType("TCAdmin.SDK.UnhandledExceptionManager, TCAdmin.SDK")
         mngr.InvokeMember("Register", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public, Nothing, Nothing, Nothing)
     End Sub
 

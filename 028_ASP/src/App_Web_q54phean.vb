@@ -70,11 +70,11 @@ Namespace ASP
         '''<remarks>
         '''Auto-generated property.
         '''</remarks>
-        Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+        Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
             Get
                 ' Throws InvalidCastException if the running application object is not
                 ' global_asax.
-                Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+                Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
             End Get
         End Property
         
@@ -206,9 +206,9 @@ Namespace ASP
         '''<remarks>
         '''Auto-generated property.
         '''</remarks>
-        Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+        Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
             Get
-                Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+                Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
             End Get
         End Property
         
@@ -534,9 +534,9 @@ Namespace ASP
         '''<remarks>
         '''Auto-generated property.
         '''</remarks>
-        Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+        Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
             Get
-                Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+                Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
             End Get
         End Property
         
@@ -615,9 +615,9 @@ Namespace ASP
         '''<remarks>
         '''Auto-generated property.
         '''</remarks>
-        Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+        Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
             Get
-                Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+                Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
             End Get
         End Property
         

@@ -49,9 +49,9 @@ Public Class interface_geotracking_livetracking_aspx
     '''<remarks>
     '''Auto-generated property.
     '''</remarks>
-    Protected Shadows ReadOnly Property ApplicationInstance() As Global.global_asax
+    Protected Shadows ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
         Get
-            Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+            Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
         End Get
     End Property
 

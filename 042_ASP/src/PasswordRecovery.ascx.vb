@@ -1,7 +1,7 @@
 Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class interface_base_usercontrols_passwordrecovery_ascx
-        Inherits Web.Base.PasswordRecovery
+        Inherits Web.Base.PasswordRecovery1
 
         ''' <summary>
         ''' The string resource is read by the first instance and then shared by all later ones. The

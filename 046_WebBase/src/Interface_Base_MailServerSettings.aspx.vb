@@ -81,10 +81,10 @@ Public Class interface_base_mailserversettings_aspx
     '''<remarks>
     '''Auto-generated property.
     '''</remarks>
-    Protected Shadows ReadOnly Property ApplicationInstance() As Global.global_asax
+    Protected Shadows ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
         Get
             ' The cast fails if the running application object is not of type global_asax.
-            Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+            Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
         End Get
     End Property
 

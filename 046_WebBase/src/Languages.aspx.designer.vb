@@ -24,9 +24,9 @@ Partial Public Class interface_base_languages_aspx
     '''<remarks>
     '''Auto-generated property.
     '''</remarks>
-    Protected Shadows ReadOnly Property ApplicationInstance() As Global.global_asax
+    Protected Shadows ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
         Get
-            Return CType(MyBase.ApplicationInstance, Global.global_asax)
+            Return CType(MyBase.ApplicationInstance, Global.ASP.global_asax)
         End Get
     End Property
 End Class

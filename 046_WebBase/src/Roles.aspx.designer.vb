@@ -21,9 +21,9 @@ Partial Public Class interface_base_roles_aspx
     '''<remarks>
     '''Auto-generated property.
     '''</remarks>
-    Protected ReadOnly Property ApplicationInstance() As Global.global_asax
+    Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
         Get
-            Return CType(Global.System.Web.HttpContext.Current.ApplicationInstance, Global.global_asax)
+            Return CType(Global.System.Web.HttpContext.Current.ApplicationInstance, Global.ASP.global_asax)
         End Get
     End Property
 End Class

@@ -97,8 +97,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelCurrentPassword() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelCurrentPassword() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelCurrentPassword = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -109,8 +109,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxCurrentPassword() As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxCurrentPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             Me.TextBoxCurrentPassword = __ctrl
             __ctrl.SkinID = "TextBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -121,8 +121,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlRequiredFieldValidatorCurrentPassword() As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator = New Global.SolneZa.SDK.Web.UI.RequiredFieldValidator()
+        Private Function __BuildControlRequiredFieldValidatorCurrentPassword() As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator = New Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator()
             Me.RequiredFieldValidatorCurrentPassword = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "RequiredFieldValidatorCurrentPassword"
@@ -135,8 +135,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelNewPassword() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelNewPassword() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelNewPassword = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -147,8 +147,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxNewPassword() As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxNewPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             Me.TextBoxNewPassword = __ctrl
             __ctrl.SkinID = "TextBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -159,8 +159,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlRequiredFieldValidatorNewPassword() As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator = New Global.SolneZa.SDK.Web.UI.RequiredFieldValidator()
+        Private Function __BuildControlRequiredFieldValidatorNewPassword() As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator = New Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator()
             Me.RequiredFieldValidatorNewPassword = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "RequiredFieldValidatorNewPassword"
@@ -173,8 +173,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelVerifyPassword() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelVerifyPassword() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelVerifyPassword = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -185,8 +185,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxVerifyPassword() As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxVerifyPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             Me.TextBoxVerifyPassword = __ctrl
             __ctrl.SkinID = "TextBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -197,8 +197,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlRequiredFieldValidatorVerifyPassword() As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator = New Global.SolneZa.SDK.Web.UI.RequiredFieldValidator()
+        Private Function __BuildControlRequiredFieldValidatorVerifyPassword() As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator = New Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator()
             Me.RequiredFieldValidatorVerifyPassword = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "RequiredFieldValidatorVerifyPassword"
@@ -211,8 +211,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCompareValidatorVerifyPassword() As Global.SolneZa.SDK.Web.UI.CompareValidator
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.CompareValidator = New Global.SolneZa.SDK.Web.UI.CompareValidator()
+        Private Function __BuildControlCompareValidatorVerifyPassword() As Global.TCAdmin.SDK.Web.UI.CompareValidator
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.CompareValidator = New Global.TCAdmin.SDK.Web.UI.CompareValidator()
             Me.CompareValidatorVerifyPassword = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "CompareValidatorVerifyPassword"
@@ -227,21 +227,21 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlPanelChangePassword() As Global.SolneZa.SDK.Web.UI.Panel
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Panel = New Global.SolneZa.SDK.Web.UI.Panel()
+        Private Function __BuildControlPanelChangePassword() As Global.TCAdmin.SDK.Web.UI.Panel
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
             Me.PanelChangePassword = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "PanelChangePassword"
-            Dim labelCurrentPasswordControl As Global.SolneZa.SDK.Web.UI.Label
-            Dim compareValidatorVerifyPasswordControl As Global.SolneZa.SDK.Web.UI.CompareValidator
-            Dim textBoxCurrentPasswordControl As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim validatorCurrentPasswordControl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-            Dim labelNewPasswordControl As Global.SolneZa.SDK.Web.UI.Label
-            Dim textBoxNewPasswordControl As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim validatorNewPasswordControl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-            Dim labelVerifyPasswordControl As Global.SolneZa.SDK.Web.UI.Label
-            Dim textBoxVerifyPasswordControl As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim validatorVerifyPasswordControl As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
+            Dim labelCurrentPasswordControl As Global.TCAdmin.SDK.Web.UI.Label
+            Dim compareValidatorVerifyPasswordControl As Global.TCAdmin.SDK.Web.UI.CompareValidator
+            Dim textBoxCurrentPasswordControl As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim validatorCurrentPasswordControl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+            Dim labelNewPasswordControl As Global.TCAdmin.SDK.Web.UI.Label
+            Dim textBoxNewPasswordControl As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim validatorNewPasswordControl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+            Dim labelVerifyPasswordControl As Global.TCAdmin.SDK.Web.UI.Label
+            Dim textBoxVerifyPasswordControl As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim validatorVerifyPasswordControl As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2177, 311, True))
             labelCurrentPasswordControl = Me.__BuildControlLabelCurrentPassword()
@@ -286,7 +286,7 @@ Namespace ASP
             __ctrl.ID = "PageViewChangePasswordInformation"
             __ctrl.Selected = True
             Dim tabToolBarControl As interface_base_usercontrols_tabtoolbar_ascx
-            Dim panelControl As Global.SolneZa.SDK.Web.UI.Panel
+            Dim panelControl As Global.TCAdmin.SDK.Web.UI.Panel
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
             tabToolBarControl = Me.__BuildControlTabToolBar1()
@@ -308,8 +308,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCheckBoxEnableTwoStep() As Global.SolneZa.SDK.Web.UI.CheckBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.CheckBox = New Global.SolneZa.SDK.Web.UI.CheckBox()
+        Private Function __BuildControlCheckBoxEnableTwoStep() As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
             Me.CheckBoxEnableTwoStep = __ctrl
             __ctrl.SkinID = "CheckBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -320,8 +320,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCheckBoxEnableTwoStepFtp() As Global.SolneZa.SDK.Web.UI.CheckBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.CheckBox = New Global.SolneZa.SDK.Web.UI.CheckBox()
+        Private Function __BuildControlCheckBoxEnableTwoStepFtp() As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
             Me.CheckBoxEnableTwoStepFtp = __ctrl
             __ctrl.SkinID = "CheckBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -331,8 +331,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlCheckBoxTwoStepFtpSkipIfKnown() As Global.SolneZa.SDK.Web.UI.CheckBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.CheckBox = New Global.SolneZa.SDK.Web.UI.CheckBox()
+        Private Function __BuildControlCheckBoxTwoStepFtpSkipIfKnown() As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
             Me.CheckBoxTwoStepFtpSkipIfKnown = __ctrl
             __ctrl.SkinID = "CheckBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -343,8 +343,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelTwoStepFtpHelp() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelTwoStepFtpHelp() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelTwoStepFtpHelp = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.EnableViewState = False
@@ -355,8 +355,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelKey() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelKey() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelKey = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -367,8 +367,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelKeyDisplay() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelKeyDisplay() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelKeyDisplay = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -378,8 +378,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlImageBarcode() As Global.SolneZa.SDK.Web.UI.Image
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Image = New Global.SolneZa.SDK.Web.UI.Image()
+        Private Function __BuildControlImageBarcode() As Global.TCAdmin.SDK.Web.UI.Image
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Image = New Global.TCAdmin.SDK.Web.UI.Image()
             Me.ImageBarcode = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "ImageBarcode"
@@ -387,8 +387,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelVerificationKeyHelp() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelVerificationKeyHelp() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelVerificationKeyHelp = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.EnableViewState = False
@@ -399,8 +399,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlLabelVerifyToken() As Global.SolneZa.SDK.Web.UI.Label
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+        Private Function __BuildControlLabelVerifyToken() As Global.TCAdmin.SDK.Web.UI.Label
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             Me.LabelVerifyToken = __ctrl
             __ctrl.SkinID = "Label"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -411,8 +411,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTextBoxVerifyToken() As Global.SolneZa.SDK.Web.UI.TextBox
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+        Private Function __BuildControlTextBoxVerifyToken() As Global.TCAdmin.SDK.Web.UI.TextBox
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             Me.TextBoxVerifyToken = __ctrl
             __ctrl.SkinID = "TextBox"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -422,15 +422,15 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlPlaceHolderAuthenticationKey() As Global.SolneZa.SDK.Web.UI.PlaceHolder
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.PlaceHolder = New Global.SolneZa.SDK.Web.UI.PlaceHolder()
+        Private Function __BuildControlPlaceHolderAuthenticationKey() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.PlaceHolder = New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
             Me.PlaceHolderAuthenticationKey = __ctrl
             __ctrl.ID = "PlaceHolderAuthenticationKey"
-            Dim checkBoxEnableTwoStepFtpControl, checkBoxSkipIfKnownControl As Global.SolneZa.SDK.Web.UI.CheckBox
-            Dim labelFtpHelpControl, labelKeyControl, labelKeyDisplayControl As Global.SolneZa.SDK.Web.UI.Label
-            Dim imageBarcodeControl As Global.SolneZa.SDK.Web.UI.Image
-            Dim labelKeyHelpControl, labelVerifyTokenControl As Global.SolneZa.SDK.Web.UI.Label
-            Dim textBoxVerifyTokenControl As Global.SolneZa.SDK.Web.UI.TextBox
+            Dim checkBoxEnableTwoStepFtpControl, checkBoxSkipIfKnownControl As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim labelFtpHelpControl, labelKeyControl, labelKeyDisplayControl As Global.TCAdmin.SDK.Web.UI.Label
+            Dim imageBarcodeControl As Global.TCAdmin.SDK.Web.UI.Image
+            Dim labelKeyHelpControl, labelVerifyTokenControl As Global.TCAdmin.SDK.Web.UI.Label
+            Dim textBoxVerifyTokenControl As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                <tr>" & vbCrLf & "                    <td class=""FieldName"">" & vbCrLf & "                    </td>" & vbCrLf & "                    <td class=""FieldValue"">" & vbCrLf & "                        "))
             checkBoxEnableTwoStepFtpControl = Me.__BuildControlCheckBoxEnableTwoStepFtp()
@@ -464,13 +464,13 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlPanelTwoStep() As Global.SolneZa.SDK.Web.UI.Panel
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Panel = New Global.SolneZa.SDK.Web.UI.Panel()
+        Private Function __BuildControlPanelTwoStep() As Global.TCAdmin.SDK.Web.UI.Panel
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
             Me.PanelTwoStep = __ctrl
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "PanelTwoStep"
-            Dim checkBoxControl As Global.SolneZa.SDK.Web.UI.CheckBox
-            Dim placeHolderControl As Global.SolneZa.SDK.Web.UI.PlaceHolder
+            Dim checkBoxControl As Global.TCAdmin.SDK.Web.UI.CheckBox
+            Dim placeHolderControl As Global.TCAdmin.SDK.Web.UI.PlaceHolder
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(3009, 383, True))
             checkBoxControl = Me.__BuildControlCheckBoxEnableTwoStep()
@@ -490,7 +490,7 @@ Namespace ASP
             __ctrl.ApplyStyleSheetSkin(Me.Page)
             __ctrl.ID = "PageViewChangeTwoStepVerification"
             Dim tabToolBarControl As interface_base_usercontrols_tabtoolbar_ascx
-            Dim panelControl As Global.SolneZa.SDK.Web.UI.Panel
+            Dim panelControl As Global.TCAdmin.SDK.Web.UI.Panel
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
             tabToolBarControl = Me.__BuildControlTabToolBar2()
@@ -523,8 +523,8 @@ Namespace ASP
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlPanelContainer() As Global.SolneZa.SDK.Web.UI.Panel
-            Dim __ctrl As Global.SolneZa.SDK.Web.UI.Panel = New Global.SolneZa.SDK.Web.UI.Panel()
+        Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
+            Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
             Me.PanelContainer = __ctrl
             __ctrl.SkinID = "Panel"
             __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -545,7 +545,7 @@ Namespace ASP
 
         <Global.System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_changepassword_ascx)
-            Dim panelContainerControl As Global.SolneZa.SDK.Web.UI.Panel = Me.__BuildControlPanelContainer()
+            Dim panelContainerControl As Global.TCAdmin.SDK.Web.UI.Panel = Me.__BuildControlPanelContainer()
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(panelContainerControl)
         End Sub

@@ -52,8 +52,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Property
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelStepInfo() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelStepInfo() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelStepInfo = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "LabelStepInfo"
@@ -62,8 +62,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelV1DBMS() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelV1DBMS() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelV1DBMS = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -98,8 +98,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlDropDownListV1DBMS() As Global.SolneZa.SDK.Web.UI.DropDownList
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.DropDownList = New Global.SolneZa.SDK.Web.UI.DropDownList()
+    Private Function __BuildControlDropDownListV1DBMS() As Global.TCAdmin.SDK.Web.UI.DropDownList
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.DropDownList = New Global.TCAdmin.SDK.Web.UI.DropDownList()
         Me.DropDownListV1DBMS = __ctrl
         __ctrl.SkinID = "DropDownList"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -110,8 +110,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelV1DatabaseFile() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelV1DatabaseFile() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelV1DatabaseFile = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -125,15 +125,15 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     Private Function __BuildControl__control6() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label = Me.__BuildControlLabelV1DatabaseFile()
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label = Me.__BuildControlLabelV1DatabaseFile()
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxV1DatabaseFile() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxV1DatabaseFile() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         Me.TextBoxV1DatabaseFile = __ctrl
         __ctrl.SkinID = "TextBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -145,7 +145,7 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     Private Function __BuildControl__control7() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.TextBox = Me.__BuildControlTextBoxV1DatabaseFile()
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.TextBox = Me.__BuildControlTextBoxV1DatabaseFile()
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Return __ctrl
@@ -176,8 +176,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabel64bit() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabel64bit() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.Label64bit = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "Label64bit"
@@ -192,7 +192,7 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     Private Function __BuildControl__control10() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label = Me.__BuildControlLabel64bit()
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label = Me.__BuildControlLabel64bit()
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Return __ctrl
@@ -216,8 +216,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelMySqlServer() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelMySqlServer() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelMySqlServer = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -228,8 +228,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxMySqlServer() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxMySqlServer() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         Me.TextBoxMySqlServer = __ctrl
         __ctrl.SkinID = "TextBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -239,8 +239,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelMySqlUser() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelMySqlUser() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelMySqlUser = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -251,8 +251,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxMySqlUser() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxMySqlUser() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         Me.TextBoxMySqlUser = __ctrl
         __ctrl.SkinID = "TextBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -262,8 +262,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelMySqlPassword() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelMySqlPassword() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelMySqlPassword = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -274,8 +274,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxMySqlPassword() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxMySqlPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         Me.TextBoxMySqlPassword = __ctrl
         __ctrl.SkinID = "TextBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -286,8 +286,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelMySqlDatabase() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelMySqlDatabase() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelMySqlDatabase = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -298,8 +298,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxMySqlDatabase() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.TextBox = New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxMySqlDatabase() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         Me.TextBoxMySqlDatabase = __ctrl
         __ctrl.SkinID = "TextBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -309,19 +309,19 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPlaceHolderMySqlInfo() As Global.SolneZa.SDK.Web.UI.PlaceHolder
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.PlaceHolder = New Global.SolneZa.SDK.Web.UI.PlaceHolder()
+    Private Function __BuildControlPlaceHolderMySqlInfo() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.PlaceHolder = New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
         Me.PlaceHolderMySqlInfo = __ctrl
         __ctrl.ID = "PlaceHolderMySqlInfo"
         __ctrl.Visible = False
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl2 As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl3 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl4 As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl5 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl6 As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim __ctrl7 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl8 As Global.SolneZa.SDK.Web.UI.TextBox
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl2 As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl3 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl4 As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl5 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl6 As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim __ctrl7 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl8 As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            <tr>" & vbCrLf & "                <td class=""FieldName"">" & vbCrLf & "                    "))
         __ctrl1 = Me.__BuildControlLabelMySqlServer()
@@ -352,14 +352,14 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPlaceHolder1() As Global.SolneZa.SDK.Web.UI.PlaceHolder
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.PlaceHolder = New Global.SolneZa.SDK.Web.UI.PlaceHolder()
+    Private Function __BuildControlPlaceHolder1() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.PlaceHolder = New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
         Me.PlaceHolder1 = __ctrl
         __ctrl.ID = "PlaceHolder1"
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl2 As Global.SolneZa.SDK.Web.UI.DropDownList
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl2 As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim __ctrl3, __ctrl4 As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim __ctrl5 As Global.SolneZa.SDK.Web.UI.PlaceHolder
+        Dim __ctrl5 As Global.TCAdmin.SDK.Web.UI.PlaceHolder
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            <tr>" & vbCrLf & "                <td class=""FieldName"">"))
         __ctrl1 = Me.__BuildControlLabelV1DBMS()
@@ -378,8 +378,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelV2Server() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelV2Server() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelV2Server = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -390,8 +390,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlDropDownListV2Server() As Global.SolneZa.SDK.Web.UI.DropDownList
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.DropDownList = New Global.SolneZa.SDK.Web.UI.DropDownList()
+    Private Function __BuildControlDropDownListV2Server() As Global.TCAdmin.SDK.Web.UI.DropDownList
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.DropDownList = New Global.TCAdmin.SDK.Web.UI.DropDownList()
         Me.DropDownListV2Server = __ctrl
         __ctrl.SkinID = "DropDownList"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -402,8 +402,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlLabelV1Server() As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Label = New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelV1Server() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         Me.LabelV1Server = __ctrl
         __ctrl.SkinID = "Label"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -414,8 +414,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlDropDownListV1Server() As Global.SolneZa.SDK.Web.UI.DropDownList
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.DropDownList = New Global.SolneZa.SDK.Web.UI.DropDownList()
+    Private Function __BuildControlDropDownListV1Server() As Global.TCAdmin.SDK.Web.UI.DropDownList
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.DropDownList = New Global.TCAdmin.SDK.Web.UI.DropDownList()
         Me.DropDownListV1Server = __ctrl
         __ctrl.SkinID = "DropDownList"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -426,15 +426,15 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPlaceHolder2() As Global.SolneZa.SDK.Web.UI.PlaceHolder
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.PlaceHolder = New Global.SolneZa.SDK.Web.UI.PlaceHolder()
+    Private Function __BuildControlPlaceHolder2() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.PlaceHolder = New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
         Me.PlaceHolder2 = __ctrl
         __ctrl.ID = "PlaceHolder2"
         __ctrl.Visible = False
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl2 As Global.SolneZa.SDK.Web.UI.DropDownList
-        Dim __ctrl3 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl4 As Global.SolneZa.SDK.Web.UI.DropDownList
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl2 As Global.TCAdmin.SDK.Web.UI.DropDownList
+        Dim __ctrl3 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl4 As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            <tr>" & vbCrLf & "                <td class=""FieldName"">"))
         __ctrl1 = Me.__BuildControlLabelV2Server()
@@ -453,8 +453,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlCheckBoxDeleteFromV1() As Global.SolneZa.SDK.Web.UI.CheckBox
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.CheckBox = New Global.SolneZa.SDK.Web.UI.CheckBox()
+    Private Function __BuildControlCheckBoxDeleteFromV1() As Global.TCAdmin.SDK.Web.UI.CheckBox
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         Me.CheckBoxDeleteFromV1 = __ctrl
         __ctrl.SkinID = "CheckBox"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -612,8 +612,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlGridV1Services() As Global.SolneZa.SDK.Web.UI.RadGrid
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.RadGrid = New Global.SolneZa.SDK.Web.UI.RadGrid()
+    Private Function __BuildControlGridV1Services() As Global.TCAdmin.SDK.Web.UI.RadGrid
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.RadGrid = New Global.TCAdmin.SDK.Web.UI.RadGrid()
         Me.GridV1Services = __ctrl
         __ctrl.SkinID = "SimpleGrid"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -628,22 +628,22 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlHiddenFieldUnselectable() As Global.SolneZa.SDK.Web.UI.HiddenField
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.HiddenField = New Global.SolneZa.SDK.Web.UI.HiddenField()
+    Private Function __BuildControlHiddenFieldUnselectable() As Global.TCAdmin.SDK.Web.UI.HiddenField
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.HiddenField = New Global.TCAdmin.SDK.Web.UI.HiddenField()
         Me.HiddenFieldUnselectable = __ctrl
         __ctrl.ID = "HiddenFieldUnselectable"
         Return __ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPlaceHolder3() As Global.SolneZa.SDK.Web.UI.PlaceHolder
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.PlaceHolder = New Global.SolneZa.SDK.Web.UI.PlaceHolder()
+    Private Function __BuildControlPlaceHolder3() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.PlaceHolder = New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
         Me.PlaceHolder3 = __ctrl
         __ctrl.ID = "PlaceHolder3"
         __ctrl.Visible = False
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.CheckBox
-        Dim __ctrl2 As Global.SolneZa.SDK.Web.UI.RadGrid
-        Dim __ctrl3 As Global.SolneZa.SDK.Web.UI.HiddenField
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.CheckBox
+        Dim __ctrl2 As Global.TCAdmin.SDK.Web.UI.RadGrid
+        Dim __ctrl3 As Global.TCAdmin.SDK.Web.UI.HiddenField
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            <tr>" & vbCrLf & "                <td colspan=""2"">" & vbCrLf & "                    <table>" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td class=""FieldName""></td>" & vbCrLf & "                        <td class=""FieldValue"">"))
         __ctrl1 = Me.__BuildControlCheckBoxDeleteFromV1()
@@ -658,8 +658,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlMessage1() As Global.SolneZa.SDK.Web.UI.Message
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Message = New Global.SolneZa.SDK.Web.UI.Message()
+    Private Function __BuildControlMessage1() As Global.TCAdmin.SDK.Web.UI.Message
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Message = New Global.TCAdmin.SDK.Web.UI.Message()
         Me.Message1 = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "Message1"
@@ -668,8 +668,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlButtonBack() As Global.SolneZa.SDK.Web.UI.Button
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Button = New Global.SolneZa.SDK.Web.UI.Button()
+    Private Function __BuildControlButtonBack() As Global.TCAdmin.SDK.Web.UI.Button
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Button = New Global.TCAdmin.SDK.Web.UI.Button()
         Me.ButtonBack = __ctrl
         __ctrl.SkinID = "NormalButton"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -680,8 +680,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlButtonNext() As Global.SolneZa.SDK.Web.UI.Button
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Button = New Global.SolneZa.SDK.Web.UI.Button()
+    Private Function __BuildControlButtonNext() As Global.TCAdmin.SDK.Web.UI.Button
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Button = New Global.TCAdmin.SDK.Web.UI.Button()
         Me.ButtonNext = __ctrl
         __ctrl.SkinID = "NormalButton"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -692,8 +692,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlButtonImport() As Global.SolneZa.SDK.Web.UI.Button
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Button = New Global.SolneZa.SDK.Web.UI.Button()
+    Private Function __BuildControlButtonImport() As Global.TCAdmin.SDK.Web.UI.Button
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Button = New Global.TCAdmin.SDK.Web.UI.Button()
         Me.ButtonImport = __ctrl
         __ctrl.SkinID = "SaveButton"
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -704,14 +704,14 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPanelButtons() As Global.SolneZa.SDK.Web.UI.Panel
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Panel = New Global.SolneZa.SDK.Web.UI.Panel()
+    Private Function __BuildControlPanelButtons() As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
         Me.PanelButtons = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "PanelButtons"
         __ctrl.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Center
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Message
-        Dim __ctrl2, __ctrl3, __ctrl4 As Global.SolneZa.SDK.Web.UI.Button
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Message
+        Dim __ctrl2, __ctrl3, __ctrl4 As Global.TCAdmin.SDK.Web.UI.Button
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <p>"))
         __ctrl1 = Me.__BuildControlMessage1()
@@ -730,14 +730,14 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlPanelConfiguration() As Global.SolneZa.SDK.Web.UI.Panel
-        Dim __ctrl As Global.SolneZa.SDK.Web.UI.Panel = New Global.SolneZa.SDK.Web.UI.Panel()
+    Private Function __BuildControlPanelConfiguration() As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim __ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
         Me.PanelConfiguration = __ctrl
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "PanelConfiguration"
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Label
-        Dim __ctrl2, __ctrl3, __ctrl4 As Global.SolneZa.SDK.Web.UI.PlaceHolder
-        Dim __ctrl5 As Global.SolneZa.SDK.Web.UI.Panel
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Label
+        Dim __ctrl2, __ctrl3, __ctrl4 As Global.TCAdmin.SDK.Web.UI.PlaceHolder
+        Dim __ctrl5 As Global.TCAdmin.SDK.Web.UI.Panel
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(13396, 271, True))
         __ctrl1 = Me.__BuildControlLabelStepInfo()
@@ -775,7 +775,7 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As interface_gamehosting_usercontrols_importv1services_ascx)
-        Dim __ctrl1 As Global.SolneZa.SDK.Web.UI.Panel = Me.__BuildControlPanelConfiguration()
+        Dim __ctrl1 As Global.TCAdmin.SDK.Web.UI.Panel = Me.__BuildControlPanelConfiguration()
         Dim __ctrl2 As Global.Telerik.Web.UI.RadScriptBlock
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)

@@ -70,9 +70,9 @@ Public Class interface_base_usercontrols_home_ascx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControlPanelContainer() As Global.SolneZa.SDK.Web.UI.Panel
-        Dim result As Global.SolneZa.SDK.Web.UI.Panel
-        Dim control As New Global.SolneZa.SDK.Web.UI.Panel()
+    Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim result As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim control As New Global.TCAdmin.SDK.Web.UI.Panel()
         PanelContainer = control
         control.SkinID = "Panel"
         control.ApplyStyleSheetSkin(Me.Page)
@@ -90,7 +90,7 @@ Public Class interface_base_usercontrols_home_ascx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_home_ascx)
-        Dim panel As Global.SolneZa.SDK.Web.UI.Panel = __BuildControlPanelContainer()
+        Dim panel As Global.TCAdmin.SDK.Web.UI.Panel = __BuildControlPanelContainer()
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
         parser.AddParsedSubObject(panel)
     End Sub

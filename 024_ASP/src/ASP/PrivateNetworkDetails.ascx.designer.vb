@@ -97,9 +97,9 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControlLabelName() As Global.SolneZa.SDK.Web.UI.Label
-        Dim result As Global.SolneZa.SDK.Web.UI.Label
-        Dim control As New Global.SolneZa.SDK.Web.UI.Label()
+    Private Function __BuildControlLabelName() As Global.TCAdmin.SDK.Web.UI.Label
+        Dim result As Global.TCAdmin.SDK.Web.UI.Label
+        Dim control As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelName = control
         control.SkinID = "Label"
         control.ApplyStyleSheetSkin(Me.Page)
@@ -111,9 +111,9 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControlTextBoxName() As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim result As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim control As New Global.SolneZa.SDK.Web.UI.TextBox()
+    Private Function __BuildControlTextBoxName() As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim control As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxName = control
         control.SkinID = "TextBox"
         control.ApplyStyleSheetSkin(Me.Page)
@@ -124,9 +124,9 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControlRequiredFieldValidatorName() As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-        Dim result As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
-        Dim control As New Global.SolneZa.SDK.Web.UI.RequiredFieldValidator()
+    Private Function __BuildControlRequiredFieldValidatorName() As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+        Dim result As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
+        Dim control As New Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator()
         RequiredFieldValidatorName = control
         control.ApplyStyleSheetSkin(Me.Page)
         control.ID = "RequiredFieldValidatorName"
@@ -159,9 +159,9 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         control.ApplyStyleSheetSkin(Me.Page)
         control.ID = "PageViewPrivateNetworkInformation"
         control.Selected = True
-        Dim nameLabel As Global.SolneZa.SDK.Web.UI.Label
-        Dim nameTextBox As Global.SolneZa.SDK.Web.UI.TextBox
-        Dim nameValidator As Global.SolneZa.SDK.Web.UI.RequiredFieldValidator
+        Dim nameLabel As Global.TCAdmin.SDK.Web.UI.Label
+        Dim nameTextBox As Global.TCAdmin.SDK.Web.UI.TextBox
+        Dim nameValidator As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
         Dim recordInformation As interface_base_usercontrols_recordinformation_ascx
         Dim parser As System.Web.UI.IParserAccessor = control
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(285, 311, True))
@@ -201,9 +201,9 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
     End Function
 
     <DebuggerNonUserCode()>
-    Private Function __BuildControlPanelContainer() As Global.SolneZa.SDK.Web.UI.Panel
-        Dim result As Global.SolneZa.SDK.Web.UI.Panel
-        Dim control As New Global.SolneZa.SDK.Web.UI.Panel()
+    Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim result As Global.TCAdmin.SDK.Web.UI.Panel
+        Dim control As New Global.TCAdmin.SDK.Web.UI.Panel()
         PanelContainer = control
         control.SkinID = "Panel"
         control.ApplyStyleSheetSkin(Me.Page)
@@ -230,7 +230,7 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
     <DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As interface_base_usercontrols_privatenetworkdetails_ascx)
         Dim ajaxManager As Global.Telerik.Web.UI.RadAjaxManagerProxy = __BuildControlRadAjaxManager1()
-        Dim panel As Global.SolneZa.SDK.Web.UI.Panel
+        Dim panel As Global.TCAdmin.SDK.Web.UI.Panel
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
         parser.AddParsedSubObject(ajaxManager)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf))

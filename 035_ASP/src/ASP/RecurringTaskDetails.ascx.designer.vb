@@ -42,9 +42,9 @@ Public Class interface_taskscheduler_usercontrols_recurringtaskdetails_ascx
     '''<summary>
     '''ApplicationInstance property.
     '''</summary>
-    Protected Shadows ReadOnly Property ApplicationInstance() As Global.global_asax
+    Protected Shadows ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
         Get
-            Return CType(Me.Context.ApplicationInstance,Global.global_asax)
+            Return CType(Me.Context.ApplicationInstance,Global.ASP.global_asax)
         End Get
     End Property
 

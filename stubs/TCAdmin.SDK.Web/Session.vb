@@ -1,0 +1,71 @@
+' Stand-in for the SDK's web session (TCAdmin.SDK.Web.Session): the signed-in user, kept by id in the
+' ASP.NET session, and sign-in, cookie sign-in and sign-out. The remember-me cookie holds the user
+' id and a random token whose hash is kept with the user, never the password.
+Imports System.Web
+Imports TCAdmin.SDK.Objects
+
+Namespace TCAdmin.SDK.Web
+    Public Class Session
+        Public Const RememberMeCookieName As String = "__RememberMe"
+        Public Const HomeUrl As String = "~/Interface/Base/Home.aspx"
+        Private Const UserKey As String = "__CurrentUserId"
+
+        ''' <summary>The signed-in user, or Nothing (also when that user was deleted meanwhile).</summary>
+        Public Shared Function GetCurrentUser() As User
+            Dim context As HttpContext = HttpContext.Current
+            If context Is Nothing OrElse context.Session Is Nothing OrElse context.Session(UserKey) Is Nothing Then Return Nothing
+            Return ObjectBase.GetById(Of User)(CInt(context.Session(UserKey)))
+        End Function
+
+        ''' <summary>Signs the user in; with rememberMe, also gives the browser a remember-me cookie for 30 days.</summary>
+        Public Shared Sub Login(user As User, rememberMe As Boolean)
+            Dim context As HttpContext = HttpContext.Current
+            context.Session(UserKey) = user.Id
+            If rememberMe Then
+                context.Response.Cookies.Add(New HttpCookie(RememberMeCookieName, user.Id & ":" & user.NewRememberMeToken()) With {.HttpOnly = True, .Expires = Date.Now.AddDays(30)})
+            End If
+        End Sub
+
+        ''' <summary>Signs in the user of a valid remember-me cookie (with a fresh token) and returns it; drops a cookie that is not valid.</summary>
+        Public Shared Function LoginFromCookie() As User
+            Dim cookie As HttpCookie = HttpContext.Current.Request.Cookies(RememberMeCookieName)
+            If cookie Is Nothing Then Return Nothing
+            Dim parts As String() = cookie.Value.Split(":"c)
+            Dim id As Integer
+            Dim user As User = Nothing
+            If parts.Length = 2 AndAlso Integer.TryParse(parts(0), id) Then user = ObjectBase.GetById(Of User)(id)
+            If user Is Nothing OrElse Not user.CheckRememberMeToken(parts(1)) Then
+                ExpireRememberMeCookie()
+                Return Nothing
+            End If
+            Login(user, True)
+            Return user
+        End Function
+
+        ''' <summary>Signs the current user out, ends the session and the remember-me token and cookie.</summary>
+        Public Shared Sub Logout()
+            Dim user As User = GetCurrentUser()
+            If user IsNot Nothing Then user.ClearRememberMeToken()
+            Dim context As HttpContext = HttpContext.Current
+            If context.Session IsNot Nothing Then
+                context.Session.Remove(UserKey)
+                context.Session.Abandon()
+            End If
+            ExpireRememberMeCookie()
+        End Sub
+
+        ''' <summary>The local ReturnUrl of the request, else the home page.</summary>
+        Public Shared Function GetReturnUrl() As String
+            Dim url As String = HttpContext.Current.Request.QueryString("ReturnUrl")
+            If String.IsNullOrEmpty(url) OrElse Not url.StartsWith("/") OrElse url.StartsWith("//") Then Return HomeUrl
+            Return url
+        End Function
+
+        Private Shared Sub ExpireRememberMeCookie()
+            Dim context As HttpContext = HttpContext.Current
+            If context.Request.Cookies(RememberMeCookieName) IsNot Nothing Then
+                context.Response.Cookies.Add(New HttpCookie(RememberMeCookieName, String.Empty) With {.HttpOnly = True, .Expires = Date.Now.AddYears(-1)})
+            End If
+        End Sub
+    End Class
+End Namespace

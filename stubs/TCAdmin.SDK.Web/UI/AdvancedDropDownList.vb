@@ -1,0 +1,10 @@
+' Stand-in for the SDK's advanced drop-down list (TCAdmin.SDK.Web.UI.AdvancedDropDownList): a
+' drop-down list.
+Namespace TCAdmin.SDK.Web.UI
+    Public Class AdvancedDropDownList
+        Inherits System.Web.UI.WebControls.DropDownList
+
+        Public Property Skin As String
+        Public Property EnableEmbeddedSkins As Boolean = True
+    End Class
+End Namespace

@@ -1,0 +1,45 @@
+' Stand-in for the SDK's message box control (TCAdmin.SDK.Web.UI.Message): shows one error or
+' information text in a div, and nothing while it has none.
+Imports System.Web.UI
+
+Namespace TCAdmin.SDK.Web.UI
+    Public Class Message
+        Inherits System.Web.UI.WebControls.Panel
+
+        Public Property Text As String
+            Get
+                Return CStr(Me.ViewState("Text"))
+            End Get
+            Set(value As String)
+                Me.ViewState("Text") = value
+            End Set
+        End Property
+
+        Public Property IsError As Boolean
+            Get
+                Return CBool(If(Me.ViewState("IsError"), False))
+            End Get
+            Set(value As Boolean)
+                Me.ViewState("IsError") = value
+            End Set
+        End Property
+
+        Public Sub ShowError(text As String)
+            Me.Text = text
+            Me.IsError = True
+        End Sub
+
+        Public Sub ShowInformation(text As String)
+            Me.Text = text
+            Me.IsError = False
+        End Sub
+
+        Protected Overrides Sub Render(writer As HtmlTextWriter)
+            If String.IsNullOrEmpty(Me.Text) Then Return
+            Me.CssClass = If(Me.IsError, "Message ErrorMessage", "Message InformationMessage")
+            Me.RenderBeginTag(writer)
+            writer.WriteEncodedText(Me.Text)
+            Me.RenderEndTag(writer)
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,25 @@
+' Stand-in for the UI library's multi-page (Telerik.Web.UI.RadMultiPage, MultiPageScrollBars): a
+' div holding its page views, scrolling as ScrollBars says.
+Imports System.Web.UI
+
+Namespace Telerik.Web.UI
+    Public Enum MultiPageScrollBars
+        None
+        Auto
+    End Enum
+
+    Public Class RadMultiPage
+        Inherits System.Web.UI.WebControls.WebControl
+
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Div)
+        End Sub
+
+        Public Property ScrollBars As MultiPageScrollBars
+
+        Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
+            MyBase.AddAttributesToRender(writer)
+            If Me.ScrollBars = MultiPageScrollBars.Auto Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "auto")
+        End Sub
+    End Class
+End Namespace
