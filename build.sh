@@ -4,12 +4,12 @@
 # Web.config, PrecompiledApp.config and the theme's stylesheets (from web/).
 set -euo pipefail
 cd "$(dirname "$0")"
-www=$PWD/out/www
+www=${PANEL_WWW:-$PWD/out/www}
 
 dotnet build Panel.sln -c Release -nologo "$@"
 
 rm -rf "$www" && mkdir -p "$www/bin"
-: > out/files.txt
+: > "$www.files"
 cp -r web/. "$www/"
 sed -i "s|@BIN@|$www/bin|" "$www/Web.config"
 
@@ -25,7 +25,7 @@ for proj in $projects; do
   files=$(sed -n 's|.*<Compile Include="\([^"]*\)".*|\1|p' "$proj" | tr '\\' '/' |
     (shopt -s globstar nullglob; cd "$dir" && while read -r f; do for g in $f; do echo "$dir/$g"; done; done))
   [ -n "$files" ] || continue
-  echo "$files" >> out/files.txt
+  echo "$files" >> "$www.files"
   # Each compiled class in namespace ASP with its virtual path: a page, master or control sets
   # AppRelativeVirtualPath in its constructor, a theme names its folder, the application class
   # inherits HttpApplication. Prints "virtualPath assembly type".
@@ -42,19 +42,19 @@ for proj in $projects; do
     /AppRelativeTemplateSourceDirectory/ { dir = 1 }
     dir && /Return "~?\/App_Themes\/[^"]+\/"/ { split($0, q, "\""); p = q[2]; sub(/^~/, "", p); sub(/\/$/, "", p); emit(p); dir = 0 }
     function emit(path) { print path, asm, type }'
-done > out/compiled.txt
+done > "$www.compiled"
 
-dups=$(awk '{ print tolower($1) }' out/compiled.txt | sort | uniq -d)
+dups=$(awk '{ print tolower($1) }' "$www.compiled" | sort | uniq -d)
 [ -z "$dups" ] || { echo "build.sh: more than one compiled class for: $dups" >&2; exit 1; }
 while read -r path asm type; do
   echo "<preserve resultType=\"3\" virtualPath=\"$path\" hash=\"1\" filehash=\"1\" flags=\"110000\" assembly=\"$asm\" type=\"$type\"><filedeps></filedeps></preserve>" \
     > "$www/bin/$(basename "$path").$type.compiled"
   # A page also gets a placeholder file, so the host finds a folder's default page (/ is /Default.aspx).
   case $path in *.aspx) mkdir -p "$www$(dirname "$path")" && echo "Precompiled page: see bin/" > "$www$path" ;; esac
-done < out/compiled.txt
+done < "$www.compiled"
 
 # Every stylesheet a compiled class links (the theme's), empty where web/ has none.
-for f in $(grep -oh '"~/App_Themes/[^"]*\.css"' $(cat out/files.txt) | tr -d '"~' | sort -u); do
+for f in $(grep -oh '"~/App_Themes/[^"]*\.css"' $(cat "$www.files") | tr -d '"~' | sort -u); do
   mkdir -p "$(dirname "$www$f")" && touch "$www$f"
 done
-echo "build.sh: $(wc -l < out/compiled.txt) compiled classes; web root: $www"
+echo "build.sh: $(wc -l < "$www.compiled") compiled classes; web root: $www"

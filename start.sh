@@ -1,4 +1,3 @@
-  code=$(exec 3<>"/dev/tcp/127.0.0.1/$port" && printf 'GET / HTTP/1.0\r\n\r\n' >&3 && read -r -t 60 _ c _ <&3 && echo "$c" || true)
 #!/usr/bin/env bash
 # Starts the built site (./build.sh first): fastcgi-mono-server4 on a unix socket and nginx on
 # 127.0.0.1:$PANEL_PORT (default 8080) in front of it; prints the address once the site answers.
@@ -6,7 +5,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 port=${PANEL_PORT:-8080}
-www=$PWD/out/www run=$PWD/out/run/$port
+www=${PANEL_WWW:-$PWD/out/www} run=$PWD/out/run/$port
 
 stop() {
   [ -f "$run/nginx.pid" ] && kill "$(cat "$run/nginx.pid")" 2>/dev/null || true
