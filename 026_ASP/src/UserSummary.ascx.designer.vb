@@ -132,7 +132,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control12() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName Top TCAdmin_VerticalSpacer")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "FieldName Top TCAdmin_VerticalSpacer")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
@@ -168,7 +168,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control17() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "Top")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "Top")
         Dim button As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
@@ -205,7 +205,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
         table.Border = 0
         table.ID = "TableUserList"
         table.EnableViewState = False
-        table.SetAttribute("class", "Table")
+        CType(table, IAttributeAccessor).SetAttribute("class", "Table")
         __BuildControl__control14(table.Rows)
         Return table
     End Function
@@ -213,7 +213,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control13() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "Centered Top")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "Centered Top")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
         Dim table As HtmlTable
         Dim parser As IParserAccessor = cell
@@ -260,7 +260,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control19() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName Top TCAdmin_VerticalSpacer")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "FieldName Top TCAdmin_VerticalSpacer")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
@@ -296,7 +296,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control24() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "Top")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "Top")
         Dim button As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
@@ -333,7 +333,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
         table.Border = 0
         table.ID = "TableSubAdminList"
         table.EnableViewState = False
-        table.SetAttribute("class", "Table")
+        CType(table, IAttributeAccessor).SetAttribute("class", "Table")
         __BuildControl__control21(table.Rows)
         Return table
     End Function
@@ -341,7 +341,7 @@ Public Class interface_base_usercontrols_usersummary_ascx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control20() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")
-        cell.SetAttribute("class", "Centered Top")
+        CType(cell, IAttributeAccessor).SetAttribute("class", "Centered Top")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
         Dim table As HtmlTable
         Dim parser As IParserAccessor = cell

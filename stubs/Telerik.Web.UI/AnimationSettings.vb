@@ -4,6 +4,8 @@ Namespace Telerik.Web.UI
     Public Enum AnimationType
         None
         Linear
+        OutQuart
+        OutQuint
     End Enum
 
     Public Class AnimationSettings

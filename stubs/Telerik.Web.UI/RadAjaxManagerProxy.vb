@@ -3,5 +3,7 @@
 Namespace Telerik.Web.UI
     Public Class RadAjaxManagerProxy
         Inherits System.Web.UI.Control
+
+        Public ReadOnly Property AjaxSettings As New AjaxSettingsCollection()
     End Class
 End Namespace

@@ -16,6 +16,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Public Property ScrollBars As MultiPageScrollBars
+        Public Property SelectedIndex As Integer
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)

@@ -7,5 +7,7 @@ Namespace Telerik.Web.UI
         Public Sub New()
             MyBase.New(System.Web.UI.HtmlTextWriterTag.Div)
         End Sub
+
+        Public Property Selected As Boolean
     End Class
 End Namespace

@@ -6,6 +6,7 @@ Namespace Telerik.Web.UI
     Public Enum PanelBarExpandMode
         SingleExpandedItem
         MultipleExpandedItems
+        FullExpandedItem
     End Enum
 
     Public Class RadPanelBar

@@ -9,5 +9,8 @@ Namespace Telerik.Web.UI
         End Sub
 
         Public Property EnableClientScriptEvaluation As Boolean
+        Public Property OnClientResponseEnded As String
+        Public Property WebMethodPath As String
+        Public Property WebMethodName As String
     End Class
 End Namespace

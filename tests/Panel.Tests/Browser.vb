@@ -38,7 +38,9 @@ Public Class Browser
             values(field("name")) = If(field.ContainsKey("value"), field("value"), If(type = "checkbox", "on", ""))
         Next
         For i = 0 To idsAndValues.Length - 1 Step 2
-            values(Find(fields, idsAndValues(i))("name")) = idsAndValues(i + 1)
+            Dim name = Find(fields, idsAndValues(i))("name")
+            ' Nothing leaves the field out, as a browser does with a check box that is not ticked.
+            If idsAndValues(i + 1) Is Nothing Then values.Remove(name) Else values(name) = idsAndValues(i + 1)
         Next
         Dim button = Find(fields, buttonId)
         values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
@@ -55,10 +57,10 @@ Public Class Browser
         Return Html
     End Function
 
-    ''' <summary>The page's inputs and selects, each as its attributes; a select's value is its chosen option's.</summary>
+    ''' <summary>The page's inputs, selects and text areas, each as its attributes; a select's value is its chosen option's, a text area's its text.</summary>
     Private Function Inputs() As List(Of Dictionary(Of String, String))
         Dim found As New List(Of Dictionary(Of String, String))
-        For Each tag As Match In Regex.Matches(Html, "<input\b[^>]*>|<select\b.*?</select>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        For Each tag As Match In Regex.Matches(Html, "<input\b[^>]*>|<select\b.*?</select>|<textarea\b.*?</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             Dim field = Attributes(Regex.Match(tag.Value, "<[^>]*>").Value)
             If tag.Value.StartsWith("<select", StringComparison.OrdinalIgnoreCase) Then
                 Dim options = Regex.Matches(tag.Value, "<option\b[^>]*>", RegexOptions.IgnoreCase).Cast(Of Match)().Select(Function(o) Attributes(o.Value)).ToList()
@@ -66,6 +68,8 @@ Public Class Browser
                 If chosen Is Nothing Then Continue For
                 field("type") = "select"
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
+            ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next

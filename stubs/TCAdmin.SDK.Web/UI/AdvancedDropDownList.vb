@@ -6,5 +6,9 @@ Namespace TCAdmin.SDK.Web.UI
 
         Public Property Skin As String
         Public Property EnableEmbeddedSkins As Boolean = True
+        Public Property MarkFirstMatch As Boolean
+        Public Property ItemRequestTimeout As Integer
+        Public ReadOnly Property ExpandAnimation As New Telerik.Web.UI.AnimationSettings()
+        Public ReadOnly Property CollapseAnimation As New Telerik.Web.UI.AnimationSettings()
     End Class
 End Namespace

@@ -24,6 +24,10 @@ Namespace TCAdmin.SDK.Web.UI
             End Set
         End Property
 
+        ''' <summary>Shown as a tool tip by the browser-side library; the stand-in shows the text in its div.</summary>
+        Public Property UseToolTip As Boolean
+        Public Property ToolTipRelativeTo As Telerik.Web.UI.ToolTipRelativeDisplay
+
         Public Sub ShowError(text As String)
             Me.Text = text
             Me.IsError = True

@@ -7,12 +7,24 @@ Imports System.Web.UI
 
 Namespace TCAdmin.SDK.Web.UI
     Public Class NumericTextBox
-        Inherits System.Web.UI.WebControls.TextBox
+        Inherits Telerik.Web.UI.RadInputControl
 
         Public Property EmptyMessage As String
         Public Property MinValue As Double = Double.MinValue
         Public Property MaxValue As Double = Double.MaxValue
         Public ReadOnly Property NumberFormat As New Telerik.Web.UI.NumberFormatSettings()
+
+        ''' <summary>The number in the box; Nothing while it is empty.</summary>
+        Public Property Value As Double?
+            Get
+                Dim number As Double
+                If Double.TryParse(Me.Text, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.CurrentCulture, number) Then Return number
+                Return Nothing
+            End Get
+            Set(value As Double?)
+                Me.Text = If(value.HasValue, value.Value.ToString("R", CultureInfo.CurrentCulture), String.Empty)
+            End Set
+        End Property
 
         Protected Overrides Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean
             Dim changed As Boolean = MyBase.LoadPostData(postDataKey, postCollection)

@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's page base class (TCAdmin.SDK.Web.UI.Page): module and page ids, the
-' signed-in check, theme and culture (from the language chosen at sign-in, kept in its cookie). The compiled pages' string resource was a native resource of
+' signed-in and permission checks, theme and culture (from the language chosen at sign-in, kept in its cookie). The compiled pages' string resource was a native resource of
 ' the original assemblies and is not in the files: reading it gives nothing, and a literal drawn
 ' from it is empty.
 Imports System.Web
@@ -9,9 +9,33 @@ Namespace TCAdmin.SDK.Web.UI
     Public Class Page
         Inherits System.Web.UI.Page
 
-        Public Property ModuleId As String = String.Empty
+        Private _moduleId As String
+
+        ''' <summary>The module as the compiled page sets it, else the module of the page's folder.</summary>
+        Public Property ModuleId As String
+            Get
+                Return If(_moduleId, PagePermissions.GetModuleId(Me.AppRelativeVirtualPath))
+            End Get
+            Set(value As String)
+                _moduleId = value
+            End Set
+        End Property
         Public Property PageId As Integer
         Public Property IsDialog As Boolean
+
+        ''' <summary>The page's AJAX manager: none, postbacks send the whole page.</summary>
+        Public ReadOnly Property DefaultAjaxManager As Telerik.Web.UI.RadAjaxControl
+            Get
+                Return Nothing
+            End Get
+        End Property
+
+        ''' <summary>The application object of the request (the designer partials of some pages read it from here).</summary>
+        Protected ReadOnly Property ApplicationInstance As HttpApplication
+            Get
+                Return Me.Context.ApplicationInstance
+            End Get
+        End Property
 
         ''' <summary>Pages a visitor may open before signing in override this.</summary>
         Protected Overridable ReadOnly Property RequiresLogin As Boolean
@@ -25,15 +49,22 @@ Namespace TCAdmin.SDK.Web.UI
 
         Protected Overrides Sub OnPreInit(e As EventArgs)
             MyBase.OnPreInit(e)
-            If Me.RequiresLogin AndAlso TCAdmin.SDK.Web.Session.GetCurrentUser() Is Nothing Then
+            Dim user As TCAdmin.SDK.Objects.User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            If Me.RequiresLogin AndAlso user Is Nothing Then
                 Me.Response.Redirect(LoginUrl & "?ReturnUrl=" & HttpUtility.UrlEncode(Me.Request.RawUrl), True)
+            ElseIf Me.RequiresLogin AndAlso Not TCAdmin.SDK.Objects.Role.CanOpen(user, Me.ModuleId, Me.PageId) Then
+                ' A signed-in user whose role lacks the permission of this page (its ModuleId and PageId) is kept from it.
+                Me.Response.Clear()
+                Me.Response.StatusCode = 403
+                Me.Response.Write("You do not have permission to open this page.")
+                Me.Response.End()
             End If
             Me.Theme = TCAdmin.SDK.Web.Theme.GetSelectedSystemThemeInfo().Name
         End Sub
 
         Protected Overrides Sub InitializeCulture()
             MyBase.InitializeCulture()
-            Dim cookie As HttpCookie = Me.Request.Cookies(LanguageCookieName)
+            Dim cookie As HttpCookie = Me.Context.Request.Cookies(LanguageCookieName)
             Dim id As Integer
             If cookie Is Nothing OrElse Not Integer.TryParse(cookie.Value, id) Then Return
             Dim language As TCAdmin.SDK.Objects.Language = TCAdmin.SDK.Objects.ObjectBase.GetById(Of TCAdmin.SDK.Objects.Language)(id)

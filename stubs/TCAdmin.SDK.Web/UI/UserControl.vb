@@ -7,6 +7,17 @@ Namespace TCAdmin.SDK.Web.UI
     Public Class UserControl
         Inherits System.Web.UI.UserControl
 
+        ''' <summary>The control's page as the SDK's page.</summary>
+        Public ReadOnly Property TCAdminPage As Page
+            Get
+                Return TryCast(Me.Page, Page)
+            End Get
+        End Property
+
+        ''' <summary>The kind of tabs that other modules may add to the tab strip named by DynamicTabsTabStrip (none here).</summary>
+        Public Property DynamicTabsType As String
+        Public Property DynamicTabsTabStrip As String
+
         Public Shadows Function ReadStringResource() As Object
             Return Nothing
         End Function

@@ -1,24 +1,31 @@
-' Stand-in for the SDK's mail sending (TCAdmin.SDK.Mail.MailSender): sends a plain text message
+' Stand-in for the SDK's mail sending (TCAdmin.SDK.Mail.MailSender): sends a message
 ' through System.Net.Mail with the SMTP settings of Web.config; when env PANEL_MAIL_PICKUP names a
-' folder, the message is written there as a file instead.
+' folder, the message is written there as a file instead. A copy of a message sent to a user is kept
+' as that user's notification (UserMessage).
 Imports System.Net.Mail
 
 Namespace TCAdmin.SDK.Mail
     Public Class MailSender
         Public Shared Sub Send(toAddress As String, subject As String, body As String)
             Using message As New MailMessage()
-                If message.From Is Nothing Then message.From = New MailAddress("noreply@localhost")
                 message.To.Add(toAddress)
                 message.Subject = subject
                 message.Body = body
-                Using client As New SmtpClient()
-                    Dim pickup As String = Environment.GetEnvironmentVariable("PANEL_MAIL_PICKUP")
-                    If Not String.IsNullOrEmpty(pickup) Then
-                        client.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory
-                        client.PickupDirectoryLocation = IO.Directory.CreateDirectory(pickup).FullName
-                    End If
-                    client.Send(message)
-                End Using
+                Send(message)
+            End Using
+            Objects.UserMessage.Record(toAddress, subject, body)
+        End Sub
+
+        ''' <summary>Sends a message the caller made (from the default sender when it names none); keeps no notification.</summary>
+        Public Shared Sub Send(message As MailMessage)
+            If message.From Is Nothing Then message.From = New MailAddress("noreply@localhost")
+            Using client As New SmtpClient()
+                Dim pickup As String = Environment.GetEnvironmentVariable("PANEL_MAIL_PICKUP")
+                If Not String.IsNullOrEmpty(pickup) Then
+                    client.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory
+                    client.PickupDirectoryLocation = IO.Directory.CreateDirectory(pickup).FullName
+                End If
+                client.Send(message)
             End Using
         End Sub
     End Class

@@ -1,7 +1,9 @@
 ' Stand-in for the SDK's stored objects (TCAdmin.SDK.Objects.ObjectBase): each object is a bag of
 ' named values with an Id; the objects of one class are kept in one XML file named after the class
 ' in the data folder (Utility.GetDataFolder). A file is read once and written again on every save or
-' delete; one lock guards all classes.
+' delete; one lock guards all classes. Each object keeps notes and who created and last changed it
+' and when (set on save, from the signed-in user of the web session), and says which of its
+' properties a grid of its class shows.
 Imports System.Globalization
 Imports System.IO
 Imports System.Xml
@@ -38,7 +40,46 @@ Namespace TCAdmin.SDK.Objects
             Return If(value Is Nothing, Date.MinValue, Date.Parse(value, CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind).ToUniversalTime())
         End Function
 
+        Public Property Notes As String
+            Get
+                Return GetValue("Notes")
+            End Get
+            Set(value As String)
+                SetValue("Notes", value)
+            End Set
+        End Property
+
+        Public ReadOnly Property CreatedOn As Date
+            Get
+                Return GetDate("CreatedOn")
+            End Get
+        End Property
+
+        ''' <summary>The id of the user who created the object (0: none signed in).</summary>
+        Public ReadOnly Property CreatedBy As Integer
+            Get
+                Return CInt(If(GetValue("CreatedBy"), "0"))
+            End Get
+        End Property
+
+        Public ReadOnly Property ModifiedOn As Date
+            Get
+                Return GetDate("ModifiedOn")
+            End Get
+        End Property
+
+        Public ReadOnly Property ModifiedBy As Integer
+            Get
+                Return CInt(If(GetValue("ModifiedBy"), "0"))
+            End Get
+        End Property
+
         Public Sub Save()
+            ' The web session keeps the signed-in user's id under this key (TCAdmin.SDK.Web.Session).
+            Dim context As System.Web.HttpContext = System.Web.HttpContext.Current
+            Dim userId As Object = If(context IsNot Nothing AndAlso context.Session IsNot Nothing, context.Session("__CurrentUserId"), Nothing)
+            SetValue(If(Me.Id = 0, "CreatedOn", "ModifiedOn"), Date.UtcNow)
+            SetValue(If(Me.Id = 0, "CreatedBy", "ModifiedBy"), If(userId, 0))
             SyncLock StoreLock
                 Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = GetTable(Me.GetType())
                 If Me.Id = 0 Then Me.Id = If(table.Count = 0, 1, table.Keys.Max() + 1)
@@ -74,11 +115,41 @@ Namespace TCAdmin.SDK.Objects
             End SyncLock
         End Function
 
+        ''' <summary>All stored objects of the class, by id.</summary>
+        Public Shared Function GetList(objectType As Type) As List(Of ObjectBase)
+            SyncLock StoreLock
+                Dim list As New List(Of ObjectBase)()
+                For Each entry As KeyValuePair(Of Integer, Dictionary(Of String, String)) In GetTable(objectType)
+                    list.Add(Create(objectType, entry.Key, entry.Value))
+                Next
+                Return list
+            End SyncLock
+        End Function
+
         Private Shared Function Create(Of T As {ObjectBase, New})(id As Integer, values As Dictionary(Of String, String)) As T
-            Dim item As New T()
+            Return DirectCast(Create(GetType(T), id, values), T)
+        End Function
+
+        Private Shared Function Create(objectType As Type, id As Integer, values As Dictionary(Of String, String)) As ObjectBase
+            Dim item As ObjectBase = DirectCast(Activator.CreateInstance(objectType), ObjectBase)
             item.Id = id
             item._values = New Dictionary(Of String, String)(values)
             Return item
+        End Function
+
+        ''' <summary>
+        ''' The columns a grid of this class offers: one for each public property of a plain type
+        ''' (text, number, yes/no, date, enum); those the class declares itself are shown until the
+        ''' user chooses, the ones every object has (id, notes, created, modified) are offered only.
+        ''' </summary>
+        Public Overridable Function GetGridColumns() As List(Of GridColumnInfo)
+            Dim columns As New List(Of GridColumnInfo)()
+            For Each p As Reflection.PropertyInfo In Me.GetType().GetProperties()
+                Dim t As Type = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                If Not p.CanRead OrElse p.GetIndexParameters().Length > 0 OrElse Not (t.IsPrimitive OrElse t.IsEnum OrElse t Is GetType(String) OrElse t Is GetType(Date) OrElse t Is GetType(Decimal)) Then Continue For
+                columns.Add(New GridColumnInfo(p.Name, Text.RegularExpressions.Regex.Replace(p.Name, "(?<=[a-z0-9])(?=[A-Z])", " "), p.DeclaringType IsNot GetType(ObjectBase)))
+            Next
+            Return columns
         End Function
 
         Private Shared Function FilePath(objectType As Type) As String

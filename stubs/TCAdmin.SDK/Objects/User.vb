@@ -70,6 +70,170 @@ Namespace TCAdmin.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The parent user (0: none); the parent has full control over its children.</summary>
+        Public Property OwnerId As Integer
+            Get
+                Return CInt(If(GetValue("OwnerId"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("OwnerId", value)
+            End Set
+        End Property
+
+        ''' <summary>True for a sub user: a user made by its parent user on the sub users pages.</summary>
+        Public Property IsSubUser As Boolean
+            Get
+                Return CBool(If(GetValue("IsSubUser"), "False"))
+            End Get
+            Set(value As Boolean)
+                SetValue("IsSubUser", value)
+            End Set
+        End Property
+
+        Public Property RoleId As Integer
+            Get
+                Return CInt(If(GetValue("RoleId"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("RoleId", value)
+            End Set
+        End Property
+
+        Public Property Status As Resources.Objects.UserStatus
+            Get
+                Return CType([Enum].Parse(GetType(Resources.Objects.UserStatus), If(GetValue("Status"), "Active")), Resources.Objects.UserStatus)
+            End Get
+            Set(value As Resources.Objects.UserStatus)
+                SetValue("Status", value.ToString())
+            End Set
+        End Property
+
+        Public Property BillingStatus As Resources.Objects.BillingStatus
+            Get
+                Return CType([Enum].Parse(GetType(Resources.Objects.BillingStatus), If(GetValue("BillingStatus"), "Active")), Resources.Objects.BillingStatus)
+            End Get
+            Set(value As Resources.Objects.BillingStatus)
+                SetValue("BillingStatus", value.ToString())
+            End Set
+        End Property
+
+        Public Property DemoMode As Boolean
+            Get
+                Return CBool(If(GetValue("DemoMode"), "False"))
+            End Get
+            Set(value As Boolean)
+                SetValue("DemoMode", value)
+            End Set
+        End Property
+
+        Public Property BillingId As String
+            Get
+                Return GetValue("BillingId")
+            End Get
+            Set(value As String)
+                SetValue("BillingId", value)
+            End Set
+        End Property
+
+        Public Property Address1 As String
+            Get
+                Return GetValue("Address1")
+            End Get
+            Set(value As String)
+                SetValue("Address1", value)
+            End Set
+        End Property
+
+        Public Property Address2 As String
+            Get
+                Return GetValue("Address2")
+            End Get
+            Set(value As String)
+                SetValue("Address2", value)
+            End Set
+        End Property
+
+        Public Property Address3 As String
+            Get
+                Return GetValue("Address3")
+            End Get
+            Set(value As String)
+                SetValue("Address3", value)
+            End Set
+        End Property
+
+        Public Property City As String
+            Get
+                Return GetValue("City")
+            End Get
+            Set(value As String)
+                SetValue("City", value)
+            End Set
+        End Property
+
+        Public Property State As String
+            Get
+                Return GetValue("State")
+            End Get
+            Set(value As String)
+                SetValue("State", value)
+            End Set
+        End Property
+
+        Public Property Country As String
+            Get
+                Return GetValue("Country")
+            End Get
+            Set(value As String)
+                SetValue("Country", value)
+            End Set
+        End Property
+
+        Public Property ZipCode As String
+            Get
+                Return GetValue("ZipCode")
+            End Get
+            Set(value As String)
+                SetValue("ZipCode", value)
+            End Set
+        End Property
+
+        Public Property HomePhone As String
+            Get
+                Return GetValue("HomePhone")
+            End Get
+            Set(value As String)
+                SetValue("HomePhone", value)
+            End Set
+        End Property
+
+        Public Property MobilePhone As String
+            Get
+                Return GetValue("MobilePhone")
+            End Get
+            Set(value As String)
+                SetValue("MobilePhone", value)
+            End Set
+        End Property
+
+        Public Property Email2 As String
+            Get
+                Return GetValue("Email2")
+            End Get
+            Set(value As String)
+                SetValue("Email2", value)
+            End Set
+        End Property
+
+        Public Property TimeZone As String
+            Get
+                Return GetValue("TimeZone")
+            End Get
+            Set(value As String)
+                SetValue("TimeZone", value)
+            End Set
+        End Property
+
         Public Sub SetPassword(password As String)
             Dim salt As Byte() = Utility.RandomBytes(16)
             SetValue("PasswordSalt", Convert.ToBase64String(salt))
@@ -114,6 +278,32 @@ Namespace TCAdmin.SDK.Objects
         ''' <summary>A new random password.</summary>
         Public Shared Function NewPassword() As String
             Return Utility.RandomCode(12, CodeCharacters)
+        End Function
+
+        ''' <summary>The users whose parent is this user.</summary>
+        Public Function GetChildren() As List(Of User)
+            Return GetList(Of User)().FindAll(Function(u) u.OwnerId = Me.Id AndAlso Me.Id <> 0)
+        End Function
+
+        ''' <summary>True when the given user is this user's parent, or its parent's parent, and so on.</summary>
+        Public Function IsChildOf(parent As User) As Boolean
+            Dim seen As New HashSet(Of Integer)()
+            Dim ownerId As Integer = Me.OwnerId
+            Do While ownerId <> 0 AndAlso seen.Add(ownerId)
+                If ownerId = parent.Id Then Return True
+                Dim owner As User = GetById(Of User)(ownerId)
+                ownerId = If(owner Is Nothing, 0, owner.OwnerId)
+            Loop
+            Return False
+        End Function
+
+        ''' <summary>A users grid shows the name, e-mail, type and status and the count of sub users (its column control).</summary>
+        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
+            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
+            Dim shown As String() = {"UserName", "FirstName", "LastName", "Email", "UserType", "Status"}
+            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
+            columns.Add(New GridColumnInfo("SubUserCount", "Sub Users", True, "~/Interface/Base/UserControls/Grid/GridColumns/UserSubUserCount.ascx"))
+            Return columns
         End Function
 
         Public Shared Function GetUserByUserName(userName As String) As User

@@ -89,6 +89,11 @@ Namespace Web.Base
                 Me.Message1.ShowError("The username or password is not valid.")
                 Return
             End If
+            ' Suspended users can't log in (the user form says so).
+            If account.Status = TCAdmin.SDK.Resources.Objects.UserStatus.Suspended Then
+                Me.Message1.ShowError("Your account is suspended.")
+                Return
+            End If
             TCAdmin.SDK.Web.Session.Login(account, Me.CheckBoxRememberMe.Checked)
             Me.Response.Redirect(TCAdmin.SDK.Web.Session.GetReturnUrl(), True)
         End Sub

@@ -1,0 +1,116 @@
+Imports System.Net.Mail
+Imports System.Web
+Imports TCAdmin.SDK.Objects
+
+Namespace Web.Base
+    ''' <summary>
+    ''' Code-behind of the mass e-mail form (~/Interface/Base/UserControls/MassEmail.ascx): the type of
+    ''' message chosen loads the control that chooses its recipients (GetUsers) and the mail template
+    ''' (subject and bodies, which may hold the recipient's variables); Save gives each recipient (and,
+    ''' when asked, each of its sub users) the message as a notification and, unless e-mails are off,
+    ''' hands the e-mails to the mass e-mail monitor page, which sends them so many at a time.
+    ''' </summary>
+    Public Class MassEmail1
+        Inherits TCAdmin.SDK.Web.UI.UserControl
+
+        ''' <summary>The control that chooses the recipients of each type of message.</summary>
+        Private Shared ReadOnly MailerPaths As New Dictionary(Of String, String) From {
+            {"user", "~/Interface/Base/UserControls/UserMassMailer.ascx"},
+            {"service", "~/Interface/GameHosting/UserControls/ServiceMassMailer.ascx"},
+            {"teamspeak", "~/Interface/GameHosting/UserControls/TeamSpeakServiceMassMailer.ascx"}}
+
+        ''' <summary>The variables a message may hold, filled from each recipient.</summary>
+        Private Shared ReadOnly UserVariables As New Dictionary(Of String, Func(Of User, String)) From {
+            {"$[User.UserName]", Function(u) u.UserName},
+            {"$[User.FirstName]", Function(u) u.FirstName},
+            {"$[User.LastName]", Function(u) u.LastName},
+            {"$[User.Email]", Function(u) u.Email}}
+
+        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
+        Protected WithEvents LabelEmailType As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents DropDownListEmailType As TCAdmin.SDK.Web.UI.DropDownList
+        Protected WithEvents PlaceHolderMailer As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents LabelFromName As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TextBoxFromName As TCAdmin.SDK.Web.UI.TextBox
+        Protected WithEvents TextBoxFromEmail As TCAdmin.SDK.Web.UI.TextBox
+        Protected WithEvents RegularExpressionValidatorFromEmailValid As TCAdmin.SDK.Web.UI.RegularExpressionValidator
+        Protected WithEvents PlaceHolderMailTemplate As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents CheckBoxOnePerUser As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents CheckBoxSendSubUsers As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents CheckBoxForceView As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents CheckBoxDisableEmail As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents LabelSendDelay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents NumericTextBoxMaxBlock As TCAdmin.SDK.Web.UI.NumericTextBox
+        Protected WithEvents LabelEmails As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents NumericTextBoxEmailBlockDelay As TCAdmin.SDK.Web.UI.NumericTextBox
+        Protected WithEvents LabelSeconds As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
+
+        Private _mailer As System.Web.UI.Control
+        Private _template As Global.Web.Base.MailTemplate
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            Me.TabToolBar1.ButtonDelete.Visible = False
+            ' The posted type is known here; its controls are made again on every request.
+            Dim path As String = Nothing
+            If Not MailerPaths.TryGetValue(Me.DropDownListEmailType.SelectedValue, path) Then Return
+            _mailer = Me.LoadControl(path)
+            _mailer.ID = "Mailer" & Me.DropDownListEmailType.SelectedValue
+            Me.PlaceHolderMailer.Controls.Add(_mailer)
+            _template = CType(Me.LoadControl("~/Interface/Base/UserControls/MailTemplate.ascx"), Global.Web.Base.MailTemplate)
+            _template.ID = "MailTemplate1"
+            Me.PlaceHolderMailTemplate.Controls.Add(_template)
+            _template.ShowMessageTo = False
+            _template.SetVariables(UserVariables.Keys)
+        End Sub
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" OrElse _mailer Is Nothing Then Return
+            Me.Page.Validate("MailTemplate")
+            If Not Me.Page.IsValid Then Return
+            ' The type's control chooses the users (late bound: the types' controls are in other parts).
+            Dim users As List(Of User) = CObj(_mailer).GetUsers()
+            If Me.CheckBoxSendSubUsers.Checked Then
+                For Each user As User In users.ToArray()
+                    users.AddRange(user.GetChildren().FindAll(Function(c) c.IsSubUser))
+                Next
+            End If
+            Dim messages As New List(Of MailMessage)()
+            For Each user As User In users
+                Dim subject As String = Fill(_template.Subject, user, False)
+                Dim html As String = Fill(_template.HtmlBody, user, True)
+                Dim text As String = Fill(_template.TextBody, user, False)
+                Dim notification As New UserMessage With {.UserId = user.UserId, .Subject = subject, .Body = If(text.Length > 0, text, html), .DateSent = Date.UtcNow}
+                notification.Save()
+                If Not Me.CheckBoxDisableEmail.Checked AndAlso Not String.IsNullOrEmpty(user.Email) Then messages.Add(NewMessage(user.Email, subject, html, text))
+            Next
+            If messages.Count > 0 Then
+                MonitorJob.Start(Me, "MassEmail", Tuple.Create(messages, CInt(If(Me.NumericTextBoxMaxBlock.Value, 25.0)), CInt(If(Me.NumericTextBoxEmailBlockDelay.Value, 30.0))))
+            End If
+            Me.TabToolBar1.ShowInformation(String.Format("The message has been given to {0} users.", users.Count))
+        End Sub
+
+        Private Function NewMessage(toAddress As String, subject As String, html As String, text As String) As MailMessage
+            Dim message As New MailMessage()
+            If Me.TextBoxFromEmail.Text.Trim().Length > 0 Then message.From = New MailAddress(Me.TextBoxFromEmail.Text.Trim(), Me.TextBoxFromName.Text.Trim())
+            message.To.Add(toAddress)
+            message.Subject = subject
+            ' Both bodies: the mail client chooses which to show.
+            message.Body = If(text.Length > 0, text, html)
+            message.IsBodyHtml = text.Length = 0
+            If text.Length > 0 AndAlso html.Length > 0 Then message.AlternateViews.Add(AlternateView.CreateAlternateViewFromString(html, Nothing, "text/html"))
+            Return message
+        End Function
+
+        ''' <summary>The text with the user's variables filled in (HTML-encoded in an HTML text).</summary>
+        Private Shared Function Fill(text As String, user As User, html As Boolean) As String
+            If String.IsNullOrEmpty(text) Then Return String.Empty
+            For Each variable As KeyValuePair(Of String, Func(Of User, String)) In UserVariables
+                Dim value As String = If(variable.Value(user), String.Empty)
+                text = text.Replace(variable.Key, If(html, HttpUtility.HtmlEncode(value), value))
+            Next
+            Return text
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,29 @@
+Imports System.Web
+Imports TCAdmin.SDK.Objects
+
+Namespace Web.Base
+    ''' <summary>
+    ''' The user that the users pages and their controls work on (?userid=), and who may manage whom:
+    ''' an administrator any user, a sub administrator any but the administrators, anyone else itself
+    ''' and its children.
+    ''' </summary>
+    Public NotInheritable Class UserSelection
+        Private Sub New()
+        End Sub
+
+        ''' <summary>The user of ?userid= when the signed-in user may manage it (else Nothing); without ?userid=, the signed-in user.</summary>
+        Public Shared Function GetSelectedUser() As User
+            Dim current As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            Dim query As String = HttpContext.Current.Request.QueryString("userid")
+            If String.IsNullOrEmpty(query) OrElse current Is Nothing Then Return current
+            Dim id As Integer
+            Dim user As User = If(Integer.TryParse(query, id), ObjectBase.GetById(Of User)(id), Nothing)
+            Return If(user IsNot Nothing AndAlso CanManage(current, user), user, Nothing)
+        End Function
+
+        Public Shared Function CanManage(manager As User, user As User) As Boolean
+            Return manager.UserType = UserType.Admin OrElse (manager.UserType = UserType.SubAdmin AndAlso user.UserType <> UserType.Admin) OrElse
+                manager.Id = user.Id OrElse user.IsChildOf(manager)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,15 @@
+' Stand-in for the UI library's tab (Telerik.Web.UI.RadTab) and tab collection (RadTabCollection):
+' a tab's text and the page view it shows; the tab strip draws it.
+Namespace Telerik.Web.UI
+    Public Class RadTab
+        Inherits System.Web.UI.WebControls.WebControl
+
+        Public Property Text As String
+        Public Property PageViewID As String
+        Public Property Selected As Boolean
+    End Class
+
+    Public Class RadTabCollection
+        Inherits List(Of RadTab)
+    End Class
+End Namespace
