@@ -9,6 +9,7 @@ Namespace TCAdmin.SDK.Web
         Public Const RememberMeCookieName As String = "__RememberMe"
         Public Const HomeUrl As String = "~/Interface/Base/Home.aspx"
         Private Const UserKey As String = "__CurrentUserId"
+        Private Const PreviousLoginKey As String = "__PreviousLogin"
 
         ''' <summary>The signed-in user, or Nothing (also when that user was deleted meanwhile).</summary>
         Public Shared Function GetCurrentUser() As User
@@ -17,10 +18,19 @@ Namespace TCAdmin.SDK.Web
             Return ObjectBase.GetById(Of User)(CInt(context.Session(UserKey)))
         End Function
 
+        ''' <summary>When the signed-in user signed in before this session; Date.MinValue if never.</summary>
+        Public Shared Function GetPreviousLogin() As Date
+            Dim value As Object = HttpContext.Current.Session(PreviousLoginKey)
+            Return If(value Is Nothing, Date.MinValue, CDate(value))
+        End Function
+
         ''' <summary>Signs the user in; with rememberMe, also gives the browser a remember-me cookie for 30 days.</summary>
         Public Shared Sub Login(user As User, rememberMe As Boolean)
             Dim context As HttpContext = HttpContext.Current
             context.Session(UserKey) = user.Id
+            context.Session(PreviousLoginKey) = user.LastLogin
+            user.LastLogin = Date.UtcNow
+            user.Save()
             If rememberMe Then
                 context.Response.Cookies.Add(New HttpCookie(RememberMeCookieName, user.Id & ":" & user.NewRememberMeToken()) With {.HttpOnly = True, .Expires = Date.Now.AddDays(30)})
             End If

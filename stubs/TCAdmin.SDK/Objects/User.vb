@@ -234,6 +234,16 @@ Namespace TCAdmin.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>When the user last signed in; Date.MinValue before the first time.</summary>
+        Public Property LastLogin As Date
+            Get
+                Return GetDate("LastLogin")
+            End Get
+            Set(value As Date)
+                SetValue("LastLogin", value)
+            End Set
+        End Property
+
         Public Sub SetPassword(password As String)
             Dim salt As Byte() = Utility.RandomBytes(16)
             SetValue("PasswordSalt", Convert.ToBase64String(salt))

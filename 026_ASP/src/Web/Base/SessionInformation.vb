@@ -59,6 +59,8 @@ Namespace Web.Base
             End If
             Me.LabelUserid.Text = user.UserName
             Me.LabelLoggedInFromIP.Text = Me.Request.UserHostAddress
+            Dim previous As Date = TCAdmin.SDK.Web.Session.GetPreviousLogin()
+            If previous <> Date.MinValue Then Me.LabelLastLoginDate.Text = previous.ToLocalTime().ToString()
             Me.PlaceHolderEditOwnDetailsLink.Visible = True
             Me.PlaceHolderChangePasswordLink.Visible = True
         End Sub
