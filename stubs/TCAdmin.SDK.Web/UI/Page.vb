@@ -1,7 +1,8 @@
 ' Stand-in for the SDK's page base class (TCAdmin.SDK.Web.UI.Page): module and page ids, the
-' signed-in and permission checks, theme and culture (from the language chosen at sign-in, kept in its cookie). The compiled pages' string resource was a native resource of
-' the original assemblies and is not in the files: reading it gives nothing, and a literal drawn
-' from it is empty.
+' signed-in and permission checks, theme and culture (from the language chosen at sign-in, kept in
+' its cookie). The compiled pages' string resource was a native resource of the original
+' assemblies and is not in the files: reading it gives nothing, and a literal drawn from it is
+' empty.
 Imports System.Web
 Imports System.Web.UI
 

@@ -7,12 +7,6 @@ Public Class Login
 
     Protected WithEvents Login1 As Global.Web.Base.Login1
 
-    Protected ReadOnly Property ApplicationInstance As System.Web.HttpApplication
-        Get
-            Return Me.Context.ApplicationInstance
-        End Get
-    End Property
-
     Protected Overrides ReadOnly Property RequiresLogin As Boolean
         Get
             Return False
