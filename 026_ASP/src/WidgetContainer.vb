@@ -68,8 +68,6 @@ Public Class WidgetContainer
         MyBase.OnPreRender(e)
         If Zones().All(Function(z) z.Controls.Count = 0) Then
             Me.Message2.ShowInformation("There are no widgets on your home page. Add one from the widget configuration.")
-        Else
-            Me.Message2.Text = Nothing
         End If
     End Sub
 

@@ -1,5 +1,6 @@
 ' Stand-in for the SDK's message box control (TCAdmin.SDK.Web.UI.Message): shows one error or
-' information text in a div, and nothing while it has none.
+' information text in a div, and nothing while it has none. A message tells of the request it is
+' set in only: it is not kept for the next postback.
 Imports System.Web.UI
 
 Namespace TCAdmin.SDK.Web.UI
@@ -7,22 +8,7 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits System.Web.UI.WebControls.Panel
 
         Public Property Text As String
-            Get
-                Return CStr(Me.ViewState("Text"))
-            End Get
-            Set(value As String)
-                Me.ViewState("Text") = value
-            End Set
-        End Property
-
         Public Property IsError As Boolean
-            Get
-                Return CBool(If(Me.ViewState("IsError"), False))
-            End Get
-            Set(value As Boolean)
-                Me.ViewState("IsError") = value
-            End Set
-        End Property
 
         ''' <summary>Shown as a tool tip by the browser-side library; the stand-in shows the text in its div.</summary>
         Public Property UseToolTip As Boolean

@@ -109,19 +109,13 @@ Namespace Web.Base
             End Get
         End Property
 
-        Private ReadOnly Property IsAdministrator As Boolean
-            Get
-                Return Me.CurrentUser.UserType = UserType.Admin OrElse Me.CurrentUser.UserType = UserType.SubAdmin
-            End Get
-        End Property
-
         ''' <summary>The parent of a new user (0: none), or -1 when ?userid= names no user the signed-in user manages.</summary>
         Private Function NewUserOwnerId() As Integer
             If Not String.IsNullOrEmpty(Me.Request.QueryString("userid")) Then
                 Dim selected As User = UserSelection.GetSelectedUser()
                 Return If(selected Is Nothing, -1, selected.Id)
             End If
-            Return If(Me.SubUserMode OrElse Not Me.IsAdministrator, Me.CurrentUser.Id, 0)
+            Return If(Me.SubUserMode OrElse Not UserSelection.IsAdministrator(Me.CurrentUser), Me.CurrentUser.Id, 0)
         End Function
 
         Protected Overrides Sub OnInit(e As EventArgs)
@@ -138,7 +132,7 @@ Namespace Web.Base
                 Return
             End If
 
-            Dim canSetType As Boolean = Me.IsAdministrator AndAlso Not Me.SubUserMode AndAlso Not Me.MyDetailsMode AndAlso ownerId = 0
+            Dim canSetType As Boolean = UserSelection.IsAdministrator(Me.CurrentUser) AndAlso Not Me.SubUserMode AndAlso Not Me.MyDetailsMode AndAlso ownerId = 0
             Me.DropDownListUserType.Visible = canSetType
             Me.LabelUserTypeDisplay.Visible = Not canSetType
             Me.TRUserType.Visible = Not Me.SubUserMode

@@ -59,18 +59,6 @@ Namespace Web.Base
             End Get
         End Property
 
-        Private ReadOnly Property IsAdministrator As Boolean
-            Get
-                Return Me.CurrentUser.UserType = UserType.Admin OrElse Me.CurrentUser.UserType = UserType.SubAdmin
-            End Get
-        End Property
-
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
-            ' A message tells of this request's step only.
-            Me.Message1.Text = Nothing
-        End Sub
-
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             Dim access As Boolean = Me.DropDownListV1DBMS.SelectedValue = "MSACCESS"
@@ -104,7 +92,7 @@ Namespace Web.Base
             Next
             Me.V1Users = users
             SetWarnings()
-            Me.DropDownListUserRole.DataSource = Role.GetRoles(If(Me.IsAdministrator, 0, Me.CurrentUser.UserId)).FindAll(Function(r) Not r.IsSubAdminRole)
+            Me.DropDownListUserRole.DataSource = UserSelection.GetRolesOf(Me.CurrentUser).FindAll(Function(r) Not r.IsSubAdminRole)
             Me.DropDownListUserRole.DataBind()
         End Sub
 
@@ -125,7 +113,7 @@ Namespace Web.Base
             Dim roleId As Integer
             Integer.TryParse(Me.DropDownListUserRole.SelectedValue, roleId)
             job.ExtendedProperties("RoleId") = roleId
-            job.ExtendedProperties("OwnerId") = If(Me.IsAdministrator, 0, Me.CurrentUser.UserId)
+            job.ExtendedProperties("OwnerId") = If(UserSelection.IsAdministrator(Me.CurrentUser), 0, Me.CurrentUser.UserId)
             Me.Message1.ShowInformation(MonitorJob.Run(Me, "ImportV1Users", job))
             SetWarnings()
         End Sub

@@ -24,8 +24,7 @@ Namespace Web.Base
                 Me.ListBoxUserStatus.Items.Add(status)
             Next
             Dim current As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
-            Dim administrator As Boolean = current.UserType = UserType.Admin OrElse current.UserType = UserType.SubAdmin
-            Me.ListBoxUserRole.DataSource = Role.GetRoles(If(administrator, 0, current.UserId)).FindAll(Function(r) Not r.IsSubAdminRole)
+            Me.ListBoxUserRole.DataSource = UserSelection.GetRolesOf(current).FindAll(Function(r) Not r.IsSubAdminRole)
             Me.ListBoxUserRole.DataBind()
         End Sub
 

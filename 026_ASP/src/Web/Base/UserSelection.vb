@@ -21,6 +21,16 @@ Namespace Web.Base
             Return If(user IsNot Nothing AndAlso CanManage(current, user), user, Nothing)
         End Function
 
+        ''' <summary>An administrator or a sub administrator: manages the system's users and gives out the system's roles.</summary>
+        Public Shared Function IsAdministrator(user As User) As Boolean
+            Return user.UserType = UserType.Admin OrElse user.UserType = UserType.SubAdmin
+        End Function
+
+        ''' <summary>The roles the user gives out: the system's for an administrator (or nobody signed in), else its own.</summary>
+        Public Shared Function GetRolesOf(user As User) As List(Of Role)
+            Return Role.GetRoles(If(user Is Nothing OrElse IsAdministrator(user), 0, user.Id))
+        End Function
+
         Public Shared Function CanManage(manager As User, user As User) As Boolean
             Return manager.UserType = UserType.Admin OrElse (manager.UserType = UserType.SubAdmin AndAlso user.UserType <> UserType.Admin) OrElse
                 manager.Id = user.Id OrElse user.IsChildOf(manager)

@@ -20,7 +20,7 @@ Namespace Web.Base
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Dim current As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
-            Dim owner As User = If(String.IsNullOrEmpty(Me.Request.QueryString("userid")) AndAlso (current.UserType = UserType.Admin OrElse current.UserType = UserType.SubAdmin), Nothing, UserSelection.GetSelectedUser())
+            Dim owner As User = If(String.IsNullOrEmpty(Me.Request.QueryString("userid")) AndAlso UserSelection.IsAdministrator(current), Nothing, UserSelection.GetSelectedUser())
             If owner Is Nothing AndAlso Not String.IsNullOrEmpty(Me.Request.QueryString("userid")) Then
                 Me.GridUsers.Filter = Function(o) False
             ElseIf owner Is Nothing Then

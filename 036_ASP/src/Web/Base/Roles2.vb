@@ -28,8 +28,7 @@ Namespace Web.Base
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Dim user As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
-            Dim administrator As Boolean = user Is Nothing OrElse user.UserType = UserType.Admin OrElse user.UserType = UserType.SubAdmin
-            Me.AdvancedDropDownList1.DataSource = Role.GetRoles(If(administrator, 0, user.Id))
+            Me.AdvancedDropDownList1.DataSource = UserSelection.GetRolesOf(user)
             Me.AdvancedDropDownList1.AutoDataBind = Me.AutoDataBind
         End Sub
     End Class
