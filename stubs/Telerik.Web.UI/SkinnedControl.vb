@@ -1,5 +1,5 @@
 ' Stand-in for the UI library's common control base: a div that renders its children, with the
-' name of its style skin (the "TCAdmin" skin comes from the theme's own stylesheets).
+' name of its style skin (the skins the theme names come from the theme's own stylesheets).
 Imports System.Web.UI
 
 Namespace Telerik.Web.UI
