@@ -11,6 +11,7 @@ dotnet build Panel.sln -c Release -nologo "$@"
 rm -rf "$www" && mkdir -p "$www/bin"
 : > "$www.files"
 cp -r web/. "$www/"
+mkdir -p "$www/Temp"   # the combined stylesheets' cache (CssCombine.ashx)
 sed -i "s|@BIN@|$www/bin|" "$www/Web.config"
 
 # The solution's projects (tests aside): their output goes to bin/, their compiled classes get markers.

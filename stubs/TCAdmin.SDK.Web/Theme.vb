@@ -1,19 +1,53 @@
-' Stand-in for the SDK's theme settings (TCAdmin.SDK.Web.Theme): the one system theme, Default,
-' with the plain layout: not full screen, side bar shown, the mobile layout for mobile browsers
-' only, and no custom header or footer HTML.
+' Stand-in for the SDK's theme settings (TCAdmin.SDK.Web.Theme): the theme of the request is the
+' one of the theme cookie (set at sign-in), else the default custom theme. A custom theme
+' (TCAdmin.Web.Theme) draws on top of its system theme: the pages link its combined stylesheet
+' (~/CssCombine.ashx?theme=OWNER:THEMEID), put its title before theirs and show its custom header
+' and footer HTML. The only system theme with a compiled theme class is Default. The plain layout:
+' not full screen, side bar shown, the mobile layout for mobile browsers only.
+Imports System.Web
+
 Namespace TCAdmin.SDK.Web
     Public Class ThemeInfo
         Public Property Name As String
     End Class
 
     Public Class Theme
+        Public Const CookieName As String = "__TCAdmin2Theme"
+        Public Const CombinedStyleSheetUrl As String = "~/CssCombine.ashx?theme="
+
+        ''' <summary>The custom theme of the request: the one the theme cookie names, else the default custom theme; Nothing for none.</summary>
+        Public Shared Function GetSelectedCustomTheme() As Global.TCAdmin.Web.Theme
+            Dim context As HttpContext = HttpContext.Current
+            Dim cookie As HttpCookie = If(context Is Nothing, Nothing, context.Request.Cookies(CookieName))
+            Dim chosen As Global.TCAdmin.Web.Theme = If(cookie Is Nothing, Nothing, Global.TCAdmin.Web.Theme.GetTheme(cookie.Value))
+            If cookie Is Nothing Then chosen = Global.TCAdmin.Web.Theme.GetThemes().Find(Function(t) t.IsDefault)
+            Return If(chosen IsNot Nothing AndAlso chosen.Enabled, chosen, Nothing)
+        End Function
+
         Public Shared Function GetSelectedSystemThemeInfo() As ThemeInfo
             Return New ThemeInfo With {.Name = "Default"}
         End Function
 
-        ''' <summary>The custom theme named by the theme cookie; there are no custom themes, so none.</summary>
+        ''' <summary>The full id (OWNER:THEMEID) of the custom theme of the request; empty for none.</summary>
         Public Shared Function GetSelectedCustomThemeFullId() As String
-            Return String.Empty
+            Dim custom As Global.TCAdmin.Web.Theme = GetSelectedCustomTheme()
+            Return If(custom Is Nothing, String.Empty, custom.FullId)
+        End Function
+
+        ''' <summary>Links the custom theme's combined stylesheet in the page's head.</summary>
+        Public Shared Sub AddCustomStyleSheet(page As System.Web.UI.Page)
+            Dim id As String = GetSelectedCustomThemeFullId()
+            If id.Length = 0 OrElse page.Header Is Nothing Then Return
+            Dim link As New System.Web.UI.HtmlControls.HtmlLink With {.Href = page.ResolveUrl(CombinedStyleSheetUrl & HttpUtility.UrlEncode(id))}
+            link.Attributes("rel") = "stylesheet"
+            link.Attributes("type") = "text/css"
+            page.Header.Controls.Add(link)
+        End Sub
+
+        ''' <summary>The custom theme's prefix of the page titles; empty for none.</summary>
+        Public Shared Function GetPageTitlePrefix() As String
+            Dim custom As Global.TCAdmin.Web.Theme = GetSelectedCustomTheme()
+            Return If(If(custom Is Nothing, Nothing, custom.PageTitle), String.Empty)
         End Function
 
         Public Shared Function IsFullScreenMode() As Boolean
@@ -34,11 +68,17 @@ Namespace TCAdmin.SDK.Web
         End Function
 
         Public Shared Function HasCustomHtmlFooter() As Boolean
-            Return False
+            Return Not String.IsNullOrEmpty(GetCustomHtmlFooter())
         End Function
 
         Public Shared Function GetCustomHtmlHeader() As String
-            Return String.Empty
+            Dim custom As Global.TCAdmin.Web.Theme = GetSelectedCustomTheme()
+            Return If(If(custom Is Nothing, Nothing, custom.HtmlHeader), String.Empty)
+        End Function
+
+        Public Shared Function GetCustomHtmlFooter() As String
+            Dim custom As Global.TCAdmin.Web.Theme = GetSelectedCustomTheme()
+            Return If(If(custom Is Nothing, Nothing, custom.HtmlFooter), String.Empty)
         End Function
     End Class
 End Namespace

@@ -22,6 +22,9 @@ Namespace TCAdmin.SDK.Web.UI
             Dim info As System.Web.UI.WebControls.Label = TryCast(Me.FindControl("PanelInfo"), System.Web.UI.WebControls.Label)
             Dim user As Object = TCAdmin.SDK.Web.Session.GetCurrentUser()
             If info IsNot Nothing AndAlso user IsNot Nothing Then info.Text = user.UserName
+            ' The custom theme's footer HTML (the main master draws it in place of the default footer).
+            Dim footer As System.Web.UI.HtmlControls.HtmlGenericControl = TryCast(Me.FindControl("DivCustomHtmlFooter"), System.Web.UI.HtmlControls.HtmlGenericControl)
+            If footer IsNot Nothing Then footer.InnerHtml = TCAdmin.SDK.Web.Theme.GetCustomHtmlFooter()
             Dim icons As Control = Me.FindControl("DivNotificationIcons")
             If icons Is Nothing OrElse user Is Nothing Then Return
             For Each message As TCAdmin.SDK.Objects.UserMessage In TCAdmin.SDK.Objects.ObjectBase.GetList(Of TCAdmin.SDK.Objects.UserMessage)().FindAll(Function(m) m.UserId = user.UserId AndAlso Not m.IsRead)

@@ -75,6 +75,22 @@ Namespace TCAdmin.SDK.Web.UI
             End If
         End Sub
 
+        ''' <summary>
+        ''' Before drawing: the page's title (its name in its module, in the request's language, after
+        ''' the custom theme's title prefix) in the head and the master's description, the custom
+        ''' theme's combined stylesheet, and the translations of the page's own controls.
+        ''' </summary>
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            Translations.ApplyWebForm(Me)
+            TCAdmin.SDK.Web.Theme.AddCustomStyleSheet(Me)
+            Dim title As String = Translations.GetPageTitle(Me.ModuleId, Me.PageId)
+            If title Is Nothing OrElse Me.Header Is Nothing Then Return
+            If String.IsNullOrEmpty(Me.Title) Then Me.Title = TCAdmin.SDK.Web.Theme.GetPageTitlePrefix() & title
+            Dim description As System.Web.UI.WebControls.Label = TryCast(If(Me.Master Is Nothing, Nothing, Me.Master.FindControl("LabelPageDescription")), System.Web.UI.WebControls.Label)
+            If description IsNot Nothing Then description.Text = title
+        End Sub
+
         Public Shadows Function ReadStringResource() As Object
             Return Nothing
         End Function

@@ -18,6 +18,12 @@ Namespace TCAdmin.SDK.Web.UI
         Public Property DynamicTabsType As String
         Public Property DynamicTabsTabStrip As String
 
+        ''' <summary>Before drawing: the translations of the control's own controls, in the request's language.</summary>
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            Translations.ApplyWebForm(Me)
+        End Sub
+
         Public Shadows Function ReadStringResource() As Object
             Return Nothing
         End Function

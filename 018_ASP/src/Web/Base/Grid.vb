@@ -11,7 +11,8 @@ Namespace Web.Base
     ''' objects of the class DataSourceClass names (in DataSourceAssembly), a page at a time
     ''' (EnablePaging), sorted by the column whose header was clicked (EnableSorting), in the columns
     ''' the signed-in user chose for that class (GridSettingsDialog) or else those the class shows
-    ''' (ObjectBase.GetGridColumns). Each text cell links to OnRowClickUrl ({0}: the object's id). A
+    ''' (ObjectBase.GetGridColumns; headers in the request's language). Each text cell links to
+    ''' OnRowClickUrl ({0}, {1}...: the row's DataKeyNames values, by default the object's id). A
     ''' column with a column control (GridColumnInfo.ControlPath) loads it into its cell of each row,
     ''' where Eval reads the row's object; a command a control in a row raises comes out as
     ''' ItemCommand. With EnableRowSelection each row has a check box (SelectedObjects). The tool bar
@@ -47,6 +48,7 @@ Namespace Web.Base
         ''' <summary>Which of the class's objects the grid lists; all when not set.</summary>
         Public Property Filter As Predicate(Of ObjectBase)
         Public Property OnRowClickUrl As String
+        Public Property DataKeyNames As String() = New String() {"Id"}
         Public Property AddNewUrl As String
         Public Property CanAddNew As Boolean
         Public Property EnablePaging As Boolean = True
@@ -98,9 +100,11 @@ Namespace Web.Base
             Return If(found IsNot Nothing AndAlso Not found.IsAbstract AndAlso GetType(ObjectBase).IsAssignableFrom(found), found, Nothing)
         End Function
 
-        ''' <summary>The columns a grid of the class offers.</summary>
+        ''' <summary>The columns a grid of the class offers, their headers in the request's language.</summary>
         Public Shared Function GetColumns(objectType As Type) As List(Of GridColumnInfo)
-            Return DirectCast(Activator.CreateInstance(objectType), ObjectBase).GetGridColumns()
+            Dim columns As List(Of GridColumnInfo) = DirectCast(Activator.CreateInstance(objectType), ObjectBase).GetGridColumns()
+            columns.ForEach(Sub(c) c.HeaderText = TCAdmin.SDK.Web.Translations.Translate(TCAdmin.SDK.Web.Translations.ColumnKey(objectType.FullName, c.Name), c.HeaderText))
+            Return columns
         End Function
 
         ''' <summary>The columns the signed-in user sees in a grid of the class: those the user chose, else those the class shows.</summary>
@@ -131,7 +135,7 @@ Namespace Web.Base
             WebGrid.ShowHeader = Me.ShowHeader
             WebGrid.ShowFooter = Me.ShowFooter
             Dim view As GridTableView = WebGrid.MasterTableView
-            view.DataKeyNames = New String() {"Id"}
+            view.DataKeyNames = Me.DataKeyNames
             view.Columns.Clear()
             _objectType = GetDataSourceType(Me.DataSourceClass, Me.DataSourceAssembly)
             If _objectType Is Nothing Then Return

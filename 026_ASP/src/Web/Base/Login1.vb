@@ -12,7 +12,7 @@ Namespace Web.Base
     Public Class Login1
         Inherits TCAdmin.SDK.Web.UI.UserControl
 
-        Private Const ThemeCookieName As String = "__TCAdmin2Theme"
+        Private Const ThemeCookieName As String = TCAdmin.SDK.Web.Theme.CookieName
 
         Protected WithEvents PanelLogin As TCAdmin.SDK.Web.UI.Panel
         Protected WithEvents LabelLoginTitle As TCAdmin.SDK.Web.UI.Label
@@ -53,7 +53,7 @@ Namespace Web.Base
                 Me.DropDownListLanguages.SelectedValue = languageCookie.Value
             End If
 
-            ' The themes are the folders of ~/App_Themes.
+            ' The system themes are the folders of ~/App_Themes.
             Dim themesFolder As String = Me.Server.MapPath("~/App_Themes")
             If IO.Directory.Exists(themesFolder) Then
                 For Each folder As String In IO.Directory.GetDirectories(themesFolder)
@@ -61,11 +61,16 @@ Namespace Web.Base
                 Next
             End If
             If Me.DropDownListTheme.Items.Count = 0 Then Me.DropDownListTheme.Items.Add("Default")
+            ' Then the custom themes made on the themes pages (value: their full id).
+            For Each custom As TCAdmin.Web.Theme In TCAdmin.Web.Theme.GetThemes()
+                Me.DropDownListTheme.Items.Add(New System.Web.UI.WebControls.ListItem(custom.Name, custom.FullId))
+            Next
             Dim theme As String = Me.Request.QueryString("theme")
             If Me.DropDownListTheme.Items.FindByValue(theme) IsNot Nothing Then
                 Me.Response.Cookies.Add(New HttpCookie(ThemeCookieName, theme) With {.Expires = Date.Now.AddYears(1)})
             Else
-                theme = TCAdmin.SDK.Web.Theme.GetSelectedSystemThemeInfo().Name
+                theme = TCAdmin.SDK.Web.Theme.GetSelectedCustomThemeFullId()
+                If theme.Length = 0 Then theme = TCAdmin.SDK.Web.Theme.GetSelectedSystemThemeInfo().Name
             End If
             If Me.DropDownListTheme.Items.FindByValue(theme) IsNot Nothing Then Me.DropDownListTheme.SelectedValue = theme
         End Sub

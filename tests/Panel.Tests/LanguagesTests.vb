@@ -1,0 +1,87 @@
+''' <summary>J09: languages, and the translation of pages, web forms and other texts.</summary>
+<Collection("Site")>
+Public Class LanguagesTests
+    Private ReadOnly Site As Site
+
+    Public Sub New(site As Site)
+        Me.Site = site
+    End Sub
+
+    ''' <summary>Creates a language of that name on the create page and returns its id, from its row link in the list.</summary>
+    Private Shared Function CreateLanguage(browser As Browser, name As String) As String
+        browser.Open("Interface/Base/CreateLanguage.aspx")
+        browser.Post("save", "TextBoxName", name, "DropDownListLanguages", "de-DE")
+        Dim found = Regex.Match(browser.Html, "langid=(\d+)""[^>]*>" & name & "<")
+        Assert.True(found.Success, name & " is not in the languages list")
+        Return found.Groups(1).Value
+    End Function
+
+    ''' <summary>Signs in as the administrator with the language of that id chosen on the login page.</summary>
+    Private Function SignInWith(languageId As String) As Browser
+        Dim browser As New Browser(Site.Address)
+        browser.Open("Interface/Base/Login.aspx")
+        browser.Post("ButtonLogin", "TextBoxUserId", Site.User, "TextBoxPassword", Site.Password, "DropDownListLanguages", languageId)
+        Return browser
+    End Function
+
+    ''' <summary>The posted name of the tree node button of that text.</summary>
+    Private Shared Function Node(browser As Browser, text As String) As String
+        Return Regex.Match(browser.Html, "name=""([^""]+)"" value=""" & Regex.Escape(text) & """").Groups(1).Value
+    End Function
+
+    <Fact>
+    Public Sub ALanguageIsCreatedEditedAndItsTranslationShownToWhoChoseIt()
+        Dim browser = Site.SignIn()
+        browser.Open("Interface/Base/CreateLanguage.aspx")
+        browser.Post("save", "TextBoxName", "")
+        Assert.Contains("The language&#39;s name is required.", browser.Html)
+
+        Dim name = "Deutsch " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim id = CreateLanguage(browser, name)
+        browser.Open("Interface/Base/EditLanguage.aspx?langid=" & id)
+        Assert.Contains("selected=""selected"" value=""de-DE""", browser.Html)
+        browser.Post("save", "TextBoxName", name & " (DE)")
+        Assert.Contains("The language has been saved.", browser.Html)
+
+        browser.Open("Interface/Base/TranslateOther.aspx?langid=" & id)
+        browser.Post("MyAccount")
+        Assert.Contains("My Account", browser.Html)
+        browser.Post("save", "TextBoxTranslatedText", "Mein Konto")
+        Assert.Contains("The translation has been saved.", browser.Html)
+
+        Dim german = SignInWith(id)
+        Assert.Contains("Mein Konto", german.Html)
+        Assert.Contains(name & " (DE)", german.Open("Interface/Base/Languages.aspx"))
+    End Sub
+
+    <Fact>
+    Public Sub ATranslationShowsForItsLanguageOnly()
+        Dim browser = Site.SignIn()
+        Dim first = CreateLanguage(browser, "First " & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim second = CreateLanguage(browser, "Second " & Guid.NewGuid().ToString("N").Substring(0, 6))
+
+        ' A page's title and a grid column's header (Translate Pages).
+        browser.Open("Interface/Base/TranslatePages.aspx?langid=" & first)
+        browser.Post(Node(browser, "Languages"))
+        browser.Post("save", "TextBoxTranslatedTitle", "Sprachen")
+        browser.Post(Node(browser, "Culture"))
+        browser.Post("save", "TextBoxTranslatedColumn", "Kultur")
+        ' A web form control's text (Translate Web Forms).
+        browser.Open("Interface/Base/TranslateWebForms.aspx?langid=" & first)
+        browser.Post("save", "DropDownListWebForms", "~/Interface/Base/UserControls/LanguageDetails.ascx")
+        browser.Post(Node(browser, "LabelNumberFormat"))
+        Assert.Contains("Number Format:", browser.Html)
+        browser.Post("save", "TextBoxValue", "Zahlenformat:")
+
+        Dim translated = SignInWith(first)
+        Assert.Matches("<title>\s*Sprachen\s*</title>", translated.Open("Interface/Base/Languages.aspx"))
+        Assert.Contains(">Kultur<", translated.Html)
+        Assert.Contains("Zahlenformat:", translated.Open("Interface/Base/EditLanguage.aspx?langid=" & first))
+
+        For Each other In {SignInWith(second), browser}
+            Assert.DoesNotContain("Sprachen", other.Open("Interface/Base/Languages.aspx"))
+            Assert.DoesNotContain("Kultur", other.Html)
+            Assert.DoesNotContain("Zahlenformat:", other.Open("Interface/Base/EditLanguage.aspx?langid=" & first))
+        Next
+    End Sub
+End Class
