@@ -46,6 +46,18 @@ http {
     listen 127.0.0.1:$port;
     root $www;
     location ~* ^/(bin|app_data|app_code)(/|$) { return 404; }
+    # A request over client_max_body_size is answered with the upload-too-large page (as a GET
+    # without the body, which nginx has not read).
+    error_page 413 /NeatUpload/Error413.aspx;
+    location = /NeatUpload/Error413.aspx {
+      include /etc/nginx/fastcgi_params;
+      fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
+      fastcgi_param PATH_INFO "";
+      fastcgi_param CONTENT_LENGTH "";
+      fastcgi_param CONTENT_TYPE "";
+      fastcgi_pass_request_body off;
+      fastcgi_pass unix:$run/fcgi.sock;
+    }
     location / {
       include /etc/nginx/fastcgi_params;
       fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;

@@ -50,6 +50,13 @@ Public Class Browser
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Function
 
+    ''' <summary>Clicks the link (a link button) of the given ID, which posts the form back with it as the event target.</summary>
+    Public Function PostBack(linkId As String, ParamArray idsAndValues As String()) As String
+        Dim target = Regex.Match(Html, "__doPostBack\(&#39;([^&]*\$" & linkId & ")&#39;").Groups(1).Value
+        If target.Length = 0 Then Throw New InvalidOperationException($"No link {linkId} on {Url}:{vbLf}{Html}")
+        Return Post("__VIEWSTATE", {"__EVENTTARGET", target}.Concat(idsAndValues).ToArray())
+    End Function
+
     Private Function Show(response As HttpResponseMessage) As String
         Url = response.RequestMessage.RequestUri
         Html = response.Content.ReadAsStringAsync().Result

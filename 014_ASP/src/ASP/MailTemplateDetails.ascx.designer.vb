@@ -93,8 +93,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlTabToolBar1() As Global.interface_base_usercontrols_tabtoolbar_ascx
-            Dim ctrl As New Global.interface_base_usercontrols_tabtoolbar_ascx()
+        Private Function __BuildControlTabToolBar1() As Global.ASP.interface_base_usercontrols_tabtoolbar_ascx
+            Dim ctrl As New Global.ASP.interface_base_usercontrols_tabtoolbar_ascx()
             Me.TabToolBar1 = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
             ctrl.ID = "TabToolBar1"
@@ -151,8 +151,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlMailTemplate() As Global.interface_base_usercontrols_mailtemplate_ascx
-            Dim ctrl As New Global.interface_base_usercontrols_mailtemplate_ascx()
+        Private Function __BuildControlMailTemplate() As Global.ASP.interface_base_usercontrols_mailtemplate_ascx
+            Dim ctrl As New Global.ASP.interface_base_usercontrols_mailtemplate_ascx()
             Me.MailTemplate = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
             ctrl.ID = "MailTemplate"
@@ -161,8 +161,8 @@ Namespace ASP
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
-        Private Function __BuildControlRecordInformation1() As Global.interface_base_usercontrols_recordinformation_ascx
-            Dim ctrl As New Global.interface_base_usercontrols_recordinformation_ascx()
+        Private Function __BuildControlRecordInformation1() As Global.ASP.interface_base_usercontrols_recordinformation_ascx
+            Dim ctrl As New Global.ASP.interface_base_usercontrols_recordinformation_ascx()
             Me.RecordInformation1 = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
             ctrl.ID = "RecordInformation1"
@@ -181,8 +181,8 @@ Namespace ASP
             Dim textBoxTemplate As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim validatorTemplate As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
             Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim mailTemplateControl As Global.interface_base_usercontrols_mailtemplate_ascx
-            Dim recordInformation As Global.interface_base_usercontrols_recordinformation_ascx
+            Dim mailTemplateControl As Global.ASP.interface_base_usercontrols_mailtemplate_ascx
+            Dim recordInformation As Global.ASP.interface_base_usercontrols_recordinformation_ascx
             Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(2046, 331, True))
             labelTemplate = Me.__BuildControlLabelTemplateName()
@@ -248,7 +248,7 @@ Namespace ASP
             ctrl.ID = "PanelContainer"
             ctrl.IsHeaderContainer = True
             Dim tabStrip As Global.Telerik.Web.UI.RadTabStrip
-            Dim toolBar As Global.interface_base_usercontrols_tabtoolbar_ascx
+            Dim toolBar As Global.ASP.interface_base_usercontrols_tabtoolbar_ascx
             Dim multiPage As Global.Telerik.Web.UI.RadMultiPage
             Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    <div>" & vbCrLf & "        "))

@@ -5,7 +5,7 @@ namespace ASP {
     ///neatupload_error413_aspx
     ///</summary>
     [global::System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()]
-    public class neatupload_error413_aspx : System.Web.UI.Page, System.Web.IHttpHandler {
+    public class neatupload_error413_aspx : global::PrecompiledPage, System.Web.IHttpHandler {
         
         private static bool @__initialized;
         

@@ -1,5 +1,4 @@
 Imports System.Net.Mail
-Imports System.Web
 Imports TCAdmin.SDK.Objects
 
 Namespace Web.Base
@@ -18,13 +17,6 @@ Namespace Web.Base
             {"user", "~/Interface/Base/UserControls/UserMassMailer.ascx"},
             {"service", "~/Interface/GameHosting/UserControls/ServiceMassMailer.ascx"},
             {"teamspeak", "~/Interface/GameHosting/UserControls/TeamSpeakServiceMassMailer.ascx"}}
-
-        ''' <summary>The variables a message may hold, filled from each recipient.</summary>
-        Private Shared ReadOnly UserVariables As New Dictionary(Of String, Func(Of User, String)) From {
-            {"$[User.UserName]", Function(u) u.UserName},
-            {"$[User.FirstName]", Function(u) u.FirstName},
-            {"$[User.LastName]", Function(u) u.LastName},
-            {"$[User.Email]", Function(u) u.Email}}
 
         Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
         Protected WithEvents LabelEmailType As TCAdmin.SDK.Web.UI.Label
@@ -62,7 +54,7 @@ Namespace Web.Base
             _template.ID = "MailTemplate1"
             Me.PlaceHolderMailTemplate.Controls.Add(_template)
             _template.ShowMessageTo = False
-            _template.SetVariables(UserVariables.Keys)
+            _template.SetVariables(CustomMailTemplate.UserVariables.Keys)
         End Sub
 
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
@@ -78,39 +70,20 @@ Namespace Web.Base
             End If
             Dim messages As New List(Of MailMessage)()
             For Each user As User In users
-                Dim subject As String = Fill(_template.Subject, user, False)
-                Dim html As String = Fill(_template.HtmlBody, user, True)
-                Dim text As String = Fill(_template.TextBody, user, False)
+                Dim subject As String = CustomMailTemplate.Fill(_template.Subject, user, False)
+                Dim html As String = CustomMailTemplate.Fill(_template.HtmlBody, user, True)
+                Dim text As String = CustomMailTemplate.Fill(_template.TextBody, user, False)
                 Dim notification As New UserMessage With {.UserId = user.UserId, .Subject = subject, .Body = If(text.Length > 0, text, html), .DateSent = Date.UtcNow}
                 notification.Save()
-                If Not Me.CheckBoxDisableEmail.Checked AndAlso Not String.IsNullOrEmpty(user.Email) Then messages.Add(NewMessage(user.Email, subject, html, text))
+                If Me.CheckBoxDisableEmail.Checked OrElse String.IsNullOrEmpty(user.Email) Then Continue For
+                Dim message As MailMessage = CustomMailTemplate.NewMessage(Me.TextBoxFromEmail.Text, Me.TextBoxFromName.Text, subject, html, text)
+                message.To.Add(user.Email)
+                messages.Add(message)
             Next
             If messages.Count > 0 Then
                 MonitorJob.Start(Me, "MassEmail", Tuple.Create(messages, CInt(If(Me.NumericTextBoxMaxBlock.Value, 25.0)), CInt(If(Me.NumericTextBoxEmailBlockDelay.Value, 30.0))))
             End If
             Me.TabToolBar1.ShowInformation(String.Format("The message has been given to {0} users.", users.Count))
         End Sub
-
-        Private Function NewMessage(toAddress As String, subject As String, html As String, text As String) As MailMessage
-            Dim message As New MailMessage()
-            If Me.TextBoxFromEmail.Text.Trim().Length > 0 Then message.From = New MailAddress(Me.TextBoxFromEmail.Text.Trim(), Me.TextBoxFromName.Text.Trim())
-            message.To.Add(toAddress)
-            message.Subject = subject
-            ' Both bodies: the mail client chooses which to show.
-            message.Body = If(text.Length > 0, text, html)
-            message.IsBodyHtml = text.Length = 0
-            If text.Length > 0 AndAlso html.Length > 0 Then message.AlternateViews.Add(AlternateView.CreateAlternateViewFromString(html, Nothing, "text/html"))
-            Return message
-        End Function
-
-        ''' <summary>The text with the user's variables filled in (HTML-encoded in an HTML text).</summary>
-        Private Shared Function Fill(text As String, user As User, html As Boolean) As String
-            If String.IsNullOrEmpty(text) Then Return String.Empty
-            For Each variable As KeyValuePair(Of String, Func(Of User, String)) In UserVariables
-                Dim value As String = If(variable.Value(user), String.Empty)
-                text = text.Replace(variable.Key, If(html, HttpUtility.HtmlEncode(value), value))
-            Next
-            Return text
-        End Function
     End Class
 End Namespace

@@ -41,6 +41,17 @@ Namespace Web.Base
         Protected WithEvents HiddenFieldCurrentLanguage As TCAdmin.SDK.Web.UI.HiddenField
         Protected WithEvents RadPanelBarBodyTemplate As Telerik.Web.UI.RadPanelBar
 
+        ''' <summary>The title over the template; the title row shows when there is one.</summary>
+        Public Property TemplateTitle As String
+            Get
+                Return Me.LabelTemplateTitle.Text
+            End Get
+            Set(value As String)
+                Me.LabelTemplateTitle.Text = value
+                Me.TRTitle.Visible = Not String.IsNullOrEmpty(value)
+            End Set
+        End Property
+
         ''' <summary>Whether the sender and recipient rows show.</summary>
         Public Property ShowMessageTo As Boolean
             Get
@@ -68,6 +79,42 @@ Namespace Web.Base
                 Return CType(Me.FindControl("TextBoxTextBody"), TCAdmin.SDK.Web.UI.TextBox).Text
             End Get
         End Property
+
+        ''' <summary>
+        ''' The role pickers of the recipient rows are hidden: the stand-in role picker always has a
+        ''' role chosen and can't be left empty, so it could not say "no role".
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            For Each control As System.Web.UI.Control In New System.Web.UI.Control() {Me.LabelToRoles, Me.RolesTo, Me.CheckBoxToRolesDontSave,
+                    Me.LabelCcRoles, Me.RolesCc, Me.CheckBoxCcRolesDontSave, Me.LabelBccRoles, Me.RolesBcc, Me.CheckBoxBccRolesDontSave}
+                control.Visible = False
+            Next
+        End Sub
+
+        ''' <summary>Shows the stored template's sender, other recipients, subject and bodies.</summary>
+        Public Sub LoadTemplate(template As TCAdmin.SDK.Objects.CustomMailTemplate)
+            Me.TextBoxFromName.Text = template.FromName
+            Me.TextBoxFromEmail.Text = template.FromEmail
+            Me.TextBoxToEmails.Text = template.ToEmails
+            Me.TextBoxCcEmails.Text = template.CcEmails
+            Me.TextBoxBccEmails.Text = template.BccEmails
+            Me.TextBoxSubject.Text = template.Subject
+            CType(Me.FindControl("RadEditorHtmlBody"), Telerik.Web.UI.RadEditor).Content = template.HtmlBody
+            CType(Me.FindControl("TextBoxTextBody"), TCAdmin.SDK.Web.UI.TextBox).Text = template.TextBody
+        End Sub
+
+        ''' <summary>Puts what was entered into the template; the page saves it.</summary>
+        Public Sub SaveTemplate(template As TCAdmin.SDK.Objects.CustomMailTemplate)
+            template.FromName = Me.TextBoxFromName.Text.Trim()
+            template.FromEmail = Me.TextBoxFromEmail.Text.Trim()
+            template.ToEmails = Me.TextBoxToEmails.Text.Trim()
+            template.CcEmails = Me.TextBoxCcEmails.Text.Trim()
+            template.BccEmails = Me.TextBoxBccEmails.Text.Trim()
+            template.Subject = Me.Subject.Trim()
+            template.HtmlBody = Me.HtmlBody
+            template.TextBody = Me.TextBody
+        End Sub
 
         ''' <summary>The variables the template may hold, as they are written in it.</summary>
         Public Sub SetVariables(variables As IEnumerable(Of String))

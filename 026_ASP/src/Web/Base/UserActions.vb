@@ -5,9 +5,9 @@ Imports UserStatus = TCAdmin.SDK.Resources.Objects.UserStatus
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the user actions (~/Interface/Base/UserControls/UserActions.ascx), table rows
-    ''' for the selected user: suspend or enable the user alone or with its sub users (no module here
-    ''' keeps services), and the link to delete it. Its mail templates and two-step verification are
-    ''' not kept here, so those rows are hidden.
+    ''' for the selected user: send it a mail template, suspend or enable the user alone or with its
+    ''' sub users (no module here keeps services), and the link to delete it. Two-step verification is
+    ''' not kept here, so its row is hidden.
     ''' </summary>
     Public Class UserActions
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -49,15 +49,21 @@ Namespace Web.Base
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             _user = UserSelection.GetSelectedUser()
-            If _user Is Nothing Then Me.Visible = False
+            If _user Is Nothing Then
+                Me.Visible = False
+            ElseIf Not Me.IsPostBack Then
+                Me.DropDownListEmailTemplates.DataSource = ObjectBase.GetList(Of CustomMailTemplate)().FindAll(Function(t) t.Enabled)
+                Me.DropDownListEmailTemplates.DataBind()
+            End If
         End Sub
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             If _user Is Nothing Then Return
-            Me.LabelSendEmail.Visible = False
-            Me.DropDownListEmailTemplates.Visible = False
-            Me.LinkButtonSendEmail.Visible = False
+            ' The send row shows when there is a template to send.
+            Me.LabelSendEmail.Visible = Me.DropDownListEmailTemplates.Items.Count > 0
+            Me.DropDownListEmailTemplates.Visible = Me.LabelSendEmail.Visible
+            Me.LinkButtonSendEmail.Visible = Me.LabelSendEmail.Visible
             Me.TRDisableTwoStep.Visible = False
             Me.TRBelowDisableTwoStep.Visible = False
             Me.PlaceHolderActive.Visible = _user.Status = UserStatus.Active
@@ -66,6 +72,18 @@ Namespace Web.Base
             Dim hasChildren As Boolean = _user.GetChildren().Count > 0
             Me.LabelDeleteDescription.Visible = hasChildren
             Me.LabelDeleteDescription2.Visible = Not hasChildren
+        End Sub
+
+        Private Sub LinkButtonSendEmail_Click(sender As Object, e As EventArgs) Handles LinkButtonSendEmail.Click
+            Dim id As Integer
+            Integer.TryParse(Me.DropDownListEmailTemplates.SelectedValue, id)
+            Dim template As CustomMailTemplate = ObjectBase.GetById(Of CustomMailTemplate)(id)
+            If _user Is Nothing OrElse template Is Nothing Then Return
+            Try
+                If template.Send(_user) Then Me.Message1.ShowInformation("The e-mail has been sent.")
+            Catch ex As Exception
+                Me.Message1.ShowError("The e-mail could not be sent: " & ex.Message)
+            End Try
         End Sub
 
         Private Sub LinkButtonSuspendUser_Click(sender As Object, e As EventArgs) Handles LinkButtonSuspendUser.Click
