@@ -76,7 +76,8 @@ Public Class Browser
                 field("type") = "select"
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
-                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
+                ' Like a browser, without the one line break that follows the tag.
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next

@@ -40,6 +40,8 @@ Public Class MailTemplatesTests
         Assert.Matches("<input[^>]*value=""Welcome back""[^>]*TextBoxSubject""", browser.Html)
         Assert.Matches("<input[^>]*value=""panel@example.com""[^>]*TextBoxFromEmail""", browser.Html)
         Assert.DoesNotMatch("<input[^>]*CheckBoxEnabled""[^>]*checked", browser.Html)
+        ' The text body went back with the form unchanged, and is kept as it was.
+        Assert.Matches("TextBoxTextBody""[^>]*>\r?\nHello\.</textarea>", browser.Html)
 
         ' A new template based on this one starts with its mail.
         browser.Open("Interface/Base/CreateMailTemplate.aspx?basetemplateid=" & id)
