@@ -42,12 +42,21 @@ Public Class Browser
             ' Nothing leaves the field out, as a browser does with a check box that is not ticked.
             If idsAndValues(i + 1) Is Nothing Then values.Remove(name) Else values(name) = idsAndValues(i + 1)
         Next
-        Dim button = Find(fields, buttonId)
-        values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
+        If buttonId Is Nothing Then
+            values("__EVENTTARGET") = Find(fields, idsAndValues(0))("name")
+        Else
+            Dim button = Find(fields, buttonId)
+            values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
+        End If
 
         Dim action = WebUtility.HtmlDecode(Regex.Match(Html, "<form\b[^>]*\baction=""([^""]*)""", RegexOptions.IgnoreCase).Groups(1).Value)
         Dim body = String.Join("&", values.Select(Function(v) WebUtility.UrlEncode(v.Key) & "=" & WebUtility.UrlEncode(v.Value)))
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
+    End Function
+
+    ''' <summary>Sets a field that posts the page back when it changes (AutoPostBack), as the page's script does.</summary>
+    Public Function Change(id As String, value As String) As String
+        Return Post(Nothing, id, value)
     End Function
 
     Private Function Show(response As HttpResponseMessage) As String

@@ -57,6 +57,12 @@ Public Class Site
         Return browser
     End Function
 
+    ''' <summary>Stops the program and starts it again, on the same port with the same data folder.</summary>
+    Public Sub Restart()
+        Script("stop").WaitForExit(60000)
+        Script("").WaitForExit(600000)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Script("stop").WaitForExit(60000)
         For Each folder In {Data, MailPickup}

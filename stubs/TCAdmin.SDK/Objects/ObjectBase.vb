@@ -159,21 +159,40 @@ Namespace TCAdmin.SDK.Objects
         Private Shared Function GetTable(objectType As Type) As SortedDictionary(Of Integer, Dictionary(Of String, String))
             Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = Nothing
             If Tables.TryGetValue(objectType, table) Then Return table
-            table = New SortedDictionary(Of Integer, Dictionary(Of String, String))()
             Dim file As String = FilePath(objectType)
-            If IO.File.Exists(file) Then
-                Dim document As New XmlDocument()
-                document.Load(file)
-                For Each node As XmlElement In document.DocumentElement.SelectNodes("Object")
-                    Dim values As New Dictionary(Of String, String)()
-                    For Each value As XmlElement In node.SelectNodes("Value")
-                        values(value.GetAttribute("Name")) = value.InnerText
-                    Next
-                    table(Integer.Parse(node.GetAttribute("Id"), CultureInfo.InvariantCulture)) = values
-                Next
-            End If
+            table = If(IO.File.Exists(file), ReadTable(LoadFile(file)), New SortedDictionary(Of Integer, Dictionary(Of String, String))())
             Tables(objectType) = table
             Return table
+        End Function
+
+        Private Shared Function LoadFile(file As String) As XmlDocument
+            Dim document As New XmlDocument()
+            document.Load(file)
+            Return document
+        End Function
+
+        Private Shared Function ReadTable(document As XmlDocument) As SortedDictionary(Of Integer, Dictionary(Of String, String))
+            Dim table As New SortedDictionary(Of Integer, Dictionary(Of String, String))()
+            For Each node As XmlElement In document.DocumentElement.SelectNodes("Object")
+                Dim values As New Dictionary(Of String, String)()
+                For Each value As XmlElement In node.SelectNodes("Value")
+                    values(value.GetAttribute("Name")) = value.InnerText
+                Next
+                table(Integer.Parse(node.GetAttribute("Id"), CultureInfo.InvariantCulture)) = values
+            Next
+            Return table
+        End Function
+
+        ''' <summary>Every class the store holds, by its full name, with the values of its objects by id (to copy the store elsewhere).</summary>
+        Public Shared Function GetStoredTables() As SortedDictionary(Of String, SortedDictionary(Of Integer, Dictionary(Of String, String)))
+            SyncLock StoreLock
+                Dim stored As New SortedDictionary(Of String, SortedDictionary(Of Integer, Dictionary(Of String, String)))()
+                For Each file As String In Directory.GetFiles(Utility.GetDataFolder(), "*.xml")
+                    Dim document As XmlDocument = LoadFile(file)
+                    If document.DocumentElement.Name = "Objects" Then stored(document.DocumentElement.GetAttribute("Class")) = ReadTable(document)
+                Next
+                Return stored
+            End SyncLock
         End Function
 
         Private Shared Sub WriteTable(objectType As Type, table As SortedDictionary(Of Integer, Dictionary(Of String, String)))
