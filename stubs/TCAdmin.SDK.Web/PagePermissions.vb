@@ -1,7 +1,8 @@
 ' Stand-in for the SDK's tables of modules and their permissions: a module is the folder of pages
 ' under ~/Interface/ and a permission is a page's PageId in it. The pages are found among the
 ' compiled pages of the site's assemblies (each built once to read its ModuleId and PageId); the
-' names come from the folder and page file names.
+' names come from the folder and page file names. Every compiled page found is kept by its virtual
+' path (FindPage), for the site map.
 Imports System.Data
 Imports System.Reflection
 Imports System.Text.RegularExpressions
@@ -12,6 +13,7 @@ Namespace TCAdmin.SDK.Web
         Private Shared ReadOnly FolderModules As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
             {"Base", TCAdmin.SDK.Objects.Role.BaseModuleId}, {"GameHosting", "d3b2aa93-7e2b-4e0d-8080-67d14b2fa8a9"}}
         Private Shared _pages As DataTable
+        Private Shared ReadOnly _compiled As New Dictionary(Of String, (ModuleId As String, PageId As Integer))(StringComparer.OrdinalIgnoreCase)
 
         ''' <summary>The module of a page's folder (~/Interface/Folder/...); empty outside ~/Interface/.</summary>
         Public Shared Function GetModuleId(virtualPath As String) As String
@@ -33,6 +35,14 @@ Namespace TCAdmin.SDK.Web
         Public Shared Function GetPermissions(moduleId As String) As DataTable
             Dim view As New DataView(GetPages(), "module_id = '" & moduleId.Replace("'", "''") & "'", "permission_id", DataViewRowState.CurrentRows)
             Return view.ToTable(False, "permission_id", "display_name")
+        End Function
+
+        ''' <summary>The module and page id of the compiled page of this virtual path (~/...); Nothing when the site has no such page.</summary>
+        Public Shared Function FindPage(virtualPath As String) As (ModuleId As String, PageId As Integer)?
+            Dim ids As (ModuleId As String, PageId As Integer)
+            GetPages()
+            If _compiled.TryGetValue(virtualPath, ids) Then Return ids
+            Return Nothing
         End Function
 
         ''' <summary>Every page that has a permission of its own: module_id, module_name, permission_id, display_name.</summary>
@@ -64,6 +74,7 @@ Namespace TCAdmin.SDK.Web
                         Try
                             Dim page As UI.Page = CType(Activator.CreateInstance(pageType), UI.Page)
                             build.Invoke(page, Nothing)
+                            _compiled(page.AppRelativeVirtualPath) = (page.ModuleId, page.PageId)
                             Dim folder As String = GetFolder(page.AppRelativeVirtualPath)
                             If page.PageId > 0 AndAlso folder.Length > 0 AndAlso seen.Add(TCAdmin.SDK.Objects.Role.PermissionKey(page.ModuleId, page.PageId)) Then
                                 pages.Rows.Add(page.ModuleId.ToLowerInvariant(), Words(folder), page.PageId, Words(IO.Path.GetFileNameWithoutExtension(page.AppRelativeVirtualPath)))
@@ -83,7 +94,7 @@ Namespace TCAdmin.SDK.Web
             Return If(match.Success, match.Groups(1).Value, String.Empty)
         End Function
 
-        Private Shared Function Words(name As String) As String
+        Friend Shared Function Words(name As String) As String
             Return Regex.Replace(name, "(?<=[a-z])(?=[A-Z])", " ")
         End Function
     End Class

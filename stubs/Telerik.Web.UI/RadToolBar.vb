@@ -6,7 +6,7 @@ Imports System.Web.UI
 
 Namespace Telerik.Web.UI
     Public Class RadToolBar
-        Inherits SkinnedControl
+        Inherits RadDataBoundControl
         Implements INamingContainer
 
         Public Property OnClientButtonClicked As String

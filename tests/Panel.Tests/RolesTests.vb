@@ -12,7 +12,7 @@ Public Class RolesTests
     End Sub
 
     ''' <summary>As the administrator: makes a role with the users list's permission and a user with that role; returns the role's id and the user's name.</summary>
-    Private Function CreateRoleAndUser(admin As Browser) As (RoleId As String, UserName As String)
+    Friend Shared Function CreateRoleAndUser(admin As Browser) As (RoleId As String, UserName As String)
         Dim role = "Operators " & Guid.NewGuid().ToString("N")
         admin.Open("Interface/Base/CreateRole.aspx")
         admin.Post("save", "TextBoxRoleName", role, UsersPermission, "on")
@@ -26,8 +26,8 @@ Public Class RolesTests
         Return (found.Groups(1).Value, name)
     End Function
 
-    Private Function SignInAs(name As String) As Browser
-        Dim browser As New Browser(Site.Address)
+    Friend Shared Function SignInAs(site As Site, name As String) As Browser
+        Dim browser As New Browser(site.Address)
         browser.Open("Interface/Base/Login.aspx")
         browser.Post("ButtonLogin", "TextBoxUserId", name, "TextBoxPassword", "Secret-" & name)
         Return browser
@@ -41,7 +41,7 @@ Public Class RolesTests
     <Fact>
     Public Sub AUserOpensThePagesOfItsRoleOnly()
         Dim created = CreateRoleAndUser(Site.SignIn())
-        Dim user = SignInAs(created.UserName)
+        Dim user = SignInAs(Site, created.UserName)
         user.Open("Interface/Base/Users.aspx")
         Assert.EndsWith("/Interface/Base/Users.aspx", user.Url.AbsolutePath)
         AssertRefused(user, "Interface/Base/Roles.aspx")
@@ -55,7 +55,7 @@ Public Class RolesTests
         admin.Post("save", "CheckBoxRoleEnabled", Nothing)
         Assert.Contains("The role has been saved.", admin.Html)
 
-        Dim user = SignInAs(created.UserName)
+        Dim user = SignInAs(Site, created.UserName)
         AssertRefused(user, "Interface/Base/Users.aspx")
         user.Open("Interface/Base/EditMyDetails.aspx")
         Assert.EndsWith("/Interface/Base/EditMyDetails.aspx", user.Url.AbsolutePath)

@@ -1,7 +1,8 @@
 ' Stand-in for the SDK's master page base class (TCAdmin.SDK.Web.UI.MasterPage). The compiled
 ' masters' string resource is not in the files: reading it gives nothing, and a literal drawn from
 ' it is empty. A master's info label (PanelInfo) shows the signed-in user's name; the main master
-' shows the session information panel, and a link to the pop-up of each unread notification.
+' shows the session information panel, the page icons (PageIcons1, in its PageIcons div), and a
+' link to the pop-up of each unread notification.
 Imports System.Web.UI
 
 Namespace TCAdmin.SDK.Web.UI
@@ -9,12 +10,19 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits System.Web.UI.MasterPage
 
         Public Const SessionInformationPath As String = "~/Interface/Base/UserControls/SessionInformation.ascx"
+        Public Const PageIconsPath As String = "~/Interface/Base/UserControls/PageIcons.ascx"
 
-        ''' <summary>The main master (the one with the notifications area) shows the session information panel at the end of its form.</summary>
+        ''' <summary>The main master (the one with the notifications area) shows the session information panel at the end of its form, and the page icons in its PageIcons div.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
             Dim form As Control = Me.FindControl("aspnetForm")
             If form IsNot Nothing AndAlso Me.FindControl("Notifications") IsNot Nothing Then form.Controls.Add(Me.LoadControl(SessionInformationPath))
+            Dim iconsDiv As Control = Me.FindControl("PageIcons")
+            If iconsDiv IsNot Nothing Then
+                Dim pageIcons As Control = Me.LoadControl(PageIconsPath)
+                pageIcons.ID = "PageIcons1"
+                iconsDiv.Controls.Add(pageIcons)
+            End If
         End Sub
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
