@@ -20,8 +20,15 @@ Public Class Site
     Private ReadOnly Root As DirectoryInfo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
     Private ReadOnly Port As Integer
     Private ReadOnly Output As New StringBuilder()
+    Private ReadOnly UsePickup As Boolean
 
     Public Sub New()
+        Me.New(True)
+    End Sub
+
+    ''' <summary>Starts the site; without the pickup folder (usePickup False) its mail goes out by SMTP.</summary>
+    Protected Sub New(usePickup As Boolean)
+        Me.UsePickup = usePickup
         Do Until File.Exists(Path.Combine(Root.FullName, "start.sh"))
             Root = Root.Parent
         Loop
@@ -75,7 +82,7 @@ Public Class Site
         info.EnvironmentVariables("PANEL_DATA") = Data
         info.EnvironmentVariables("PANEL_ADMIN_USER") = User
         info.EnvironmentVariables("PANEL_ADMIN_PASSWORD") = Password
-        info.EnvironmentVariables("PANEL_MAIL_PICKUP") = MailPickup
+        If UsePickup Then info.EnvironmentVariables("PANEL_MAIL_PICKUP") = MailPickup
         Dim process As New Process With {.StartInfo = info}
         Dim print As DataReceivedEventHandler = Sub(sender, e)
                                                     SyncLock Output

@@ -5,5 +5,8 @@ Namespace TCAdmin.SDK.Web.UI
 
         ''' <summary>Whether the mask is hidden while the box has no focus (a browser-side setting).</summary>
         Public Property HideOnBlur As Boolean
+        ''' <summary>The browser-side input mask (a: a letter or digit); the server takes the text as typed.</summary>
+        Public Property Mask As String
+        Public Property SelectionOnFocus As Telerik.Web.UI.SelectionOnFocus
     End Class
 End Namespace
