@@ -15,7 +15,7 @@ Public Class SettingsTests
     Public Sub CompanySettingsAreKeptAndUpdatesCanNotBeChecked()
         Dim browser = Site.SignIn()
         browser.Open("Interface/Base/GeneralSettings.aspx")
-        Assert.Contains("href=""CompanyInfo.aspx""", browser.Html)
+        Assert.Contains("<td><a href=""CompanyInfo.aspx"">Company Info</a></td>", browser.Html)
         browser.Open("Interface/Base/CompanyInfo.aspx")
         browser.Post("save", "TextBoxCompanyName", "Acme Hosting", "TextBoxControlPanelUrl", "")
         Assert.Contains("The control panel url is required.", browser.Html)

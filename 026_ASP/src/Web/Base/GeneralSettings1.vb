@@ -1,7 +1,8 @@
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the general settings control (~/Interface/Base/UserControls/GeneralSettings.ascx):
-    ''' the site map of the system settings pages, each a link to its page.
+    ''' the site map of the system settings pages, a link to each page of the site map that the
+    ''' settings page leads to and that the signed-in user's role opens.
     ''' </summary>
     Public Class GeneralSettings1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -10,14 +11,10 @@ Namespace Web.Base
         Protected WithEvents DivDetail As System.Web.UI.HtmlControls.HtmlGenericControl
         Protected WithEvents RadSiteMap1 As Telerik.Web.UI.RadSiteMap
 
-        ''' <summary>The settings pages, in the order the site map shows them.</summary>
-        Private Shared ReadOnly SettingsPages As String() = {"CompanyInfo", "SecuritySettings", "ApiSettings", "MailServerSettings", "RemoteDbConnection", "Tools", "Languages", "Themes", "MailTemplates", "CheckUpdates", "About"}
-
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            For Each name As String In SettingsPages
-                Dim text As String = System.Text.RegularExpressions.Regex.Replace(name, "(?<=[a-z])(?=[A-Z])", " ")
-                Me.RadSiteMap1.Nodes.Add(New Telerik.Web.UI.RadSiteMapNode(text, "~/Interface/Base/" & name & ".aspx"))
+            For Each child In TCAdmin.SDK.Web.SiteMap.GetChildPages(Me.Page.AppRelativeVirtualPath, TCAdmin.SDK.Web.Session.GetCurrentUser())
+                Me.RadSiteMap1.Nodes.Add(New Telerik.Web.UI.RadSiteMapNode(child.Title, child.Url))
             Next
         End Sub
     End Class
