@@ -1,6 +1,9 @@
 ' Stand-in for the SDK's place holder (TCAdmin.SDK.Web.UI.PlaceHolder). Given FlagColumns, it shows
 ' one check box a flag in a table of that many columns: the members of the enum named by FlagType,
-' or, with no FlagType, the sixteen bits 1 to 32768; Flags is the sum of the checked ones.
+' or, with no FlagType, the sixteen bits 1 to 32768; Flags is the sum of the checked ones. Given
+' RequiredPermissions, it shows only to a signed-in user who meets one of its groups "(...)": each
+' "{module,permission,flags[,custom flags]}" of the group asks that the user be of a type the flags
+' name (any type when they name none) and open the module's page of that id (none when 0 or less).
 Imports System.Web.UI
 
 Namespace TCAdmin.SDK.Web.UI
@@ -9,6 +12,7 @@ Namespace TCAdmin.SDK.Web.UI
 
         Public Property FlagColumns As Integer
         Public Property FlagType As String
+        Public Property RequiredPermissions As String
         Private ReadOnly _flagBoxes As New Dictionary(Of Long, System.Web.UI.WebControls.CheckBox)()
 
         Public Property Flags As Long
@@ -25,6 +29,7 @@ Namespace TCAdmin.SDK.Web.UI
         ''' <summary>The check boxes are made in Init, so that their posted state comes back.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
+            If Not String.IsNullOrEmpty(Me.RequiredPermissions) Then Me.Visible = HasRequiredPermissions(TCAdmin.SDK.Web.Session.GetCurrentUser(), Me.RequiredPermissions)
             If Me.FlagColumns <= 0 Then Return
             Dim names As New List(Of KeyValuePair(Of Long, String))()
             If String.IsNullOrEmpty(Me.FlagType) Then
@@ -49,5 +54,23 @@ Namespace TCAdmin.SDK.Web.UI
             Next
             Me.Controls.Add(New LiteralControl("</tr></table>"))
         End Sub
+
+        Private Shared Function HasRequiredPermissions(user As TCAdmin.SDK.Objects.User, required As String) As Boolean
+            If user Is Nothing Then Return False
+            ' The flags of the user types, in the order of UserType.
+            Dim types As Security.PermissionFlags() = {Security.PermissionFlags.Admin, Security.PermissionFlags.SubAdmin, Security.PermissionFlags.Reseller, Security.PermissionFlags.User}
+            Dim typeFlags As Long = types.Aggregate(0L, Function(all, flag) all Or flag)
+            For Each group As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(required, "\(([^)]*)\)")
+                Dim met As Boolean = True
+                For Each permission As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(group.Groups(1).Value, "\{([^,}]*),\s*(-?\d+),\s*(\d+)[^}]*\}")
+                    Dim flags As Long = CLng(permission.Groups(3).Value) And typeFlags
+                    Dim pageId As Integer = CInt(permission.Groups(2).Value)
+                    met = met AndAlso (flags = 0 OrElse (flags And types(CInt(user.UserType))) <> 0) AndAlso
+                        (pageId <= 0 OrElse TCAdmin.SDK.Objects.Role.CanOpen(user, permission.Groups(1).Value.Trim(), pageId))
+                Next
+                If met Then Return True
+            Next
+            Return False
+        End Function
     End Class
 End Namespace

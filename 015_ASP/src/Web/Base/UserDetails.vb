@@ -276,7 +276,7 @@ Namespace Web.Base
             End If
         End Sub
 
-        Private Shared Sub SelectValue(list As System.Web.UI.WebControls.ListControl, value As String)
+        Friend Shared Sub SelectValue(list As System.Web.UI.WebControls.ListControl, value As String)
             If value IsNot Nothing AndAlso list.Items.FindByValue(value) IsNot Nothing Then list.SelectedValue = value
         End Sub
 

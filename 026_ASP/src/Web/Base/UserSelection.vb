@@ -3,7 +3,8 @@ Imports TCAdmin.SDK.Objects
 
 Namespace Web.Base
     ''' <summary>
-    ''' The user that the users pages and their controls work on (?userid=), and who may manage whom:
+    ''' The user that the users pages and their controls work on (?userid=), the user package of the
+    ''' package pages (?userpackageid=), and who may manage whom:
     ''' an administrator any user, a sub administrator any but the administrators, anyone else itself
     ''' and its children.
     ''' </summary>
@@ -29,6 +30,16 @@ Namespace Web.Base
         ''' <summary>The roles the user gives out: the system's for an administrator (or nobody signed in), else its own.</summary>
         Public Shared Function GetRolesOf(user As User) As List(Of Role)
             Return Role.GetRoles(If(user Is Nothing OrElse IsAdministrator(user), 0, user.Id))
+        End Function
+
+        ''' <summary>The user package of ?userpackageid= when the signed-in user may manage its user, else Nothing.</summary>
+        Public Shared Function GetSelectedUserPackage() As UserPackage
+            Dim current As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            Dim id As Integer
+            If current Is Nothing OrElse Not Integer.TryParse(HttpContext.Current.Request.QueryString("userpackageid"), id) Then Return Nothing
+            Dim userPackage As UserPackage = ObjectBase.GetById(Of UserPackage)(id)
+            Dim user As User = If(userPackage Is Nothing, Nothing, ObjectBase.GetById(Of User)(userPackage.UserId))
+            Return If(user IsNot Nothing AndAlso CanManage(current, user), userPackage, Nothing)
         End Function
 
         Public Shared Function CanManage(manager As User, user As User) As Boolean

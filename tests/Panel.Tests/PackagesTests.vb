@@ -1,0 +1,75 @@
+''' <summary>J07: reseller packages, user packages and the user package home.</summary>
+<Collection("Site")>
+Public Class PackagesTests
+    Private ReadOnly Site As Site
+
+    Public Sub New(site As Site)
+        Me.Site = site
+    End Sub
+
+    ''' <summary>Creates a reseller package; returns its id, from its row link in the list.</summary>
+    Private Shared Function CreatePackage(browser As Browser, name As String, Optional enabled As Boolean = True) As String
+        browser.Open("Interface/Base/CreateResellerPackage.aspx")
+        browser.Post("save", "TextBoxName", name, "CheckBoxEnabled", If(enabled, "on", Nothing))
+        Assert.EndsWith("/Interface/Base/ResellerPackages.aspx", browser.Url.AbsolutePath)
+        Dim found = Regex.Match(browser.Html, "packageid=(\d+)""[^>]*>" & name & "<")
+        Assert.True(found.Success, name & " is not in the packages list")
+        Return found.Groups(1).Value
+    End Function
+
+    <Fact>
+    Public Sub PackagesAreCreatedListedEditedAndOpened()
+        Dim browser = Site.SignIn()
+        Dim name = "Gold " & Guid.NewGuid().ToString("N")
+        Dim packageId = CreatePackage(browser, name)
+        browser.Open("Interface/Base/EditResellerPackage.aspx?packageid=" & packageId)
+        browser.Post("save", "TextBoxName", name & " Plus")
+        Assert.Contains("The package has been saved.", browser.Html)
+        browser.Open("Interface/Base/ResellerPackages.aspx")
+        Assert.Contains(">" & name & " Plus<", browser.Html)
+
+        ' The signed-in user's packages; New gives the user one.
+        browser.Open("Interface/Base/UserPackages.aspx")
+        browser.Open(Regex.Match(browser.Html, "href=""/(Interface/Base/CreateUserPackage\.aspx\?userid=\d+)""").Groups(1).Value)
+        Dim billingId = "B-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Post("save", "DropDownListPackage", packageId, "TextBoxBillingId", billingId)
+        Assert.EndsWith("/Interface/Base/UserPackages.aspx", browser.Url.AbsolutePath)
+        Dim row = Regex.Match(browser.Html, "userpackageid=(\d+)""[^>]*>" & billingId & "<")
+        Assert.True(row.Success, billingId & " is not in the user packages list")
+
+        browser.Open("Interface/Base/EditUserPackage.aspx?userpackageid=" & row.Groups(1).Value)
+        browser.Post("save", "DropDownListStatus", "1")
+        Assert.Contains("The package has been saved.", browser.Html)
+        browser.Open("Interface/Base/UserPackageHome.aspx?userpackageid=" & row.Groups(1).Value)
+        Assert.Contains(">" & name & " Plus<", browser.Html)
+        Assert.Contains(">Suspended<", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyAnEnabledPackageIsGivenToAUser()
+        Dim browser = Site.SignIn()
+        Dim off = "Off " & Guid.NewGuid().ToString("N"), enabled = "On " & Guid.NewGuid().ToString("N")
+        CreatePackage(browser, off, enabled:=False)
+        Dim enabledId = CreatePackage(browser, enabled)
+        browser.Open("Interface/Base/CreateUserPackage.aspx")
+        Assert.DoesNotContain(">" & off & "<", browser.Html)
+        Assert.Contains(">" & enabled & "<", browser.Html)
+
+        ' Disabled while the form is open: the save is refused.
+        Dim other = Site.SignIn()
+        other.Open("Interface/Base/EditResellerPackage.aspx?packageid=" & enabledId)
+        other.Post("save", "CheckBoxEnabled", Nothing)
+        browser.Post("save", "DropDownListPackage", enabledId)
+        Assert.EndsWith("/Interface/Base/CreateUserPackage.aspx", browser.Url.AbsolutePath)
+        Assert.Contains("The package " & enabled & " is disabled.", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyPackageNameIsRefused()
+        Dim browser = Site.SignIn()
+        browser.Open("Interface/Base/CreateResellerPackage.aspx")
+        browser.Post("save", "TextBoxName", "")
+        Assert.EndsWith("/Interface/Base/CreateResellerPackage.aspx", browser.Url.AbsolutePath)
+        Assert.Contains("name is required.", browser.Html)
+    End Sub
+End Class
