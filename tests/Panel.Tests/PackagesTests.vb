@@ -65,6 +65,36 @@ Public Class PackagesTests
     End Sub
 
     <Fact>
+    Public Sub AUserSeesItsPackageWithoutTheAdministratorsActions()
+        Dim admin = Site.SignIn()
+        Dim role = "Package owners " & Guid.NewGuid().ToString("N")
+        admin.Open("Interface/Base/CreateRole.aspx")
+        admin.Post("save", "TextBoxRoleName", role, "07405876-e8c2-4b24-a774-4ef57f596384:51", "on")
+        Dim roleId = Regex.Match(admin.Html, "roleid=(\d+)""[^>]*>" & role & "<").Groups(1).Value
+        Dim name = "owner" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        admin.Open("Interface/Base/CreateUser.aspx")
+        admin.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "DropDownListRole", roleId)
+        Dim userId = Regex.Match(admin.Html, "userid=(\d+)""[^>]*>" & name & "<").Groups(1).Value
+
+        Dim package = "Bronze " & Guid.NewGuid().ToString("N")
+        Dim packageId = CreatePackage(admin, package)
+        admin.Open("Interface/Base/CreateUserPackage.aspx?userid=" & userId)
+        admin.Post("save", "DropDownListPackage", packageId)
+        Dim home = "Interface/Base/UserPackageHome.aspx?userpackageid=" & Regex.Match(admin.Html, "userpackageid=(\d+)""").Groups(1).Value
+        admin.Open(home)
+        Assert.Contains("LinkButtonSuspendUserPackage", admin.Html)
+        Assert.Contains("ButtonSavePackage", admin.Html)
+
+        Dim user As New Browser(Site.Address)
+        user.Open("Interface/Base/Login.aspx")
+        user.Post("ButtonLogin", "TextBoxUserId", name, "TextBoxPassword", "Secret-" & name)
+        user.Open(home)
+        Assert.Contains(">" & package & "<", user.Html)
+        Assert.DoesNotContain("LinkButtonSuspendUserPackage", user.Html)
+        Assert.DoesNotContain("ButtonSavePackage", user.Html)
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyPackageNameIsRefused()
         Dim browser = Site.SignIn()
         browser.Open("Interface/Base/CreateResellerPackage.aspx")

@@ -4,7 +4,8 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the user package home (~/Interface/Base/UserControls/UserPackageInformation.ascx):
     ''' the user package of ?userpackageid= (of a user the signed-in user manages), its package's name
-    ''' on the first tab, its status and its record information, whose notes Save keeps.
+    ''' on the first tab, its status and its record information, whose notes Save keeps, and its
+    ''' actions (UserPackageActions.ascx) on the Actions tab.
     ''' </summary>
     Public Class UserPackageInformation
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -30,6 +31,13 @@ Namespace Web.Base
 
         Private _userPackage As UserPackage
 
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Dim actions As System.Web.UI.Control = Me.LoadControl("~/Interface/Base/UserControls/UserPackageActions.ascx")
+            actions.ID = "UserPackageActions1"
+            Me.PlaceHolderActions.Controls.Add(actions)
+        End Sub
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             _userPackage = UserSelection.GetSelectedUserPackage()
@@ -38,8 +46,14 @@ Namespace Web.Base
                 Return
             End If
             Me.TabPackageInfo.Text = Me.TabPackageInfo.Text.Replace("$[UserPackage.PackageName]", _userPackage.PackageName)
-            Me.LabelUserPackageStatusDisplay.Text = CInt(_userPackage.Status).ToString()
             If Not Me.IsPostBack Then Me.RecordInformation1.LoadRecordInformation(_userPackage)
+        End Sub
+
+        ''' <summary>The status, after the actions have run.</summary>
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            Dim current As UserPackage = If(_userPackage Is Nothing, Nothing, ObjectBase.GetById(Of UserPackage)(_userPackage.Id))
+            If current IsNot Nothing Then Me.LabelUserPackageStatusDisplay.Text = CInt(current.Status).ToString()
         End Sub
 
         Private Sub ButtonSavePackage_Click(sender As Object, e As EventArgs) Handles ButtonSavePackage.Click
