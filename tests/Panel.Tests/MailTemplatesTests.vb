@@ -46,6 +46,11 @@ Public Class MailTemplatesTests
         ' A new template based on this one starts with its mail.
         browser.Open("Interface/Base/CreateMailTemplate.aspx?basetemplateid=" & id)
         Assert.Matches("<input[^>]*value=""Welcome back""[^>]*TextBoxSubject""", browser.Html)
+
+        browser.Open("Interface/Base/EditMailTemplate.aspx?templateid=" & id)
+        browser.Post("delete")
+        Assert.EndsWith("/Interface/Base/MailTemplates.aspx", browser.Url.AbsolutePath)
+        Assert.DoesNotContain(">" & name & "<", browser.Html)
     End Sub
 
     <Fact>
