@@ -60,7 +60,8 @@ Namespace Web.Base
                 Case "save"
                     Save()
                 Case "delete"
-                    _template.Delete()
+                    ' On the create page the template shown is only the one the new one is based on.
+                    If Not Me.NewTemplateMode Then _template.Delete()
                     Me.Response.Redirect(ListUrl, True)
             End Select
         End Sub
