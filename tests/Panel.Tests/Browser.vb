@@ -42,12 +42,28 @@ Public Class Browser
             ' Nothing leaves the field out, as a browser does with a check box that is not ticked.
             If idsAndValues(i + 1) Is Nothing Then values.Remove(name) Else values(name) = idsAndValues(i + 1)
         Next
-        Dim button = Find(fields, buttonId)
-        values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
+        If buttonId Is Nothing Then
+            values("__EVENTTARGET") = Find(fields, idsAndValues(0))("name")
+        Else
+            Dim button = Find(fields, buttonId)
+            values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
+        End If
 
         Dim action = WebUtility.HtmlDecode(Regex.Match(Html, "<form\b[^>]*\baction=""([^""]*)""", RegexOptions.IgnoreCase).Groups(1).Value)
         Dim body = String.Join("&", values.Select(Function(v) WebUtility.UrlEncode(v.Key) & "=" & WebUtility.UrlEncode(v.Value)))
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
+    End Function
+
+    ''' <summary>Clicks the link (a link button) of the given ID, which posts the form back with it as the event target.</summary>
+    Public Function PostBack(linkId As String, ParamArray idsAndValues As String()) As String
+        Dim target = Regex.Match(Html, "__doPostBack\(&#39;([^&]*\$" & linkId & ")&#39;").Groups(1).Value
+        If target.Length = 0 Then Throw New InvalidOperationException($"No link {linkId} on {Url}:{vbLf}{Html}")
+        Return Post("__VIEWSTATE", {"__EVENTTARGET", target}.Concat(idsAndValues).ToArray())
+    End Function
+
+    ''' <summary>Sets a field that posts the page back when it changes (AutoPostBack), as the page's script does.</summary>
+    Public Function Change(id As String, value As String) As String
+        Return Post(Nothing, id, value)
     End Function
 
     Private Function Show(response As HttpResponseMessage) As String
@@ -69,7 +85,8 @@ Public Class Browser
                 field("type") = "select"
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
-                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
+                ' Like a browser, without the one line break that follows the tag.
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next
