@@ -2,7 +2,7 @@
 ' master. The SDK's own map can't be had; the web root's App_Data/SiteMap.txt holds it (that file
 ' says how). A page named there that is not compiled into the site (PagePermissions.FindPage) or
 ' that the user's role does not open (Role.CanOpen) is left out; $[name] in an address takes the
-' request's query string value of name.
+' request's query string value of name. A page icon's text is translated (Translate Pages).
 Imports System.Text.RegularExpressions
 Imports System.Web
 
@@ -19,7 +19,12 @@ Namespace TCAdmin.SDK.Web
             Return children.FindAll(Function(child)
                                         Dim ids = PagePermissions.FindPage(child.Url.Split("?"c)(0))
                                         Return ids.HasValue AndAlso TCAdmin.SDK.Objects.Role.CanOpen(user, ids.Value.ModuleId, ids.Value.PageId)
-                                    End Function).ConvertAll(Function(child) (Regex.Replace(child.Url, "\$\[(\w+)\]", Function(m) HttpUtility.UrlEncode(If(query(m.Groups(1).Value), String.Empty))), child.Title))
+                                    End Function).ConvertAll(Function(child)
+                                                                 ' The title is the page icon's text, in the request's language.
+                                                                 Dim ids = PagePermissions.FindPage(child.Url.Split("?"c)(0)).Value
+                                                                 Return (Regex.Replace(child.Url, "\$\[(\w+)\]", Function(m) HttpUtility.UrlEncode(If(query(m.Groups(1).Value), String.Empty))),
+                                                                         Translations.Translate(Translations.PageKey(ids.ModuleId, ids.PageId, "IconText"), child.Title))
+                                                             End Function)
         End Function
 
         ''' <summary>The map, read once: each page's virtual path with the pages it leads to.</summary>

@@ -26,6 +26,11 @@ Namespace TCAdmin.SDK.Web
             Return If(language Is Nothing, 0, language.Id)
         End Function
 
+        ''' <summary>The language a translation page works on: the one of the id given (its ?langid=), else the request's.</summary>
+        Public Shared Function GetLanguageToTranslate(id As String) As Language
+            Return If(Language.GetLanguage(id), ObjectBase.GetById(Of Language)(GetCurrentLanguageId()))
+        End Function
+
         ''' <summary>The request's language's text for the key, or the original.</summary>
         Public Shared Function Translate(key As String, original As String) As String
             Return Translation.GetText(GetCurrentLanguageId(), key, original)

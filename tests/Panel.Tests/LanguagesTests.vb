@@ -60,10 +60,10 @@ Public Class LanguagesTests
         Dim first = CreateLanguage(browser, "First " & Guid.NewGuid().ToString("N").Substring(0, 6))
         Dim second = CreateLanguage(browser, "Second " & Guid.NewGuid().ToString("N").Substring(0, 6))
 
-        ' A page's title and a grid column's header (Translate Pages).
+        ' A page's title and icon text, and a grid column's header (Translate Pages).
         browser.Open("Interface/Base/TranslatePages.aspx?langid=" & first)
         browser.Post(Node(browser, "Languages"))
-        browser.Post("save", "TextBoxTranslatedTitle", "Sprachen")
+        browser.Post("save", "TextBoxTranslatedTitle", "Sprachen", "TextBoxTranslatedIconText", "Sprachliste")
         browser.Post(Node(browser, "Culture"))
         browser.Post("save", "TextBoxTranslatedColumn", "Kultur")
         ' A web form control's text (Translate Web Forms).
@@ -74,11 +74,13 @@ Public Class LanguagesTests
         browser.Post("save", "TextBoxValue", "Zahlenformat:")
 
         Dim translated = SignInWith(first)
+        Assert.Contains(">Sprachliste<", translated.Html)
         Assert.Matches("<title>\s*Sprachen\s*</title>", translated.Open("Interface/Base/Languages.aspx"))
         Assert.Contains(">Kultur<", translated.Html)
         Assert.Contains("Zahlenformat:", translated.Open("Interface/Base/EditLanguage.aspx?langid=" & first))
 
         For Each other In {SignInWith(second), browser}
+            Assert.DoesNotContain("Sprachliste", other.Open("Interface/Base/Home.aspx"))
             Assert.DoesNotContain("Sprachen", other.Open("Interface/Base/Languages.aspx"))
             Assert.DoesNotContain("Kultur", other.Html)
             Assert.DoesNotContain("Zahlenformat:", other.Open("Interface/Base/EditLanguage.aspx?langid=" & first))

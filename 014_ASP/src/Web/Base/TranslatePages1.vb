@@ -6,11 +6,12 @@ Imports Telerik.Web.UI
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the translation of pages (~/Interface/Base/UserControls/TranslatePages.ascx)
-    ''' into the language of ?langid=: a page's title and icon text and description (the pages by
-    ''' module), a page category (a module's name) and a grid column's header (the columns by stored
-    ''' class). A click in a tree shows the original and the translation; Save keeps the
-    ''' translations shown. The pages show their title, and the grids their column headers, in the
-    ''' language the user chose at sign-in.
+    ''' into the language of ?langid= (else the one the user chose at sign-in): a page's title and
+    ''' icon text and description (the pages by module), a page category (a module's name) and a
+    ''' grid column's header (the columns by stored class). A click in a tree shows the original and
+    ''' the translation; Save keeps the translations shown. The pages show their title, the page
+    ''' icons their text, and the grids their column headers, in the language the user chose at
+    ''' sign-in.
     ''' </summary>
     Public Class TranslatePages1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -90,7 +91,7 @@ Namespace Web.Base
         ''' <summary>Fills the trees (before the posted click is read).</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
-            _language = Language.GetLanguage(Me.Request.QueryString("langid"))
+            _language = Translations.GetLanguageToTranslate(Me.Request.QueryString("langid"))
             If _language Is Nothing Then Return
             For Each moduleRow As DataRow In PagePermissions.GetModules().Rows
                 Dim moduleId As String = CStr(moduleRow("module_id"))

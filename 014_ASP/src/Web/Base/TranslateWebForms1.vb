@@ -6,9 +6,10 @@ Imports Telerik.Web.UI
 
 Namespace Web.Base
     ''' <summary>
-    ''' Code-behind of the translation of web forms (~/Interface/Base/UserControls/TranslateWebForms.ascx)
-    ''' into the language of ?langid=: the web forms (the compiled user controls of the site), the
-    ''' controls of the chosen one that have a text, a tool tip or an error message, and for the
+    ''' Code-behind of the translation of web forms
+    ''' (~/Interface/Base/UserControls/TranslateWebForms.ascx) into the language of ?langid= (else
+    ''' the one the user chose at sign-in): the web forms (the compiled user controls of the site),
+    ''' the controls of the chosen one that have a text, a tool tip or an error message, and for the
     ''' control clicked each of those attributes with its original and its translation; Save keeps
     ''' the translations. A form draws its controls with them for a user who chose that language at
     ''' sign-in. The form's other texts (its code's own) have none here: the Other tab stays empty.
@@ -58,7 +59,7 @@ Namespace Web.Base
         ''' <summary>Lists the forms and the controls of the chosen one (before the posted click is read).</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
-            _language = Language.GetLanguage(Me.Request.QueryString("langid"))
+            _language = Translations.GetLanguageToTranslate(Me.Request.QueryString("langid"))
             If _language Is Nothing Then Return
             Dim forms As List(Of String) = GetWebForms()
             For Each form As String In forms

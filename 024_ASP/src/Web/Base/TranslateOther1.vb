@@ -4,8 +4,9 @@ Imports TCAdmin.SDK.Web
 
 Namespace Web.Base
     ''' <summary>
-    ''' Code-behind of the translation of other texts (~/Interface/Base/UserControls/TranslateOther.ascx)
-    ''' into the language of ?langid=: the resource classes (the classes of a Resources namespace
+    ''' Code-behind of the translation of other texts
+    ''' (~/Interface/Base/UserControls/TranslateOther.ascx) into the language of ?langid= (else the
+    ''' one the user chose at sign-in): the resource classes (the classes of a Resources namespace
     ''' with text messages), the messages of the chosen one in the tree, and the original and
     ''' translated text of the message clicked there; Save keeps the translation. The code reads the
     ''' message in the language the user chose at sign-in.
@@ -71,7 +72,7 @@ Namespace Web.Base
         ''' <summary>Lists the resources and the messages of the chosen one (before the posted click is read).</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
-            _language = Language.GetLanguage(Me.Request.QueryString("langid"))
+            _language = Translations.GetLanguageToTranslate(Me.Request.QueryString("langid"))
             If _language Is Nothing Then Return
             Dim resources As List(Of Type) = GetResourceTypes()
             For Each resource As Type In resources

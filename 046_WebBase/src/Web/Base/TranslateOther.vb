@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Code-behind of ~/Interface/Base/TranslateOther.aspx: the TranslateOther1 form translates the
-''' messages of the resource classes into the language of ?langid=.
+''' messages of the resource classes into the language of ?langid= (else the one the user chose at
+''' sign-in).
 ''' </summary>
 Public Class TranslateOther
     Inherits TCAdmin.SDK.Web.UI.Page

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Code-behind of ~/Interface/Base/TranslateWebForms.aspx: the TranslateWebForms1 form translates
-''' the texts of the web forms' controls into the language of ?langid=.
+''' the texts of the web forms' controls into the language of ?langid= (else the one the user chose
+''' at sign-in).
 ''' </summary>
 Public Class TranslateWebForms
     Inherits TCAdmin.SDK.Web.UI.Page
