@@ -1,9 +1,10 @@
 ' Stand-in for the SDK's theme settings (TCAdmin.SDK.Web.Theme): the theme of the request is the
-' one of the theme cookie (set at sign-in), else the default custom theme. A custom theme
-' (TCAdmin.Web.Theme) draws on top of its system theme: the pages link its combined stylesheet
-' (~/CssCombine.ashx?theme=OWNER:THEMEID), put its title before theirs and show its custom header
-' and footer HTML. The only system theme with a compiled theme class is Default. The plain layout:
-' not full screen, side bar shown, the mobile layout for mobile browsers only.
+' one of the theme cookie (set at sign-in), else the custom theme of the address's host name, else
+' the default custom theme. A custom theme (TCAdmin.Web.Theme) draws on top of its system theme:
+' the pages link its combined stylesheet (~/CssCombine.ashx?theme=OWNER:THEMEID), put its title
+' before theirs and show its custom header and footer HTML. The only system theme with a compiled
+' theme class is Default. The plain layout: not full screen, side bar shown, the mobile layout for
+' mobile browsers only.
 Imports System.Web
 
 Namespace TCAdmin.SDK.Web
@@ -15,12 +16,15 @@ Namespace TCAdmin.SDK.Web
         Public Const CookieName As String = "__TCAdmin2Theme"
         Public Const CombinedStyleSheetUrl As String = "~/CssCombine.ashx?theme="
 
-        ''' <summary>The custom theme of the request: the one the theme cookie names, else the default custom theme; Nothing for none.</summary>
+        ''' <summary>The custom theme of the request: the one the theme cookie names, else the one of the request's host name, else the default custom theme; Nothing for none.</summary>
         Public Shared Function GetSelectedCustomTheme() As Global.TCAdmin.Web.Theme
             Dim context As HttpContext = HttpContext.Current
             Dim cookie As HttpCookie = If(context Is Nothing, Nothing, context.Request.Cookies(CookieName))
             Dim chosen As Global.TCAdmin.Web.Theme = If(cookie Is Nothing, Nothing, Global.TCAdmin.Web.Theme.GetTheme(cookie.Value))
-            If cookie Is Nothing Then chosen = Global.TCAdmin.Web.Theme.GetThemes().Find(Function(t) t.IsDefault)
+            If cookie Is Nothing Then
+                Dim themes As List(Of Global.TCAdmin.Web.Theme) = Global.TCAdmin.Web.Theme.GetThemes()
+                chosen = If(themes.Find(Function(t) String.Equals(t.HostName, context.Request.Url.Host, StringComparison.OrdinalIgnoreCase)), themes.Find(Function(t) t.IsDefault))
+            End If
             Return If(chosen IsNot Nothing AndAlso chosen.Enabled, chosen, Nothing)
         End Function
 
