@@ -52,7 +52,7 @@ Partial Class interface_gamehosting_usercontrols_gamedetails_ascx
 
         ctl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        ctl.SetAttribute("class", "FieldValue")
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
 
 
         ' Children added through the parser accessor render in the order they are added, so the
@@ -218,7 +218,7 @@ Partial Class interface_gamehosting_usercontrols_gamedetails_ascx
 
         ctl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        ctl.SetAttribute("class", "FieldName")
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
 
 
         Dim __parser As System.Web.UI.IParserAccessor = ctl
@@ -262,7 +262,7 @@ Partial Class interface_gamehosting_usercontrols_gamedetails_ascx
 
         ctl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        ctl.SetAttribute("class", "FieldValue")
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
 
 
         Dim __parser As System.Web.UI.IParserAccessor = ctl

@@ -14,7 +14,7 @@ Imports TCAdmin.SDK.Web.UI
 Imports TCAdmin.SDK.Extensions
 
 Partial Public Class GameDetails
-    Inherits System.Web.UI.UserControl
+    Inherits TCAdmin.SDK.Web.UI.UserControl
 
 #Region "Methods"
 

@@ -4,5 +4,7 @@ Namespace Telerik.Web.UI
     Public Class NumberFormatSettings
         Public Property GroupSeparator As String = ","
         Public Property DecimalDigits As Integer = -1
+        ''' <summary>Whether a number typed with more digits is rounded (the stand-in box rounds to DecimalDigits in any case).</summary>
+        Public Property AllowRounding As Boolean
     End Class
 End Namespace

@@ -7,6 +7,7 @@ Namespace Telerik.Web.UI
         Public Property Text As String
         Public Property PageViewID As String
         Public Property Selected As Boolean
+        Public Property Value As String
     End Class
 
     Public Class RadTabCollection

@@ -60,8 +60,8 @@ Public Class Browser
     ''' <summary>The page's inputs, selects and text areas, each as its attributes; a select's value is its chosen option's, a text area's its text.</summary>
     Private Function Inputs() As List(Of Dictionary(Of String, String))
         Dim found As New List(Of Dictionary(Of String, String))
-        For Each tag As Match In Regex.Matches(Html, "<input\b[^>]*>|<select\b.*?</select>|<textarea\b.*?</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            Dim field = Attributes(Regex.Match(tag.Value, "<[^>]*>").Value)
+        For Each tag As Match In Regex.Matches(Html, "<input\b(?:[^>""]|""[^""]*"")*>|<select\b.*?</select>|<textarea\b(?:[^>""]|""[^""]*"")*>.*?</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Dim field = Attributes(Regex.Match(tag.Value, "<(?:[^>""]|""[^""]*"")*>").Value)
             If tag.Value.StartsWith("<select", StringComparison.OrdinalIgnoreCase) Then
                 Dim options = Regex.Matches(tag.Value, "<option\b[^>]*>", RegexOptions.IgnoreCase).Cast(Of Match)().Select(Function(o) Attributes(o.Value)).ToList()
                 Dim chosen = If(options.FirstOrDefault(Function(o) o.ContainsKey("selected")), options.FirstOrDefault())
@@ -69,7 +69,7 @@ Public Class Browser
                 field("type") = "select"
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
-                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, "^<(?:[^>""]|""[^""]*"")*>(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next

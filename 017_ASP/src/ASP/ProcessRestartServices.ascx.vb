@@ -1,6 +1,6 @@
 Namespace ASP
 <System.Runtime.CompilerServices.CompilerGlobalScope()>
-Partial Class interface_gamehosting_usercontrols_processrestartservices_ascx
+Partial Public Class interface_gamehosting_usercontrols_processrestartservices_ascx
     Inherits Global.Web.GameHosting.ProcessRestartServices
 
     Private Shared __initialized As Boolean

@@ -1,0 +1,1218 @@
+' Stand-in for the game-hosting SDK's game object (TCAdmin.GameHosting.SDK.Objects.Game): a game
+' that game services are created from, kept in the object store, with the settings of the game
+' form (~/Interface/GameHosting/UserControls/GameDetails.ascx). Deleting a game deletes the stored
+' objects that belong to it (those of this assembly with its GameId). Export and FromExport write
+' and read a game as XML for the game import dialog.
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Xml
+Imports TCAdmin.SDK.Objects
+
+Namespace TCAdmin.GameHosting.SDK.Objects
+    Public Class Game
+        Inherits ObjectBase
+
+        Public ReadOnly Property GameId As Integer
+            Get
+                Return Me.Id
+            End Get
+        End Property
+
+        Public Property Name As String
+            Get
+                Return GetValue("Name")
+            End Get
+            Set(value As String)
+                SetValue("Name", value)
+            End Set
+        End Property
+
+        Public Property ShortName As String
+            Get
+                Return GetValue("ShortName")
+            End Get
+            Set(value As String)
+                SetValue("ShortName", value)
+            End Set
+        End Property
+
+        Public Property V1GameId As String
+            Get
+                Return GetValue("V1GameId")
+            End Get
+            Set(value As String)
+                SetValue("V1GameId", value)
+            End Set
+        End Property
+
+        Public Property OperatingSystem As Integer
+            Get
+                Return CInt(If(GetValue("OperatingSystem"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("OperatingSystem", value)
+            End Set
+        End Property
+
+        Public Property MinSlots As Integer
+            Get
+                Return CInt(If(GetValue("MinSlots"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("MinSlots", value)
+            End Set
+        End Property
+
+        Public Property MaxSlots As Integer
+            Get
+                Return CInt(If(GetValue("MaxSlots"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("MaxSlots", value)
+            End Set
+        End Property
+
+        Public Property DefaultSlots As Integer
+            Get
+                Return CInt(If(GetValue("DefaultSlots"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("DefaultSlots", value)
+            End Set
+        End Property
+
+        Public Property ShowInCreateList As Boolean
+            Get
+                Return GetValue("ShowInCreateList") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ShowInCreateList", value)
+            End Set
+        End Property
+
+        Public Property IsVoiceServer As Boolean
+            Get
+                Return GetValue("IsVoiceServer") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("IsVoiceServer", value)
+            End Set
+        End Property
+
+        Public Property IsGameTemplate As Boolean
+            Get
+                Return GetValue("IsGameTemplate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("IsGameTemplate", value)
+            End Set
+        End Property
+
+        Public Property CreateSymlink As Boolean
+            Get
+                Return GetValue("CreateSymlink") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("CreateSymlink", value)
+            End Set
+        End Property
+
+        Public Property ExcludeFromLoadBalancing As Boolean
+            Get
+                Return GetValue("ExcludeFromLoadBalancing") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ExcludeFromLoadBalancing", value)
+            End Set
+        End Property
+
+        Public Property QueryProtocol As String
+            Get
+                Return GetValue("QueryProtocol")
+            End Get
+            Set(value As String)
+                SetValue("QueryProtocol", value)
+            End Set
+        End Property
+
+        Public Property HostNameServerVariable As String
+            Get
+                Return GetValue("HostNameServerVariable")
+            End Get
+            Set(value As String)
+                SetValue("HostNameServerVariable", value)
+            End Set
+        End Property
+
+        Public Property MapServerVariable As String
+            Get
+                Return GetValue("MapServerVariable")
+            End Get
+            Set(value As String)
+                SetValue("MapServerVariable", value)
+            End Set
+        End Property
+
+        Public Property SlotsServerVariable As String
+            Get
+                Return GetValue("SlotsServerVariable")
+            End Get
+            Set(value As String)
+                SetValue("SlotsServerVariable", value)
+            End Set
+        End Property
+
+        Public Property PrivateServerVariable As String
+            Get
+                Return GetValue("PrivateServerVariable")
+            End Get
+            Set(value As String)
+                SetValue("PrivateServerVariable", value)
+            End Set
+        End Property
+
+        Public Property PrivateServerVariableValue As String
+            Get
+                Return GetValue("PrivateServerVariableValue")
+            End Get
+            Set(value As String)
+                SetValue("PrivateServerVariableValue", value)
+            End Set
+        End Property
+
+        Public Property ExcludeRules As String
+            Get
+                Return GetValue("ExcludeRules")
+            End Get
+            Set(value As String)
+                SetValue("ExcludeRules", value)
+            End Set
+        End Property
+
+        Public Property RConProtocol As String
+            Get
+                Return GetValue("RConProtocol")
+            End Get
+            Set(value As String)
+                SetValue("RConProtocol", value)
+            End Set
+        End Property
+
+        Public Property ServiceNameFromQuery As Boolean
+            Get
+                Return GetValue("ServiceNameFromQuery") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ServiceNameFromQuery", value)
+            End Set
+        End Property
+
+        Public Property OnlyUsePrimaryIP As Boolean
+            Get
+                Return GetValue("OnlyUsePrimaryIP") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("OnlyUsePrimaryIP", value)
+            End Set
+        End Property
+
+        Public Property OnlyUseDefaultPorts As Boolean
+            Get
+                Return GetValue("OnlyUseDefaultPorts") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("OnlyUseDefaultPorts", value)
+            End Set
+        End Property
+
+        Public Property SupportsIpv6 As Boolean
+            Get
+                Return GetValue("SupportsIpv6") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("SupportsIpv6", value)
+            End Set
+        End Property
+
+        Public Property UniquePorts As Integer
+            Get
+                Return CInt(If(GetValue("UniquePorts"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("UniquePorts", value)
+            End Set
+        End Property
+
+        Public Property GamePort As Integer
+            Get
+                Return CInt(If(GetValue("GamePort"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("GamePort", value)
+            End Set
+        End Property
+
+        Public Property QueryPort As Integer
+            Get
+                Return CInt(If(GetValue("QueryPort"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("QueryPort", value)
+            End Set
+        End Property
+
+        Public Property RConPort As Integer
+            Get
+                Return CInt(If(GetValue("RConPort"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("RConPort", value)
+            End Set
+        End Property
+
+        Public Property CustomPort1 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort1"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort1", value)
+            End Set
+        End Property
+
+        Public Property CustomPort2 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort2"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort2", value)
+            End Set
+        End Property
+
+        Public Property CustomPort3 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort3"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort3", value)
+            End Set
+        End Property
+
+        Public Property CustomPort4 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort4"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort4", value)
+            End Set
+        End Property
+
+        Public Property CustomPort5 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort5"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort5", value)
+            End Set
+        End Property
+
+        Public Property CustomPort6 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort6"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort6", value)
+            End Set
+        End Property
+
+        Public Property CustomPort7 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort7"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort7", value)
+            End Set
+        End Property
+
+        Public Property CustomPort8 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort8"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort8", value)
+            End Set
+        End Property
+
+        Public Property CustomPort9 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort9"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort9", value)
+            End Set
+        End Property
+
+        Public Property CustomPort10 As Integer
+            Get
+                Return CInt(If(GetValue("CustomPort10"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("CustomPort10", value)
+            End Set
+        End Property
+
+        Public Property GamePortIncrement As Integer
+            Get
+                Return CInt(If(GetValue("GamePortIncrement"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("GamePortIncrement", value)
+            End Set
+        End Property
+
+        Public Property QueryPortExpression As String
+            Get
+                Return GetValue("QueryPortExpression")
+            End Get
+            Set(value As String)
+                SetValue("QueryPortExpression", value)
+            End Set
+        End Property
+
+        Public Property RConPortExpression As String
+            Get
+                Return GetValue("RConPortExpression")
+            End Get
+            Set(value As String)
+                SetValue("RConPortExpression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort1Expression As String
+            Get
+                Return GetValue("CustomPort1Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort1Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort2Expression As String
+            Get
+                Return GetValue("CustomPort2Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort2Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort3Expression As String
+            Get
+                Return GetValue("CustomPort3Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort3Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort4Expression As String
+            Get
+                Return GetValue("CustomPort4Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort4Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort5Expression As String
+            Get
+                Return GetValue("CustomPort5Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort5Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort6Expression As String
+            Get
+                Return GetValue("CustomPort6Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort6Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort7Expression As String
+            Get
+                Return GetValue("CustomPort7Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort7Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort8Expression As String
+            Get
+                Return GetValue("CustomPort8Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort8Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort9Expression As String
+            Get
+                Return GetValue("CustomPort9Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort9Expression", value)
+            End Set
+        End Property
+
+        Public Property CustomPort10Expression As String
+            Get
+                Return GetValue("CustomPort10Expression")
+            End Get
+            Set(value As String)
+                SetValue("CustomPort10Expression", value)
+            End Set
+        End Property
+
+        Public Property RelativeExecutable As String
+            Get
+                Return GetValue("RelativeExecutable")
+            End Get
+            Set(value As String)
+                SetValue("RelativeExecutable", value)
+            End Set
+        End Property
+
+        Public Property RelativeWorkingDir As String
+            Get
+                Return GetValue("RelativeWorkingDir")
+            End Get
+            Set(value As String)
+                SetValue("RelativeWorkingDir", value)
+            End Set
+        End Property
+
+        Public Property RelativeSubAdminFiles As String
+            Get
+                Return GetValue("RelativeSubAdminFiles")
+            End Get
+            Set(value As String)
+                SetValue("RelativeSubAdminFiles", value)
+            End Set
+        End Property
+
+        Public Property RelativeResellerFiles As String
+            Get
+                Return GetValue("RelativeResellerFiles")
+            End Get
+            Set(value As String)
+                SetValue("RelativeResellerFiles", value)
+            End Set
+        End Property
+
+        Public Property RelativeUserFiles As String
+            Get
+                Return GetValue("RelativeUserFiles")
+            End Get
+            Set(value As String)
+                SetValue("RelativeUserFiles", value)
+            End Set
+        End Property
+
+        Public Property FilesFolderName As String
+            Get
+                Return GetValue("FilesFolderName")
+            End Get
+            Set(value As String)
+                SetValue("FilesFolderName", value)
+            End Set
+        End Property
+
+        Public Property EnableFileIntegrity As Boolean
+            Get
+                Return GetValue("EnableFileIntegrity") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableFileIntegrity", value)
+            End Set
+        End Property
+
+        Public Property FileIntegrityVerifyMethod As String
+            Get
+                Return GetValue("FileIntegrityVerifyMethod")
+            End Get
+            Set(value As String)
+                SetValue("FileIntegrityVerifyMethod", value)
+            End Set
+        End Property
+
+        Public Property IntegrityVerifyAfterCreate As Boolean
+            Get
+                Return GetValue("IntegrityVerifyAfterCreate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("IntegrityVerifyAfterCreate", value)
+            End Set
+        End Property
+
+        Public Property IntegrityVerifyAfterReinstall As Boolean
+            Get
+                Return GetValue("IntegrityVerifyAfterReinstall") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("IntegrityVerifyAfterReinstall", value)
+            End Set
+        End Property
+
+        Public Property IntegrityVerifyAfterModMapUpdate As Boolean
+            Get
+                Return GetValue("IntegrityVerifyAfterModMapUpdate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("IntegrityVerifyAfterModMapUpdate", value)
+            End Set
+        End Property
+
+        Public Property EnableExternalDownload As Boolean
+            Get
+                Return GetValue("EnableExternalDownload") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableExternalDownload", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadUrl As String
+            Get
+                Return GetValue("ExternalDownloadUrl")
+            End Get
+            Set(value As String)
+                SetValue("ExternalDownloadUrl", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadSaveName As String
+            Get
+                Return GetValue("ExternalDownloadSaveName")
+            End Get
+            Set(value As String)
+                SetValue("ExternalDownloadSaveName", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadExtractOption As Integer
+            Get
+                Return CInt(If(GetValue("ExternalDownloadExtractOption"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("ExternalDownloadExtractOption", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadScriptEngine As String
+            Get
+                Return GetValue("ExternalDownloadScriptEngine")
+            End Get
+            Set(value As String)
+                SetValue("ExternalDownloadScriptEngine", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadScript As String
+            Get
+                Return GetValue("ExternalDownloadScript")
+            End Get
+            Set(value As String)
+                SetValue("ExternalDownloadScript", value)
+            End Set
+        End Property
+
+        Public Property ExternalDownloadLicense As String
+            Get
+                Return GetValue("ExternalDownloadLicense")
+            End Get
+            Set(value As String)
+                SetValue("ExternalDownloadLicense", value)
+            End Set
+        End Property
+
+        Public Property AlwaysStartCPU0 As Boolean
+            Get
+                Return GetValue("AlwaysStartCPU0") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("AlwaysStartCPU0", value)
+            End Set
+        End Property
+
+        Public Property EnableInteractDesktop As Boolean
+            Get
+                Return GetValue("EnableInteractDesktop") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableInteractDesktop", value)
+            End Set
+        End Property
+
+        Public Property EnableConfigFilesIcon As Boolean
+            Get
+                Return GetValue("EnableConfigFilesIcon") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableConfigFilesIcon", value)
+            End Set
+        End Property
+
+        Public Property EnableLogViewer As Boolean
+            Get
+                Return GetValue("EnableLogViewer") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableLogViewer", value)
+            End Set
+        End Property
+
+        Public Property LogExtensions As String
+            Get
+                Return GetValue("LogExtensions")
+            End Get
+            Set(value As String)
+                SetValue("LogExtensions", value)
+            End Set
+        End Property
+
+        Public Property BrandedText As String
+            Get
+                Return GetValue("BrandedText")
+            End Get
+            Set(value As String)
+                SetValue("BrandedText", value)
+            End Set
+        End Property
+
+        Public Property SpaceBrandedText As Boolean
+            Get
+                Return GetValue("SpaceBrandedText") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("SpaceBrandedText", value)
+            End Set
+        End Property
+
+        Public Property BrandedTextAtEnd As Boolean
+            Get
+                Return GetValue("BrandedTextAtEnd") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("BrandedTextAtEnd", value)
+            End Set
+        End Property
+
+        Public Property BrandedTextRegularExpression As String
+            Get
+                Return GetValue("BrandedTextRegularExpression")
+            End Get
+            Set(value As String)
+                SetValue("BrandedTextRegularExpression", value)
+            End Set
+        End Property
+
+        Public Property BrandedTextRegularExpressionCaseInsensitive As Boolean
+            Get
+                Return GetValue("BrandedTextRegularExpressionCaseInsensitive") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("BrandedTextRegularExpressionCaseInsensitive", value)
+            End Set
+        End Property
+
+        Public Property StopDelay As Integer
+            Get
+                Return CInt(If(GetValue("StopDelay"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("StopDelay", value)
+            End Set
+        End Property
+
+        Public Property ScheduledTasksLimit As Integer
+            Get
+                Return CInt(If(GetValue("ScheduledTasksLimit"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("ScheduledTasksLimit", value)
+            End Set
+        End Property
+
+        Public Property ForceConfigEditorCreation As Boolean
+            Get
+                Return GetValue("ForceConfigEditorCreation") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ForceConfigEditorCreation", value)
+            End Set
+        End Property
+
+        Public Property CollapseModGroups As Boolean
+            Get
+                Return GetValue("CollapseModGroups") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("CollapseModGroups", value)
+            End Set
+        End Property
+
+        Public Property DefaultCommandLine As String
+            Get
+                Return GetValue("DefaultCommandLine")
+            End Get
+            Set(value As String)
+                SetValue("DefaultCommandLine", value)
+            End Set
+        End Property
+
+        Public Property PrivateCommandLine As String
+            Get
+                Return GetValue("PrivateCommandLine")
+            End Get
+            Set(value As String)
+                SetValue("PrivateCommandLine", value)
+            End Set
+        End Property
+
+        Public Property DefaultCustomCommandLine As String
+            Get
+                Return GetValue("DefaultCustomCommandLine")
+            End Get
+            Set(value As String)
+                SetValue("DefaultCustomCommandLine", value)
+            End Set
+        End Property
+
+        Public Property PrivateCustomCommandLine As String
+            Get
+                Return GetValue("PrivateCustomCommandLine")
+            End Get
+            Set(value As String)
+                SetValue("PrivateCustomCommandLine", value)
+            End Set
+        End Property
+
+        Public Property DisableCustomCommandLineParameterSelection As Boolean
+            Get
+                Return GetValue("DisableCustomCommandLineParameterSelection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("DisableCustomCommandLineParameterSelection", value)
+            End Set
+        End Property
+
+        Public Property SteamUpdateType As String
+            Get
+                Return GetValue("SteamUpdateType")
+            End Get
+            Set(value As String)
+                SetValue("SteamUpdateType", value)
+            End Set
+        End Property
+
+        Public Property SteamGameType As String
+            Get
+                Return GetValue("SteamGameType")
+            End Get
+            Set(value As String)
+                SetValue("SteamGameType", value)
+            End Set
+        End Property
+
+        Public Property SteamStoreId As Integer
+            Get
+                Return CInt(If(GetValue("SteamStoreId"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("SteamStoreId", value)
+            End Set
+        End Property
+
+        Public Property SteamExtraOptions As String
+            Get
+                Return GetValue("SteamExtraOptions")
+            End Get
+            Set(value As String)
+                SetValue("SteamExtraOptions", value)
+            End Set
+        End Property
+
+        Public Property SteamAccount As String
+            Get
+                Return GetValue("SteamAccount")
+            End Get
+            Set(value As String)
+                SetValue("SteamAccount", value)
+            End Set
+        End Property
+
+        Public Property SteamPassword As String
+            Get
+                Return GetValue("SteamPassword")
+            End Get
+            Set(value As String)
+                SetValue("SteamPassword", value)
+            End Set
+        End Property
+
+        Public Property SteamValidate As Boolean
+            Get
+                Return GetValue("SteamValidate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("SteamValidate", value)
+            End Set
+        End Property
+
+        Public Property SteamUpdateAfterCreate As Boolean
+            Get
+                Return GetValue("SteamUpdateAfterCreate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("SteamUpdateAfterCreate", value)
+            End Set
+        End Property
+
+        Public Property SteamUpdateAsServiceUser As Boolean
+            Get
+                Return GetValue("SteamUpdateAsServiceUser") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("SteamUpdateAsServiceUser", value)
+            End Set
+        End Property
+
+        Public Property PunkbusterUpdateEnabled As Boolean
+            Get
+                Return GetValue("PunkbusterUpdateEnabled") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("PunkbusterUpdateEnabled", value)
+            End Set
+        End Property
+
+        Public Property RelativePunkbusterPath As String
+            Get
+                Return GetValue("RelativePunkbusterPath")
+            End Get
+            Set(value As String)
+                SetValue("RelativePunkbusterPath", value)
+            End Set
+        End Property
+
+        Public Property PunkbusterDownloadUrl As String
+            Get
+                Return GetValue("PunkbusterDownloadUrl")
+            End Get
+            Set(value As String)
+                SetValue("PunkbusterDownloadUrl", value)
+            End Set
+        End Property
+
+        Public Property PunkbusterUpdateAfterCreate As Boolean
+            Get
+                Return GetValue("PunkbusterUpdateAfterCreate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("PunkbusterUpdateAfterCreate", value)
+            End Set
+        End Property
+
+        Public Property FileManagerSettings As String
+            Get
+                Return GetValue("FileManagerSettings")
+            End Get
+            Set(value As String)
+                SetValue("FileManagerSettings", value)
+            End Set
+        End Property
+
+        Public Property FeaturePermissions As String
+            Get
+                Return GetValue("FeaturePermissions")
+            End Get
+            Set(value As String)
+                SetValue("FeaturePermissions", value)
+            End Set
+        End Property
+
+        Public Property RunAs As Integer
+            Get
+                Return CInt(If(GetValue("RunAs"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("RunAs", value)
+            End Set
+        End Property
+
+        Public Property SpecificUser As String
+            Get
+                Return GetValue("SpecificUser")
+            End Get
+            Set(value As String)
+                SetValue("SpecificUser", value)
+            End Set
+        End Property
+
+        Public Property SpecificUserPassword As String
+            Get
+                Return GetValue("SpecificUserPassword")
+            End Get
+            Set(value As String)
+                SetValue("SpecificUserPassword", value)
+            End Set
+        End Property
+
+        Public Property ControlConsoleInput As Boolean
+            Get
+                Return GetValue("ControlConsoleInput") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ControlConsoleInput", value)
+            End Set
+        End Property
+
+        Public Property ControlConsoleOutput As Boolean
+            Get
+                Return GetValue("ControlConsoleOutput") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("ControlConsoleOutput", value)
+            End Set
+        End Property
+
+        Public Property StopCommands As String
+            Get
+                Return GetValue("StopCommands")
+            End Get
+            Set(value As String)
+                SetValue("StopCommands", value)
+            End Set
+        End Property
+
+        Public Property StopCommandsWaitSeconds As Integer
+            Get
+                Return CInt(If(GetValue("StopCommandsWaitSeconds"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("StopCommandsWaitSeconds", value)
+            End Set
+        End Property
+
+        Public Property EnableWebConsole As Boolean
+            Get
+                Return GetValue("EnableWebConsole") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableWebConsole", value)
+            End Set
+        End Property
+
+        Public Property WebConsoleOutputSource As String
+            Get
+                Return GetValue("WebConsoleOutputSource")
+            End Get
+            Set(value As String)
+                SetValue("WebConsoleOutputSource", value)
+            End Set
+        End Property
+
+        Public Property WebConsoleOutputLogFile As String
+            Get
+                Return GetValue("WebConsoleOutputLogFile")
+            End Get
+            Set(value As String)
+                SetValue("WebConsoleOutputLogFile", value)
+            End Set
+        End Property
+
+        Public Property WebConsoleInputSource As String
+            Get
+                Return GetValue("WebConsoleInputSource")
+            End Get
+            Set(value As String)
+                SetValue("WebConsoleInputSource", value)
+            End Set
+        End Property
+
+        Public Property WebConsolePrintRConResponse As Boolean
+            Get
+                Return GetValue("WebConsolePrintRConResponse") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("WebConsolePrintRConResponse", value)
+            End Set
+        End Property
+
+        Public Property InstallUserMailTemplate As String
+            Get
+                Return GetValue("InstallUserMailTemplate")
+            End Get
+            Set(value As String)
+                SetValue("InstallUserMailTemplate", value)
+            End Set
+        End Property
+
+        Public Property InstallAdminMailTemplate As String
+            Get
+                Return GetValue("InstallAdminMailTemplate")
+            End Get
+            Set(value As String)
+                SetValue("InstallAdminMailTemplate", value)
+            End Set
+        End Property
+
+        Public Property ReinstallUserMailTemplate As String
+            Get
+                Return GetValue("ReinstallUserMailTemplate")
+            End Get
+            Set(value As String)
+                SetValue("ReinstallUserMailTemplate", value)
+            End Set
+        End Property
+
+        Public Property ReinstallAdminMailTemplate As String
+            Get
+                Return GetValue("ReinstallAdminMailTemplate")
+            End Get
+            Set(value As String)
+                SetValue("ReinstallAdminMailTemplate", value)
+            End Set
+        End Property
+
+        Public Property EnableFastDownload As Boolean
+            Get
+                Return GetValue("EnableFastDownload") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableFastDownload", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadRoot As String
+            Get
+                Return GetValue("FastDownloadRoot")
+            End Get
+            Set(value As String)
+                SetValue("FastDownloadRoot", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadUrl As String
+            Get
+                Return GetValue("FastDownloadUrl")
+            End Get
+            Set(value As String)
+                SetValue("FastDownloadUrl", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadFiles As String
+            Get
+                Return GetValue("FastDownloadFiles")
+            End Get
+            Set(value As String)
+                SetValue("FastDownloadFiles", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadExcludeFiles As String
+            Get
+                Return GetValue("FastDownloadExcludeFiles")
+            End Get
+            Set(value As String)
+                SetValue("FastDownloadExcludeFiles", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadSyncOnCreate As Boolean
+            Get
+                Return GetValue("FastDownloadSyncOnCreate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("FastDownloadSyncOnCreate", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadAutoSync As Boolean
+            Get
+                Return GetValue("FastDownloadAutoSync") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("FastDownloadAutoSync", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadCompressFiles As Boolean
+            Get
+                Return GetValue("FastDownloadCompressFiles") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("FastDownloadCompressFiles", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadCompressFormat As String
+            Get
+                Return GetValue("FastDownloadCompressFormat")
+            End Get
+            Set(value As String)
+                SetValue("FastDownloadCompressFormat", value)
+            End Set
+        End Property
+
+        Public Property FastDownloadDiskSpace As Integer
+            Get
+                Return CInt(If(GetValue("FastDownloadDiskSpace"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("FastDownloadDiskSpace", value)
+            End Set
+        End Property
+
+        ''' <summary>The game templates whose settings the game takes, by group (name=value pairs).</summary>
+        Public Property Templates As String
+            Get
+                Return GetValue("Templates")
+            End Get
+            Set(value As String)
+                SetValue("Templates", value)
+            End Set
+        End Property
+
+        ''' <summary>The game of ?gameid= of the current request, or Nothing.</summary>
+        Public Shared Function GetSelectedGame() As Game
+            Dim context As System.Web.HttpContext = System.Web.HttpContext.Current
+            Dim id As Integer
+            If context Is Nothing OrElse Not Integer.TryParse(context.Request.QueryString("gameid"), id) Then Return Nothing
+            Return GetById(Of Game)(id)
+        End Function
+
+        ''' <summary>Deletes the game and the stored objects of this assembly that belong to it (their GameId is its id).</summary>
+        Public Shadows Sub Delete()
+            For Each t As Type In GetType(Game).Assembly.GetTypes()
+                Dim gameIdProperty As PropertyInfo = t.GetProperty("GameId")
+                If t Is GetType(Game) OrElse Not t.IsSubclassOf(GetType(ObjectBase)) OrElse t.IsAbstract OrElse gameIdProperty Is Nothing Then Continue For
+                For Each item As ObjectBase In GetList(t)
+                    If CInt(gameIdProperty.GetValue(item)) = Me.Id Then item.Delete()
+                Next
+            Next
+            MyBase.Delete()
+        End Sub
+
+        ''' <summary>The grid of games shows its name, short name and system; the other settings are offered.</summary>
+        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
+            Dim shown As String() = {"Name", "ShortName", "OperatingSystem", "MaxSlots"}
+            Return MyBase.GetGridColumns().ConvertAll(Function(c) New GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,45 @@
+''' <summary>J13: the games catalog: games, their export and import, the query tool.</summary>
+<Collection("Site")>
+Public Class GamesTests
+    Private ReadOnly Site As Site
+
+    Public Sub New(site As Site)
+        Me.Site = site
+    End Sub
+
+    ''' <summary>Creates a game through the create page; the page then shows it for editing (EditGame.aspx?gameid=).</summary>
+    Friend Shared Function CreateGame(browser As Browser, name As String, ParamArray more As String()) As String
+        browser.Open("Interface/GameHosting/CreateGame.aspx")
+        browser.Post("save", {"TextBoxName", name, "TextBoxShortName", name.ToLowerInvariant()}.Concat(more).ToArray())
+        Assert.EndsWith("/Interface/GameHosting/EditGame.aspx", browser.Url.AbsolutePath)
+        Return Regex.Match(browser.Url.Query, "gameid=(\d+)").Groups(1).Value
+    End Function
+
+    <Fact>
+    Public Sub AGameIsCreatedListedEditedAndDeleted()
+        Dim browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/CreateGame.aspx")
+        browser.Post("save", "TextBoxShortName", "nameless")
+        Assert.EndsWith("/Interface/GameHosting/CreateGame.aspx", browser.Url.AbsolutePath)
+        Assert.Matches("<span id=""[^""]*RequiredFieldValidatorName""(?![^>]*display:none)", browser.Html)
+
+        Dim name = "Game" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = CreateGame(browser, name, "NumericTextBoxGamePort", "27015", "TextBoxDefaultCmdLine", "+map start", "SteamUpdate", "RadioButtonSteamUpdateSteamCmd")
+        browser.Open("Interface/GameHosting/Games.aspx")
+        Assert.Contains("gameid=" & id & """>" & name & "<", browser.Html)
+
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        Assert.Contains("value=""27015""", browser.Html)
+        Assert.Contains("+map start", browser.Html)
+        Assert.Matches("<input id=""[^""]*RadioButtonSteamUpdateSteamCmd""[^>]*checked", browser.Html)
+        browser.Post("save", "TextBoxName", name & " edited")
+        Assert.Contains("The game has been saved.", browser.Html)
+        browser.Open("Interface/GameHosting/Games.aspx")
+        Assert.Contains(">" & name & " edited<", browser.Html)
+
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        browser.Post("delete")
+        Assert.EndsWith("/Interface/GameHosting/Games.aspx", browser.Url.AbsolutePath)
+        Assert.DoesNotContain(">" & name & " edited<", browser.Html)
+    End Sub
+End Class
