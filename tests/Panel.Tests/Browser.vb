@@ -46,8 +46,26 @@ Public Class Browser
         values(button("name")) = If(button.ContainsKey("value"), button("value"), "")
 
         Dim action = WebUtility.HtmlDecode(Regex.Match(Html, "<form\b[^>]*\baction=""([^""]*)""", RegexOptions.IgnoreCase).Groups(1).Value)
+        If upload IsNot Nothing Then
+            ' A form with a file is posted as multipart/form-data, the file under its input's name.
+            Dim multipart As New MultipartFormDataContent()
+            For Each v In values
+                multipart.Add(New StringContent(v.Value, Encoding.UTF8), v.Key)
+            Next
+            multipart.Add(New ByteArrayContent(Encoding.UTF8.GetBytes(upload.Item3)), Find(fields, upload.Item1)("name"), upload.Item2)
+            upload = Nothing
+            Return Show(Client.PostAsync(New Uri(Url, action), multipart).Result)
+        End If
         Dim body = String.Join("&", values.Select(Function(v) WebUtility.UrlEncode(v.Key) & "=" & WebUtility.UrlEncode(v.Value)))
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
+    End Function
+
+    Private upload As Tuple(Of String, String, String)
+
+    ''' <summary>Clicks the button as Post does, with a file (name and text) chosen in the file input of the given ID.</summary>
+    Public Function PostFile(buttonId As String, fileInputId As String, fileName As String, content As String, ParamArray idsAndValues As String()) As String
+        upload = Tuple.Create(fileInputId, fileName, content)
+        Return Post(buttonId, idsAndValues)
     End Function
 
     Private Function Show(response As HttpResponseMessage) As String

@@ -42,4 +42,35 @@ Public Class GamesTests
         Assert.EndsWith("/Interface/GameHosting/Games.aspx", browser.Url.AbsolutePath)
         Assert.DoesNotContain(">" & name & " edited<", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AnExportedGameIsImportedAgain()
+        Dim browser = Site.SignIn()
+        Dim name = "Export" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id = CreateGame(browser, name, "NumericTextBoxMaxSlots", "64", "CheckBoxEnableWebConsole", "on")
+        Dim exported = browser.Post("export")
+        Assert.Contains(">" & name & "<", exported)
+
+        browser.Open("Interface/GameHosting/GameImportDialog.aspx")
+        browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", "<NotAGame />")
+        Assert.Contains("The file is not an exported game.", browser.Html)
+        browser.Open("Interface/GameHosting/GameImportDialog.aspx")
+        browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", exported.Replace(">" & name & "<", ">" & name & " copy<"))
+        Assert.Contains("The game " & name & " copy has been imported.", browser.Html)
+
+        browser.Open("Interface/GameHosting/Games.aspx")
+        Dim copyId = Regex.Match(browser.Html, "gameid=(\d+)"">" & name & " copy<").Groups(1).Value
+        Assert.NotEqual(id, copyId)
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & copyId)
+        Assert.Contains("value=""64""", browser.Html)
+        Assert.Matches("<input id=""[^""]*CheckBoxEnableWebConsole""[^>]*checked", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub TheQueryToolReportsAServerThatDoesNotRespond()
+        Dim browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/GameQueryTool.aspx")
+        browser.Post("ButtonQuery", "TextBoxGameServerIp", "127.0.0.1", "NumericTextBoxQueryPort", "27015")
+        Assert.Contains("The game server 127.0.0.1:27015 did not respond.", browser.Html)
+    End Sub
 End Class

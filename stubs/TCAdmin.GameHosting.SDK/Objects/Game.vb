@@ -1,8 +1,8 @@
 ' Stand-in for the game-hosting SDK's game object (TCAdmin.GameHosting.SDK.Objects.Game): a game
 ' that game services are created from, kept in the object store, with the settings of the game
 ' form (~/Interface/GameHosting/UserControls/GameDetails.ascx). Deleting a game deletes the stored
-' objects that belong to it (those of this assembly with its GameId). Export and FromExport write
-' and read a game as XML for the game import dialog.
+' objects that belong to it (those of this assembly with its GameId). Export
+' and Import write and read a game's settings as XML for the game import dialog.
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Xml
@@ -1208,6 +1208,40 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Next
             MyBase.Delete()
         End Sub
+
+        ''' <summary>The game's settings as an XML document (a Game element with a Setting element for each setting that is set).</summary>
+        Public Function Export() As String
+            Dim document As New XmlDocument()
+            Dim root As XmlElement = document.AppendChild(document.CreateElement("Game"))
+            For Each setting As PropertyInfo In Settings()
+                Dim value As Object = setting.GetValue(Me)
+                If value Is Nothing Then Continue For
+                Dim element As XmlElement = root.AppendChild(document.CreateElement("Setting"))
+                element.SetAttribute("Name", setting.Name)
+                element.InnerText = Convert.ToString(value, CultureInfo.InvariantCulture)
+            Next
+            Return document.OuterXml
+        End Function
+
+        ''' <summary>Takes the settings of a game exported by Export; a document that is no such export throws a FormatException.</summary>
+        Public Sub Import(exported As String)
+            Dim document As New XmlDocument()
+            Try
+                document.LoadXml(exported)
+            Catch ex As XmlException
+                Throw New FormatException("The file is not an exported game.", ex)
+            End Try
+            If document.DocumentElement.Name <> "Game" Then Throw New FormatException("The file is not an exported game.")
+            For Each element As XmlElement In document.DocumentElement.SelectNodes("Setting")
+                Dim setting As PropertyInfo = Settings().FirstOrDefault(Function(p) p.Name = element.GetAttribute("Name"))
+                If setting IsNot Nothing Then setting.SetValue(Me, Convert.ChangeType(element.InnerText, setting.PropertyType, CultureInfo.InvariantCulture))
+            Next
+        End Sub
+
+        ''' <summary>The game's own settings: the properties it declares that can be set.</summary>
+        Private Shared Function Settings() As IEnumerable(Of PropertyInfo)
+            Return GetType(Game).GetProperties(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Where(Function(p) p.CanWrite)
+        End Function
 
         ''' <summary>The grid of games shows its name, short name and system; the other settings are offered.</summary>
         Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)

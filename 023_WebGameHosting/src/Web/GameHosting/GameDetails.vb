@@ -8,7 +8,7 @@ Imports TCAdmin.SDK.Objects
 ''' <summary>
 ''' Code-behind of the game form (~/Interface/GameHosting/UserControls/GameDetails.ascx). With
 ''' NewGameMode it creates a game (CreateGame.aspx); without it, it edits the game of ?gameid=
-''' (EditGame.aspx) and can delete it. Each settings tab's boxes are kept in the game's property of
+''' (EditGame.aspx) and can delete it or export it (for the game import dialog). Each settings tab's boxes are kept in the game's property of
 ''' the same name; the templates tab names, for each group of settings, a game template
 ''' (IsGameTemplate) whose settings the game takes. The service information tab belongs to a game
 ''' service's settings and is not shown for a game.
@@ -566,6 +566,7 @@ Partial Public Class GameDetails
         Me.TabServiceInfo.Visible = False
         Me.PageViewServiceInformation.Visible = False
         Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewGameMode
+        If Not Me.NewGameMode Then Me.TabToolBar1.AddButton("Export", "export", "TabToolBarExportButton")
         If Me.IsPostBack Then Return
 
         Dim record As Game = If(_game, New Game With {.ShowInCreateList = True, .MinSlots = 1, .MaxSlots = 32, .DefaultSlots = 16, .OperatingSystem = 1})
@@ -619,6 +620,13 @@ Partial Public Class GameDetails
                 Me.Response.Redirect("~/Interface/GameHosting/Games.aspx", True)
             Case "cancel"
                 Me.Response.Redirect("~/Interface/GameHosting/Games.aspx", True)
+            Case "export"
+                ' The game's settings as a file that the game import dialog reads.
+                Me.Response.Clear()
+                Me.Response.ContentType = "text/xml"
+                Me.Response.AddHeader("Content-Disposition", "attachment; filename=" & _game.ShortName & ".xml")
+                Me.Response.Write(_game.Export())
+                Me.Response.End()
         End Select
     End Sub
 
