@@ -1179,6 +1179,34 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The BukGet settings of the game's config page (BukGet, the plug-in site, can't be had here).</summary>
+        Public Property BukGetEnabled As Boolean
+            Get
+                Return GetValue("BukGetEnabled") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("BukGetEnabled", value)
+            End Set
+        End Property
+
+        Public Property BukGetPluginsPath As String
+            Get
+                Return GetValue("BukGetPluginsPath")
+            End Get
+            Set(value As String)
+                SetValue("BukGetPluginsPath", value)
+            End Set
+        End Property
+
+        Public Property BukGetServerType As String
+            Get
+                Return GetValue("BukGetServerType")
+            End Get
+            Set(value As String)
+                SetValue("BukGetServerType", value)
+            End Set
+        End Property
+
         ''' <summary>The game templates whose settings the game takes, by group (name=value pairs).</summary>
         Public Property Templates As String
             Get
