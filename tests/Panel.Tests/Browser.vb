@@ -50,6 +50,16 @@ Public Class Browser
         End If
 
         Dim action = WebUtility.HtmlDecode(Regex.Match(Html, "<form\b[^>]*\baction=""([^""]*)""", RegexOptions.IgnoreCase).Groups(1).Value)
+        If upload IsNot Nothing Then
+            ' A form with a file is posted as multipart/form-data, the file under its input's name.
+            Dim multipart As New MultipartFormDataContent()
+            For Each v In values
+                multipart.Add(New StringContent(v.Value, Encoding.UTF8), v.Key)
+            Next
+            multipart.Add(New ByteArrayContent(Encoding.UTF8.GetBytes(upload.Item3)), Find(fields, upload.Item1)("name"), upload.Item2)
+            upload = Nothing
+            Return Show(Client.PostAsync(New Uri(Url, action), multipart).Result)
+        End If
         Dim body = String.Join("&", values.Select(Function(v) WebUtility.UrlEncode(v.Key) & "=" & WebUtility.UrlEncode(v.Value)))
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Function
@@ -66,6 +76,14 @@ Public Class Browser
         Return Post(Nothing, id, value)
     End Function
 
+    Private upload As Tuple(Of String, String, String)
+
+    ''' <summary>Clicks the button as Post does, with a file (name and text) chosen in the file input of the given ID.</summary>
+    Public Function PostFile(buttonId As String, fileInputId As String, fileName As String, content As String, ParamArray idsAndValues As String()) As String
+        upload = Tuple.Create(fileInputId, fileName, content)
+        Return Post(buttonId, idsAndValues)
+    End Function
+
     Private Function Show(response As HttpResponseMessage) As String
         Url = response.RequestMessage.RequestUri
         Html = response.Content.ReadAsStringAsync().Result
@@ -76,8 +94,8 @@ Public Class Browser
     ''' <summary>The page's inputs, selects and text areas, each as its attributes; a select's value is its chosen option's, a text area's its text.</summary>
     Private Function Inputs() As List(Of Dictionary(Of String, String))
         Dim found As New List(Of Dictionary(Of String, String))
-        For Each tag As Match In Regex.Matches(Html, "<input\b[^>]*>|<select\b.*?</select>|<textarea\b.*?</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            Dim field = Attributes(Regex.Match(tag.Value, "<[^>]*>").Value)
+        For Each tag As Match In Regex.Matches(Html, "<input\b(?:[^>""]|""[^""]*"")*>|<select\b.*?</select>|<textarea\b(?:[^>""]|""[^""]*"")*>.*?</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Dim field = Attributes(Regex.Match(tag.Value, "<(?:[^>""]|""[^""]*"")*>").Value)
             If tag.Value.StartsWith("<select", StringComparison.OrdinalIgnoreCase) Then
                 Dim options = Regex.Matches(tag.Value, "<option\b[^>]*>", RegexOptions.IgnoreCase).Cast(Of Match)().Select(Function(o) Attributes(o.Value)).ToList()
                 Dim chosen = If(options.FirstOrDefault(Function(o) o.ContainsKey("selected")), options.FirstOrDefault())
@@ -86,7 +104,7 @@ Public Class Browser
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
                 ' Like a browser, without the one line break that follows the tag.
-                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, "^<(?:[^>""]|""[^""]*"")*>(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next
