@@ -70,4 +70,31 @@ Public Class ThemesTests
         Assert.DoesNotContain(link, browser.Open("Interface/Base/Home.aspx"), StringComparison.OrdinalIgnoreCase)
         Assert.DoesNotContain("ChosenHeader", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AUserMakesAsManyThemesAsItsRoleAllowsAndSeesItsOwnOnly()
+        Dim admin = Site.SignIn()
+        Dim systemTheme = "System" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        CreateTheme(admin, systemTheme)
+        ' A role that opens the themes list and the create page, with the default limit of one theme.
+        Dim role = "Designers " & Guid.NewGuid().ToString("N")
+        admin.Open("Interface/Base/CreateRole.aspx")
+        admin.Post("save", "TextBoxRoleName", role, "07405876-e8c2-4b24-a774-4ef57f596384:47", "on", "07405876-e8c2-4b24-a774-4ef57f596384:48", "on")
+        Dim roleId = Regex.Match(admin.Html, "roleid=(\d+)""[^>]*>" & role & "<").Groups(1).Value
+        Dim name = "designer" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        admin.Open("Interface/Base/CreateUser.aspx")
+        admin.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "DropDownListRole", roleId)
+
+        Dim user = RolesTests.SignInAs(Site, name)
+        Dim own = "Own" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim ownerId = CreateTheme(user, own).Split(":"c)(0)
+        Assert.DoesNotContain(">" & systemTheme & "<", user.Html)
+        user.Open("Interface/Base/CreateTheme.aspx")
+        user.Post("save", "TextBoxName", own & "2")
+        Assert.Contains("You have reached the number of themes your role allows.", user.Html)
+        Assert.DoesNotContain(own & "2", user.Open("Interface/Base/Themes.aspx"))
+        ' The user goes again, so that the users list keeps the length the other tests expect.
+        admin.Open("Interface/Base/DeleteUser.aspx?userid=" & ownerId)
+        admin.Post("delete")
+    End Sub
 End Class

@@ -7,8 +7,10 @@ Namespace Web.Base
     ''' theme's name, title prefix, host name, log out address and switches; its options (the values
     ''' of its system theme's .config files, shown with the system theme's values until the theme
     ''' sets its own); and its custom header and footer HTML and stylesheet. With NewThemeMode it
-    ''' creates a theme of the system; without it, it edits the theme of ?themeowner= and ?themeid=
-    ''' and can delete it.
+    ''' creates a theme: an administrator's belongs to the system, another user's to that user, who
+    ''' makes no more than the theme limit of the user's role. Without it, it edits the theme of
+    ''' ?themeowner= and ?themeid= (the user's own, for a user who is not an administrator) and can
+    ''' delete it.
     ''' </summary>
     Public Class ThemeDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -73,6 +75,7 @@ Namespace Web.Base
         Public Property NewThemeMode As Boolean
 
         Private _theme As TCAdmin.Web.Theme
+        Private _ownerId As Integer
 
         ''' <summary>The system themes: the folders of ~/App_Themes.</summary>
         Private Function GetSystemThemes() As List(Of String)
@@ -81,8 +84,9 @@ Namespace Web.Base
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
+            _ownerId = Themes1.GetOwnerId()
             If Not Me.NewThemeMode Then _theme = TCAdmin.Web.Theme.GetTheme(Me.Request.QueryString("themeowner") & ":" & Me.Request.QueryString("themeid"))
-            If Not Me.NewThemeMode AndAlso _theme Is Nothing Then
+            If Not Me.NewThemeMode AndAlso (_theme Is Nothing OrElse (_ownerId <> 0 AndAlso _theme.OwnerId <> _ownerId)) Then
                 Me.PanelContainer.Visible = False
                 Return
             End If
@@ -186,7 +190,11 @@ Namespace Web.Base
         Private Sub Save()
             Me.Page.Validate("Theme")
             If Not Me.Page.IsValid Then Return
-            Dim theme As TCAdmin.Web.Theme = If(_theme, New TCAdmin.Web.Theme With {.SystemTheme = Me.DropDownListSystemTheme.SelectedValue})
+            If _theme Is Nothing AndAlso Themes1.HasReachedLimit(_ownerId) Then
+                Me.TabToolBar1.ShowError(Themes1.LimitMessage)
+                Return
+            End If
+            Dim theme As TCAdmin.Web.Theme = If(_theme, New TCAdmin.Web.Theme With {.OwnerId = _ownerId, .SystemTheme = Me.DropDownListSystemTheme.SelectedValue})
             theme.Name = Me.TextBoxName.Text.Trim()
             theme.PageTitle = Me.TextBoxPageTitle.Text
             theme.HostName = Me.TextBoxHostName.Text.Trim()
