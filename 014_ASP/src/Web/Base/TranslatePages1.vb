@@ -126,13 +126,7 @@ Namespace Web.Base
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            If _language Is Nothing Then
-                Me.PanelContainer.Visible = False
-                Return
-            End If
-            Me.LabelSelectedLanguageDisplay.Text = _language.Name
-            Me.TabToolBar1.ButtonDelete.Visible = False
-            Me.TabToolBar1.ButtonCancel.NavigateUrl = "~/Interface/Base/EditLanguage.aspx?langid=" & _language.Id
+            Global.Web.Base.Languages1.ShowTranslatedLanguage(_language, Me.PanelContainer, Me.LabelSelectedLanguageDisplay, Me.TabToolBar1)
         End Sub
 
         ''' <summary>A page node (not a module's) shows the page's title and icon texts.</summary>

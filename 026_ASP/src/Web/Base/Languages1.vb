@@ -19,6 +19,20 @@ Namespace Web.Base
         Protected WithEvents LinkButtonImport As TCAdmin.SDK.Web.UI.LinkButton
         Protected WithEvents HyperLinkCancel As TCAdmin.SDK.Web.UI.HyperLink
 
+        ''' <summary>
+        ''' Sets up a translation form of the language: its name shown, no Delete, Cancel back to the
+        ''' language; without a language the form is hidden.
+        ''' </summary>
+        Public Shared Sub ShowTranslatedLanguage(language As Language, container As System.Web.UI.Control, languageLabel As TCAdmin.SDK.Web.UI.Label, toolBar As TabToolBar)
+            If language Is Nothing Then
+                container.Visible = False
+                Return
+            End If
+            languageLabel.Text = language.Name
+            toolBar.ButtonDelete.Visible = False
+            toolBar.ButtonCancel.NavigateUrl = "~/Interface/Base/EditLanguage.aspx?langid=" & language.Id
+        End Sub
+
         Private Sub LinkButtonImport_Click(sender As Object, e As EventArgs) Handles LinkButtonImport.Click
             Dim toolBar As TabToolBar = DirectCast(Me.Grid1.FindControl("TabToolBar1"), TabToolBar)
             If Not Me.FileUploadLanguage.HasFile Then
