@@ -10,8 +10,10 @@ Imports TCAdmin.SDK.Objects
 
 Namespace TCAdmin.SDK.Web
     Public Class Translations
-        ''' <summary>The attributes of a web form's controls that can be translated.</summary>
-        Public Shared ReadOnly WebFormAttributes As String() = {"Text", "ToolTip", "ErrorMessage"}
+        ''' <summary>The attributes of a web form's control that can be translated: text, tool tip and error message, but not the text of a field the user fills in.</summary>
+        Public Shared Function GetWebFormAttributes(target As Control) As String()
+            Return If(TypeOf target Is IEditableTextControl, New String() {"ToolTip", "ErrorMessage"}, New String() {"Text", "ToolTip", "ErrorMessage"})
+        End Function
 
         <ThreadStatic>
         Private Shared _readingOriginal As Boolean
@@ -96,7 +98,7 @@ Namespace TCAdmin.SDK.Web
                 Dim parts As String() = text.Key.Substring(prefix.Length).Split(":"c)
                 Dim target As Control = If(parts.Length = 2, form.FindControl(parts(0)), Nothing)
                 Dim attribute As Reflection.PropertyInfo = If(target Is Nothing, Nothing, target.GetType().GetProperty(parts(1), GetType(String)))
-                If attribute IsNot Nothing AndAlso attribute.CanWrite Then attribute.SetValue(target, text.Value, Nothing)
+                If attribute IsNot Nothing AndAlso attribute.CanWrite AndAlso GetWebFormAttributes(target).Contains(parts(1)) Then attribute.SetValue(target, text.Value, Nothing)
             Next
         End Sub
     End Class

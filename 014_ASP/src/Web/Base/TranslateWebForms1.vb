@@ -88,7 +88,7 @@ Namespace Web.Base
         ''' <summary>The control's translatable attributes that have a value, with that value.</summary>
         Private Shared Function GetAttributes(target As Control) As Dictionary(Of String, String)
             Dim found As New Dictionary(Of String, String)()
-            For Each name As String In Translations.WebFormAttributes
+            For Each name As String In Translations.GetWebFormAttributes(target)
                 Dim attribute As Reflection.PropertyInfo = target.GetType().GetProperty(name, GetType(String))
                 Dim value As String = If(attribute Is Nothing OrElse Not attribute.CanWrite, Nothing, CStr(attribute.GetValue(target, Nothing)))
                 If Not String.IsNullOrEmpty(value) Then found(name) = value
