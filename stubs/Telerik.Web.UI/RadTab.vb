@@ -4,6 +4,9 @@ Namespace Telerik.Web.UI
     Public Class RadTab
         Inherits System.Web.UI.WebControls.WebControl
 
+        ''' <summary>Whether choosing the tab posts back; the stand-in strip switches in the browser.</summary>
+        Public Property PostBack As Boolean
+
         Public Property Text As String
         Public Property PageViewID As String
         Public Property Selected As Boolean

@@ -1,7 +1,11 @@
 ' Stand-in for the UI library's tree node (Telerik.Web.UI.RadTreeNode) and node collection
-' (RadTreeNodeCollection): a node's text, value, check state and child nodes.
+' (RadTreeNodeCollection): a node's text, value, check and selected state and child nodes; and the
+' arguments of a node's event (RadTreeNodeEventArgs).
 Namespace Telerik.Web.UI
     Public Class RadTreeNode
+        Public Sub New()
+        End Sub
+
         Public Sub New(text As String, value As String)
             Me.Text = text
             Me.Value = value
@@ -10,10 +14,27 @@ Namespace Telerik.Web.UI
         Public Property Text As String
         Public Property Value As String
         Public Property Checked As Boolean
+        Public Property Selected As Boolean
+        ''' <summary>Whether the node may be dragged in the browser; the stand-in drags none.</summary>
+        Public Property AllowDrag As Boolean = True
+
+        ''' <summary>Nodes take no skin here.</summary>
+        Public Sub ApplyStyleSheetSkin(page As System.Web.UI.Page)
+        End Sub
         Public ReadOnly Property Nodes As New RadTreeNodeCollection()
     End Class
 
     Public Class RadTreeNodeCollection
         Inherits List(Of RadTreeNode)
+    End Class
+
+    Public Class RadTreeNodeEventArgs
+        Inherits EventArgs
+
+        Public Sub New(node As RadTreeNode)
+            Me.Node = node
+        End Sub
+
+        Public ReadOnly Property Node As RadTreeNode
     End Class
 End Namespace

@@ -2,18 +2,45 @@
 ' nested lists; with CheckBoxes, each node has a check box (named after the tree and the node's
 ' value) whose state comes back on postback. The nodes are not kept in view state: the page adds
 ' them on every request, before the posted data is loaded (in Init). With CheckChildNodes, a checked
-' node checks the nodes under it.
+' node checks the nodes under it. With AutoPostBack (an attribute of the markup), a node's text is a
+' link that posts back and raises NodeClick with that node, which becomes the selected one.
 Imports System.Collections.Specialized
 Imports System.Web.UI
 
 Namespace Telerik.Web.UI
     Public Class RadTreeView
         Inherits SkinnedControl
-        Implements IPostBackDataHandler
+        Implements IPostBackDataHandler, IPostBackEventHandler
 
         Public ReadOnly Property Nodes As New RadTreeNodeCollection()
         Public Property CheckBoxes As Boolean
         Public Property CheckChildNodes As Boolean
+        ''' <summary>Moving nodes by dragging them in the browser; the stand-in draws none.</summary>
+        Public Property EnableDragAndDrop As Boolean
+        Public Property EnableDragAndDropBetweenNodes As Boolean
+
+        Public Event NodeClick As EventHandler(Of RadTreeNodeEventArgs)
+
+        Public ReadOnly Property SelectedNode As RadTreeNode
+            Get
+                Return GetAllNodes().FirstOrDefault(Function(n) n.Selected)
+            End Get
+        End Property
+
+        Private ReadOnly Property AutoPostBack As Boolean
+            Get
+                Return String.Equals(Me.Attributes("AutoPostBack"), "True", StringComparison.OrdinalIgnoreCase)
+            End Get
+        End Property
+
+        Private Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
+            Dim clicked As RadTreeNode = GetAllNodes().FirstOrDefault(Function(n) n.Value = eventArgument)
+            If clicked Is Nothing Then Return
+            For Each node As RadTreeNode In GetAllNodes()
+                node.Selected = node Is clicked
+            Next
+            RaiseEvent NodeClick(Me, New RadTreeNodeEventArgs(clicked))
+        End Sub
 
         ''' <summary>Every node, depth first.</summary>
         Public Function GetAllNodes() As List(Of RadTreeNode)
@@ -73,7 +100,15 @@ Namespace Telerik.Web.UI
                     writer.RenderBeginTag(HtmlTextWriterTag.Input)
                     writer.RenderEndTag()
                 End If
-                writer.WriteEncodedText(node.Text)
+                If Me.AutoPostBack Then
+                    writer.AddAttribute(HtmlTextWriterAttribute.Href, Me.Page.ClientScript.GetPostBackClientHyperlink(Me, node.Value))
+                    If node.Selected Then writer.AddAttribute(HtmlTextWriterAttribute.Class, "rtSelected")
+                    writer.RenderBeginTag(HtmlTextWriterTag.A)
+                    writer.WriteEncodedText(node.Text)
+                    writer.RenderEndTag()
+                Else
+                    writer.WriteEncodedText(node.Text)
+                End If
                 writer.RenderEndTag()
                 RenderNodes(writer, node.Nodes)
                 writer.RenderEndTag()

@@ -5,6 +5,8 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits System.Web.UI.WebControls.Button
 
         Public Property DefaultButton As Boolean
+        ''' <summary>Whether the button is offered in the demonstration mode; unused here.</summary>
+        Public Property AvailableInDemoMode As Boolean = True
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)

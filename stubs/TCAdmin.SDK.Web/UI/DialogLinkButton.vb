@@ -1,7 +1,9 @@
 ' Stand-in for the SDK's link button that opens a dialog (TCAdmin.SDK.Web.UI.DialogLinkButton): a
-' link button.
+' link button (with UseCustomOnClick, its OnClientClick opens the dialog).
 Namespace TCAdmin.SDK.Web.UI
     Public Class DialogLinkButton
         Inherits LinkButton
+
+        Public Property UseCustomOnClick As Boolean
     End Class
 End Namespace

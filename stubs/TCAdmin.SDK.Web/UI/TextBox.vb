@@ -1,7 +1,15 @@
-' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox).
+' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox): with DefaultFocus, the browser
+' puts the cursor in it when the page opens.
 Namespace TCAdmin.SDK.Web.UI
     Public Class TextBox
         Inherits System.Web.UI.WebControls.TextBox
+
+        Public Property DefaultFocus As Boolean
+
+        Protected Overrides Sub AddAttributesToRender(writer As System.Web.UI.HtmlTextWriter)
+            If Me.DefaultFocus Then writer.AddAttribute("autofocus", "autofocus")
+            MyBase.AddAttributesToRender(writer)
+        End Sub
 
         ''' <summary>
         ''' A text area holds its text as it is: Mono's text box puts the writer's indent (tabs) before
