@@ -92,11 +92,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>The config files of the game, by view order, then path.</summary>
-        Public Shared Function GetGameConfigFiles(gameId As Integer) As List(Of GameConfigFile)
-            Return GetList(Of GameConfigFile)().Where(Function(f) f.GameId = gameId).OrderBy(Function(f) f.ViewOrder).ThenBy(Function(f) f.RelativePath).ToList()
-        End Function
-
         Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
             Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
             columns.RemoveAll(Function(c) c.Name = "Template" OrElse c.Name = "FormItems" OrElse c.Name = "GameId")

@@ -3,7 +3,7 @@ Imports System.Web.UI.HtmlControls
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the form builder's slider settings (~/Interface/Base/UserControls/DynamicForms/FormBuilder/Slider.ascx):
-    ''' its range and step; Preview shows a slider with these settings.
+    ''' its range and step; Preview shows them.
     ''' </summary>
     Public Class SliderFormItem
         Inherits FormBuilderItem
@@ -25,7 +25,7 @@ Namespace Web.Base
         Private Sub LinkButtonPreview_Click(sender As Object, e As EventArgs) Handles LinkButtonPreview.Click
             Me.TRPreview.Visible = True
             Me.SliderPreview.Visible = True
-            Me.SliderPreview.ToolTip = String.Format("{0} - {1}, step {2}", Me.NumericTextBoxMinValue.Value, Me.NumericTextBoxMaxValue.Value, Me.NumericTextBoxStepIncrement.Value)
+            Me.LabelSliderValue.Text = String.Format("{0} - {1}, step {2}", Me.NumericTextBoxMinValue.Value, Me.NumericTextBoxMaxValue.Value, Me.NumericTextBoxStepIncrement.Value)
         End Sub
     End Class
 End Namespace

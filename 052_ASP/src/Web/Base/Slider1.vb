@@ -1,6 +1,5 @@
 Imports System.Globalization
 Imports System.Web.UI.HtmlControls
-Imports System.Web.UI.WebControls
 
 Namespace Web.Base
     ''' <summary>
@@ -17,32 +16,31 @@ Namespace Web.Base
         Protected WithEvents LabelSliderValue As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents Slider1 As Telerik.Web.UI.RadSlider
 
-        Private ReadOnly _input As New System.Web.UI.WebControls.TextBox With {.ID = "SliderValue"}
+        Private ReadOnly _input As New HtmlInputText("range") With {.ID = "SliderValue"}
 
         Public Overrides Sub LoadItem()
             Me.LabelSlider.Text = Me.Item.Label
             Me.LabelSlider.ToolTip = Me.Item.Description
-            _input.Attributes("type") = "range"
             _input.Attributes("min") = Me.Item.GetSetting("NumericTextBoxMinValue", "0")
             _input.Attributes("max") = Me.Item.GetSetting("NumericTextBoxMaxValue", "100")
             _input.Attributes("step") = Me.Item.GetSetting("NumericTextBoxStepIncrement", "1")
             _input.Attributes("oninput") = "document.getElementById('" & Me.LabelSliderValue.ClientID & "').innerHTML=this.value;"
             If Not Me.Slider1.Controls.Contains(_input) Then Me.Slider1.Controls.Add(_input)
-            If _input.Text.Length = 0 Then _input.Text = _input.Attributes("min")
+            If _input.Value.Length = 0 Then _input.Value = _input.Attributes("min")
         End Sub
 
         Public Overrides Property Value As String
             Get
-                Return _input.Text
+                Return _input.Value
             End Get
             Set(value As String)
-                _input.Text = value
+                _input.Value = value
             End Set
         End Property
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
-            Me.LabelSliderValue.Text = _input.Text
+            Me.LabelSliderValue.Text = _input.Value
         End Sub
     End Class
 End Namespace
