@@ -7,6 +7,14 @@ Public Class GameConfigFilesTests
         Me.Site = site
     End Sub
 
+    ''' <summary>Makes a game and returns its id.</summary>
+    Private Shared Function CreateGame(browser As Browser) As Integer
+        Dim name = "Game" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Open("Interface/GameHosting/CreateGame.aspx")
+        browser.Post("save", "TextBoxName", name, "TextBoxShortName", name.ToLowerInvariant())
+        Return Integer.Parse(Regex.Match(browser.Url.Query, "gameid=(\d+)").Groups(1).Value)
+    End Function
+
     ''' <summary>Makes a config file of the game with this template and returns its id, from its row link in the game's config files.</summary>
     Private Shared Function CreateConfigFile(browser As Browser, gameId As Integer, path As String, template As String) As String
         browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & gameId)
@@ -33,7 +41,7 @@ Public Class GameConfigFilesTests
     <Fact>
     Public Sub ConfigFileFormIsBuiltKeptAndDrawnBackByTheViewer()
         Dim browser = Site.SignIn()
-        Dim gameId = New Random().Next(1000, 100000)
+        Dim gameId = CreateGame(browser)
         browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & gameId)
         browser.Post("save", "TextBoxDescription", "No path")
         Assert.Contains("The file's relative path is required.", browser.Html)
@@ -58,12 +66,18 @@ Public Class GameConfigFilesTests
         ' The tree lists the three items, and an item opens with what was saved.
         browser.PostBack("RadTreeViewItems", "__EVENTARGUMENT", "1")
         Assert.Matches("<input [^>]*value=""Enable PvP""[^>]*TextBoxCheckBoxText""", browser.Html)
+
+        ' The config file goes with its game.
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & gameId)
+        browser.Post("delete")
+        browser.Open("Interface/GameHosting/GameConfigFiles.aspx?gameid=" & gameId)
+        Assert.DoesNotContain("cfg/server.cfg", browser.Html)
     End Sub
 
     <Fact>
     Public Sub AnItemIsDrawnOnlyUnderTheValuesOfItsParentVariable()
         Dim browser = Site.SignIn()
-        Dim gameId = New Random().Next(1000, 100000)
+        Dim gameId = CreateGame(browser)
         Dim id = CreateConfigFile(browser, gameId, "pvp.cfg", "pvp $[Pvp]" & vbLf & "damage $[Damage]" & vbLf & "peace $[Peace]")
         Dim editor = "Interface/GameHosting/GameConfigFileFormBuilder.aspx?gameid=" & gameId & "&configfileid=" & id
         AddItem(browser, editor, 4, "DropDownListVariable", "Pvp", "TextBoxLabel", "PvP", "TextBoxOnValue", "1", "TextBoxOffValue", "0")
@@ -79,7 +93,7 @@ Public Class GameConfigFilesTests
     <Fact>
     Public Sub AnItemThatSetsNoVariableIsRefused()
         Dim browser = Site.SignIn()
-        Dim gameId = New Random().Next(1000, 100000)
+        Dim gameId = CreateGame(browser)
         Dim id = CreateConfigFile(browser, gameId, "plain.cfg", "no variables here")
         browser.Open("Interface/GameHosting/GameConfigFileFormBuilder.aspx?gameid=" & gameId & "&configfileid=" & id)
         browser.Post("save", "TextBoxLabel", "Orphan")

@@ -4,8 +4,8 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the config file form (~/Interface/GameHosting/UserControls/GameConfigFileDetails.ascx):
-    ''' a config file of the game of ?gameid=: its relative path (required), description, view
-    ''' order, whether the configuration editor is offered, values are read back and the path is
+    ''' a config file of the game of ?gameid= (a stored game): its relative path (required),
+    ''' description, view order, whether the configuration editor is offered, values are read back and the path is
     ''' hidden, and its template (with the variables its configuration editor's form sets, to insert).
     ''' With NewConfigFileMode it creates one; without it, it edits the config file of ?configfileid=,
     ''' can delete it and opens its configuration editor (GameConfigFileFormBuilder.aspx).
@@ -55,7 +55,7 @@ Namespace Web.GameHosting
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            _found = Integer.TryParse(Me.Request.QueryString("gameid"), _gameId)
+            _found = Integer.TryParse(Me.Request.QueryString("gameid"), _gameId) AndAlso ObjectBase.GetById(Of Game)(_gameId) IsNot Nothing
             If _found AndAlso Not Me.NewConfigFileMode Then
                 Dim id As Integer
                 If Integer.TryParse(Me.Request.QueryString("configfileid"), id) Then _file = ObjectBase.GetById(Of GameConfigFile)(id)
