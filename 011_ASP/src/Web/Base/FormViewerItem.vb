@@ -20,6 +20,12 @@ Namespace Web.Base
         Public Overridable Sub LoadItem()
         End Sub
 
+        ''' <summary>Shows the item's label, its description as the label's tip.</summary>
+        Protected Sub ShowLabel(label As System.Web.UI.WebControls.Label)
+            label.Text = Me.Item.Label
+            label.ToolTip = Me.Item.Description
+        End Sub
+
         ''' <summary>The value of the item's variable ("" for the items that set none).</summary>
         Public Overridable Property Value As String
             Get

@@ -16,8 +16,7 @@ Namespace Web.Base
         Protected WithEvents CheckBox1 As TCAdmin.SDK.Web.UI.CheckBox
 
         Public Overrides Sub LoadItem()
-            Me.LabelCheckBox.Text = Me.Item.Label
-            Me.LabelCheckBox.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelCheckBox)
             Me.CheckBox1.Text = Me.Item.GetSetting("TextBoxCheckBoxText")
         End Sub
 

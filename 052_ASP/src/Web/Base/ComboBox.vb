@@ -18,8 +18,7 @@ Namespace Web.Base
         Protected WithEvents DropDownList1 As TCAdmin.SDK.Web.UI.DropDownList
 
         Public Overrides Sub LoadItem()
-            Me.LabelComboBox.Text = Me.Item.Label
-            Me.LabelComboBox.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelComboBox)
             Me.DropDownList1.Items.Clear()
             Dim entries As List(Of DynamicFormListItem) = GetListEntries(Me.Item)
             For Each entry As DynamicFormListItem In entries

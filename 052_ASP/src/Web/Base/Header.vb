@@ -9,8 +9,7 @@ Namespace Web.Base
         Protected WithEvents LabelHeader As TCAdmin.SDK.Web.UI.Label
 
         Public Overrides Sub LoadItem()
-            Me.LabelHeader.Text = Me.Item.Label
-            Me.LabelHeader.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelHeader)
         End Sub
     End Class
 End Namespace

@@ -29,8 +29,7 @@ Namespace Web.Base
         End Property
 
         Public Overrides Sub LoadItem()
-            Me.LabelMultiSelectList.Text = Me.Item.Label
-            Me.LabelMultiSelectList.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelMultiSelectList)
             _entries = GetListEntries(Me.Item)
             _list.Items.Clear()
             For Each entry As DynamicFormListItem In _entries

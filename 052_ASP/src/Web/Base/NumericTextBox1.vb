@@ -17,8 +17,7 @@ Namespace Web.Base
         Protected WithEvents NumericTextBoxItem As TCAdmin.SDK.Web.UI.NumericTextBox
 
         Public Overrides Sub LoadItem()
-            Me.LabelNumericTextBox.Text = Me.Item.Label
-            Me.LabelNumericTextBox.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelNumericTextBox)
             Me.NumericTextBoxItem.MinValue = ToNumber(Me.Item.GetSetting("NumericTextBoxMinValue"), Double.MinValue)
             Me.NumericTextBoxItem.MaxValue = ToNumber(Me.Item.GetSetting("NumericTextBoxMaxValue"), Double.MaxValue)
             Me.NumericTextBoxItem.NumberFormat.DecimalDigits = ToInteger(Me.Item.GetSetting("NumericTextBoxDecimalDigits"), 0)

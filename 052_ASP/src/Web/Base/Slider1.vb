@@ -19,8 +19,7 @@ Namespace Web.Base
         Private ReadOnly _input As New HtmlInputText("range") With {.ID = "SliderValue"}
 
         Public Overrides Sub LoadItem()
-            Me.LabelSlider.Text = Me.Item.Label
-            Me.LabelSlider.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelSlider)
             _input.Attributes("min") = Me.Item.GetSetting("NumericTextBoxMinValue", "0")
             _input.Attributes("max") = Me.Item.GetSetting("NumericTextBoxMaxValue", "100")
             _input.Attributes("step") = Me.Item.GetSetting("NumericTextBoxStepIncrement", "1")

@@ -20,8 +20,7 @@ Namespace Web.Base
         Protected WithEvents TextBox1 As TCAdmin.SDK.Web.UI.TextBox
 
         Public Overrides Sub LoadItem()
-            Me.LabelTextBox.Text = Me.Item.Label
-            Me.LabelTextBox.ToolTip = Me.Item.Description
+            ShowLabel(Me.LabelTextBox)
             Me.TextBox1.MaxLength = ToInteger(Me.Item.GetSetting("NumericTextBoxMaxLength"), 255)
             Dim mode As TextBoxMode
             If [Enum].TryParse(Me.Item.GetSetting("DropDownListMode"), mode) Then Me.TextBox1.TextMode = mode
