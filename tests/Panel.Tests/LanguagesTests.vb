@@ -24,10 +24,12 @@ Public Class LanguagesTests
         Return browser
     End Function
 
-    ''' <summary>The posted name of the tree node button of that text.</summary>
-    Private Shared Function Node(browser As Browser, text As String) As String
-        Return Regex.Match(browser.Html, "name=""([^""]+)"" value=""" & Regex.Escape(text) & """").Groups(1).Value
-    End Function
+    ''' <summary>Clicks the tree node of that text: its link posts the form back with its tree and value as the event.</summary>
+    Private Shared Sub ClickNode(browser As Browser, text As String)
+        Dim link = Regex.Match(browser.Html, "__doPostBack\(&#39;([^&]+)&#39;,&#39;([^&]+)&#39;\)""[^>]*>" & Regex.Escape(text) & "</a>")
+        Assert.True(link.Success, "No tree node " & text)
+        browser.Post("__VIEWSTATE", "__EVENTTARGET", link.Groups(1).Value, "__EVENTARGUMENT", link.Groups(2).Value)
+    End Sub
 
     <Fact>
     Public Sub ALanguageIsCreatedEditedAndItsTranslationShownToWhoChoseIt()
@@ -44,7 +46,7 @@ Public Class LanguagesTests
         Assert.Contains("The language has been saved.", browser.Html)
 
         browser.Open("Interface/Base/TranslateOther.aspx?langid=" & id)
-        browser.Post("MyAccount")
+        ClickNode(browser, "MyAccount")
         Assert.Contains("My Account", browser.Html)
         browser.Post("save", "TextBoxTranslatedText", "Mein Konto")
         Assert.Contains("The translation has been saved.", browser.Html)
@@ -62,14 +64,14 @@ Public Class LanguagesTests
 
         ' A page's title and icon text, and a grid column's header (Translate Pages).
         browser.Open("Interface/Base/TranslatePages.aspx?langid=" & first)
-        browser.Post(Node(browser, "Languages"))
+        ClickNode(browser, "Languages")
         browser.Post("save", "TextBoxTranslatedTitle", "Sprachen", "TextBoxTranslatedIconText", "Sprachliste")
-        browser.Post(Node(browser, "Culture"))
+        ClickNode(browser, "Culture")
         browser.Post("save", "TextBoxTranslatedColumn", "Kultur")
         ' A web form control's text (Translate Web Forms).
         browser.Open("Interface/Base/TranslateWebForms.aspx?langid=" & first)
         browser.Post("save", "DropDownListWebForms", "~/Interface/Base/UserControls/LanguageDetails.ascx")
-        browser.Post(Node(browser, "LabelNumberFormat"))
+        ClickNode(browser, "LabelNumberFormat")
         Assert.Contains("Number Format:", browser.Html)
         browser.Post("save", "TextBoxValue", "Zahlenformat:")
 
