@@ -24,9 +24,14 @@ stop
 mkdir -p "$run/tmp"
 
 # MONO_IOMAP=all also makes System.Web compare virtual paths without regard to case.
-MONO_IOMAP=all setsid fastcgi-mono-server4 /applications=/:"$www" /socket=unix:"$run/fcgi.sock" \
-  /loglevels=Standard /printlog=true </dev/null >"$run/mono.log" 2>&1 &
-echo $! > "$run/mono.pid"
+start_mono() {
+  rm -f "$run/fcgi.sock"
+  MONO_IOMAP=all setsid fastcgi-mono-server4 /applications=/:"$www" /socket=unix:"$run/fcgi.sock" \
+    /loglevels=Standard /printlog=true </dev/null >>"$run/mono.log" 2>&1 &
+  echo $! > "$run/mono.pid"
+}
+: > "$run/mono.log"
+start_mono
 
 cat > "$run/nginx.conf" <<EOF
 worker_processes 1;
@@ -71,10 +76,16 @@ nginx -e "$run/nginx-error.log" -p "$run" -c "$run/nginx.conf" </dev/null >>"$ru
   { echo "start.sh: nginx did not start:" >&2; cat "$run/nginx-error.log" >&2; stop; exit 1; }
 
 # The first request starts the application; wait until a page (not nginx's 502) answers.
+restarts=0
 for _ in $(seq 240); do
   code=$( (exec 3<>"/dev/tcp/127.0.0.1/$port" && printf 'GET / HTTP/1.0\r\n\r\n' >&3 && read -r -t 60 _ c _ <&3 && echo "$c") 2>/dev/null || true)
   case $code in ''|502|503|504) ;; *) echo "http://127.0.0.1:$port/"; exit 0 ;; esac
-  kill -0 "$(cat "$run/mono.pid")" 2>/dev/null || break
+  # Mono 6.8 now and then dies loading the site's assemblies at the first request: start it again, twice at most.
+  if ! kill -0 "$(cat "$run/mono.pid")" 2>/dev/null; then
+    ((++restarts <= 2)) || break
+    echo "start.sh: mono ended while starting; starting it again" >>"$run/mono.log"
+    start_mono
+  fi
   sleep 0.5
 done
 echo "start.sh: the site did not answer; see $run/mono.log" >&2
