@@ -1,7 +1,7 @@
 Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class interface_base_usercontrols_datacenters_ascx
-        Inherits Web.Base.Datacenters
+        Inherits Web.Base.Datacenters1
 
         Private Shared __initialized As Boolean
         Private Shared __stringResource As Object

@@ -15,6 +15,8 @@ Namespace Web.Base
         Public Property AutoDataBind As Boolean = True
         ''' <summary>Load the servers when the list opens; the stand-in list has them from the start.</summary>
         Public Property LoadOnDemand As Boolean
+        ''' <summary>List virtual servers too; the store's servers hold none (they are kept as VirtualServer objects).</summary>
+        Public Property ShowVirtualServers As Boolean = True
 
         Public Property AutoPostBack As Boolean
             Get

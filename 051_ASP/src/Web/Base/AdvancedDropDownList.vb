@@ -15,6 +15,13 @@ Namespace Web.Base
         Public Property ShowDropDownOnTextboxClick As Boolean
         Public Property DataSource As Object
 
+        ''' <summary>The list itself.</summary>
+        Public ReadOnly Property DropDownList As TCAdmin.SDK.Web.UI.AdvancedDropDownList
+            Get
+                Return Me.AdvancedDropDownList1
+            End Get
+        End Property
+
         Public Property DataTextField As String
             Get
                 Return Me.AdvancedDropDownList1.DataTextField
