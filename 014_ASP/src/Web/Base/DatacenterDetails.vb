@@ -3,26 +3,23 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the datacenter form (~/Interface/Base/UserControls/DatacenterDetails.ascx):
-    ''' with NewDatacenterMode it creates a datacenter; without it, it edits (or deletes) the
-    ''' datacenter of ?datacenterid=. Name and location are required; the custom fields and the
-    ''' remote database connection are kept with it.
+    ''' makes a new datacenter, or edits or deletes the datacenter of ?datacenterid=. Name and
+    ''' location are required; the custom fields and the remote database connection are kept with it.
     ''' </summary>
     Public Class DatacenterDetails
-        Inherits TCAdmin.SDK.Web.UI.UserControl
+        Inherits ObjectDetails(Of Datacenter)
 
         Protected WithEvents RadAjaxManager1 As Telerik.Web.UI.RadAjaxManagerProxy
         Protected WithEvents TabDatacenterInfo As Telerik.Web.UI.RadTab
         Protected WithEvents TabDatacenterCustomFields As Telerik.Web.UI.RadTab
         Protected WithEvents TabRemoteDbInfo As Telerik.Web.UI.RadTab
         Protected WithEvents RadTabStripDatacenterDetails As Telerik.Web.UI.RadTabStrip
-        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
         Protected WithEvents LabelName As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxName As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents RequiredFieldValidatorName As TCAdmin.SDK.Web.UI.RequiredFieldValidator
         Protected WithEvents LabelLocation As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxLocation As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents RequiredFieldValidatorLocation As TCAdmin.SDK.Web.UI.RequiredFieldValidator
-        Protected WithEvents RecordInformation1 As Global.Web.Base.RecordInformation
         Protected WithEvents PageViewDatacenterInformation As Telerik.Web.UI.RadPageView
         Protected WithEvents LabelCustomField1 As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxCustomField1 As TCAdmin.SDK.Web.UI.TextBox
@@ -69,14 +66,10 @@ Namespace Web.Base
         Protected WithEvents TextBoxRemoteDbAdditionalParameters As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents PageViewRemoteDbConnection As Telerik.Web.UI.RadPageView
         Protected WithEvents RadMultiPageDatacenterDetails As Telerik.Web.UI.RadMultiPage
-        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        Private Const ListUrl As String = "~/Interface/Base/Datacenters.aspx"
-
-        ''' <summary>Set by the create page (before Load): the form makes a new datacenter.</summary>
-        Public Property NewDatacenterMode As Boolean
-
-        Private _datacenter As Datacenter
+        Public Sub New()
+            MyBase.New("datacenterid", "~/Interface/Base/Datacenters.aspx", "Datacenter", "The datacenter has been saved.")
+        End Sub
 
         Private ReadOnly Property CustomFieldBoxes As TCAdmin.SDK.Web.UI.TextBox()
             Get
@@ -93,19 +86,7 @@ Namespace Web.Base
             End Get
         End Property
 
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
-            If Not Me.NewDatacenterMode Then
-                Dim id As Integer
-                If Integer.TryParse(Me.Request.QueryString("datacenterid"), id) Then _datacenter = ObjectBase.GetById(Of Datacenter)(id)
-                If _datacenter Is Nothing Then
-                    Me.PanelContainer.Visible = False
-                    Return
-                End If
-            End If
-            Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewDatacenterMode
-            If Me.IsPostBack Then Return
-            Dim datacenter As Datacenter = If(_datacenter, New Datacenter())
+        Protected Overrides Sub Show(datacenter As Datacenter)
             Me.TextBoxName.Text = datacenter.Name
             Me.TextBoxLocation.Text = datacenter.Location
             For i As Integer = 1 To 15
@@ -115,26 +96,9 @@ Namespace Web.Base
             For Each box As KeyValuePair(Of String, TCAdmin.SDK.Web.UI.TextBox) In Me.RemoteDbBoxes
                 box.Value.Text = datacenter.RemoteDb(box.Key)
             Next
-            Me.RecordInformation1.LoadRecordInformation(datacenter)
         End Sub
 
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            If _datacenter Is Nothing AndAlso Not Me.NewDatacenterMode Then Return
-            Select Case e.Item.Value
-                Case "save"
-                    Save()
-                Case "delete"
-                    _datacenter.Delete()
-                    Me.Response.Redirect(ListUrl, True)
-                Case "cancel"
-                    Me.Response.Redirect(ListUrl, True)
-            End Select
-        End Sub
-
-        Private Sub Save()
-            Me.Page.Validate("Datacenter")
-            If Not Me.Page.IsValid Then Return
-            Dim datacenter As Datacenter = If(_datacenter, New Datacenter())
+        Protected Overrides Sub Fill(datacenter As Datacenter)
             datacenter.Name = Me.TextBoxName.Text.Trim()
             datacenter.Location = Me.TextBoxLocation.Text.Trim()
             For i As Integer = 1 To 15
@@ -146,10 +110,6 @@ Namespace Web.Base
             Next
             ' A password box comes back empty: an empty one keeps the password.
             If Me.TextBoxRemoteDbPassword.Text.Length > 0 Then datacenter.RemoteDb("Password") = Me.TextBoxRemoteDbPassword.Text
-            Me.RecordInformation1.SaveRecordInformation(datacenter)
-            datacenter.Save()
-            If Me.NewDatacenterMode Then Me.Response.Redirect(ListUrl, True)
-            Me.TabToolBar1.ShowInformation("The datacenter has been saved.")
         End Sub
     End Class
 End Namespace

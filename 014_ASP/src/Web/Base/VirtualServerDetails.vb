@@ -3,17 +3,16 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the virtual server form (~/Interface/Base/UserControls/VirtualServerDetails.ascx):
-    ''' with NewVirtualServerMode it creates a virtual server on the server of ?serverid=; without
-    ''' it, it edits (or deletes) the virtual server of ?virtualserverid=. It sets the cores, the
-    ''' datacenter, memory and disk space, the user it is given to and its billing.
+    ''' makes a new virtual server on the server of ?serverid=, or edits or deletes the virtual
+    ''' server of ?virtualserverid=, whose server must exist. It sets the cores, the datacenter,
+    ''' memory and disk space, the user it is given to and its billing.
     ''' </summary>
     Public Class VirtualServerDetails
-        Inherits TCAdmin.SDK.Web.UI.UserControl
+        Inherits ObjectDetails(Of VirtualServer)
 
         Protected WithEvents RadAjaxManager1 As Telerik.Web.UI.RadAjaxManagerProxy
         Protected WithEvents TabServerInfo As Telerik.Web.UI.RadTab
         Protected WithEvents RadTabStripServerDetails As Telerik.Web.UI.RadTabStrip
-        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
         Protected WithEvents CheckBoxEnabled As TCAdmin.SDK.Web.UI.CheckBox
         Protected WithEvents LabelAffinity As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents VirtualServerAffinity As Global.Web.Base.ServiceAffinity
@@ -32,35 +31,31 @@ Namespace Web.Base
         Protected WithEvents TextBoxBillingId As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents LabelBillingStatus As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents DropDownListBillingStatus As TCAdmin.SDK.Web.UI.DropDownList
-        Protected WithEvents RecordInformation1 As Global.Web.Base.RecordInformation
         Protected WithEvents PageViewServerInformation As Telerik.Web.UI.RadPageView
         Protected WithEvents RadMultiPageServerDetails As Telerik.Web.UI.RadMultiPage
-        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        Private Const ListUrl As String = "~/Interface/Base/VirtualServers.aspx"
-
-        ''' <summary>Set by the create page (before Load): the form makes a new virtual server.</summary>
-        Public Property NewVirtualServerMode As Boolean
-
-        Private _virtualServer As VirtualServer
         Private _parent As Server
 
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
+        Public Sub New()
+            MyBase.New("virtualserverid", "~/Interface/Base/VirtualServers.aspx", "Server", "The virtual server has been saved.")
+        End Sub
+
+        ''' <summary>The virtual server, and the server it is (or is to be) part of.</summary>
+        Protected Overrides Function Find() As Boolean
             Dim id As Integer
-            If Me.NewVirtualServerMode Then
+            If Me.NewMode Then
                 If Integer.TryParse(Me.Request.QueryString("serverid"), id) Then _parent = ObjectBase.GetById(Of Server)(id)
-            ElseIf Integer.TryParse(Me.Request.QueryString("virtualserverid"), id) Then
-                _virtualServer = ObjectBase.GetById(Of VirtualServer)(id)
-                If _virtualServer IsNot Nothing Then _parent = ObjectBase.GetById(Of Server)(_virtualServer.ParentServerId)
+            ElseIf MyBase.Find() Then
+                _parent = ObjectBase.GetById(Of Server)(Me.Item.ParentServerId)
             End If
-            If _parent Is Nothing Then
-                Me.PanelContainer.Visible = False
-                Return
-            End If
-            Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewVirtualServerMode
-            If Me.IsPostBack Then Return
-            Dim virtualServer As VirtualServer = If(_virtualServer, New VirtualServer())
+            Return _parent IsNot Nothing
+        End Function
+
+        Protected Overrides Function NewItem() As VirtualServer
+            Return New VirtualServer With {.ParentServerId = _parent.Id}
+        End Function
+
+        Protected Overrides Sub Show(virtualServer As VirtualServer)
             Me.DropDownListDatacenter.DataSource = ObjectBase.GetList(Of Datacenter)()
             Me.DropDownListDatacenter.DataBind()
             SelectValue(Me.DropDownListDatacenter, virtualServer.DatacenterId.ToString())
@@ -73,7 +68,19 @@ Namespace Web.Base
             Me.NumericTextBoxDiskSpace.Value = virtualServer.DiskSpace
             Me.UsersServerOwner.SelectedValue = virtualServer.OwnerId.ToString()
             Me.TextBoxBillingId.Text = virtualServer.BillingId
-            Me.RecordInformation1.LoadRecordInformation(virtualServer)
+        End Sub
+
+        Protected Overrides Sub Fill(virtualServer As VirtualServer)
+            virtualServer.Enabled = Me.CheckBoxEnabled.Checked
+            virtualServer.Affinity = Me.VirtualServerAffinity.Value
+            virtualServer.Name = Me.TextBoxServerName.Text.Trim()
+            virtualServer.DatacenterId = ToId(Me.DropDownListDatacenter.SelectedValue)
+            virtualServer.DisableVirtualServerUser = Me.CheckBoxDisableVirtualServerUser.Checked
+            virtualServer.Memory = CLng(If(Me.NumericTextBoxMemory.Value, 0))
+            virtualServer.DiskSpace = CLng(If(Me.NumericTextBoxDiskSpace.Value, 0))
+            virtualServer.OwnerId = ToId(Me.UsersServerOwner.SelectedValue)
+            virtualServer.BillingId = Me.TextBoxBillingId.Text.Trim()
+            virtualServer.BillingStatus = CType(CInt(Me.DropDownListBillingStatus.SelectedValue), TCAdmin.SDK.Resources.Objects.BillingStatus)
         End Sub
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
@@ -93,36 +100,5 @@ Namespace Web.Base
             Integer.TryParse(value, id)
             Return id
         End Function
-
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            If _parent Is Nothing Then Return
-            Select Case e.Item.Value
-                Case "save"
-                    Save()
-                Case "delete"
-                    _virtualServer.Delete()
-                    Me.Response.Redirect(ListUrl, True)
-                Case "cancel"
-                    Me.Response.Redirect(ListUrl, True)
-            End Select
-        End Sub
-
-        Private Sub Save()
-            Dim virtualServer As VirtualServer = If(_virtualServer, New VirtualServer With {.ParentServerId = _parent.Id})
-            virtualServer.Enabled = Me.CheckBoxEnabled.Checked
-            virtualServer.Affinity = Me.VirtualServerAffinity.Value
-            virtualServer.Name = Me.TextBoxServerName.Text.Trim()
-            virtualServer.DatacenterId = ToId(Me.DropDownListDatacenter.SelectedValue)
-            virtualServer.DisableVirtualServerUser = Me.CheckBoxDisableVirtualServerUser.Checked
-            virtualServer.Memory = CLng(If(Me.NumericTextBoxMemory.Value, 0))
-            virtualServer.DiskSpace = CLng(If(Me.NumericTextBoxDiskSpace.Value, 0))
-            virtualServer.OwnerId = ToId(Me.UsersServerOwner.SelectedValue)
-            virtualServer.BillingId = Me.TextBoxBillingId.Text.Trim()
-            virtualServer.BillingStatus = CType(CInt(Me.DropDownListBillingStatus.SelectedValue), TCAdmin.SDK.Resources.Objects.BillingStatus)
-            Me.RecordInformation1.SaveRecordInformation(virtualServer)
-            virtualServer.Save()
-            If Me.NewVirtualServerMode Then Me.Response.Redirect(ListUrl, True)
-            Me.TabToolBar1.ShowInformation("The virtual server has been saved.")
-        End Sub
     End Class
 End Namespace

@@ -8,6 +8,6 @@ Public Class CreateDatacenter
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.DatacenterDetails1.NewDatacenterMode = True
+        Me.DatacenterDetails1.NewMode = True
     End Sub
 End Class

@@ -8,6 +8,6 @@ Public Class CreateFileServer
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.FileServerDetails1.NewFileServerMode = True
+        Me.FileServerDetails1.NewMode = True
     End Sub
 End Class

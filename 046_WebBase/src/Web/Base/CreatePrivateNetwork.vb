@@ -8,6 +8,6 @@ Public Class CreatePrivateNetwork
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.PrivateNetworks1.NewPrivateNetworkMode = True
+        Me.PrivateNetworks1.NewMode = True
     End Sub
 End Class

@@ -8,6 +8,6 @@ Public Class CreateVirtualServer
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.VirtualServerDetails1.NewVirtualServerMode = True
+        Me.VirtualServerDetails1.NewMode = True
     End Sub
 End Class
