@@ -36,6 +36,13 @@ Namespace TCAdmin.SDK
             Return folder
         End Function
 
+        ''' <summary>The folder of the servers' disks (ServerMonitor): env PANEL_SERVERS, else Servers in the data folder.</summary>
+        Public Shared Function GetServersFolder() As String
+            Dim folder As String = Environment.GetEnvironmentVariable("PANEL_SERVERS")
+            If String.IsNullOrEmpty(folder) Then folder = IO.Path.Combine(GetDataFolder(), "Servers")
+            Return IO.Directory.CreateDirectory(IO.Path.GetFullPath(folder)).FullName
+        End Function
+
         Friend Shared Function RandomBytes(count As Integer) As Byte()
             Dim bytes(count - 1) As Byte
             Random.GetBytes(bytes)

@@ -2,7 +2,8 @@
 ' nested lists; with CheckBoxes, each node has a check box (named after the tree and the node's
 ' value) whose state comes back on postback. The nodes are not kept in view state: the page adds
 ' them on every request, before the posted data is loaded (in Init). With CheckChildNodes, a checked
-' node checks the nodes under it.
+' node checks the nodes under it. A tree whose NodeClick is handled draws each node as a button
+' (named after the tree and the node's value) that posts back and raises NodeClick.
 Imports System.Collections.Specialized
 Imports System.Web.UI
 
@@ -14,6 +15,9 @@ Namespace Telerik.Web.UI
         Public ReadOnly Property Nodes As New RadTreeNodeCollection()
         Public Property CheckBoxes As Boolean
         Public Property CheckChildNodes As Boolean
+
+        Public Event NodeClick As EventHandler(Of RadTreeNodeEventArgs)
+        Private _clicked As RadTreeNode
 
         ''' <summary>Every node, depth first.</summary>
         Public Function GetAllNodes() As List(Of RadTreeNode)
@@ -31,11 +35,14 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
-            If Me.CheckBoxes AndAlso Me.Page IsNot Nothing Then Me.Page.RegisterRequiresPostBack(Me)
+            If (Me.CheckBoxes OrElse NodeClickEvent IsNot Nothing) AndAlso Me.Page IsNot Nothing Then Me.Page.RegisterRequiresPostBack(Me)
         End Sub
 
         Private Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            If Not Me.CheckBoxes Then Return False
+            If Not Me.CheckBoxes Then
+                _clicked = GetAllNodes().Find(Function(n) postCollection(Me.UniqueID & "$" & n.Value) IsNot Nothing)
+                Return _clicked IsNot Nothing
+            End If
             LoadChecks(Me.Nodes, postCollection, False)
             Return False
         End Function
@@ -48,6 +55,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Private Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+            If _clicked IsNot Nothing Then RaiseEvent NodeClick(Me, New RadTreeNodeEventArgs(_clicked))
         End Sub
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
@@ -73,7 +81,16 @@ Namespace Telerik.Web.UI
                     writer.RenderBeginTag(HtmlTextWriterTag.Input)
                     writer.RenderEndTag()
                 End If
-                writer.WriteEncodedText(node.Text)
+                If Not Me.CheckBoxes AndAlso NodeClickEvent IsNot Nothing Then
+                    writer.AddAttribute(HtmlTextWriterAttribute.Type, "submit")
+                    writer.AddAttribute(HtmlTextWriterAttribute.Name, Me.UniqueID & "$" & node.Value)
+                    writer.AddAttribute(HtmlTextWriterAttribute.Value, node.Text)
+                    writer.AddAttribute(HtmlTextWriterAttribute.Class, "TreeNodeLink")
+                    writer.RenderBeginTag(HtmlTextWriterTag.Input)
+                    writer.RenderEndTag()
+                Else
+                    writer.WriteEncodedText(node.Text)
+                End If
                 writer.RenderEndTag()
                 RenderNodes(writer, node.Nodes)
                 writer.RenderEndTag()

@@ -15,6 +15,8 @@ Public Class Site
     Public ReadOnly User As String = "admin"
     Public ReadOnly Password As String = Guid.NewGuid().ToString("N")
     Public ReadOnly MailPickup As String = NewFolder()
+    ''' <summary>The folder of the servers' disks (PANEL_SERVERS): server n's disk is its folder n.</summary>
+    Public ReadOnly Servers As String = NewFolder()
     Public ReadOnly Address As Uri
     Private ReadOnly Data As String = NewFolder()
     Private ReadOnly Root As DirectoryInfo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -72,7 +74,7 @@ Public Class Site
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Script("stop").WaitForExit(60000)
-        For Each folder In {Data, MailPickup}
+        For Each folder In {Data, MailPickup, Servers}
             Try
                 Directory.Delete(folder, True)
             Catch ex As IOException
@@ -88,6 +90,7 @@ Public Class Site
         info.EnvironmentVariables("PANEL_DATA") = Data
         info.EnvironmentVariables("PANEL_ADMIN_USER") = User
         info.EnvironmentVariables("PANEL_ADMIN_PASSWORD") = Password
+        info.EnvironmentVariables("PANEL_SERVERS") = Servers
         If UsePickup Then info.EnvironmentVariables("PANEL_MAIL_PICKUP") = MailPickup
         Dim process As New Process With {.StartInfo = info}
         Dim print As DataReceivedEventHandler = Sub(sender, e)

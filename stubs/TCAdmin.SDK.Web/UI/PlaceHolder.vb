@@ -13,6 +13,8 @@ Namespace TCAdmin.SDK.Web.UI
         Public Property FlagColumns As Integer
         Public Property FlagType As String
         Public Property RequiredPermissions As String
+        ''' <summary>What the flags are for (the stand-in shows it on none of them).</summary>
+        Public Property ToolTip As String
         Private ReadOnly _flagBoxes As New Dictionary(Of Long, System.Web.UI.WebControls.CheckBox)()
 
         Public Property Flags As Long

@@ -1,7 +1,15 @@
-' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox).
+' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox). With DefaultFocus it has the focus
+' when the page opens.
 Namespace TCAdmin.SDK.Web.UI
     Public Class TextBox
         Inherits System.Web.UI.WebControls.TextBox
+
+        Public Property DefaultFocus As Boolean
+
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            If Me.DefaultFocus AndAlso Not Me.Page.IsPostBack Then Me.Focus()
+        End Sub
 
         ''' <summary>
         ''' A text area holds its text as it is: Mono's text box puts the writer's indent (tabs) before

@@ -47,6 +47,7 @@ Namespace Web.Base
         ''' <summary>Which of the class's objects the grid lists; all when not set.</summary>
         Public Property Filter As Predicate(Of ObjectBase)
         Public Property OnRowClickUrl As String
+        Public Property DataKeyNames As String() = New String() {"Id"}
         Public Property AddNewUrl As String
         Public Property CanAddNew As Boolean
         Public Property EnablePaging As Boolean = True
@@ -131,7 +132,7 @@ Namespace Web.Base
             WebGrid.ShowHeader = Me.ShowHeader
             WebGrid.ShowFooter = Me.ShowFooter
             Dim view As GridTableView = WebGrid.MasterTableView
-            view.DataKeyNames = New String() {"Id"}
+            view.DataKeyNames = Me.DataKeyNames
             view.Columns.Clear()
             _objectType = GetDataSourceType(Me.DataSourceClass, Me.DataSourceAssembly)
             If _objectType Is Nothing Then Return
