@@ -6,7 +6,7 @@ Namespace Global.ASP
     ''' edit server IP pages name. The first commit holds neither its markup nor its compiled class:
     ''' this one is written in the style of the other forms (the server form, the private network
     ''' form), from the controls the pages list: a tab strip and tool bar, the server, the IP address
-    ''' (required, an IPv4 address) and the record information, in validation group "ServerIp".
+    ''' (required, an IPv4 address, one the server does not have yet) and the record information, in validation group "ServerIp".
     ''' </summary>
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class interface_base_usercontrols_serveripdetails_ascx
@@ -115,6 +115,20 @@ Namespace Global.ASP
         End Function
 
         <DebuggerNonUserCode()>
+        Private Function __BuildControlCustomValidatorIpAddress() As System.Web.UI.WebControls.CustomValidator
+            Dim control As New System.Web.UI.WebControls.CustomValidator()
+            CustomValidatorIpAddress = control
+            control.ApplyStyleSheetSkin(Me.Page)
+            control.ID = "CustomValidatorIpAddress"
+            control.Display = System.Web.UI.WebControls.ValidatorDisplay.Dynamic
+            control.ControlToValidate = "TextBoxIpAddress"
+            control.ValidationGroup = "ServerIp"
+            control.ErrorMessage = "The server already has this IP address."
+            control.SetFocusOnError = True
+            Return control
+        End Function
+
+        <DebuggerNonUserCode()>
         Private Function __BuildControlRecordInformation1() As interface_base_usercontrols_recordinformation_ascx
             Dim control As New interface_base_usercontrols_recordinformation_ascx()
             RecordInformation1 = control
@@ -146,6 +160,7 @@ Namespace Global.ASP
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl("<div class=""Validator"">"))
             parser.AddParsedSubObject(__BuildControlRequiredFieldValidatorIpAddress())
             parser.AddParsedSubObject(__BuildControlRegularExpressionValidatorIpAddress())
+            parser.AddParsedSubObject(__BuildControlCustomValidatorIpAddress())
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl("</div></td>" & vbCrLf & "    </tr>" & vbCrLf & "    "))
             parser.AddParsedSubObject(__BuildControlRecordInformation1())
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "</table>" & vbCrLf))

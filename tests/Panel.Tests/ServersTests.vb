@@ -50,7 +50,7 @@ Public Class ServersTests
         AddIp(browser, second, "127.0.0.3")
         browser.Open("Interface/Base/CreateServerIp.aspx?serverid=" & first)
         browser.Post("save", "TextBoxIpAddress", "127.0.0.3")
-        Assert.Contains("The server already has the IP address 127.0.0.3.", browser.Html)
+        Assert.Contains("The server already has this IP address.", browser.Html)
         ' Deleting the second server's IP leaves the first one's.
         browser.Open("Interface/Base/EditServerIp.aspx?serverid=" & second & "&ipaddress=127.0.0.3")
         browser.Post("delete")

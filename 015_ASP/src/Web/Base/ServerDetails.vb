@@ -5,14 +5,14 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the server form (~/Interface/Base/UserControls/ServerDetails.ascx). With
-    ''' NewServerMode it creates a server (the first one is the master, the machine the panel runs on);
+    ''' NewMode it creates a server (the first one is the master, the machine the panel runs on);
     ''' without it, it edits the server of ?serverid= or deletes it with its IPs and components. The
     ''' datacenter and private network lists hold the stored ones; the Windows firewall row is for a
     ''' Windows server. The primary IP is one of the server's IPs. The web proxy settings apply to all
     ''' servers: they are kept in the system settings.
     ''' </summary>
     Public Class ServerDetails
-        Inherits TCAdmin.SDK.Web.UI.UserControl
+        Inherits ObjectDetails(Of Server)
 
         Protected WithEvents TabServerInfo As Telerik.Web.UI.RadTab
         Protected WithEvents TabVirtualServerInfo As Telerik.Web.UI.RadTab
@@ -20,7 +20,6 @@ Namespace Web.Base
         Protected WithEvents TabWebSiteInfo As Telerik.Web.UI.RadTab
         Protected WithEvents TabServerCustomFields As Telerik.Web.UI.RadTab
         Protected WithEvents RadTabStripServerDetails As Telerik.Web.UI.RadTabStrip
-        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
         Protected WithEvents CheckBoxIsMaster As TCAdmin.SDK.Web.UI.CheckBox
         Protected WithEvents CheckBoxEnabled As TCAdmin.SDK.Web.UI.CheckBox
         Protected WithEvents LabelDatacenter As TCAdmin.SDK.Web.UI.Label
@@ -63,7 +62,6 @@ Namespace Web.Base
         Protected WithEvents LabelCustomThumbPrint As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxCustomThumbPrint As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents TRCustomThumbPrint As HtmlTableRow
-        Protected WithEvents RecordInformation1 As Global.Web.Base.RecordInformation
         Protected WithEvents PageViewServerInformation As Telerik.Web.UI.RadPageView
         Protected WithEvents LabelVirtualServerCheckInterval As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents NumericTextBoxVirtualServerCheckInterval As TCAdmin.SDK.Web.UI.NumericTextBox
@@ -139,15 +137,10 @@ Namespace Web.Base
         Protected WithEvents TextBoxCustomField15 As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents PageViewServerCustomFields As Telerik.Web.UI.RadPageView
         Protected WithEvents RadMultiPageServerDetails As Telerik.Web.UI.RadMultiPage
-        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        ''' <summary>Set by the create page (before Load): the form makes a new server.</summary>
-        Public Property NewServerMode As Boolean
-
-        Private _server As Server
-        Private _found As Boolean
-
-        Private Const ListUrl As String = "~/Interface/Base/Servers.aspx"
+        Public Sub New()
+            MyBase.New("serverid", "~/Interface/Base/Servers.aspx", "Server", "The server has been saved.")
+        End Sub
 
         ''' <summary>The fields kept with the server, by the name of the value.</summary>
         Private Function ServerFields() As Dictionary(Of String, Control)
@@ -173,34 +166,55 @@ Namespace Web.Base
             Return New Dictionary(Of String, Control) From {{"WebProxyIp", TextBoxWebProxyIp}, {"WebProxyIpHeader", TextBoxWebProxyIpHeader}, {"WebProxyDebug", CheckBoxWebProxyDebug}}
         End Function
 
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
-            If Not Me.NewServerMode Then
-                Dim id As Integer
-                If Integer.TryParse(Me.Request.QueryString("serverid"), id) Then _server = ObjectBase.GetById(Of Server)(id)
-            End If
-            _found = Me.NewServerMode OrElse _server IsNot Nothing
-            If Not _found Then
-                Me.PanelContainer.Visible = False
-                Return
-            End If
-            Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewServerMode
-            If Me.IsPostBack Then Return
+        Protected Overrides Function NewItem() As Server
+            Return New Server With {.IsMaster = ObjectBase.GetList(Of Server)().Count = 0}
+        End Function
 
-            Fill(Me.DropDownListDatacenter, ObjectBase.GetList(Of Datacenter)())
-            Fill(Me.DropDownListPrivateNetwork, ObjectBase.GetList(Of PrivateNetwork)())
+        Protected Overrides Sub Show(item As Server)
+            FillList(Me.DropDownListDatacenter, ObjectBase.GetList(Of Datacenter)())
+            FillList(Me.DropDownListPrivateNetwork, ObjectBase.GetList(Of PrivateNetwork)())
             Dim settings As SystemSettings = SystemSettings.GetSettings()
             For Each field As KeyValuePair(Of String, Control) In GlobalFields()
                 ShowValue(field.Value, settings(field.Key))
             Next
-            If _server Is Nothing Then Return
             For Each field As KeyValuePair(Of String, Control) In ServerFields()
-                ShowValue(field.Value, _server.Setting(field.Key))
+                ShowValue(field.Value, item.Setting(field.Key))
             Next
-            Me.CheckBoxIsMaster.Checked = _server.IsMaster
-            Me.UsersServerOwner.SelectedValue = _server.OwnerId.ToString()
-            Me.MonitorAffinity.Value = _server.Setting("MonitorAffinity")
-            Me.RecordInformation1.LoadRecordInformation(_server)
+            Me.CheckBoxIsMaster.Checked = item.IsMaster
+            Me.UsersServerOwner.SelectedValue = item.OwnerId.ToString()
+            Me.MonitorAffinity.Value = item.Setting("MonitorAffinity")
+        End Sub
+
+        Protected Overrides Sub Fill(item As Server)
+            For Each field As KeyValuePair(Of String, Control) In ServerFields()
+                item.Setting(field.Key) = FieldValue(field.Value)
+            Next
+            Dim ownerId As Integer
+            Integer.TryParse(Me.UsersServerOwner.SelectedValue, ownerId)
+            item.OwnerId = ownerId
+            item.Setting("MonitorAffinity") = Me.MonitorAffinity.Value
+            Dim settings As SystemSettings = SystemSettings.GetSettings()
+            For Each field As KeyValuePair(Of String, Control) In GlobalFields()
+                settings(field.Key) = FieldValue(field.Value)
+            Next
+            settings.Save()
+        End Sub
+
+        ''' <summary>The primary IP is one of the server's IPs.</summary>
+        Protected Overrides Sub Saved(item As Server)
+            If ServerIp.GetServerIp(item.Id, item.PrimaryIp) Is Nothing Then
+                Dim ip As New ServerIp With {.ServerId = item.Id, .IpAddress = item.PrimaryIp}
+                ip.Save()
+            End If
+        End Sub
+
+        Protected Overrides Sub Deleting(item As Server)
+            For Each ip As ServerIp In item.GetIps()
+                ip.Delete()
+            Next
+            For Each component As ModuleComponent In ObjectBase.GetList(Of ModuleComponent)().FindAll(Function(c) c.ServerId = item.Id)
+                component.Delete()
+            Next
         End Sub
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
@@ -209,7 +223,7 @@ Namespace Web.Base
         End Sub
 
         ''' <summary>Fills a list with the stored objects, after a blank choice (value 0).</summary>
-        Private Shared Sub Fill(list As System.Web.UI.WebControls.DropDownList, items As IEnumerable(Of ObjectBase))
+        Private Shared Sub FillList(list As System.Web.UI.WebControls.DropDownList, items As IEnumerable(Of ObjectBase))
             list.DataSource = items
             list.DataBind()
             list.Items.Insert(0, New System.Web.UI.WebControls.ListItem(String.Empty, "0"))
@@ -236,50 +250,5 @@ Namespace Web.Base
             If TypeOf field Is System.Web.UI.WebControls.ListControl Then Return DirectCast(field, System.Web.UI.WebControls.ListControl).SelectedValue
             Return DirectCast(field, ITextControl).Text.Trim()
         End Function
-
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            If Not _found Then Return
-            Select Case e.Item.Value
-                Case "save"
-                    Save()
-                Case "delete"
-                    For Each ip As ServerIp In _server.GetIps()
-                        ip.Delete()
-                    Next
-                    For Each component As ModuleComponent In ObjectBase.GetList(Of ModuleComponent)().FindAll(Function(c) c.ServerId = _server.Id)
-                        component.Delete()
-                    Next
-                    _server.Delete()
-                    Me.Response.Redirect(ListUrl, True)
-                Case "cancel"
-                    Me.Response.Redirect(ListUrl, True)
-            End Select
-        End Sub
-
-        Private Sub Save()
-            Me.Page.Validate("Server")
-            If Not Me.Page.IsValid Then Return
-            Dim server As Server = If(_server, New Server With {.IsMaster = ObjectBase.GetList(Of Server)().Count = 0})
-            For Each field As KeyValuePair(Of String, Control) In ServerFields()
-                server.Setting(field.Key) = FieldValue(field.Value)
-            Next
-            Dim ownerId As Integer
-            Integer.TryParse(Me.UsersServerOwner.SelectedValue, ownerId)
-            server.OwnerId = ownerId
-            server.Setting("MonitorAffinity") = Me.MonitorAffinity.Value
-            Me.RecordInformation1.SaveRecordInformation(server)
-            server.Save()
-            If ServerIp.GetServerIp(server.Id, server.PrimaryIp) Is Nothing Then
-                Dim ip As New ServerIp With {.ServerId = server.Id, .IpAddress = server.PrimaryIp}
-                ip.Save()
-            End If
-            Dim settings As SystemSettings = SystemSettings.GetSettings()
-            For Each field As KeyValuePair(Of String, Control) In GlobalFields()
-                settings(field.Key) = FieldValue(field.Value)
-            Next
-            settings.Save()
-            If Me.NewServerMode Then Me.Response.Redirect(ListUrl, True)
-            Me.TabToolBar1.ShowInformation("The server has been saved.")
-        End Sub
     End Class
 End Namespace

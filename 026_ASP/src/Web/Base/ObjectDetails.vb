@@ -48,6 +48,21 @@ Namespace Web.Base
             Return New T()
         End Function
 
+        ''' <summary>The list the form goes back to.</summary>
+        Protected Overridable ReadOnly Property ListUrl As String
+            Get
+                Return _listUrl
+            End Get
+        End Property
+
+        ''' <summary>After the object is saved, before the form goes back to the list.</summary>
+        Protected Overridable Sub Saved(item As T)
+        End Sub
+
+        ''' <summary>Before the object is deleted.</summary>
+        Protected Overridable Sub Deleting(item As T)
+        End Sub
+
         ''' <summary>Shows the object's values in the form (on the first request).</summary>
         Protected MustOverride Sub Show(item As T)
 
@@ -78,13 +93,17 @@ Namespace Web.Base
                     Fill(item)
                     Me.RecordInformation1.SaveRecordInformation(item)
                     item.Save()
-                    If Me.NewMode Then Me.Response.Redirect(_listUrl, True)
+                    Saved(item)
+                    If Me.NewMode Then Me.Response.Redirect(Me.ListUrl, True)
                     Me.TabToolBar1.ShowInformation(_savedMessage)
                 Case "delete"
-                    If Me.Item IsNot Nothing Then Me.Item.Delete()
-                    Me.Response.Redirect(_listUrl, True)
+                    If Me.Item IsNot Nothing Then
+                        Deleting(Me.Item)
+                        Me.Item.Delete()
+                    End If
+                    Me.Response.Redirect(Me.ListUrl, True)
                 Case "cancel"
-                    Me.Response.Redirect(_listUrl, True)
+                    Me.Response.Redirect(Me.ListUrl, True)
             End Select
         End Sub
     End Class

@@ -8,6 +8,6 @@ Public Class CreateServer
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.ServerDetails1.NewServerMode = True
+        Me.ServerDetails1.NewMode = True
     End Sub
 End Class

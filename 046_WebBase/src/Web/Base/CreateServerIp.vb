@@ -8,6 +8,6 @@ Public Class CreateServerIp
 
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
-        Me.ServerIpDetails1.NewServerIpMode = True
+        Me.ServerIpDetails1.NewMode = True
     End Sub
 End Class
