@@ -7,9 +7,9 @@ Namespace Web.Base
     ''' Code-behind of the server form (~/Interface/Base/UserControls/ServerDetails.ascx). With
     ''' NewMode it creates a server (the first one is the master, the machine the panel runs on);
     ''' without it, it edits the server of ?serverid= or deletes it with its IPs and components. The
-    ''' datacenter and private network lists hold the stored ones; the Windows firewall row is for a
-    ''' Windows server. The primary IP is one of the server's IPs. The web proxy settings apply to all
-    ''' servers: they are kept in the system settings.
+    ''' datacenter, private network and mail template lists hold the stored ones; the Windows
+    ''' firewall row is for a Windows server. The primary IP is one of the server's IPs. The web proxy
+    ''' settings apply to all servers: they are kept in the system settings.
     ''' </summary>
     Public Class ServerDetails
         Inherits ObjectDetails(Of Server)
@@ -152,6 +152,8 @@ Namespace Web.Base
                 {"BillingStatus", DropDownListBillingStatus}, {"MonitorPriority", DropDownListMonitorPriority}, {"CustomThumbPrint", TextBoxCustomThumbPrint},
                 {"VirtualServerCheckInterval", NumericTextBoxVirtualServerCheckInterval}, {"MaxMemoryDetections", NumericTextBoxMaxMemoryDetections},
                 {"MemoryLimitActions", PlaceHolderMemoryLimitActions}, {"MaxMemoryDetectionsActions", PlaceHolderMaxMemoryDetectionsActions},
+                {"MemoryLimitUserTemplate", DropDownListMemoryLimitUserTemplate}, {"MemoryLimitAdminTemplate", DropDownListMemoryLimitAdminTemplate},
+                {"MaxMemoryDetectionsUserTemplate", DropDownListMaxMemoryDetectionsUserTemplate}, {"MaxMemoryDetectionsAdminTemplate", DropDownListMaxMemoryDetectionsAdminTemplate},
                 {"WindowsFirewallSupport", CheckBoxWindowsFirewallSupport}, {"UPnPRouterSupport", CheckBoxuPnPRouterSupport},
                 {"KeepAliveDefault", RadioButtonUseGlobalKeepAlive}, {"KeepAliveEnabled", RadiotButtonEnableKeepAlive}, {"KeepAliveDisabled", RadioButtonDisableKeepAlive},
                 {"EnablePublicWebsite", CheckBoxEnablePublicWebsite}, {"EnableBasicAuth", CheckBoxEnableBasicAuth}, {"Realm", TextBoxRealm}, {"LogOutUrl", TextBoxLogOutUrl}}
@@ -173,6 +175,9 @@ Namespace Web.Base
         Protected Overrides Sub Show(item As Server)
             FillList(Me.DropDownListDatacenter, ObjectBase.GetList(Of Datacenter)())
             FillList(Me.DropDownListPrivateNetwork, ObjectBase.GetList(Of PrivateNetwork)())
+            For Each list As System.Web.UI.WebControls.DropDownList In {DropDownListMemoryLimitUserTemplate, DropDownListMemoryLimitAdminTemplate, DropDownListMaxMemoryDetectionsUserTemplate, DropDownListMaxMemoryDetectionsAdminTemplate}
+                FillList(list, ObjectBase.GetList(Of CustomMailTemplate)())
+            Next
             Dim settings As SystemSettings = SystemSettings.GetSettings()
             For Each field As KeyValuePair(Of String, Control) In GlobalFields()
                 ShowValue(field.Value, settings(field.Key))
