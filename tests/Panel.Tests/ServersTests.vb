@@ -12,7 +12,7 @@ Public Class ServersTests
     ''' <summary>Creates a server (Linux) with the primary IP given; returns its id from the servers list.</summary>
     Private Shared Function CreateServer(browser As Browser, name As String, ip As String) As String
         browser.Open("Interface/Base/CreateServer.aspx")
-        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "1")
+        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "2")
         Assert.EndsWith("/Interface/Base/Servers.aspx", browser.Url.AbsolutePath)
         Dim found = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<")
         Assert.True(found.Success, name & " is not in the list")

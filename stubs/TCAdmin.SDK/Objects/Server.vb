@@ -32,7 +32,7 @@ Namespace TCAdmin.SDK.Objects
 
         Public Property OperatingSystem As Resources.Objects.OperatingSystem
             Get
-                Return CType(CInt(If(GetValue("OperatingSystem"), "0")), Resources.Objects.OperatingSystem)
+                Return CType(CInt(If(GetValue("OperatingSystem"), "1")), Resources.Objects.OperatingSystem)
             End Get
             Set(value As Resources.Objects.OperatingSystem)
                 SetValue("OperatingSystem", CInt(value))

@@ -1,11 +1,6 @@
-' Stand-in for the SDK's display enums of a server (TCAdmin.SDK.Resources.Objects.OperatingSystem,
-' ProcessPriorityClass): the lists that name them by EnumType show their members.
+' Stand-in for the SDK's process priority enum (TCAdmin.SDK.Resources.Objects.ProcessPriorityClass):
+' the server form's list of the monitor's priority shows its members.
 Namespace TCAdmin.SDK.Resources.Objects
-    Public Enum OperatingSystem
-        Windows
-        Linux
-    End Enum
-
     Public Enum ProcessPriorityClass
         Normal = Diagnostics.ProcessPriorityClass.Normal
         Idle = Diagnostics.ProcessPriorityClass.Idle
