@@ -16,7 +16,7 @@ Namespace TCAdmin.SDK
         End Sub
 
         ''' <summary>The folder that stands for the server's disk.</summary>
-        Public ReadOnly Property DiskFolder As String
+        Private ReadOnly Property DiskFolder As String
             Get
                 Return Directory.CreateDirectory(Path.Combine(Utility.GetServersFolder(), _server.Id.ToString(Globalization.CultureInfo.InvariantCulture))).FullName
             End Get
@@ -62,15 +62,9 @@ Namespace TCAdmin.SDK
             If IsComponentInstalled(name) Then Directory.Delete(ComponentFolder(name), True)
         End Sub
 
-        ''' <summary>The version of the monitor on the server; Nothing when it has never been told one.</summary>
-        Public Function GetVersion() As Version
-            Dim file As String = Path.Combine(DiskFolder, "Monitor", "Version")
-            Return If(IO.File.Exists(file), New Version(IO.File.ReadAllText(file).Trim()), Nothing)
-        End Function
-
-        ''' <summary>Brings the monitor on the server to the version given.</summary>
+        ''' <summary>Brings the monitor on the server to the version given (kept in its Version file).</summary>
         Public Sub Update(version As Version)
-            IO.File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(DiskFolder, "Monitor")).FullName, "Version"), version.ToString())
+            IO.File.WriteAllText(Path.Combine(Directory.CreateDirectory(MapPath("/Monitor")).FullName, "Version"), version.ToString())
         End Sub
 
         Private Function ComponentFolder(name As String) As String
