@@ -76,16 +76,16 @@ Public Class ServersTests
         Directory.CreateDirectory(Path.Combine(disk, "games", "cs"))
         File.WriteAllText(Path.Combine(disk, "games", "server.cfg"), "")
         browser.Open("Interface/Base/FolderBrowseDialog.aspx?serverid=" & id)
-        Assert.Contains("t$/games""", browser.Html)
-        Assert.DoesNotContain("t$/games/cs""", browser.Html)
-        browser.Post("t$/games")
-        Assert.Contains("t$/games/cs""", browser.Html)
+        Assert.Contains("&#39;/games&#39;)", browser.Html)
+        Assert.DoesNotContain("&#39;/games/cs&#39;)", browser.Html)
+        browser.PostBack("t", "__EVENTARGUMENT", "/games")
+        Assert.Contains("&#39;/games/cs&#39;)", browser.Html)
         Assert.DoesNotContain("server.cfg", browser.Html)
         browser.Post("save")
         Assert.Contains("GetRadWindow().close(""/games"")", browser.Html)
         browser.Open("Interface/Base/FileBrowseDialog.aspx?serverid=" & id)
-        browser.Post("t$/games")
-        Assert.Contains("t$/games/server.cfg""", browser.Html)
+        browser.PostBack("t", "__EVENTARGUMENT", "/games")
+        Assert.Contains("&#39;/games/server.cfg&#39;)", browser.Html)
     End Sub
 
     <Fact>

@@ -1,14 +1,14 @@
-' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox). With DefaultFocus it has the focus
-' when the page opens.
+' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox): with DefaultFocus, the browser
+' puts the cursor in it when the page opens.
 Namespace TCAdmin.SDK.Web.UI
     Public Class TextBox
         Inherits System.Web.UI.WebControls.TextBox
 
         Public Property DefaultFocus As Boolean
 
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            If Me.DefaultFocus AndAlso Not Me.Page.IsPostBack Then Me.Focus()
+        Protected Overrides Sub AddAttributesToRender(writer As System.Web.UI.HtmlTextWriter)
+            If Me.DefaultFocus Then writer.AddAttribute("autofocus", "autofocus")
+            MyBase.AddAttributesToRender(writer)
         End Sub
 
         ''' <summary>

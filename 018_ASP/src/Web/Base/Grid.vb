@@ -11,7 +11,8 @@ Namespace Web.Base
     ''' objects of the class DataSourceClass names (in DataSourceAssembly), a page at a time
     ''' (EnablePaging), sorted by the column whose header was clicked (EnableSorting), in the columns
     ''' the signed-in user chose for that class (GridSettingsDialog) or else those the class shows
-    ''' (ObjectBase.GetGridColumns). Each text cell links to OnRowClickUrl ({0}: the object's id). A
+    ''' (ObjectBase.GetGridColumns; headers in the request's language). Each text cell links to
+    ''' OnRowClickUrl ({0}, {1}...: the row's DataKeyNames values, by default the object's id). A
     ''' column with a column control (GridColumnInfo.ControlPath) loads it into its cell of each row,
     ''' where Eval reads the row's object; a command a control in a row raises comes out as
     ''' ItemCommand. With EnableRowSelection each row has a check box (SelectedObjects). The tool bar
@@ -99,9 +100,11 @@ Namespace Web.Base
             Return If(found IsNot Nothing AndAlso Not found.IsAbstract AndAlso GetType(ObjectBase).IsAssignableFrom(found), found, Nothing)
         End Function
 
-        ''' <summary>The columns a grid of the class offers.</summary>
+        ''' <summary>The columns a grid of the class offers, their headers in the request's language.</summary>
         Public Shared Function GetColumns(objectType As Type) As List(Of GridColumnInfo)
-            Return DirectCast(Activator.CreateInstance(objectType), ObjectBase).GetGridColumns()
+            Dim columns As List(Of GridColumnInfo) = DirectCast(Activator.CreateInstance(objectType), ObjectBase).GetGridColumns()
+            columns.ForEach(Sub(c) c.HeaderText = TCAdmin.SDK.Web.Translations.Translate(TCAdmin.SDK.Web.Translations.ColumnKey(objectType.FullName, c.Name), c.HeaderText))
+            Return columns
         End Function
 
         ''' <summary>The columns the signed-in user sees in a grid of the class: those the user chose, else those the class shows.</summary>
