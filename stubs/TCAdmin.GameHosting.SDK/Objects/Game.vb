@@ -1207,6 +1207,422 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The game-tracker site settings of the game (the site itself can't be had here): integration, submission, the site's game type, the banners shown and their custom code.</summary>
+        Public Property GameTrackerEnabled As Boolean
+            Get
+                Return GetValue("GameTrackerEnabled") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerEnabled", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerSubmitPublic As Boolean
+            Get
+                Return GetValue("GameTrackerSubmitPublic") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerSubmitPublic", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerSubmitPrivate As Boolean
+            Get
+                Return GetValue("GameTrackerSubmitPrivate") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerSubmitPrivate", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerUserSubmission As Boolean
+            Get
+                Return GetValue("GameTrackerUserSubmission") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerUserSubmission", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerGameType As String
+            Get
+                Return GetValue("GameTrackerGameType")
+            End Get
+            Set(value As String)
+                SetValue("GameTrackerGameType", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerShow560x95Banner As Boolean
+            Get
+                Return GetValue("GameTrackerShow560x95Banner") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerShow560x95Banner", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerShow350x20Banner As Boolean
+            Get
+                Return GetValue("GameTrackerShow350x20Banner") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerShow350x20Banner", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerShow160Banner As Boolean
+            Get
+                Return GetValue("GameTrackerShow160Banner") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerShow160Banner", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerShowHtmlBanner As Boolean
+            Get
+                Return GetValue("GameTrackerShowHtmlBanner") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("GameTrackerShowHtmlBanner", value)
+            End Set
+        End Property
+
+        Public Property GameTracker560x95BannerHtmlCode As String
+            Get
+                Return GetValue("GameTracker560x95BannerHtmlCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker560x95BannerHtmlCode", value)
+            End Set
+        End Property
+
+        Public Property GameTracker560x95BannerForumCode As String
+            Get
+                Return GetValue("GameTracker560x95BannerForumCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker560x95BannerForumCode", value)
+            End Set
+        End Property
+
+        Public Property GameTracker350x20BannerHtmlCode As String
+            Get
+                Return GetValue("GameTracker350x20BannerHtmlCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker350x20BannerHtmlCode", value)
+            End Set
+        End Property
+
+        Public Property GameTracker350x20BannerForumCode As String
+            Get
+                Return GetValue("GameTracker350x20BannerForumCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker350x20BannerForumCode", value)
+            End Set
+        End Property
+
+        Public Property GameTracker160BannerHtmlCode As String
+            Get
+                Return GetValue("GameTracker160BannerHtmlCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker160BannerHtmlCode", value)
+            End Set
+        End Property
+
+        Public Property GameTracker160BannerForumCode As String
+            Get
+                Return GetValue("GameTracker160BannerForumCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTracker160BannerForumCode", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerHtmlBannerHtmlCode As String
+            Get
+                Return GetValue("GameTrackerHtmlBannerHtmlCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTrackerHtmlBannerHtmlCode", value)
+            End Set
+        End Property
+
+        Public Property GameTrackerHtmlBannerForumCode As String
+            Get
+                Return GetValue("GameTrackerHtmlBannerForumCode")
+            End Get
+            Set(value As String)
+                SetValue("GameTrackerHtmlBannerForumCode", value)
+            End Set
+        End Property
+
+        ''' <summary>The query monitoring settings of the game: how often its services are queried, and which mail templates go out when a query fails, the slots grow, a private service turns public or the branding goes; the monitor runs them.</summary>
+        Public Property QueryInterval As Integer
+            Get
+                Return CInt(If(GetValue("QueryInterval"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("QueryInterval", value)
+            End Set
+        End Property
+
+        Public Property QueryIntervalRetry As Integer
+            Get
+                Return CInt(If(GetValue("QueryIntervalRetry"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("QueryIntervalRetry", value)
+            End Set
+        End Property
+
+        Public Property QueryMaxRestarts As Integer
+            Get
+                Return CInt(If(GetValue("QueryMaxRestarts"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("QueryMaxRestarts", value)
+            End Set
+        End Property
+
+        Public Property AdditionalSlotsAllowed As Integer
+            Get
+                Return CInt(If(GetValue("AdditionalSlotsAllowed"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("AdditionalSlotsAllowed", value)
+            End Set
+        End Property
+
+        Public Property StatsCollectionInterval As Integer
+            Get
+                Return CInt(If(GetValue("StatsCollectionInterval"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("StatsCollectionInterval", value)
+            End Set
+        End Property
+
+        Public Property DetailedStatsMaxDays As Integer
+            Get
+                Return CInt(If(GetValue("DetailedStatsMaxDays"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("DetailedStatsMaxDays", value)
+            End Set
+        End Property
+
+        Public Property HistoricalStatsMaxDays As Integer
+            Get
+                Return CInt(If(GetValue("HistoricalStatsMaxDays"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("HistoricalStatsMaxDays", value)
+            End Set
+        End Property
+
+        Public Property EnableQueryFailureDetection As Boolean
+            Get
+                Return GetValue("EnableQueryFailureDetection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableQueryFailureDetection", value)
+            End Set
+        End Property
+
+        Public Property EnableSlotDetection As Boolean
+            Get
+                Return GetValue("EnableSlotDetection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableSlotDetection", value)
+            End Set
+        End Property
+
+        Public Property EnablePrivateDetection As Boolean
+            Get
+                Return GetValue("EnablePrivateDetection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnablePrivateDetection", value)
+            End Set
+        End Property
+
+        Public Property EnableBrandDetection As Boolean
+            Get
+                Return GetValue("EnableBrandDetection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableBrandDetection", value)
+            End Set
+        End Property
+
+        Public Property EnableRuleDetection As Boolean
+            Get
+                Return GetValue("EnableRuleDetection") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableRuleDetection", value)
+            End Set
+        End Property
+
+        Public Property EnableLiveStats As Boolean
+            Get
+                Return GetValue("EnableLiveStats") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableLiveStats", value)
+            End Set
+        End Property
+
+        Public Property EnableStats As Boolean
+            Get
+                Return GetValue("EnableStats") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("EnableStats", value)
+            End Set
+        End Property
+
+        Public Property QueryFailureActions As Long
+            Get
+                Return CLng(If(GetValue("QueryFailureActions"), "0"))
+            End Get
+            Set(value As Long)
+                SetValue("QueryFailureActions", value)
+            End Set
+        End Property
+
+        Public Property MaxQueryFailuresActions As Long
+            Get
+                Return CLng(If(GetValue("MaxQueryFailuresActions"), "0"))
+            End Get
+            Set(value As Long)
+                SetValue("MaxQueryFailuresActions", value)
+            End Set
+        End Property
+
+        Public Property SlotDetectionActions As Long
+            Get
+                Return CLng(If(GetValue("SlotDetectionActions"), "0"))
+            End Get
+            Set(value As Long)
+                SetValue("SlotDetectionActions", value)
+            End Set
+        End Property
+
+        Public Property PrivateDetectionActions As Long
+            Get
+                Return CLng(If(GetValue("PrivateDetectionActions"), "0"))
+            End Get
+            Set(value As Long)
+                SetValue("PrivateDetectionActions", value)
+            End Set
+        End Property
+
+        Public Property BrandDetectionActions As Long
+            Get
+                Return CLng(If(GetValue("BrandDetectionActions"), "0"))
+            End Get
+            Set(value As Long)
+                SetValue("BrandDetectionActions", value)
+            End Set
+        End Property
+
+        Public Property QueryFailureUserTemplate As String
+            Get
+                Return GetValue("QueryFailureUserTemplate")
+            End Get
+            Set(value As String)
+                SetValue("QueryFailureUserTemplate", value)
+            End Set
+        End Property
+
+        Public Property QueryFailureAdminTemplate As String
+            Get
+                Return GetValue("QueryFailureAdminTemplate")
+            End Get
+            Set(value As String)
+                SetValue("QueryFailureAdminTemplate", value)
+            End Set
+        End Property
+
+        Public Property MaxQueryFailuresUserTemplate As String
+            Get
+                Return GetValue("MaxQueryFailuresUserTemplate")
+            End Get
+            Set(value As String)
+                SetValue("MaxQueryFailuresUserTemplate", value)
+            End Set
+        End Property
+
+        Public Property MaxQueryFailuresAdminTemplate As String
+            Get
+                Return GetValue("MaxQueryFailuresAdminTemplate")
+            End Get
+            Set(value As String)
+                SetValue("MaxQueryFailuresAdminTemplate", value)
+            End Set
+        End Property
+
+        Public Property SlotDetectionUserTemplate As String
+            Get
+                Return GetValue("SlotDetectionUserTemplate")
+            End Get
+            Set(value As String)
+                SetValue("SlotDetectionUserTemplate", value)
+            End Set
+        End Property
+
+        Public Property SlotDetectionAdminTemplate As String
+            Get
+                Return GetValue("SlotDetectionAdminTemplate")
+            End Get
+            Set(value As String)
+                SetValue("SlotDetectionAdminTemplate", value)
+            End Set
+        End Property
+
+        Public Property PrivateDetectionUserTemplate As String
+            Get
+                Return GetValue("PrivateDetectionUserTemplate")
+            End Get
+            Set(value As String)
+                SetValue("PrivateDetectionUserTemplate", value)
+            End Set
+        End Property
+
+        Public Property PrivateDetectionAdminTemplate As String
+            Get
+                Return GetValue("PrivateDetectionAdminTemplate")
+            End Get
+            Set(value As String)
+                SetValue("PrivateDetectionAdminTemplate", value)
+            End Set
+        End Property
+
+        Public Property BrandDetectionUserTemplate As String
+            Get
+                Return GetValue("BrandDetectionUserTemplate")
+            End Get
+            Set(value As String)
+                SetValue("BrandDetectionUserTemplate", value)
+            End Set
+        End Property
+
+        Public Property BrandDetectionAdminTemplate As String
+            Get
+                Return GetValue("BrandDetectionAdminTemplate")
+            End Get
+            Set(value As String)
+                SetValue("BrandDetectionAdminTemplate", value)
+            End Set
+        End Property
+
         ''' <summary>The game templates whose settings the game takes, by group (name=value pairs).</summary>
         Public Property Templates As String
             Get

@@ -13,6 +13,7 @@ Namespace TCAdmin.SDK.Web.UI
         Public Property FlagColumns As Integer
         Public Property FlagType As String
         Public Property RequiredPermissions As String
+        Public Property ToolTip As String
         Private ReadOnly _flagBoxes As New Dictionary(Of Long, System.Web.UI.WebControls.CheckBox)()
 
         Public Property Flags As Long
