@@ -2,7 +2,7 @@
 ' a tab's text and the page view it shows; the tab strip draws it.
 Namespace Telerik.Web.UI
     Public Class RadTab
-        Inherits System.Web.UI.WebControls.WebControl
+        Inherits ControlItem
 
         Public Property Text As String
         Public Property PageViewID As String

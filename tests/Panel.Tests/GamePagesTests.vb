@@ -7,6 +7,37 @@ Public Class GamePagesTests
         Me.Site = site
     End Sub
 
+    ''' <summary>
+    ''' Puts a service of the game for the administrator in the store (no page creates one before
+    ''' the monitor stand-in lands) and restarts the site so that it reads it; returns its id.
+    ''' </summary>
+    Private Function StoreService(gameId As String) As String
+        Dim file = IO.Path.Combine(Site.Data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
+        Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
+        Dim id = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1
+        Dim values = {"UserId", "1", "GameId", gameId, "Name", "Service " & id, "IpAddress", "127.0.0.1", "GamePort", "27015", "QueryPort", "27016", "Slots", "16"}
+        document.Root.Add(New XElement("Object", New XAttribute("Id", id),
+            Enumerable.Range(0, values.Length \ 2).Select(Function(i) New XElement("Value", New XAttribute("Name", values(2 * i)), values(2 * i + 1)))))
+        document.Save(file)
+        Site.Restart()
+        Return id.ToString()
+    End Function
+
+    <Fact>
+    Public Sub EveryPageOfAServiceOpens()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim id = StoreService(gameId)
+        browser = Site.SignIn()
+        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx"}
+            browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)
+        Next
+        browser.Open("Interface/GameHosting/UserGameServers.aspx")
+        Assert.Contains("serviceid=" & id & """", browser.Html)
+        browser.Open("Interface/GameHosting/ServiceQueryStatus.aspx?serviceid=" & id)
+        Assert.Contains("The game server 127.0.0.1:27016 did not respond.", browser.Html)
+    End Sub
+
     <Fact>
     Public Sub AGamesQueryMonitoringAndGameTrackerSettingsAreSaved()
         Dim browser = Site.SignIn()

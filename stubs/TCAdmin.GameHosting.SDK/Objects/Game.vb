@@ -1623,6 +1623,13 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>Values that other programs keep with the game, by key (none are set here).</summary>
+        Public ReadOnly Property AppData As AppData
+            Get
+                Return New AppData(GetValue("AppData"))
+            End Get
+        End Property
+
         ''' <summary>The game templates whose settings the game takes, by group (name=value pairs).</summary>
         Public Property Templates As String
             Get
@@ -1633,11 +1640,15 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>The game of ?gameid= of the current request, or Nothing.</summary>
+        ''' <summary>The game of ?gameid= of the current request, else the game of its service (?serviceid=), or Nothing.</summary>
         Public Shared Function GetSelectedGame() As Game
             Dim context As System.Web.HttpContext = System.Web.HttpContext.Current
             Dim id As Integer
-            If context Is Nothing OrElse Not Integer.TryParse(context.Request.QueryString("gameid"), id) Then Return Nothing
+            If context Is Nothing Then Return Nothing
+            If Not Integer.TryParse(context.Request.QueryString("gameid"), id) Then
+                Dim service As Service = Service.GetSelectedService()
+                Return If(service Is Nothing, Nothing, service.Game)
+            End If
             Return GetById(Of Game)(id)
         End Function
 

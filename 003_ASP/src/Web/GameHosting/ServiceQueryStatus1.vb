@@ -6,7 +6,8 @@ Namespace Web.GameHosting
     ''' Its compiled class holds no control tree, so this class builds, from the markup, the part it
     ''' shows: with QueryToolMode (the query tool page), the query tool's protocol, address and port
     ''' and its Query button, which queries that game server (TCAdmin.GameHosting.SDK.GameQuery) and
-    ''' shows its answer. A game service's status is not drawn here.
+    ''' shows its answer. Otherwise it queries the game service of ?serviceid= at its address and
+    ''' query port with its game's protocol, and shows that answer.
     ''' </summary>
     Public Class ServiceQueryStatus1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -58,6 +59,21 @@ Namespace Web.GameHosting
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Me.PanelQueryTool.Visible = Me.QueryToolMode
+            Dim service As TCAdmin.GameHosting.SDK.Objects.Service = TCAdmin.GameHosting.SDK.Objects.Service.GetSelectedService()
+            If Me.QueryToolMode OrElse service Is Nothing Then Return
+            Dim port As Integer = If(service.QueryPort <> 0, service.QueryPort, service.GamePort)
+            Dim protocol As String = If(service.Game Is Nothing, Nothing, service.Game.QueryProtocol)
+            ' The message leaves the hidden query tool's table.
+            Me.PanelContainer.Controls.Add(Me.Message1)
+            ShowAnswer(TCAdmin.GameHosting.SDK.GameQuery.Query(service.IpAddress, port, protocol))
+        End Sub
+
+        Private Sub ShowAnswer(answer As TCAdmin.GameHosting.SDK.GameQueryResult)
+            If answer.Responded Then
+                Me.Message1.ShowInformation(String.Format("The game server {0}:{1} responded.", answer.Host, answer.Port))
+            Else
+                Me.Message1.ShowError(String.Format("The game server {0}:{1} did not respond.", answer.Host, answer.Port))
+            End If
         End Sub
 
         Private Sub ButtonQuery_Click(sender As Object, e As EventArgs) Handles ButtonQuery.Click
@@ -65,12 +81,7 @@ Namespace Web.GameHosting
             If Not Me.Page.IsValid Then Return
             Dim host As String = Me.TextBoxGameServerIp.Text.Trim()
             Dim port As Integer = CInt(If(Me.NumericTextBoxQueryPort.Value, 0))
-            Dim answer As TCAdmin.GameHosting.SDK.GameQueryResult = TCAdmin.GameHosting.SDK.GameQuery.Query(host, port, Me.DropDownListQueryProtocol.SelectedValue)
-            If answer.Responded Then
-                Me.Message1.ShowInformation(String.Format("The game server {0}:{1} responded.", host, port))
-            Else
-                Me.Message1.ShowError(String.Format("The game server {0}:{1} did not respond.", host, port))
-            End If
+            ShowAnswer(TCAdmin.GameHosting.SDK.GameQuery.Query(host, port, Me.DropDownListQueryProtocol.SelectedValue))
         End Sub
     End Class
 End Namespace
