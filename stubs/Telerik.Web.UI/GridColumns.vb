@@ -1,6 +1,7 @@
 ' Stand-in for the UI library's grid columns (Telerik.Web.UI.GridColumn, GridBoundColumn,
 ' GridHyperLinkColumn, GridTemplateColumn, GridClientSelectColumn, GridColumnCollection): each
-' column fills its cell of every row from the row's data item.
+' column fills its cell of every row from the row's data item. A column's filter settings are kept;
+' the grid draws no filter row.
 Imports System.Globalization
 Imports System.Web
 Imports System.Web.UI
@@ -12,6 +13,12 @@ Namespace Telerik.Web.UI
         Public Property HeaderText As String
         ''' <summary>The field the rows are sorted by when the header is clicked; none: not sortable.</summary>
         Public Property SortExpression As String
+        Public Property AllowFiltering As Boolean = True
+        Public Property AutoPostBackOnFilter As Boolean
+        Public Property FilterListOptions As GridFilterListOptions
+        Public Property CurrentFilterFunction As GridKnownFunction
+        Public Property ForceExtractValue As GridForceExtractValues
+        Public Property DataType As Type
 
         ''' <summary>Fills the column's cell of a row; the row is in the page and holds its data item.</summary>
         Friend MustOverride Sub InitializeCell(cell As TableCell, item As GridDataItem)
@@ -55,6 +62,8 @@ Namespace Telerik.Web.UI
     Public Class GridTemplateColumn
         Inherits GridColumn
 
+        ''' <summary>The field the column's filter and sorting go by; the template draws the cell.</summary>
+        Public Property DataField As String
         Public Property ItemTemplate As ITemplate
 
         Friend Overrides Sub InitializeCell(cell As TableCell, item As GridDataItem)
@@ -72,6 +81,19 @@ Namespace Telerik.Web.UI
             cell.Controls.Add(New CheckBox With {.ID = CheckBoxId})
         End Sub
     End Class
+
+    Public Enum GridFilterListOptions
+        VaryByDataType
+        VaryByDataTypeAllowCustom
+    End Enum
+
+    Public Enum GridKnownFunction
+        NoFilter
+    End Enum
+
+    Public Enum GridForceExtractValues
+        None
+    End Enum
 
     Public Class GridColumnCollection
         Inherits System.Collections.ObjectModel.Collection(Of GridColumn)

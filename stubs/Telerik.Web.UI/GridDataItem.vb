@@ -5,8 +5,13 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
-    Public Class GridDataItem
+    ''' <summary>A row of a grid (Telerik.Web.UI.GridItem); the data rows are GridDataItems.</summary>
+    Public MustInherit Class GridItem
         Inherits TableRow
+    End Class
+
+    Public Class GridDataItem
+        Inherits GridItem
         Implements INamingContainer, IDataItemContainer
 
         Private ReadOnly _keys As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)

@@ -6,6 +6,7 @@ Namespace Telerik.Web.UI
     Public Enum MultiPageScrollBars
         None
         Auto
+        Hidden
     End Enum
 
     Public Class RadMultiPage
@@ -21,6 +22,7 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)
             If Me.ScrollBars = MultiPageScrollBars.Auto Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "auto")
+            If Me.ScrollBars = MultiPageScrollBars.Hidden Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "hidden")
         End Sub
     End Class
 End Namespace

@@ -7,6 +7,8 @@ Namespace TCAdmin.SDK.Web.UI
 
         Public Property EnumType As String
         Public Property EnumAssembly As String
+        ''' <summary>Whether the list is to take the focus when the page loads (kept only).</summary>
+        Public Property DefaultFocus As Boolean
 
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)

@@ -70,6 +70,13 @@ Namespace Web.Base
         Public Property ShowCursorOnMouseOverRow As Boolean = True
         Public Property AlwaysShowMessage As Boolean = True
 
+        ''' <summary>The grid's tool bar (new, refresh, settings and the buttons a page adds).</summary>
+        Public ReadOnly Property ToolBar As RadToolBar
+            Get
+                Return TabToolBar1.ToolBar
+            End Get
+        End Property
+
         Public ReadOnly Property Grid As TCAdmin.SDK.Web.UI.RadGrid
             Get
                 Return WebGrid
