@@ -13,6 +13,7 @@ Namespace Telerik.Web.UI
 
     Public Class AjaxUpdatedControl
         Public Property ControlID As String
+        Public Property UpdatePanelHeight As System.Web.UI.WebControls.Unit
     End Class
 
     Public Class AjaxUpdatedControlsCollection

@@ -8,6 +8,7 @@ Namespace Telerik.Web.UI
         Public Property BorderSize As Integer
         Public Property PanesBorderSize As Integer
         Public Property VisibleDuringInit As Boolean = True
+        Public Property ResizeWithBrowserWindow As Boolean
 
         Protected Overrides Sub AddAttributesToRender(writer As System.Web.UI.HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)
