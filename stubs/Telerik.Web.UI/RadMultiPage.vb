@@ -9,7 +9,7 @@ Namespace Telerik.Web.UI
     End Enum
 
     Public Class RadMultiPage
-        Inherits System.Web.UI.WebControls.WebControl
+        Inherits RadWebControl
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Div)

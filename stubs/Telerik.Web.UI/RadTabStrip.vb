@@ -5,12 +5,14 @@ Imports System.Web.UI
 
 Namespace Telerik.Web.UI
     Public Class RadTabStrip
-        Inherits SkinnedControl
+        Inherits RadDataBoundControl
 
         Public ReadOnly Property Tabs As New RadTabCollection()
         Public Property MultiPageID As String
         Public Property SelectedIndex As Integer
         Public Property AutoPostBack As Boolean
+        ''' <summary>The validators checked when a tab switch posts back; the stand-in strip switches in the browser.</summary>
+        Public Property ValidationGroup As String
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             MyBase.RenderContents(writer)
