@@ -4,7 +4,7 @@ Option Explicit On
 
 Namespace ASP
 
-Partial Class interface_gamehosting_usercontrols_gameupdates_ascx
+Partial Public Class interface_gamehosting_usercontrols_gameupdates_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGridGameUpdates() As interface_base_usercontrols_grid_grid_ascx
