@@ -54,6 +54,13 @@ Public Class Browser
         Return Show(Client.PostAsync(New Uri(Url, action), New StringContent(body, Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Function
 
+    ''' <summary>Clicks the link (a link button) of the given ID, which posts the form back with it as the event target.</summary>
+    Public Function PostBack(linkId As String, ParamArray idsAndValues As String()) As String
+        Dim target = Regex.Match(Html, "__doPostBack\(&#39;([^&]*\$" & linkId & ")&#39;").Groups(1).Value
+        If target.Length = 0 Then Throw New InvalidOperationException($"No link {linkId} on {Url}:{vbLf}{Html}")
+        Return Post("__VIEWSTATE", {"__EVENTTARGET", target}.Concat(idsAndValues).ToArray())
+    End Function
+
     ''' <summary>Sets a field that posts the page back when it changes (AutoPostBack), as the page's script does.</summary>
     Public Function Change(id As String, value As String) As String
         Return Post(Nothing, id, value)
@@ -78,7 +85,8 @@ Public Class Browser
                 field("type") = "select"
                 field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
-                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
+                ' Like a browser, without the one line break that follows the tag.
+                field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, ">(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)
             End If
             found.Add(field)
         Next
