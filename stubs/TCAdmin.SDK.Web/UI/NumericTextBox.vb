@@ -12,6 +12,8 @@ Namespace TCAdmin.SDK.Web.UI
         Public Property EmptyMessage As String
         Public Property MinValue As Double = Double.MinValue
         Public Property MaxValue As Double = Double.MaxValue
+        ''' <summary>What the box selects when it gets the focus, a browser-side setting.</summary>
+        Public Property SelectionOnFocus As Telerik.Web.UI.SelectionOnFocus
         Public ReadOnly Property NumberFormat As New Telerik.Web.UI.NumberFormatSettings()
 
         ''' <summary>The number in the box; Nothing while it is empty.</summary>

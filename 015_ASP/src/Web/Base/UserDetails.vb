@@ -95,6 +95,8 @@ Namespace Web.Base
         Public Property NewUserMode As Boolean
         ''' <summary>Set by the sub user pages: the user is a sub user of its parent.</summary>
         Public Property SubUserMode As Boolean
+        ''' <summary>Whether the form shows its tool bar; a host that saves the user itself hides it.</summary>
+        Public Property DisplayToolBar As Boolean = True
 
         Private ReadOnly Property CurrentUser As User
             Get
@@ -121,6 +123,7 @@ Namespace Web.Base
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
             Me.TabToolBar1.ButtonDelete.Visible = False
+            Me.TabToolBar1.Visible = Me.DisplayToolBar
         End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
