@@ -1,21 +1,9 @@
 ' Stand-in for the SDK's key of a game (TCAdmin.GameHosting.SDK.Objects.GameKey): a licence key that a
 ' game server of the game (GameId) is given, on one server or any, kept in the object store. Handing
 ' keys to game servers can't be had here.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameKey
-        Inherits ObjectBase
-
-        ''' <summary>The game the key belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property Key As String
             Get
@@ -67,11 +55,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the key, its server, and whether it is reusable and assigned.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Key", "ServerId", "Reusable", "Assigned"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Key", "ServerId", "Reusable", "Assigned"}
     End Class
 End Namespace

@@ -1,21 +1,9 @@
 ' Stand-in for the SDK's link of a game (TCAdmin.GameHosting.SDK.Objects.GameLink): a link that the
 ' game's servers show their users (its address may hold variables of the service), kept in the
 ' object store with its game's id (GameId).
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameLink
-        Inherits ObjectBase
-
-        ''' <summary>The game the link belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property Name As String
             Get
@@ -73,11 +61,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the name, description and address.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Name", "Description", "Url"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Name", "Description", "Url"}
     End Class
 End Namespace

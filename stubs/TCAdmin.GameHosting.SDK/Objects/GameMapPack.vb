@@ -2,21 +2,9 @@
 ' maps that the game's servers can install, from a compressed file or from files with the given
 ' extensions, kept in the object store with its game's id (GameId). Installing it on a game server
 ' can't be had here.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameMapPack
-        Inherits ObjectBase
-
-        ''' <summary>The game the map pack belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property Name As String
             Get
@@ -92,11 +80,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the name, type and comments.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Name", "MapPackType", "Comments"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Name", "MapPackType", "Comments"}
     End Class
 End Namespace

@@ -2,21 +2,9 @@
 ' game's servers can install (the files for Windows and Linux, where they go, what it needs and what
 ' it can't go with, who may install it), kept in the object store with its game's id (GameId).
 ' Installing it on a game server can't be had here.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameMod
-        Inherits ObjectBase
-
-        ''' <summary>The game the mod belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property Name As String
             Get
@@ -230,11 +218,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the name, group and comments.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Name", "ModGroup", "Comments"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Name", "ModGroup", "Comments"}
     End Class
 End Namespace

@@ -1,21 +1,9 @@
 ' Stand-in for the SDK's script of a game (TCAdmin.GameHosting.SDK.Objects.GameScript): a script that
 ' runs on the game's servers at an event or when a user runs it, kept in the object store with its
 ' game's id (GameId). Running it on a game server can't be had here.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameScript
-        Inherits ObjectBase
-
-        ''' <summary>The game the script belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property OperatingSystem As Integer
             Get
@@ -190,11 +178,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the description, event and execution order.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Description", "ServiceEvent", "ExecutionOrder"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Description", "ServiceEvent", "ExecutionOrder"}
     End Class
 End Namespace

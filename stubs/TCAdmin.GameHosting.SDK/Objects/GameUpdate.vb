@@ -1,21 +1,9 @@
 ' Stand-in for the SDK's update of a game (TCAdmin.GameHosting.SDK.Objects.GameUpdate): files that
 ' bring the game's servers up to date (for Windows and Linux, and where they go), kept in the object
 ' store with its game's id (GameId). Installing it on a game server can't be had here.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class GameUpdate
-        Inherits ObjectBase
-
-        ''' <summary>The game the update belongs to.</summary>
-        Public Property GameId As Integer
-            Get
-                Return CInt(If(GetValue("GameId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("GameId", value)
-            End Set
-        End Property
+        Inherits GameItem
 
         Public Property Name As String
             Get
@@ -126,11 +114,6 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         End Property
 
         ''' <summary>A grid of them shows the name, group and view order.</summary>
-        Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
-            Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
-            Dim shown As String() = {"Name", "UpdateGroup", "ViewOrder"}
-            columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
-        End Function
+        Protected Overrides ReadOnly Property ShownColumns As String() = {"Name", "UpdateGroup", "ViewOrder"}
     End Class
 End Namespace

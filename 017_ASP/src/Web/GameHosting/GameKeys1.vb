@@ -3,7 +3,7 @@ Imports TCAdmin.GameHosting.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the keys list (~/Interface/GameHosting/UserControls/GameKeys.ascx): the keys of
-    ''' the game of ?gameid=. The import panel adds many keys at once (one a line), with the server,
+    ''' the game of ?gameid=. The import panel (of a game that is there) adds many keys at once (one a line), with the server,
     ''' hide and reusable settings it gives.
     ''' </summary>
     Public Class GameKeys1
@@ -26,11 +26,11 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             Integer.TryParse(Me.Request.QueryString("gameid"), _gameId)
             ShowGameItems(Me.GridGameKeys, "~/Interface/GameHosting/EditGameKey.aspx?gameid={0}&gamekey={1}")
-            Me.PanelImport.Visible = _gameId > 0
+            Me.PanelImport.Visible = Me.GridGameKeys.CanAddNew
         End Sub
 
         Private Sub LinkButtonImport_Click(sender As Object, e As EventArgs) Handles LinkButtonImport.Click
-            If _gameId <= 0 Then Return
+            If Not Me.PanelImport.Visible Then Return
             For Each line As String In Me.TextBoxKeys.Text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
                 If line.Trim().Length = 0 Then Continue For
                 Dim key As New GameKey With {.GameId = _gameId, .Key = line.Trim(), .ServerId = CInt(Val(Me.Servers1.SelectedValue)),

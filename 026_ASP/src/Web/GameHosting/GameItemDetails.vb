@@ -3,7 +3,7 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' What the forms of a game's sub-items (custom variables, maps, mods, scripts, updates, keys,
-    ''' links) share. The game is ?gameid=; with the item's id in the query string (ItemIdParameter)
+    ''' links) share. The game is ?gameid= (the form shows nothing for a game that is not there); with the item's id in the query string (ItemIdParameter)
     ''' the form edits that item, which must be one of that game's, and without it the form makes a
     ''' new item of the game. Save (on the tab tool bar) checks the form's validation group, takes the
     ''' fields back (TakeItem) and saves the item; a new one then goes to the game's list (ListPage).
@@ -61,8 +61,10 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             Dim idText As String = Me.Request.QueryString(Me.ItemIdParameter)
             Dim id As Integer
-            If String.IsNullOrEmpty(idText) Then
-                _found = _gameId > 0
+            If ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.Game)(_gameId) Is Nothing Then
+                _found = False
+            ElseIf String.IsNullOrEmpty(idText) Then
+                _found = True
             ElseIf Integer.TryParse(idText, id) Then
                 _item = ObjectBase.GetById(Of T)(id)
                 _found = _item IsNot Nothing AndAlso CObj(_item).GameId = _gameId
@@ -118,7 +120,7 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' What the lists of a game's sub-items share: the grid lists the items of the game of ?gameid=,
     ''' and its row address, written with {0} for the game's id and {1} for the item's, leads to the
-    ''' row's item of that game.
+    ''' row's item of that game. New is offered for a game that is there.
     ''' </summary>
     Public Module GameItemList
         Public Sub ShowGameItems(grid As Global.Web.Base.Grid, rowUrl As String)
@@ -126,7 +128,7 @@ Namespace Web.GameHosting
             Integer.TryParse(System.Web.HttpContext.Current.Request.QueryString("gameid"), gameId)
             grid.Filter = Function(o) CObj(o).GameId = gameId
             grid.OnRowClickUrl = rowUrl.Replace("{0}", gameId.ToString()).Replace("{1}", "{0}")
-            grid.CanAddNew = gameId > 0
+            grid.CanAddNew = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.Game)(gameId) IsNot Nothing
         End Sub
     End Module
 End Namespace
