@@ -87,4 +87,33 @@ Public Class GameItemsTests
         browser.Open("Interface/GameHosting/GameMods.aspx?gameid=" & gameId)
         Assert.Contains("No records to display.", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AnEnabledMailTemplateNeedsItsSubjectsAndIsKept()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Mail"))
+        browser.Open("Interface/GameHosting/GameMailTemplates.aspx?gameid=" & gameId)
+        browser.Post("save", "CheckBoxEnableCustomInstallTemplate", "on", "MailTemplateUserInstall$TextBoxSubject", "Welcome")
+        Assert.Matches("<span id=""[^""]*MailTemplateAdminInstall_RequiredFieldValidatorSubject""(?![^>]*display:none)", browser.Html)
+        Assert.DoesNotContain("The changes have been saved.", browser.Html)
+
+        ' The reinstall kind is not enabled: its subjects may stay empty.
+        browser.Post("save", "CheckBoxEnableCustomInstallTemplate", "on", "MailTemplateUserInstall$TextBoxSubject", "Welcome", "MailTemplateAdminInstall$TextBoxSubject", "New server")
+        Assert.Contains("The changes have been saved.", browser.Html)
+        browser.Open("Interface/GameHosting/GameMailTemplates.aspx?gameid=" & gameId)
+        Assert.Contains("value=""New server""", browser.Html)
+        Assert.Matches("<input id=""[^""]*CheckBoxEnableCustomInstallTemplate""[^>]*checked", browser.Html)
+        Assert.DoesNotMatch("<input id=""[^""]*CheckBoxEnableCustomReinstallTemplate""[^>]*checked", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub KeysAreImportedOneALine()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Keys"))
+        browser.Open("Interface/GameHosting/GameKeys.aspx?gameid=" & gameId)
+        browser.PostBack("LinkButtonImport", "TextBoxKeys", "KEY-ONE" & vbCrLf & vbCrLf & "  KEY-TWO  " & vbCrLf)
+        Assert.Contains(">KEY-ONE<", browser.Html)
+        Assert.Contains(">KEY-TWO<", browser.Html)
+        Assert.Contains("2 items", browser.Html)
+    End Sub
 End Class
