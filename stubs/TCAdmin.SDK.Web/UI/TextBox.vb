@@ -1,14 +1,14 @@
-' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox).
+' Stand-in for the SDK's text box (TCAdmin.SDK.Web.UI.TextBox): with DefaultFocus, the browser
+' puts the cursor in it when the page opens.
 Namespace TCAdmin.SDK.Web.UI
     Public Class TextBox
         Inherits System.Web.UI.WebControls.TextBox
 
-        ''' <summary>The box has the focus when the page opens.</summary>
         Public Property DefaultFocus As Boolean
 
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            If Me.DefaultFocus Then Me.Page.SetFocus(Me)
+        Protected Overrides Sub AddAttributesToRender(writer As System.Web.UI.HtmlTextWriter)
+            If Me.DefaultFocus Then writer.AddAttribute("autofocus", "autofocus")
+            MyBase.AddAttributesToRender(writer)
         End Sub
 
         ''' <summary>
