@@ -1,7 +1,7 @@
 ' Stand-in for the game-hosting SDK's game object (TCAdmin.GameHosting.SDK.Objects.Game): a game
 ' that game services are created from, kept in the object store, with the settings of the game
 ' form (~/Interface/GameHosting/UserControls/GameDetails.ascx). Deleting a game deletes the stored
-' objects that belong to it (those of this assembly with its GameId). Export
+' objects that belong to it (those of this assembly with its GameId, and its custom variables). Export
 ' and Import write and read a game's settings as XML for the game import dialog.
 Imports System.Globalization
 Imports System.Reflection
@@ -1652,9 +1652,9 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Return GetById(Of Game)(id)
         End Function
 
-        ''' <summary>Deletes the game and the stored objects of this assembly that belong to it (their GameId is its id).</summary>
+        ''' <summary>Deletes the game and the stored objects of this assembly that belong to it (their GameId is its id), and its custom variables.</summary>
         Public Shadows Sub Delete()
-            For Each t As Type In GetType(Game).Assembly.GetTypes()
+            For Each t As Type In GetType(Game).Assembly.GetTypes().Concat({GetType(CustomVariable)})
                 Dim gameIdProperty As PropertyInfo = t.GetProperty("GameId")
                 If t Is GetType(Game) OrElse Not t.IsSubclassOf(GetType(ObjectBase)) OrElse t.IsAbstract OrElse gameIdProperty Is Nothing Then Continue For
                 For Each item As ObjectBase In GetList(t)
