@@ -1,7 +1,9 @@
 ' Stand-in for the SDK's game service object (TCAdmin.GameHosting.SDK.Objects.Service): a game
 ' server of a user, kept in the object store, with its game and server, the game's short name, the
 ' address players connect to and the settings of its pages (name, slots, command line). The game
-' server itself can't be had here.
+' server itself can't be had here: the monitor stand-in of its server (TCAdmin.SDK.ServerMonitor)
+' keeps the service's folder (its config files, its console log) and runs the game's executable
+' when it is in that folder.
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class Service
         Inherits TCAdmin.SDK.Objects.ObjectBase
@@ -174,5 +176,157 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 Return String.Format("{0} - {1}:{2}", Me.GameShortName, Me.IpAddress, Me.GamePort)
             End Get
         End Property
+
+        ''' <summary>The server the service runs on, or Nothing.</summary>
+        Public ReadOnly Property Server As TCAdmin.SDK.Objects.Server
+            Get
+                Return GetById(Of TCAdmin.SDK.Objects.Server)(Me.ServerId)
+            End Get
+        End Property
+
+        Private ReadOnly Property Monitor As TCAdmin.SDK.ServerMonitor
+            Get
+                Return Me.Server.GetMonitor()
+            End Get
+        End Property
+
+        ''' <summary>The service's folder on its server: Services/(its id) on the server's disk.</summary>
+        Public ReadOnly Property RootDirectory As String
+            Get
+                Return Me.Monitor.Combine(Me.Monitor.Combine(Me.Monitor.GetRoot(), "Services"), Me.Id.ToString(Globalization.CultureInfo.InvariantCulture))
+            End Get
+        End Property
+
+        ''' <summary>A path in the service's folder, from a path relative to it (a game's setting or a config file's).</summary>
+        Public Function GetPath(relativePath As String) As String
+            Return If(String.IsNullOrEmpty(relativePath), Me.RootDirectory, Me.Monitor.Combine(Me.RootDirectory, relativePath.TrimStart("\"c, "/"c)))
+        End Function
+
+        ''' <summary>The log the service's output is written to, in its folder; the log viewer and the web console read it.</summary>
+        Public ReadOnly Property ConsoleLogFile As String
+            Get
+                Return GetPath("Console.log")
+            End Get
+        End Property
+
+        ''' <summary>The command line the service's executable gets: the game's (its private one for a private service), then the service's own, with the service's variables put in.</summary>
+        Public ReadOnly Property CommandLine As String
+            Get
+                Dim game As Game = Me.Game
+                Dim gameCommandLine As String = If(Me.Private AndAlso Not String.IsNullOrEmpty(game.PrivateCommandLine), game.PrivateCommandLine, game.DefaultCommandLine)
+                Return ReplaceVariables((gameCommandLine & " " & Me.CustomCommandLine).Trim(), Nothing)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' A text with the given values put in for their variables ($[Name] or ![Name]), then the
+        ''' service's own (ServiceId, Name, IpAddress, GamePort, QueryPort, RConPort, Slots); a variable
+        ''' that has no value is left out.
+        ''' </summary>
+        Public Function ReplaceVariables(text As String, values As IDictionary(Of String, String)) As String
+            Dim own As New Dictionary(Of String, String) From {
+                {"ServiceId", Me.Id.ToString()}, {"Name", Me.Name}, {"IpAddress", Me.IpAddress}, {"GamePort", Me.GamePort.ToString()},
+                {"QueryPort", Me.QueryPort.ToString()}, {"RConPort", Me.RConPort.ToString()}, {"Slots", Me.Slots.ToString()}}
+            Return System.Text.RegularExpressions.Regex.Replace(If(text, String.Empty), "[$!]\[([A-Za-z0-9_.]+)\]",
+                Function(m)
+                    Dim value As String = Nothing
+                    If values IsNot Nothing AndAlso values.TryGetValue(m.Groups(1).Value, value) Then Return value
+                    Return If(own.TryGetValue(m.Groups(1).Value, value), value, String.Empty)
+                End Function)
+        End Function
+
+        ''' <summary>Makes the service's folder on its server and writes its game's config files there, each from its template with the values given for it (by config file id; none: the service's own).</summary>
+        Public Sub CreateFiles(configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
+            Me.Monitor.CreateDirectory(Me.RootDirectory)
+            Dim gameId As Integer = Me.GameId
+            For Each file As GameConfigFile In GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = gameId)
+                Dim values As Dictionary(Of String, String) = Nothing
+                If configValues IsNot Nothing Then configValues.TryGetValue(file.Id, values)
+                WriteConfigFile(file, values)
+            Next
+        End Sub
+
+        ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form.</summary>
+        Public Sub WriteConfigFile(file As GameConfigFile, values As IDictionary(Of String, String))
+            SaveConfigFile(file, ReplaceVariables(file.Template, values))
+        End Sub
+
+        ''' <summary>The text of a config file of the game in the service's folder (empty when it is not there).</summary>
+        Public Function ReadConfigFile(file As GameConfigFile) As String
+            Return Me.Monitor.ReadFile(GetPath(file.RelativePath))
+        End Function
+
+        Public Sub SaveConfigFile(file As GameConfigFile, text As String)
+            Me.Monitor.WriteFile(GetPath(file.RelativePath), text)
+        End Sub
+
+        ''' <summary>The id of the process of the service's executable while it was last started (0: none).</summary>
+        Public Property ProcessId As Integer
+            Get
+                Return CInt(If(GetValue("ProcessId"), "0"))
+            End Get
+            Private Set(value As Integer)
+                SetValue("ProcessId", value)
+            End Set
+        End Property
+
+        ''' <summary>When the service was last started.</summary>
+        Public ReadOnly Property StartedOn As Date
+            Get
+                Return GetDate("StartedOn")
+            End Get
+        End Property
+
+        ''' <summary>Running from a start until a stop, unless the executable it ran has ended.</summary>
+        Public ReadOnly Property Status As TCAdmin.SDK.Resources.Objects.ServiceStatus
+            Get
+                If GetValue("Status") <> "Running" OrElse (Me.ProcessId <> 0 AndAlso Not Me.Monitor.IsProcessRunning(Me.ProcessId)) Then Return TCAdmin.SDK.Resources.Objects.ServiceStatus.Stopped
+                Return TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
+            End Get
+        End Property
+
+        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder.</summary>
+        Public Sub Start()
+            If Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
+            Dim game As Game = Me.Game
+            Dim executable As String = GetPath(game.RelativeExecutable)
+            Me.ProcessId = If(String.IsNullOrEmpty(game.RelativeExecutable) OrElse Not Me.Monitor.FileExists(executable), 0,
+                Me.Monitor.StartProcess(executable, Me.CommandLine, GetPath(game.RelativeWorkingDir), Me.ConsoleLogFile))
+            SetValue("Status", "Running")
+            SetValue("StartedOn", Date.UtcNow)
+            Save()
+        End Sub
+
+        ''' <summary>Stops the service and the process of its executable.</summary>
+        Public Sub [Stop]()
+            If Me.ProcessId <> 0 Then Me.Monitor.StopProcess(Me.ProcessId)
+            Me.ProcessId = 0
+            SetValue("Status", "Stopped")
+            Save()
+        End Sub
+
+        Public Sub Restart()
+            [Stop]()
+            Start()
+        End Sub
+
+        ''' <summary>Sends a line to the console (the input) of the service's running executable; False when none runs.</summary>
+        Public Function SendConsoleInput(line As String) As Boolean
+            Return Me.ProcessId <> 0 AndAlso Me.Monitor.WriteProcessInput(Me.ProcessId, line)
+        End Function
+
+        ''' <summary>What the service's executable has written (its console log).</summary>
+        Public Function GetConsoleOutput() As String
+            Return Me.Monitor.ReadFile(Me.ConsoleLogFile)
+        End Function
+
+        ''' <summary>Stops the service, deletes its folder on its server, and the service.</summary>
+        Public Shadows Sub Delete()
+            If Me.Server IsNot Nothing Then
+                [Stop]()
+                Me.Monitor.DeleteDirectory(Me.RootDirectory)
+            End If
+            MyBase.Delete()
+        End Sub
     End Class
 End Namespace

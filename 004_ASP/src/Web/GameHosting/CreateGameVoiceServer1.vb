@@ -1,9 +1,12 @@
+Imports TCAdmin.GameHosting.SDK.Objects
+Imports TCAdmin.SDK.Objects
+
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the create game and voice server form (~/Interface/GameHosting/UserControls/CreateGameVoiceServer.ascx,
     ''' built from its pieces CreateGameVoiceServer.N.ascx.*) on the create game voice server page: the
-    ''' owner, the game server's and the voice server's settings, and their billing. Creating the
-    ''' services is the game services' job, which comes later; here the form opens.
+    ''' owner, the game server's and the voice server's settings, and their billing. Save creates the
+    ''' game service for an existing owner on the server chosen (the voice service is not created here).
     ''' </summary>
     Public Class CreateGameVoiceServer1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -160,5 +163,123 @@ Namespace Web.GameHosting
         Protected WithEvents RadMultiPageCreateGameServer As Telerik.Web.UI.RadMultiPage
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
         Protected WithEvents RadScriptBlock As Telerik.Web.UI.RadScriptBlock
+
+        ''' <summary>The game of the game server list, or Nothing.</summary>
+        Private ReadOnly Property SelectedGame As Game
+            Get
+                Return ObjectBase.GetById(Of Game)(ToInteger(Me.DropDownListGameServers.SelectedValue))
+            End Get
+        End Property
+
+        Private ReadOnly Property SelectedServer As Server
+            Get
+                Return ObjectBase.GetById(Of Server)(ToInteger(Me.ServersGameServerDedicatedServer.SelectedValue))
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' A game service is created on the server chosen: the games offered for creation (the game of
+        ''' ?gameid= chosen), the server's IPs, the port (the game's first free one on that IP when
+        ''' automatic) and the game's slots; the configuration editor shows the forms of the game's config files.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            Me.TRGameServerDedicatedServer.Visible = True
+            If Not Me.IsPostBack Then
+                Me.ServersGameServerDedicatedServer.DataBind()
+                Me.DropDownListGameServers.DataSource = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.ShowInCreateList AndAlso Not g.IsVoiceServer)
+                Me.DropDownListGameServers.DataBind()
+                Dim gameId As String = Me.Request.QueryString("gameid")
+                If Me.DropDownListGameServers.Items.FindByValue(If(gameId, String.Empty)) IsNot Nothing Then Me.DropDownListGameServers.SelectedValue = gameId
+            End If
+            Dim server As Server = Me.SelectedServer
+            Dim game As Game = Me.SelectedGame
+            Me.PlaceHolderGameServerDetails.Visible = server IsNot Nothing
+            If server Is Nothing OrElse game Is Nothing Then Return
+            Me.TRGameServerIp.Visible = True
+            Me.TRGameServerPort.Visible = True
+            Dim shown As String = server.Id & "/" & game.Id
+            If CStr(Me.ViewState("Shown")) <> shown Then
+                Me.ViewState("Shown") = shown
+                Me.DropDownListGameServerIps.DataSource = server.GetIps()
+                Me.DropDownListGameServerIps.DataBind()
+                Me.NumericTextBoxGameServerSlots.Value = game.DefaultSlots
+            End If
+            Me.NumericTextBoxGameServerPort.Enabled = Not Me.CheckBoxGameServerAutomaticPort.Checked
+            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = FreePort(game, Me.DropDownListGameServerIps.SelectedValue)
+            Dim editorFiles As List(Of GameConfigFile) = ConfigEditorFiles(game)
+            Me.RadioButtonGameServerDefaultValues.Enabled = editorFiles.Count > 0
+            Me.RadioButtonGameServerConfigEditor.Enabled = editorFiles.Count > 0
+            If Me.RadioButtonGameServerConfigEditor.Checked Then
+                For Each file As GameConfigFile In editorFiles
+                    Dim viewer As Global.Web.Base.FormViewer = DirectCast(Me.LoadControl("~/Interface/Base/UserControls/DynamicForms/FormViewer.ascx"), Global.Web.Base.FormViewer)
+                    viewer.ID = "ConfigFile" & file.Id
+                    Me.PlaceHolderCreateGameServerSettings.Controls.Add(viewer)
+                    viewer.LoadForm(DynamicFormItem.FromXml(file.FormItems))
+                Next
+            End If
+        End Sub
+
+        ''' <summary>The game's config files that have a configuration editor.</summary>
+        Private Shared Function ConfigEditorFiles(game As Game) As List(Of GameConfigFile)
+            Return ObjectBase.GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = game.Id AndAlso f.EnableConfigurationEditor).OrderBy(Function(f) f.ViewOrder).ToList()
+        End Function
+
+        ''' <summary>The game's port, stepped by its increment past the ports that services on the IP have.</summary>
+        Private Shared Function FreePort(game As Game, ipAddress As String) As Integer
+            Dim taken As List(Of Integer) = ObjectBase.GetList(Of Service)().FindAll(Function(s) s.IpAddress = ipAddress).Select(Function(s) s.GamePort).ToList()
+            Dim port As Integer = game.GamePort
+            While taken.Contains(port)
+                port += Math.Max(1, game.GamePortIncrement)
+            End While
+            Return port
+        End Function
+
+        Private Shared Function ToInteger(text As String) As Integer
+            Dim value As Integer
+            Integer.TryParse(text, value)
+            Return value
+        End Function
+
+        ''' <summary>Save creates the game service for the owner on the server: its folder with its config files (from their forms' values with the configuration editor); it is started when asked, and its home opens.</summary>
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" Then Return
+            Dim owner As User = ObjectBase.GetById(Of User)(ToInteger(Me.UsersOwner.SelectedValue))
+            Dim server As Server = Me.SelectedServer
+            Dim game As Game = Me.SelectedGame
+            Dim message As String = Nothing
+            If owner Is Nothing Then
+                message = "Select the owner of the service."
+            ElseIf server Is Nothing Then
+                message = "Select the server of the game server."
+            ElseIf game Is Nothing Then
+                message = "Select a game server."
+            ElseIf String.IsNullOrEmpty(Me.DropDownListGameServerIps.SelectedValue) Then
+                message = "The server has no IP address."
+            ElseIf Not Me.NumericTextBoxGameServerPort.Value.HasValue Then
+                message = "Enter the game server's port."
+            ElseIf Not Me.NumericTextBoxGameServerSlots.Value.HasValue Then
+                message = "Enter the game server's slots."
+            End If
+            Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
+            For Each viewer As Global.Web.Base.FormViewer In Me.PlaceHolderCreateGameServerSettings.Controls.OfType(Of Global.Web.Base.FormViewer)()
+                If message Is Nothing Then message = viewer.ValidateForm()
+                values(ToInteger(viewer.ID.Substring("ConfigFile".Length))) = viewer.GetValues()
+            Next
+            If message IsNot Nothing Then
+                Me.TabToolBar1.ShowError(message)
+                Return
+            End If
+            Dim portOffset As Integer = CInt(Me.NumericTextBoxGameServerPort.Value.Value) - game.GamePort
+            Dim service As New Service With {.UserId = owner.Id, .ServerId = server.Id, .GameId = game.Id, .GameShortName = game.ShortName,
+                .Name = game.Name, .IpAddress = Me.DropDownListGameServerIps.SelectedValue, .GamePort = game.GamePort + portOffset,
+                .QueryPort = If(game.QueryPort = 0, 0, game.QueryPort + portOffset), .RConPort = If(game.RConPort = 0, 0, game.RConPort + portOffset),
+                .Slots = CInt(Me.NumericTextBoxGameServerSlots.Value.Value), .Private = Me.CheckBoxGameServerPrivate.Checked,
+                .Branded = Me.CheckBoxGameServerBranded.Checked}
+            service.Save()
+            service.CreateFiles(values)
+            If Me.CheckBoxStartGameServerAfterCreation.Checked Then service.Start()
+            Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & service.Id)
+        End Sub
     End Class
 End Namespace
