@@ -29,11 +29,16 @@ Public Class GamePagesTests
         Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Dim id = StoreService(gameId)
         browser = Site.SignIn()
-        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx"}
+        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx"}
             browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)
         Next
         browser.Open("Interface/GameHosting/UserGameServers.aspx")
         Assert.Contains("serviceid=" & id & """", browser.Html)
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
+        browser.PostBack("LinkButtonChangeDisplayName")
+        browser.PostBack("LinkButtonApplyDisplayName", "TextBoxLabelDisplayName", "Renamed " & id)
+        browser.Open("Interface/GameHosting/GameServers.aspx")
+        Assert.Contains(">Renamed " & id & "<", browser.Html)
         browser.Open("Interface/GameHosting/ServiceQueryStatus.aspx?serviceid=" & id)
         Assert.Contains("The game server 127.0.0.1:27016 did not respond.", browser.Html)
     End Sub

@@ -1,0 +1,177 @@
+Imports TCAdmin.GameHosting.SDK.Objects
+Imports TCAdmin.SDK.Objects
+
+Namespace Web.GameHosting
+    ''' <summary>
+    ''' Code-behind of a service's home (~/Interface/GameHosting/UserControls/ServiceInformation.ascx):
+    ''' the name (which can be changed), owner, slots, addresses, server and notes of the service of
+    ''' ?serviceid=, its scheduled tasks and its actions.
+    ''' </summary>
+    Public Class ServiceInformation
+        Inherits TCAdmin.SDK.Web.UI.UserControl
+
+        Protected WithEvents TabServiceInfo As Telerik.Web.UI.RadTab
+        Protected WithEvents TabServiceScheduledTasks As Telerik.Web.UI.RadTab
+        Protected WithEvents TabServiceActions As Telerik.Web.UI.RadTab
+        Protected WithEvents RadTabStripServiceHome As Telerik.Web.UI.RadTabStrip
+        Protected WithEvents LabelDisplayName As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TextBoxLabelDisplayName As TCAdmin.SDK.Web.UI.TextBoxLabel
+        Protected WithEvents LinkButtonChangeDisplayName As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents LinkButtonApplyDisplayName As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents LinkButtonCancelDisplayName As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents RequiredFieldValidatorDisplayName As TCAdmin.SDK.Web.UI.RequiredFieldValidator
+        Protected WithEvents PanelDisplayName As TCAdmin.SDK.Web.UI.Panel
+        Protected WithEvents LabelOwnerId As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelOwnerIdDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents HyperLinkOwnerIdDisplay As TCAdmin.SDK.Web.UI.HyperLink
+        Protected WithEvents PlaceHolderOwnerInfo As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents LabelPlayers As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelMaxPlayers As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelPlayersDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelPublicPrivate As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TRPlayers As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelConnectionInfo As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelConnectionInfoDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelQueryInfo As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelQueryInfoDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TRQueryInfo As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelFtp As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents HyperLinkFtpDisplay As TCAdmin.SDK.Web.UI.HyperLink
+        Protected WithEvents PlaceHolderFtpAccess As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents LabelServer As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents HyperLinkServer As TCAdmin.SDK.Web.UI.HyperLink
+        Protected WithEvents PlaceHolderServer As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents LabelFastDownload As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents HyperLinkFastDownloadDisplay As TCAdmin.SDK.Web.UI.HyperLink
+        Protected WithEvents PlaceHolderFastDownloadAccess As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents LabelServiceStatus As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelServiceStatusDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelServicePid As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelStartedOn As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LabelStartedOnDisplay As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TRStartedOn As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents ImageStart As TCAdmin.SDK.Web.UI.Image
+        Protected WithEvents LabelStart As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LinkButtonStart As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents Image1 As TCAdmin.SDK.Web.UI.Image
+        Protected WithEvents LabelRestart As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LinkButtonRestart As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents Image2 As TCAdmin.SDK.Web.UI.Image
+        Protected WithEvents LabelStop As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents LinkButtonStop As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents TRServiceCommands As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelNotes As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TextBoxLabelNotes As TCAdmin.SDK.Web.UI.TextBoxLabel
+        Protected WithEvents PlaceHolderRecordInformation As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents Message1 As TCAdmin.SDK.Web.UI.Message
+        Protected WithEvents LabelCurrentPlayers As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents MeterPlayersBar As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents MeterPlayersText As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents TRCurrentPlayers As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelCurrentCpu As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents MeterCpuBar As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents MeterCpuText As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents TRCurrentCpu As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelCurrentMemory As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents MeterMemoryBar As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents MeterMemoryText As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents TRCurrentMemory As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelCurrentBandwidth As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents MeterBandwidthBar As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents MeterBandwidthText As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents TRCurrentBandwidth As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents LabelCurrentDiskSpace As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TRCurrentDiskSpace As System.Web.UI.HtmlControls.HtmlTableRow
+        Protected WithEvents CheckBoxAutoRefresh As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents DivCurrentStats As System.Web.UI.HtmlControls.HtmlGenericControl
+        Protected WithEvents PanelServiceInfo As TCAdmin.SDK.Web.UI.Panel
+        Protected WithEvents PageViewServiceInfo As Telerik.Web.UI.RadPageView
+        Protected WithEvents GridServiceScheduledTasks As Web.Base.Grid
+        Protected WithEvents LabelTaskType As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents DropDownListTaskType As TCAdmin.SDK.Web.UI.DropDownList
+        Protected WithEvents LinkButtonNewTask As TCAdmin.SDK.Web.UI.LinkButton
+        Protected WithEvents HyperLinkCancel As TCAdmin.SDK.Web.UI.HyperLink
+        Protected WithEvents PanelNewTask As TCAdmin.SDK.Web.UI.Panel
+        Protected WithEvents PanelScheduledTasks As TCAdmin.SDK.Web.UI.Panel
+        Protected WithEvents PageViewScheduledTasks As Telerik.Web.UI.RadPageView
+        Protected WithEvents PlaceHolderActions As TCAdmin.SDK.Web.UI.PlaceHolder
+        Protected WithEvents PanelActions As TCAdmin.SDK.Web.UI.Panel
+        Protected WithEvents PageViewServiceActions As Telerik.Web.UI.RadPageView
+        Protected WithEvents RadMultiPageServiceHome As Telerik.Web.UI.RadMultiPage
+        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
+
+        Private _service As Service
+
+        ''' <summary>The texts the page's script shows.</summary>
+        Protected ReadOnly Property Message_SteamUpdateAvailable As String = "A game update is available."
+        Protected ReadOnly Property Message_BandwidthPerSecond As String = "{0}/s"
+
+        ''' <summary>The tool tip manager that the Steam update notice shows its tool tip with.</summary>
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Me.Controls.Add(New Telerik.Web.UI.RadToolTipManager With {.ID = "ToolTipManager"})
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            _service = Service.GetSelectedService()
+            Me.PanelContainer.Visible = _service IsNot Nothing
+            If _service Is Nothing Then Return
+            If Not Me.IsPostBack Then ShowService()
+        End Sub
+
+        ''' <summary>The service's name, owner, slots, addresses, server and notes.</summary>
+        Private Sub ShowService()
+            Me.TextBoxLabelDisplayName.Text = _service.Name
+            EditDisplayName(False)
+            Dim owner As User = ObjectBase.GetById(Of User)(_service.UserId)
+            Me.HyperLinkOwnerIdDisplay.Text = If(owner Is Nothing, "#" & _service.UserId, owner.UserName)
+            Me.HyperLinkOwnerIdDisplay.NavigateUrl = "~/Interface/Base/UserHome.aspx?userid=" & _service.UserId
+            Me.LabelOwnerIdDisplay.Visible = False
+            Me.LabelPlayers.Visible = False
+            Me.LabelMaxPlayers.Visible = True
+            Me.LabelPlayersDisplay.Text = _service.Slots.ToString()
+            Me.LabelPublicPrivate.Text = If(_service.Private, " (Private)", " (Public)")
+            Me.LabelConnectionInfoDisplay.Text = String.Format("{0}:{1}", _service.IpAddress, _service.GamePort)
+            Me.LabelQueryInfoDisplay.Text = String.Format("{0}:{1}", _service.IpAddress, _service.QueryPort)
+            Me.TRQueryInfo.Visible = _service.QueryPort <> 0
+            Dim server As Server = ObjectBase.GetById(Of Server)(_service.ServerId)
+            Me.PlaceHolderServer.Visible = server IsNot Nothing
+            If server IsNot Nothing Then Me.HyperLinkServer.Text = server.Name
+            ' FTP and fast download access, the service's status and its current use are the monitor's (not here yet).
+            Me.PlaceHolderFtpAccess.Visible = False
+            Me.PlaceHolderFastDownloadAccess.Visible = False
+            Me.TRStartedOn.Visible = False
+            Me.DivCurrentStats.Visible = False
+            Me.TextBoxLabelNotes.Text = System.Web.HttpUtility.HtmlEncode(_service.Notes)
+        End Sub
+
+        ''' <summary>The name as a text box with Apply and Cancel, or as a label with Change.</summary>
+        Private Sub EditDisplayName(editing As Boolean)
+            Me.TextBoxLabelDisplayName.ReadOnly = Not editing
+            Me.LinkButtonChangeDisplayName.Visible = Not editing
+            Me.LinkButtonApplyDisplayName.Visible = editing
+            Me.LinkButtonCancelDisplayName.Visible = editing
+        End Sub
+
+        Private Sub LinkButtonChangeDisplayName_Click(sender As Object, e As EventArgs) Handles LinkButtonChangeDisplayName.Click
+            EditDisplayName(True)
+        End Sub
+
+        Private Sub LinkButtonApplyDisplayName_Click(sender As Object, e As EventArgs) Handles LinkButtonApplyDisplayName.Click
+            Me.Page.Validate(Me.RequiredFieldValidatorDisplayName.ValidationGroup)
+            If Not Me.Page.IsValid Then Return
+            _service.Name = Me.TextBoxLabelDisplayName.Text.Trim()
+            _service.Save()
+            ShowService()
+        End Sub
+
+        Private Sub LinkButtonCancelDisplayName_Click(sender As Object, e As EventArgs) Handles LinkButtonCancelDisplayName.Click
+            ShowService()
+        End Sub
+
+        ''' <summary>Start, restart and stop (told apart by CommandName): running the service is the monitor's work (not here yet).</summary>
+        Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
+        End Sub
+    End Class
+End Namespace
