@@ -29,7 +29,7 @@ Public Class GamePagesTests
         Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Dim id = StoreService(gameId)
         browser = Site.SignIn()
-        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx"}
+        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx"}
             browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)
         Next
         browser.Open("Interface/GameHosting/UserGameServers.aspx")
@@ -39,6 +39,11 @@ Public Class GamePagesTests
         browser.PostBack("LinkButtonApplyDisplayName", "TextBoxLabelDisplayName", "Renamed " & id)
         browser.Open("Interface/GameHosting/GameServers.aspx")
         Assert.Contains(">Renamed " & id & "<", browser.Html)
+        browser.Open("Interface/GameHosting/ServiceSettings.aspx?serviceid=" & id)
+        browser.Post("save", "NumericTextBoxSlots", "24")
+        Assert.Contains("The service has been saved.", browser.Html)
+        browser.Open("Interface/GameHosting/ServiceSettings.aspx?serviceid=" & id)
+        Assert.Matches("<input[^>]*id=""[^""]*NumericTextBoxSlots""[^>]*value=""24""|<input[^>]*value=""24""[^>]*id=""[^""]*NumericTextBoxSlots""", browser.Html)
         browser.Open("Interface/GameHosting/ServiceQueryStatus.aspx?serviceid=" & id)
         Assert.Contains("The game server 127.0.0.1:27016 did not respond.", browser.Html)
     End Sub

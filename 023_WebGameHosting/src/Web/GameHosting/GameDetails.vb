@@ -11,7 +11,8 @@ Imports TCAdmin.SDK.Objects
 ''' (EditGame.aspx) and can delete it or export it (for the game import dialog). Each settings tab's boxes are kept in the game's property of
 ''' the same name; the templates tab names, for each group of settings, a game template
 ''' (IsGameTemplate) whose settings the game takes. The service information tab belongs to a game
-''' service's settings and is not shown for a game.
+''' service's settings and is not shown for a game; with ServiceMode (ServiceSettings.aspx) the form
+''' shows only that tab, for the service of ?serviceid=, and saves it to the service.
 ''' </summary>
 Partial Public Class GameDetails
     Protected WithEvents PageViewCmdLines As Telerik.Web.UI.RadPageView
@@ -463,6 +464,11 @@ Partial Public Class GameDetails
     ''' <summary>Set by the create page (before Load): the form makes a new game.</summary>
     Public Property NewGameMode As Boolean
 
+    ''' <summary>Set by the service settings page: the form holds the settings of the service of ?serviceid=.</summary>
+    Public Property ServiceMode As Boolean
+
+    Private _service As Service
+
     Private _game As Game
 
     ''' <summary>The boxes of the form and the game's property each one keeps.</summary>
@@ -558,6 +564,10 @@ Partial Public Class GameDetails
     ''' <summary>Finds the game (the page sets NewGameMode before this) and shows it.</summary>
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
+        If Me.ServiceMode Then
+            LoadService()
+            Return
+        End If
         If Not Me.NewGameMode Then _game = Game.GetSelectedGame()
         If Not Me.NewGameMode AndAlso _game Is Nothing Then
             Me.PanelContainer.Visible = False
@@ -611,6 +621,10 @@ Partial Public Class GameDetails
     End Function
 
     Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+        If Me.ServiceMode Then
+            If _service IsNot Nothing AndAlso e.Item.Value = "save" Then SaveService()
+            Return
+        End If
         If Not Me.NewGameMode AndAlso _game Is Nothing Then Return
         Select Case e.Item.Value
             Case "save"
@@ -666,5 +680,48 @@ Partial Public Class GameDetails
         record.Save()
         If Me.NewGameMode Then Me.Response.Redirect("~/Interface/GameHosting/EditGame.aspx?gameid=" & record.Id, True)
         Me.TabToolBar1.ShowInformation("The game has been saved.")
+    End Sub
+
+    ''' <summary>Shows only the service information tab, with the service's game, slots, addresses and command line.</summary>
+    Private Sub LoadService()
+        _service = Service.GetSelectedService()
+        Me.PanelContainer.Visible = _service IsNot Nothing
+        If _service Is Nothing Then Return
+        For Each tab As RadTab In Me.RadTabStripGameDetails.Tabs
+            tab.Visible = tab Is Me.TabServiceInfo
+        Next
+        Me.RadTabStripGameDetails.SelectedIndex = Me.RadTabStripGameDetails.Tabs.IndexOf(Me.TabServiceInfo)
+        For Each view As Control In Me.RadMultiPageGameDetails.Controls
+            If TypeOf view Is RadPageView Then view.Visible = view Is Me.PageViewServiceInformation
+        Next
+        Me.TabToolBar1.ButtonDelete.Visible = False
+        If Me.IsPostBack Then Return
+        Me.LabelGameName.Text = If(_service.Game Is Nothing, String.Empty, _service.Game.Name)
+        Me.NumericTextBoxSlots.Text = _service.Slots.ToString()
+        Me.RadioButtonPrivate.Checked = _service.Private
+        Me.RadioButtonPublic.Checked = Not _service.Private
+        Me.CheckBoxBranded.Checked = _service.Branded
+        Me.NumericTextBoxServiceGamePort.Text = _service.GamePort.ToString()
+        Me.NumericTextBoxServiceQueryPort.Text = _service.QueryPort.ToString()
+        Me.NumericTextBoxServiceRConPort.Text = _service.RConPort.ToString()
+        Me.CheckBoxOverrideCommandLine.Checked = Not String.IsNullOrEmpty(_service.CustomCommandLine)
+        Me.TextBoxOverrideCommandLine.Text = _service.CustomCommandLine
+        Me.RecordInformation2.LoadRecordInformation(_service)
+    End Sub
+
+    Private Sub SaveService()
+        Me.Page.Validate()
+        If Not Me.Page.IsValid Then Return
+        Dim number As Integer
+        _service.Slots = If(Integer.TryParse(Me.NumericTextBoxSlots.Text, number), number, 0)
+        _service.Private = Me.RadioButtonPrivate.Checked
+        _service.Branded = Me.CheckBoxBranded.Checked
+        _service.GamePort = If(Integer.TryParse(Me.NumericTextBoxServiceGamePort.Text, number), number, 0)
+        _service.QueryPort = If(Integer.TryParse(Me.NumericTextBoxServiceQueryPort.Text, number), number, 0)
+        _service.RConPort = If(Integer.TryParse(Me.NumericTextBoxServiceRConPort.Text, number), number, 0)
+        _service.CustomCommandLine = If(Me.CheckBoxOverrideCommandLine.Checked, Me.TextBoxOverrideCommandLine.Text.Trim(), String.Empty)
+        Me.RecordInformation2.SaveRecordInformation(_service)
+        _service.Save()
+        Me.TabToolBar1.ShowInformation("The service has been saved.")
     End Sub
 End Class
