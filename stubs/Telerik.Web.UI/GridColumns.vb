@@ -19,6 +19,8 @@ Namespace Telerik.Web.UI
         Public Property CurrentFilterFunction As GridKnownFunction
         Public Property ForceExtractValue As GridForceExtractValues
         Public Property DataType As Type
+        ''' <summary>A hidden column draws neither its header nor its cells.</summary>
+        Public Property Visible As Boolean = True
 
         ''' <summary>Fills the column's cell of a row; the row is in the page and holds its data item.</summary>
         Friend MustOverride Sub InitializeCell(cell As TableCell, item As GridDataItem)

@@ -74,7 +74,7 @@ Namespace Telerik.Web.UI
                 _keys(name) = DataBinder.Eval(Me.DataItem, name)
             Next
             For Each column As GridColumn In columns
-                Dim cell As New TableCell()
+                Dim cell As New TableCell With {.Visible = column.Visible}
                 Me.Cells.Add(cell)
                 If Not String.IsNullOrEmpty(column.UniqueName) Then _cells(column.UniqueName) = cell
                 column.InitializeCell(cell, Me)

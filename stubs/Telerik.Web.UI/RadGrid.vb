@@ -184,6 +184,7 @@ Namespace Telerik.Web.UI
                 writer.RenderBeginTag(HtmlTextWriterTag.Thead)
                 writer.RenderBeginTag(HtmlTextWriterTag.Tr)
                 For Each column As GridColumn In columns
+                    If Not column.Visible Then Continue For
                     writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgHeader")
                     writer.RenderBeginTag(HtmlTextWriterTag.Th)
                     If Me.Sorting AndAlso Not String.IsNullOrEmpty(column.SortExpression) Then

@@ -7,6 +7,8 @@ Namespace Telerik.Web.UI
         None
         Auto
         Hidden
+        Vertical
+        Both
     End Enum
 
     Public Class RadMultiPage
@@ -21,7 +23,8 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             MyBase.AddAttributesToRender(writer)
-            If Me.ScrollBars = MultiPageScrollBars.Auto Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "auto")
+            If Me.ScrollBars = MultiPageScrollBars.Auto OrElse Me.ScrollBars = MultiPageScrollBars.Both Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "auto")
+            If Me.ScrollBars = MultiPageScrollBars.Vertical Then writer.AddStyleAttribute(HtmlTextWriterStyle.OverflowY, "auto")
             If Me.ScrollBars = MultiPageScrollBars.Hidden Then writer.AddStyleAttribute(HtmlTextWriterStyle.Overflow, "hidden")
         End Sub
     End Class
