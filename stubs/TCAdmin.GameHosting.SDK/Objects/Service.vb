@@ -328,5 +328,12 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End If
             MyBase.Delete()
         End Sub
+
+        ''' <summary>A grid of services offers none of the members that ask the service's server (its folder, command line and process).</summary>
+        Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
+            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns()
+            columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
+            Return columns
+        End Function
     End Class
 End Namespace

@@ -83,6 +83,11 @@ Namespace TCAdmin.SDK
             Return IO.File.Exists(MapPath(file))
         End Function
 
+        ''' <summary>The size and times of a file of the server.</summary>
+        Public Function GetFileInfo(file As String) As FileInfo
+            Return New FileInfo(MapPath(file))
+        End Function
+
         ''' <summary>The text of a file of the server; empty when there is no such file.</summary>
         Public Function ReadFile(file As String) As String
             Return If(FileExists(file), IO.File.ReadAllText(MapPath(file)), String.Empty)

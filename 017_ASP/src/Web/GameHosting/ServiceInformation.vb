@@ -138,10 +138,15 @@ Namespace Web.GameHosting
             Dim server As Server = ObjectBase.GetById(Of Server)(_service.ServerId)
             Me.PlaceHolderServer.Visible = server IsNot Nothing
             If server IsNot Nothing Then Me.HyperLinkServer.Text = server.Name
-            ' FTP and fast download access, the service's status and its current use are the monitor's (not here yet).
+            ' FTP and fast download access and the service's current use are the monitor's (not here yet).
             Me.PlaceHolderFtpAccess.Visible = False
             Me.PlaceHolderFastDownloadAccess.Visible = False
-            Me.TRStartedOn.Visible = False
+            Dim running As Boolean = server IsNot Nothing AndAlso _service.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
+            Me.LabelServiceStatusDisplay.Text = CInt(If(running, TCAdmin.SDK.Resources.Objects.ServiceStatus.Running, TCAdmin.SDK.Resources.Objects.ServiceStatus.Stopped)).ToString()
+            Me.LabelServicePid.Text = If(running AndAlso _service.ProcessId <> 0, String.Format(" (PID {0})", _service.ProcessId), String.Empty)
+            Me.TRStartedOn.Visible = running
+            Me.LabelStartedOnDisplay.Text = _service.StartedOn.ToLocalTime().ToString()
+            Me.TRServiceCommands.Visible = server IsNot Nothing
             Me.DivCurrentStats.Visible = False
             Me.TextBoxLabelNotes.Text = System.Web.HttpUtility.HtmlEncode(_service.Notes)
         End Sub
@@ -170,8 +175,17 @@ Namespace Web.GameHosting
             ShowService()
         End Sub
 
-        ''' <summary>Start, restart and stop (told apart by CommandName): running the service is the monitor's work (not here yet).</summary>
+        ''' <summary>Start, restart and stop (told apart by CommandName), carried out by the monitor of the service's server.</summary>
         Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
+            Select Case DirectCast(sender, System.Web.UI.WebControls.LinkButton).CommandName
+                Case "Start"
+                    _service.Start()
+                Case "Restart"
+                    _service.Restart()
+                Case "Stop"
+                    _service.Stop()
+            End Select
+            ShowService()
         End Sub
     End Class
 End Namespace

@@ -3,8 +3,8 @@ Imports TCAdmin.GameHosting.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's web console input (~/Interface/GameHosting/UserControls/ServiceWebConsoleInput.ascx):
-    ''' the command box of the service of ?serviceid=. Sending the command to the running service is
-    ''' the monitor's work (not here yet).
+    ''' the command box of the service of ?serviceid=: a command entered goes to the console (the
+    ''' input) of the service's running executable.
     ''' </summary>
     Public Class ServiceWebConsoleInput1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -19,6 +19,13 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             Dim service As Service = Service.GetSelectedService()
             Me.PanelContainer.Visible = service IsNot Nothing AndAlso service.Game IsNot Nothing
+        End Sub
+
+        Private Sub TextBoxCommand_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCommand.TextChanged
+            Dim service As Service = Service.GetSelectedService()
+            If service Is Nothing OrElse Me.TextBoxCommand.Text.Length = 0 Then Return
+            service.SendConsoleInput(Me.TextBoxCommand.Text)
+            Me.TextBoxCommand.Text = String.Empty
         End Sub
     End Class
 End Namespace
