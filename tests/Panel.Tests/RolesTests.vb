@@ -11,17 +11,18 @@ Public Class RolesTests
         Me.Site = site
     End Sub
 
-    ''' <summary>As the administrator: makes a role with the users list's permission and a user with that role; returns the role's id and the user's name.</summary>
-    Friend Shared Function CreateRoleAndUser(admin As Browser) As (RoleId As String, UserName As String)
+    ''' <summary>As the administrator: makes a role with the users list's permission (and the fields given) and a user with that role; returns the role's id and the user's name.</summary>
+    Friend Shared Function CreateRoleAndUser(admin As Browser, ParamArray more As String()) As (RoleId As String, UserName As String)
         Dim role = "Operators " & Guid.NewGuid().ToString("N")
         admin.Open("Interface/Base/CreateRole.aspx")
-        admin.Post("save", "TextBoxRoleName", role, UsersPermission, "on")
+        admin.Post("save", {"TextBoxRoleName", role, UsersPermission, "on"}.Concat(more).ToArray())
         Assert.EndsWith("/Interface/Base/Roles.aspx", admin.Url.AbsolutePath)
-        Dim found = Regex.Match(admin.Html, "roleid=(\d+)""[^>]*>" & role & "<")
-        Assert.True(found.Success, role & " is not in the roles list")
 
+        ' The user form lists every role (the roles list shows only its first page).
         Dim name = "oper" & Guid.NewGuid().ToString("N").Substring(0, 8)
         admin.Open("Interface/Base/CreateUser.aspx")
+        Dim found = Regex.Match(admin.Html, "<option value=""(\d+)"">" & role & "<")
+        Assert.True(found.Success, role & " is not in the roles of the user form")
         admin.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "DropDownListRole", found.Groups(1).Value)
         Return (found.Groups(1).Value, name)
     End Function

@@ -47,7 +47,7 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             Dim file As GameConfigFile = Me.EditedFile
             ShowEditor(If(file Is Nothing, Nothing, CStr(Me.ViewState("Mode"))))
-            If file IsNot Nothing AndAlso CStr(Me.ViewState("Mode")) = "ConfigEditor" Then Me.FormViewer1.LoadForm(DynamicFormItem.FromXml(file.FormItems), FileValues(file))
+            If file IsNot Nothing AndAlso CStr(Me.ViewState("Mode")) = "ConfigEditor" Then Me.FormViewer1.LoadForm(DynamicFormItem.FromXml(file.FormItems))
         End Sub
 
         Private Sub ShowEditor(mode As String)
@@ -101,7 +101,10 @@ Namespace Web.GameHosting
             If file Is Nothing Then Return
             ShowEditor(button.CommandName)
             If button.CommandName = "TextEditor" Then Me.TextBoxEditor.Text = _service.ReadConfigFile(file)
-            If button.CommandName = "ConfigEditor" Then Me.FormViewer1.LoadForm(DynamicFormItem.FromXml(file.FormItems), FileValues(file))
+            If button.CommandName = "ConfigEditor" Then
+                Me.FormViewer1.LoadForm(DynamicFormItem.FromXml(file.FormItems))
+                Me.FormViewer1.SetValues(FileValues(file))
+            End If
         End Sub
 
         ''' <summary>Save writes the file in the service's folder: the editor's text, or the template with the form's values (refused while a required value is missing).</summary>
