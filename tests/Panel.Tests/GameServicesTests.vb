@@ -82,6 +82,10 @@ Public Class GameServicesTests
         browser.Open("Interface/GameHosting/ServiceWebConsoleInput.aspx?serviceid=" & id)
         browser.Change("TextBoxCommand", "status")
         WaitForLog(serviceFolder, "got status")
+        browser.Open("Interface/GameHosting/ServiceWebConsole.aspx?serviceid=" & id)
+        Dim output = Regex.Match(browser.Html, "<iframe [^>]*src=""([^""]*StreamConsole\.aspx\?serviceid=" & id & ")""").Groups(1).Value
+        browser.Open(output.TrimStart("/"c))
+        Assert.Equal("started +port " & port & vbLf & "got status" & vbLf, browser.Html)
         browser.Open("Interface/GameHosting/ServiceLogViewer.aspx?serviceid=" & id)
         browser.PostBack("LinkButtonStreamFile")
         Assert.Equal("started +port " & port & vbLf & "got status" & vbLf, browser.Html)

@@ -14,13 +14,14 @@ Namespace Web.GameHosting
         Protected WithEvents RadPaneBottom As Telerik.Web.UI.RadPane
         Protected WithEvents RadSplitter1 As Telerik.Web.UI.RadSplitter
 
-        ''' <summary>The input frame takes the service's commands; the output frame, the service's console, is the monitor's to stream (not here yet).</summary>
+        ''' <summary>The input frame takes the service's commands; the output frame shows the service's console output (StreamConsole).</summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Dim service As Service = Service.GetSelectedService()
             Me.RadSplitter1.Visible = service IsNot Nothing
             If service Is Nothing Then Return
             Me.IFrameInput.Attributes("src") = Me.ResolveUrl("~/Interface/GameHosting/ServiceWebConsoleInput.aspx?serviceid=" & service.Id)
+            Me.IFrameOutput.Attributes("src") = Me.ResolveUrl("~/Public/FileSystem/StreamConsole.aspx?serviceid=" & service.Id)
         End Sub
     End Class
 End Namespace
