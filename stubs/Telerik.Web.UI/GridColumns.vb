@@ -21,6 +21,7 @@ Namespace Telerik.Web.UI
         Public Property DataType As Type
         ''' <summary>A hidden column draws neither its header nor its cells.</summary>
         Public Property Visible As Boolean = True
+        Public ReadOnly Property HeaderStyle As New TableItemStyle()
 
         ''' <summary>Fills the column's cell of a row; the row is in the page and holds its data item.</summary>
         Friend MustOverride Sub InitializeCell(cell As TableCell, item As GridDataItem)
@@ -67,6 +68,8 @@ Namespace Telerik.Web.UI
         ''' <summary>The field the column's filter and sorting go by; the template draws the cell.</summary>
         Public Property DataField As String
         Public Property ItemTemplate As ITemplate
+        ''' <summary>The cell of a row being edited (the grid edits no row: kept only).</summary>
+        Public Property EditItemTemplate As ITemplate
 
         Friend Overrides Sub InitializeCell(cell As TableCell, item As GridDataItem)
             If Me.ItemTemplate IsNot Nothing Then Me.ItemTemplate.InstantiateIn(cell)
