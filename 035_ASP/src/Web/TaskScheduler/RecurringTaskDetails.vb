@@ -1,0 +1,155 @@
+Imports System.Web.UI
+Imports System.Web.UI.WebControls
+Imports TCAdmin.SDK.Objects
+Imports TCAdmin.TaskScheduler.SDK.Objects
+
+Namespace Web.TaskScheduler
+    ''' <summary>
+    ''' Code-behind of the recurring task form (~/Interface/TaskScheduler/UserControls/RecurringTaskDetails.ascx):
+    ''' the Schedule tab (name, enabled, the trigger) and the Actions tab (the grid of the task's
+    ''' actions, with the action form under it: Apply adds the action, Delete removes the rows ticked,
+    ''' Cancel clears the form). The actions are kept with the form until it is saved. With
+    ''' NewRecurringTaskMode it creates a task; without it, it edits the task of ?rtaskid= and can
+    ''' delete it.
+    ''' </summary>
+    Public Class RecurringTaskDetails
+        Inherits TCAdmin.SDK.Web.UI.UserControl
+
+        Protected WithEvents TabGeneralSettings As Telerik.Web.UI.RadTab
+        Protected WithEvents TabActions As Telerik.Web.UI.RadTab
+        Protected WithEvents RadTabStripTaskSettings As Telerik.Web.UI.RadTabStrip
+        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
+        Protected WithEvents LabelName As TCAdmin.SDK.Web.UI.Label
+        Protected WithEvents TextBoxName As TCAdmin.SDK.Web.UI.TextBox
+        Protected WithEvents RequiredFieldValidatorName As TCAdmin.SDK.Web.UI.RequiredFieldValidator
+        Protected WithEvents CheckBoxEnabled As TCAdmin.SDK.Web.UI.CheckBox
+        Protected WithEvents Trigger1 As Global.Web.TaskScheduler.Trigger
+        Protected WithEvents RecordInformation1 As Global.Web.Base.RecordInformation
+        Protected WithEvents PageViewTaskSettings As Telerik.Web.UI.RadPageView
+        Protected WithEvents GridActions As Global.Web.Base.Grid
+        Protected WithEvents PageViewActions As Telerik.Web.UI.RadPageView
+        Protected WithEvents RadMultiPageTaskSettings As Telerik.Web.UI.RadMultiPage
+        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
+
+        Private Const ListUrl As String = "~/Interface/TaskScheduler/RecurringTasks.aspx"
+
+        ''' <summary>Set by the create page (before Load): the form makes a new recurring task.</summary>
+        Public Property NewRecurringTaskMode As Boolean
+
+        Private _task As RecurringTask
+        Private _actionForm As RecurringAction
+
+        ''' <summary>The actions of the form, in order: each its kind's key and its server's id.</summary>
+        Private Property Actions As List(Of Pair)
+            Get
+                Return If(CType(Me.ViewState("Actions"), List(Of Pair)), New List(Of Pair)())
+            End Get
+            Set(value As List(Of Pair))
+                Me.ViewState("Actions") = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Me.GridActions.DataSourceAssembly = "TCAdmin.TaskScheduler.SDK"
+            Me.GridActions.DataSourceClass = GetType(RecurringTaskAction).FullName
+            Me.GridActions.EnableRowSelection = True
+            Me.GridActions.EnableMultiRowSelection = True
+            AddHandler Me.GridActions.Grid.NeedDataSource, AddressOf GridActions_NeedDataSource
+            _actionForm = CType(Me.LoadControl("~/Interface/TaskScheduler/UserControls/RecurringAction.ascx"), RecurringAction)
+            _actionForm.ID = "RecurringAction1"
+            Me.PageViewActions.Controls.Add(_actionForm)
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            If Not Me.NewRecurringTaskMode Then
+                Dim id As Integer
+                If Integer.TryParse(Me.Request.QueryString("rtaskid"), id) Then _task = ObjectBase.GetById(Of RecurringTask)(id)
+                If _task Is Nothing Then
+                    Me.PanelContainer.Visible = False
+                    Return
+                End If
+            End If
+            Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewRecurringTaskMode
+            If Me.IsPostBack Then Return
+            If _task Is Nothing Then
+                Me.Trigger1.LoadTrigger(New RecurringTask())
+                Return
+            End If
+            Me.TextBoxName.Text = _task.Name
+            Me.CheckBoxEnabled.Checked = _task.Enabled
+            Me.Trigger1.LoadTrigger(_task)
+            Me.RecordInformation1.LoadRecordInformation(_task)
+            Me.Actions = _task.GetActions().Select(Function(a) New Pair(a.ActionType, a.ServerId)).ToList()
+        End Sub
+
+        ''' <summary>The grid lists the form's actions (not those stored) as actions numbered from 1.</summary>
+        Private Sub GridActions_NeedDataSource(sender As Object, e As EventArgs)
+            Me.GridActions.Grid.DataSource = Me.Actions.Select(Function(a, i) New RecurringTaskAction With {.Id = i + 1, .ActionType = CStr(a.First), .ServerId = CInt(a.Second)}).ToList()
+        End Sub
+
+        ''' <summary>The commands of the action form's buttons.</summary>
+        Protected Overrides Function OnBubbleEvent(source As Object, args As EventArgs) As Boolean
+            Dim command As CommandEventArgs = TryCast(args, CommandEventArgs)
+            If command Is Nothing OrElse Not TypeOf source Is Control OrElse Not IsWithin(CType(source, Control), _actionForm) Then Return False
+            Dim actions As List(Of Pair) = Me.Actions
+            Select Case command.CommandName
+                Case "Update"
+                    Dim kind As RecurringActionType = _actionForm.ActionType
+                    If kind Is Nothing Then
+                        _actionForm.ShowError("Select the action.")
+                    ElseIf kind.RunsOnServer AndAlso _actionForm.ServerId = 0 Then
+                        _actionForm.ShowError("Select the server where the action will be executed.")
+                    Else
+                        actions.Add(New Pair(kind.UniqueKeyValue, _actionForm.ServerId))
+                    End If
+                Case "Delete"
+                    Dim selected As List(Of Integer) = Me.GridActions.SelectedObjects.Select(Function(a) a.Id - 1).ToList()
+                    actions = actions.Where(Function(a, i) Not selected.Contains(i)).ToList()
+            End Select
+            Me.Actions = actions
+            Me.RadTabStripTaskSettings.SelectedIndex = 1
+            Me.RadMultiPageTaskSettings.SelectedIndex = 1
+            Return True
+        End Function
+
+        Private Shared Function IsWithin(control As Control, container As Control) As Boolean
+            While control IsNot Nothing
+                If control Is container Then Return True
+                control = control.Parent
+            End While
+            Return False
+        End Function
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If Not Me.PanelContainer.Visible Then Return
+            Select Case e.Item.Value
+                Case "save"
+                    Save()
+                Case "delete"
+                    If _task IsNot Nothing Then _task.Delete()
+                    Me.Response.Redirect(ListUrl, True)
+            End Select
+        End Sub
+
+        Private Sub Save()
+            Me.Page.Validate("RecurringTask")
+            If Not Me.Page.IsValid Then Return
+            Dim task As RecurringTask = If(_task, New RecurringTask())
+            task.Name = Me.TextBoxName.Text.Trim()
+            task.Enabled = Me.CheckBoxEnabled.Checked
+            Me.Trigger1.SaveTrigger(task)
+            Me.RecordInformation1.SaveRecordInformation(task)
+            task.Save()
+            task.GetActions().ForEach(Sub(a) a.Delete())
+            For Each action As Pair In Me.Actions
+                Dim stored As New RecurringTaskAction With {.RecurringTaskId = task.Id, .ActionType = CStr(action.First), .ServerId = CInt(action.Second)}
+                stored.Save()
+            Next
+            If Me.NewRecurringTaskMode Then Me.Response.Redirect(ListUrl, True)
+            Me.RecordInformation1.LoadRecordInformation(task)
+            Me.TabToolBar1.ShowInformation("The recurring task has been saved.")
+        End Sub
+    End Class
+End Namespace
