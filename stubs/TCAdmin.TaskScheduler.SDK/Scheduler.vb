@@ -1,6 +1,7 @@
 ' Stand-in for the servers' agent's task scheduler: in the product the monitor runs the recurring
 ' tasks; here the stand-in starts with the web application (PreApplicationStartMethod) and looks every
-' few seconds for the enabled recurring tasks that are due (NextRun passed). Each is run once: its
+' few seconds for the tasks set to run later whose time has come, and for the enabled recurring
+' tasks that are due (NextRun passed). Each recurring task is run once: its
 ' next run is moved past now before its run starts, then a task is made with a step an action and
 ' executed (Task.Execute), so the run shows in the task manager and the task log.
 Imports TCAdmin.SDK.Objects
@@ -33,8 +34,14 @@ Namespace TCAdmin.TaskScheduler.SDK
             End Try
         End Sub
 
-        ''' <summary>Runs each enabled recurring task that is due at this time (universal time), once.</summary>
+        ''' <summary>
+        ''' Runs each task set to run later than it was made whose time has come, and each enabled
+        ''' recurring task that is due at this time (universal time), once.
+        ''' </summary>
         Public Shared Sub RunDueTasks(now As Date)
+            For Each task As Task In ObjectBase.GetList(Of Task)()
+                If task.Status = Resources.Objects.TaskStatus.NotExecuted AndAlso task.ScheduledTime <= now AndAlso task.ScheduledTime > task.CreatedOn Then task.Execute()
+            Next
             For Each recurring As RecurringTask In ObjectBase.GetList(Of RecurringTask)()
                 If Not recurring.Enabled OrElse recurring.NextRun = Date.MinValue OrElse recurring.NextRun > now Then Continue For
                 recurring.SaveRun(now)

@@ -71,7 +71,10 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>When the task was set to run (universal time); set on its first save.</summary>
+        ''' <summary>
+        ''' When the task is to run (universal time); set to its first save's time when not given. A
+        ''' task set to run later than its first save is run by the scheduler then (Scheduler).
+        ''' </summary>
         Public Property ScheduledTime As Date
             Get
                 Return GetDate("ScheduledTime")
@@ -112,10 +115,17 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             MyBase.Save()
         End Sub
 
-        ''' <summary>Runs the steps in order; a step that fails ends the task in error, a cancel before a step ends it canceled.</summary>
+        ''' <summary>
+        ''' Runs the steps in order; a step that fails ends the task in error, a cancel before a step
+        ''' ends it canceled. A task that has started already (here or from another copy) is left alone.
+        ''' </summary>
         Public Sub Execute()
-            Me.Status = TaskStatus.Executing
-            Me.Save()
+            SyncLock Handlers
+                Dim stored As Task = If(Me.Id = 0, Nothing, GetById(Of Task)(Me.Id))
+                If stored IsNot Nothing AndAlso stored.Status <> TaskStatus.NotExecuted Then Return
+                Me.Status = TaskStatus.Executing
+                Me.Save()
+            End SyncLock
             For Each taskStep As TaskStep In GetSteps()
                 If GetById(Of Task)(Me.Id).Status = TaskStatus.Canceled Then
                     Me.Status = TaskStatus.Canceled
