@@ -9,8 +9,6 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             New RecurringActionType("Compress Files", "~/Interface/Base/UserControls/ProcessCompressConfig.ascx", True),
             New RecurringActionType("Delete Logs", "~/Interface/Base/UserControls/ProcessDeleteLogs.ascx", True),
             New RecurringActionType("FTP Upload", "~/Interface/Base/UserControls/ProcessFtpUploadConfig.ascx", True),
-            New RecurringActionType("Restart Services", "~/Interface/GameHosting/UserControls/ProcessRestartServices.ascx", True),
-            New RecurringActionType("Steam Game Downloader", "~/Interface/GameHosting/UserControls/ProcessSteamGameDownloader.ascx", True),
             New RecurringActionType("Sync Billing Info", "~/Interface/GameHosting/UserControls/ProcessSyncBillingInfo.ascx", False),
             New RecurringActionType("Verify Game Accounts", "~/Interface/GameHosting/UserControls/ProcessVerifyGameAccounts.ascx", False),
             New RecurringActionType("Support Tickets Auto Close", "~/Interface/Support/UserControls/ProcessAutoClose.ascx", False)}
