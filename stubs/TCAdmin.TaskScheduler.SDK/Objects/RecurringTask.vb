@@ -9,12 +9,6 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
     Public Class RecurringTask
         Inherits TCAdmin.SDK.Objects.ObjectBase
 
-        Public ReadOnly Property RecurringTaskId As Integer
-            Get
-                Return Me.Id
-            End Get
-        End Property
-
         Public Property Name As String
             Get
                 Return GetValue("Name")

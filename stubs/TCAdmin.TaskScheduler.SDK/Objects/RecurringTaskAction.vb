@@ -1,7 +1,7 @@
 ' Stand-in for the task scheduler SDK's recurring task action
 ' (TCAdmin.TaskScheduler.SDK.Objects.RecurringTaskAction): one thing a recurring task does when it
-' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one;
-' with its arguments), kept in the object store, in order.
+' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one),
+' kept in the object store, in order.
 Namespace TCAdmin.TaskScheduler.SDK.Objects
     Public Class RecurringTaskAction
         Inherits TCAdmin.SDK.Objects.ObjectBase
@@ -30,15 +30,6 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Get
             Set(value As Integer)
                 SetValue("ServerId", value)
-            End Set
-        End Property
-
-        Public Property Arguments As String
-            Get
-                Return GetValue("Arguments")
-            End Get
-            Set(value As String)
-                SetValue("Arguments", value)
             End Set
         End Property
 

@@ -84,12 +84,6 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
-        Public ReadOnly Property CompletedTime As Date
-            Get
-                Return GetDate("CompletedTime")
-            End Get
-        End Property
-
         ''' <summary>The local time the task manager's calendar shows the task at.</summary>
         Public ReadOnly Property FilterTime As Date
             Get
@@ -137,7 +131,6 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
                 End If
             Next
             If Me.Status = TaskStatus.Executing Then Me.Status = TaskStatus.Completed
-            SetValue("CompletedTime", Date.UtcNow)
             Me.Save()
         End Sub
 
@@ -170,11 +163,5 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             Me.Status = TaskStatus.Canceled
             Me.Save()
         End Sub
-
-        Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
-            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns()
-            columns.ForEach(Sub(c) c.Shown = {"Name", "Status", "FilterTime"}.Contains(c.Name))
-            Return columns
-        End Function
     End Class
 End Namespace
