@@ -7,14 +7,17 @@ Public Class TaskSchedulerTests
         Me.Site = site
     End Sub
 
-    ''' <summary>Creates a recurring task with one action (a kind that runs on no server); the start is the form's (now) unless given.</summary>
-    Private Shared Sub CreateRecurringTask(browser As Browser, name As String, type As String, Optional start As String = Nothing)
+    ''' <summary>
+    ''' Creates a recurring task of the trigger type with one action (a kind that runs on no server),
+    ''' and the other fields given as pairs; the start is the form's (now) unless given.
+    ''' </summary>
+    Private Shared Sub CreateRecurringTask(browser As Browser, name As String, type As String, start As String, ParamArray fields As String())
         browser.Open("Interface/TaskScheduler/CreateRecurringTask.aspx")
         browser.Change("DropDownListType", type)
         browser.Post("ButtonApply", "DropDownListUserControls", "~/Interface/GameHosting/UserControls/ProcessSyncBillingInfo.ascx")
-        Dim fields As New List(Of String) From {"TextBoxName", name}
-        If start IsNot Nothing Then fields.AddRange({"DateTime" & If(type = "1", "Daily", "OneTime") & "StartTime$DateTimePicker1", start})
-        browser.Post("save", fields.ToArray())
+        Dim values As New List(Of String)(fields) From {"TextBoxName", name}
+        If start IsNot Nothing Then values.AddRange({"DateTime" & {"OneTime", "Daily", "Weekly"}(CInt(type)) & "StartTime$DateTimePicker1", start})
+        browser.Post("save", values.ToArray())
         Assert.EndsWith("/Interface/TaskScheduler/RecurringTasks.aspx", browser.Url.AbsolutePath)
     End Sub
 
@@ -33,7 +36,7 @@ Public Class TaskSchedulerTests
     Public Sub ARecurringTaskDueNowRunsAndShowsInTheTaskLog()
         Dim browser = Site.SignIn()
         Dim name = "Sync " & Guid.NewGuid().ToString("N")
-        CreateRecurringTask(browser, name, "0")
+        CreateRecurringTask(browser, name, "0", Nothing)
         Assert.Contains(">" & name & "<", browser.Html)
 
         Dim taskIds = Runs(browser, name)
@@ -59,6 +62,25 @@ Public Class TaskSchedulerTests
         Assert.Single(Runs(browser, name))
         browser.Open("Interface/TaskScheduler/RecurringTasks.aspx")
         Dim row = Regex.Match(browser.Html, ">" & name & "<.*?</tr>", RegexOptions.Singleline).Value
+        Dim nextRun = Date.ParseExact(start, "yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture).AddDays(1).ToUniversalTime()
+        Assert.Contains(nextRun.ToString("MM/dd/yyyy HH:mm", Globalization.CultureInfo.InvariantCulture), row)
+    End Sub
+
+    <Fact>
+    Public Sub ADisabledTaskAndOneWhoseDayHasNotComeDoNotRun()
+        Dim browser = Site.SignIn()
+        Dim off = "Off " & Guid.NewGuid().ToString("N"), weekly = "Weekly " & Guid.NewGuid().ToString("N")
+        CreateRecurringTask(browser, off, "0", Nothing, "CheckBoxEnabled", Nothing)
+        ' Weekly from now, on tomorrow's day only.
+        Dim start = Date.Now.ToString("yyyy-MM-dd HH:mm")
+        Dim tomorrow = Date.Now.AddDays(1)
+        CreateRecurringTask(browser, weekly, "2", start, "PlaceHolderWeeklyDays_" & (1 << CInt(tomorrow.DayOfWeek)), "on")
+        Threading.Thread.Sleep(8000)
+        browser.Open("Interface/TaskScheduler/TaskManager.aspx")
+        Assert.DoesNotContain(">" & off & "<", browser.Html)
+        Assert.DoesNotContain(">" & weekly & "<", browser.Html)
+        browser.Open("Interface/TaskScheduler/RecurringTasks.aspx")
+        Dim row = Regex.Match(browser.Html, ">" & weekly & "<.*?</tr>", RegexOptions.Singleline).Value
         Dim nextRun = Date.ParseExact(start, "yyyy-MM-dd HH:mm", Globalization.CultureInfo.InvariantCulture).AddDays(1).ToUniversalTime()
         Assert.Contains(nextRun.ToString("MM/dd/yyyy HH:mm", Globalization.CultureInfo.InvariantCulture), row)
     End Sub

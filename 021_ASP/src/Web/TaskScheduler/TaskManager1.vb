@@ -6,7 +6,8 @@ Namespace Web.TaskScheduler
     ''' <summary>
     ''' Code-behind of the task manager (~/Interface/TaskScheduler/UserControls/TaskManager.ascx): the
     ''' stored tasks on the scheduler's calendar at their time, those of the statuses ticked, of the
-    ''' server chosen (tasks of no server always) and of the service chosen; Apply applies the filter.
+    ''' server chosen where there are several (tasks of no server always) and of the service chosen;
+    ''' Apply applies the filter.
     ''' A task clicked opens its status pop-up (~/Interface/TaskScheduler/TaskStatusPopup.aspx).
     ''' </summary>
     Public Class TaskManager1
@@ -47,7 +48,10 @@ Namespace Web.TaskScheduler
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             Dim serviceId As String = Me.DropDownListServices.SelectedValue
-            Dim serverId As Integer = Me.ServerId
+            ' The server filter shows only where there is a server to choose among.
+            Me.TRServerLabel.Visible = ObjectBase.GetList(Of Server)().Count > 1
+            Me.TRServers.Visible = Me.TRServerLabel.Visible
+            Dim serverId As Integer = If(Me.TRServers.Visible, Me.ServerId, 0)
             Me.DropDownListServices.Items.Clear()
             Me.DropDownListServices.Items.Add(New System.Web.UI.WebControls.ListItem("All", String.Empty))
             For Each service As TCAdmin.GameHosting.SDK.Objects.Service In ObjectBase.GetList(Of TCAdmin.GameHosting.SDK.Objects.Service)()
