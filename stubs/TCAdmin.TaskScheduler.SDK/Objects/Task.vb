@@ -2,8 +2,10 @@
 ' action hands to the servers' agent (a service's start or restart, a recurring task's run), kept in
 ' the object store with its steps (TaskStep), in order. Execute runs the steps one after the other;
 ' each step's kind of work (ActionType) is carried out by the handler registered for it
-' (RegisterAction: the servers' agent stand-in and the parts register theirs); a step of a kind with
-' no handler here is recorded in its log and completed. Cancel stops a task before its next step.
+' (RegisterAction: the servers' agent stand-in and the parts register theirs), else, for a kind keyed
+' by its settings control, by that control's shared Run(Date) where it has one (the support
+' auto-close); a step of a kind with neither is recorded in its log and completed. Cancel stops a
+' task before its next step.
 Imports TCAdmin.TaskScheduler.SDK.Resources.Objects
 
 Namespace TCAdmin.TaskScheduler.SDK.Objects
@@ -139,6 +141,7 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             SyncLock Handlers
                 Handlers.TryGetValue(If(taskStep.ActionType, String.Empty), handler)
             End SyncLock
+            If handler Is Nothing Then handler = ControlAction(taskStep.ActionType)
             taskStep.Status = TaskStatus.Executing
             taskStep.Save()
             Try
@@ -155,6 +158,23 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Try
             taskStep.Save()
             Return taskStep.Status = TaskStatus.Completed
+        End Function
+
+        ''' <summary>
+        ''' The work of a kind whose key is its settings control (~/....ascx) and whose control's class
+        ''' has a public shared Run(Date): that method, given the time (universal time); else Nothing.
+        ''' </summary>
+        Private Shared Function ControlAction(key As String) As Action(Of TaskStep)
+            If key Is Nothing OrElse Not key.StartsWith("~/", StringComparison.Ordinal) Then Return Nothing
+            Dim control As Type
+            Try
+                control = System.Web.Compilation.BuildManager.GetCompiledType(key)
+            Catch ex As Exception
+                Return Nothing
+            End Try
+            Dim run As Reflection.MethodInfo = control.GetMethod("Run", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.FlattenHierarchy, Nothing, {GetType(Date)}, Nothing)
+            If run Is Nothing Then Return Nothing
+            Return Sub(taskStep) taskStep.AppendLog(taskStep.Name & ": done (" & Convert.ToString(run.Invoke(Nothing, New Object() {Date.UtcNow}), Globalization.CultureInfo.InvariantCulture) & ").")
         End Function
 
         ''' <summary>Stops the task before its next step (a task that has ended stays as it is).</summary>
