@@ -121,9 +121,14 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>Saves the task, due next at its first time after its last run (from its start when it has not run).</summary>
-        Public Shadows Sub Save()
+        ''' <summary>Sets the next run: the trigger's first time after the last run (from the start when it has not run).</summary>
+        Public Sub Schedule()
             Me.NextRun = GetNextRun(If(Me.LastRun = Date.MinValue, Me.StartTime, Me.LastRun.AddSeconds(1)))
+        End Sub
+
+        ''' <summary>Saves the task, scheduled (Schedule).</summary>
+        Public Shadows Sub Save()
+            Schedule()
             MyBase.Save()
         End Sub
 

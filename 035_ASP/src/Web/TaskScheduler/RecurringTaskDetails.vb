@@ -1,6 +1,5 @@
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
-Imports TCAdmin.SDK.Objects
 Imports TCAdmin.TaskScheduler.SDK.Objects
 
 Namespace Web.TaskScheduler
@@ -8,36 +7,30 @@ Namespace Web.TaskScheduler
     ''' Code-behind of the recurring task form (~/Interface/TaskScheduler/UserControls/RecurringTaskDetails.ascx):
     ''' the Schedule tab (name, enabled, the trigger) and the Actions tab (the grid of the task's
     ''' actions, with the action form under it: Apply adds the action, Delete removes the rows ticked,
-    ''' Cancel clears the form). The actions are kept with the form until it is saved. With
-    ''' NewRecurringTaskMode it creates a task; without it, it edits the task of ?rtaskid= and can
-    ''' delete it.
+    ''' Cancel clears the form). The actions are kept with the form until it is saved. With NewMode it
+    ''' creates a task; without it, it edits the task of ?rtaskid= and can delete it (with its actions).
     ''' </summary>
     Public Class RecurringTaskDetails
-        Inherits TCAdmin.SDK.Web.UI.UserControl
+        Inherits Global.Web.Base.ObjectDetails(Of RecurringTask)
 
         Protected WithEvents TabGeneralSettings As Telerik.Web.UI.RadTab
         Protected WithEvents TabActions As Telerik.Web.UI.RadTab
         Protected WithEvents RadTabStripTaskSettings As Telerik.Web.UI.RadTabStrip
-        Protected WithEvents TabToolBar1 As Global.Web.Base.TabToolBar
         Protected WithEvents LabelName As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxName As TCAdmin.SDK.Web.UI.TextBox
         Protected WithEvents RequiredFieldValidatorName As TCAdmin.SDK.Web.UI.RequiredFieldValidator
         Protected WithEvents CheckBoxEnabled As TCAdmin.SDK.Web.UI.CheckBox
         Protected WithEvents Trigger1 As Global.Web.TaskScheduler.Trigger
-        Protected WithEvents RecordInformation1 As Global.Web.Base.RecordInformation
         Protected WithEvents PageViewTaskSettings As Telerik.Web.UI.RadPageView
         Protected WithEvents GridActions As Global.Web.Base.Grid
         Protected WithEvents PageViewActions As Telerik.Web.UI.RadPageView
         Protected WithEvents RadMultiPageTaskSettings As Telerik.Web.UI.RadMultiPage
-        Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        Private Const ListUrl As String = "~/Interface/TaskScheduler/RecurringTasks.aspx"
-
-        ''' <summary>Set by the create page (before Load): the form makes a new recurring task.</summary>
-        Public Property NewRecurringTaskMode As Boolean
-
-        Private _task As RecurringTask
         Private _actionForm As RecurringAction
+
+        Public Sub New()
+            MyBase.New("rtaskid", "~/Interface/TaskScheduler/RecurringTasks.aspx", "RecurringTask", "The recurring task has been saved.")
+        End Sub
 
         ''' <summary>The actions of the form, in order: each its kind's key and its server's id.</summary>
         Private Property Actions As List(Of Pair)
@@ -61,27 +54,31 @@ Namespace Web.TaskScheduler
             Me.PageViewActions.Controls.Add(_actionForm)
         End Sub
 
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
-            If Not Me.NewRecurringTaskMode Then
-                Dim id As Integer
-                If Integer.TryParse(Me.Request.QueryString("rtaskid"), id) Then _task = ObjectBase.GetById(Of RecurringTask)(id)
-                If _task Is Nothing Then
-                    Me.PanelContainer.Visible = False
-                    Return
-                End If
-            End If
-            Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewRecurringTaskMode
-            If Me.IsPostBack Then Return
-            If _task Is Nothing Then
-                Me.Trigger1.LoadTrigger(New RecurringTask())
-                Return
-            End If
-            Me.TextBoxName.Text = _task.Name
-            Me.CheckBoxEnabled.Checked = _task.Enabled
-            Me.Trigger1.LoadTrigger(_task)
-            Me.RecordInformation1.LoadRecordInformation(_task)
-            Me.Actions = _task.GetActions().Select(Function(a) New Pair(a.ActionType, a.ServerId)).ToList()
+        Protected Overrides Sub Show(item As RecurringTask)
+            Me.TextBoxName.Text = item.Name
+            Me.CheckBoxEnabled.Checked = item.Enabled
+            Me.Trigger1.LoadTrigger(item)
+            Me.Actions = item.GetActions().Select(Function(a) New Pair(a.ActionType, a.ServerId)).ToList()
+        End Sub
+
+        Protected Overrides Sub Fill(item As RecurringTask)
+            item.Name = Me.TextBoxName.Text.Trim()
+            item.Enabled = Me.CheckBoxEnabled.Checked
+            Me.Trigger1.SaveTrigger(item)
+            item.Schedule()
+        End Sub
+
+        ''' <summary>The form's actions replace the task's.</summary>
+        Protected Overrides Sub Saved(item As RecurringTask)
+            Deleting(item)
+            For Each action As Pair In Me.Actions
+                Dim stored As New RecurringTaskAction With {.RecurringTaskId = item.Id, .ActionType = CStr(action.First), .ServerId = CInt(action.Second)}
+                stored.Save()
+            Next
+        End Sub
+
+        Protected Overrides Sub Deleting(item As RecurringTask)
+            item.GetActions().ForEach(Sub(a) a.Delete())
         End Sub
 
         ''' <summary>The grid lists the form's actions (not those stored) as actions numbered from 1.</summary>
@@ -121,35 +118,5 @@ Namespace Web.TaskScheduler
             End While
             Return False
         End Function
-
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            If Not Me.PanelContainer.Visible Then Return
-            Select Case e.Item.Value
-                Case "save"
-                    Save()
-                Case "delete"
-                    If _task IsNot Nothing Then _task.Delete()
-                    Me.Response.Redirect(ListUrl, True)
-            End Select
-        End Sub
-
-        Private Sub Save()
-            Me.Page.Validate("RecurringTask")
-            If Not Me.Page.IsValid Then Return
-            Dim task As RecurringTask = If(_task, New RecurringTask())
-            task.Name = Me.TextBoxName.Text.Trim()
-            task.Enabled = Me.CheckBoxEnabled.Checked
-            Me.Trigger1.SaveTrigger(task)
-            Me.RecordInformation1.SaveRecordInformation(task)
-            task.Save()
-            task.GetActions().ForEach(Sub(a) a.Delete())
-            For Each action As Pair In Me.Actions
-                Dim stored As New RecurringTaskAction With {.RecurringTaskId = task.Id, .ActionType = CStr(action.First), .ServerId = CInt(action.Second)}
-                stored.Save()
-            Next
-            If Me.NewRecurringTaskMode Then Me.Response.Redirect(ListUrl, True)
-            Me.RecordInformation1.LoadRecordInformation(task)
-            Me.TabToolBar1.ShowInformation("The recurring task has been saved.")
-        End Sub
     End Class
 End Namespace

@@ -9,7 +9,7 @@ Namespace Web.TaskScheduler
 
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
-            Me.RecurringTasksDetails1.NewRecurringTaskMode = True
+            Me.RecurringTasksDetails1.NewMode = True
         End Sub
     End Class
 End Namespace
