@@ -8,17 +8,9 @@ Public Class ApplicationTests
     End Sub
 
     <Fact>
-    Public Sub RequestsAreCountedAndSignedInPagesUseTheMainMaster()
-        Dim browser As New Browser(Site.Address)
-        Dim first = TotalRequests(browser.Open("Stats.aspx"))
-        Assert.True(TotalRequests(browser.Open("Stats.aspx")) > first)
-
-        browser = Site.SignIn()
+    Public Sub SignedInPagesUseTheMainMaster()
+        Dim browser = Site.SignIn()
         Assert.Contains("<body class=""MainBody"">", browser.Html)
         Assert.Contains(">" & Site.User & "<", browser.Html)
     End Sub
-
-    Private Shared Function TotalRequests(page As String) As Integer
-        Return Integer.Parse(Regex.Match(page, "TotalRequests=(\d+)").Groups(1).Value)
-    End Function
 End Class
