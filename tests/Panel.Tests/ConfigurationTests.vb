@@ -1,10 +1,14 @@
 ''' <summary>J24: the configuration wizard and the restart of the monitor.</summary>
 <Collection("Site")>
 Public Class ConfigurationTests
-    Private ReadOnly Site As Site
+    Implements IClassFixture(Of MariaDb)
 
-    Public Sub New(site As Site)
+    Private ReadOnly Site As Site
+    Private ReadOnly Db As MariaDb
+
+    Public Sub New(site As Site, db As MariaDb)
         Me.Site = site
+        Me.Db = db
     End Sub
 
     <Fact>
@@ -24,6 +28,20 @@ Public Class ConfigurationTests
         ' The wizard opens again on what was saved.
         Dim html = New Browser(Site.Address).Open("Interface/Configuration/Default.aspx")
         Assert.Contains("value=""RadioButtonRemoteServer"" checked=""checked""", html)
+    End Sub
+
+    <Fact>
+    Public Sub TheDatabaseStepConnectsToMySql()
+        Dim database = "w" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Db.Sql($"CREATE DATABASE {database}")
+        Dim browser As New Browser(Site.Address)
+        browser.Open("Interface/Configuration/Default.aspx")
+        browser.Post("ButtonNext", "ServerType", "RadioButtonRemoteServer")
+        browser.Post("ButtonNext")
+        browser.Change("DropDownListDBMS", "MySql")
+        Dim fields = {"TextBoxDatabaseServer", Db.Server, "TextBoxDatabaseServerUser", Db.User, "TextBoxDatabaseName", database}
+        Assert.Contains("Could not connect to the database", browser.Post("ButtonNext", fields.Concat({"TextBoxDatabaseServerPassword", "wrong"}).ToArray()))
+        Assert.Contains("NumericTextBoxStandardPort", browser.Post("ButtonNext", fields.Concat({"TextBoxDatabaseServerPassword", Db.Password}).ToArray()))
     End Sub
 
     <Fact>

@@ -112,10 +112,16 @@ Namespace Web.Configuration
             End Set
         End Property
 
-        ''' <summary>The MySQL password: a password box does not show it again, so it is kept here once typed or loaded.</summary>
+        ''' <summary>
+        ''' The MySQL password: a password box does not show it again, so it is kept here once typed or
+        ''' taken from an uploaded file; else it is the saved one, which never leaves the server.
+        ''' </summary>
         Private Property DatabasePassword As String
             Get
-                Return CStr(Me.ViewState("DatabasePassword"))
+                If Me.ViewState("DatabasePassword") IsNot Nothing OrElse Not File.Exists(MonitorConfigFile) Then Return CStr(Me.ViewState("DatabasePassword"))
+                Dim saved As New TCAdmin.SDK.Database.XmlField()
+                saved.LoadFromFile(MonitorConfigFile)
+                Return CStr(saved("DatabasePassword"))
             End Get
             Set(value As String)
                 Me.ViewState("DatabasePassword") = value
@@ -180,7 +186,7 @@ Namespace Web.Configuration
             For Each entry As KeyValuePair(Of String, System.Web.UI.WebControls.CheckBox) In CheckValues()
                 If wanted(entry.Key) Then entry.Value.Checked = CBool(values(entry.Key))
             Next
-            If wanted("DatabasePassword") Then Me.DatabasePassword = CStr(values("DatabasePassword"))
+            If wanted("DatabasePassword") AndAlso only IsNot Nothing Then Me.DatabasePassword = CStr(values("DatabasePassword"))
             If wanted("DBMS") AndAlso Me.DropDownListDBMS.Items.FindByValue(CStr(values("DBMS"))) IsNot Nothing Then Me.DropDownListDBMS.SelectedValue = CStr(values("DBMS"))
             If wanted("ServerType") Then
                 Me.RadioButtonRemoteServer.Checked = CStr(values("ServerType")) = "Remote"
