@@ -186,6 +186,7 @@ Namespace Web.Configuration
             For Each entry As KeyValuePair(Of String, System.Web.UI.WebControls.CheckBox) In CheckValues()
                 If wanted(entry.Key) Then entry.Value.Checked = CBool(values(entry.Key))
             Next
+            ' An uploaded file's password is kept for the form; the saved one stays on the server (DatabasePassword reads it).
             If wanted("DatabasePassword") AndAlso only IsNot Nothing Then Me.DatabasePassword = CStr(values("DatabasePassword"))
             If wanted("DBMS") AndAlso Me.DropDownListDBMS.Items.FindByValue(CStr(values("DBMS"))) IsNot Nothing Then Me.DropDownListDBMS.SelectedValue = CStr(values("DBMS"))
             If wanted("ServerType") Then
