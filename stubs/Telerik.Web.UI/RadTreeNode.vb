@@ -15,6 +15,10 @@ Namespace Telerik.Web.UI
         Public Property Value As String
         Public Property Checked As Boolean
         Public Property Selected As Boolean
+        ''' <summary>Whether the nodes under it show; the stand-in tree shows them all.</summary>
+        Public Property Expanded As Boolean
+        ''' <summary>A node that is not visible is not drawn, nor the nodes under it.</summary>
+        Public Property Visible As Boolean = True
         ''' <summary>Whether the node may be dragged in the browser; the stand-in drags none.</summary>
         Public Property AllowDrag As Boolean = True
 

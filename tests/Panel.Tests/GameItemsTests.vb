@@ -116,4 +116,21 @@ Public Class GameItemsTests
         Assert.Contains(">KEY-TWO<", browser.Html)
         Assert.Contains("2 items", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AFileSystemPermissionIsAddedAndKept()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Files"))
+        browser.Open("Interface/GameHosting/GameFileSystemPermissions.aspx?gameid=" & gameId)
+        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "new:Name:0")
+        browser.Post("save", "TextBoxFileNames", "")
+        Assert.Matches("<span id=""[^""]*RequiredFieldValidatorFileNames""(?![^>]*display:none)", browser.Html)
+        browser.Post("save", "TextBoxFileNames", "*.cfg;*.ini", "CheckBoxFilePermissionWrite", "on")
+        Assert.Contains("The file system permissions have been saved.", browser.Html)
+
+        browser.Open("Interface/GameHosting/GameFileSystemPermissions.aspx?gameid=" & gameId)
+        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "rule:0:0")
+        Assert.Contains("value=""*.cfg;*.ini""", browser.Html)
+        Assert.Matches("<input id=""[^""]*CheckBoxFilePermissionWrite""[^>]*checked", browser.Html)
+    End Sub
 End Class

@@ -5,5 +5,7 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits LinkButton
 
         Public Property UseCustomOnClick As Boolean
+        ''' <summary>The browser-side dialog it opens.</summary>
+        Public Property DialogName As String
     End Class
 End Namespace
