@@ -1,7 +1,7 @@
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the scripts list (~/Interface/GameHosting/UserControls/GameScripts.ascx): the
-    ''' scripts of the game of ?gameid=; New makes one, a row edits it.
+    ''' scripts of the game of ?gameid=; a row edits its script (the page's icons lead to the create page).
     ''' </summary>
     Public Class GameScripts1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -10,7 +10,6 @@ Namespace Web.GameHosting
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            Me.GridGameScripts.AddNewUrl = "~/Interface/GameHosting/CreateGameScript.aspx?gameid=$[gameid]"
             ShowGameItems(Me.GridGameScripts, "~/Interface/GameHosting/EditGameScript.aspx?gameid={0}&scriptid={1}")
         End Sub
     End Class
