@@ -3,9 +3,9 @@ Imports TCAdmin.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' What the forms of a game's sub-items (custom variables, maps, mods, scripts, updates, keys,
-    ''' links) share. The game is ?gameid= (the form shows nothing for a game that is not there); with the item's id in the query string (ItemIdParameter)
-    ''' the form edits that item, which must be one of that game's, and without it the form makes a
-    ''' new item of the game. Save (on the tab tool bar) checks the form's validation group, takes the
+    ''' links) share. The game is ?gameid= (the form shows nothing for a game that is not there); with
+    ''' the item's id in the query string (ItemIdParameter) the form edits that item, which must be one
+    ''' of that game's, and without it the form makes a new item of the game. Save (on the tab tool bar) checks the form's validation group, takes the
     ''' fields back (TakeItem) and saves the item; a new one then goes to the game's list (ListPage).
     ''' Delete deletes the item and Cancel goes back to the list.
     ''' </summary>
