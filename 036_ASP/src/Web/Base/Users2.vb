@@ -7,7 +7,8 @@ Namespace Web.Base
     ''' administrators, sub administrators and the signed-in user left out as the Show properties
     ''' say. SelectedValue is the chosen UserId; a value set before the list is bound is chosen once
     ''' it is. The browser-side list loaded its users on demand, all of them once "Show all users"
-    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn.
+    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn. With
+    ''' AutoDataBind turned off the parent binds it.
     ''' </summary>
     Public Class Users2
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -18,6 +19,7 @@ Namespace Web.Base
 
         Private _selectedValue As String
 
+        Public Property AutoDataBind As Boolean = True
         Public Property EnableShowAll As Boolean = True
         Public Property ShowCurrentUser As Boolean = True
         Public Property ShowSubAdmins As Boolean = True
@@ -47,7 +49,7 @@ Namespace Web.Base
             MyBase.OnLoad(e)
             Me.CheckBoxShowAllUsers.Visible = False
             Me.AdvancedDropDownList1.AutoDataBind = False
-            If Me.ViewState("Bound") Is Nothing Then Me.DataBind()
+            If Me.AutoDataBind AndAlso Me.ViewState("Bound") Is Nothing Then Me.DataBind()
         End Sub
 
         Public Overrides Sub DataBind()
