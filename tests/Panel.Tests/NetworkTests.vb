@@ -41,12 +41,27 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
-    Public Sub DatacentersAndPrivateNetworksAreCreatedListedEditedAndDeleted()
+    Public Sub DatacentersVirtualServersAndPrivateNetworksAreCreatedListedEditedAndDeleted()
         Dim browser = Site.SignIn()
         Dim datacenter = NewName("Datacenter")
-        Dim id = Create(browser, "Interface/Base/CreateDatacenter.aspx", "/Interface/Base/Datacenters.aspx", "datacenterid", datacenter,
+        Dim datacenterId = Create(browser, "Interface/Base/CreateDatacenter.aspx", "/Interface/Base/Datacenters.aspx", "datacenterid", datacenter,
             "TextBoxName", datacenter, "TextBoxLocation", "Frankfurt")
-        Edit(browser, "Interface/Base/EditDatacenter.aspx?datacenterid=" & id, "The datacenter has been saved.", "Interface/Base/Datacenters.aspx", "TextBoxLocation", "Berlin " & id)
+        Edit(browser, "Interface/Base/EditDatacenter.aspx?datacenterid=" & datacenterId, "The datacenter has been saved.", "Interface/Base/Datacenters.aspx", "TextBoxLocation", "Berlin " & datacenterId)
+
+        ' A virtual server is made on a server, picked under the virtual servers list.
+        Dim server = NewName("Host")
+        Dim serverId = Create(browser, "Interface/Base/CreateServer.aspx", "/Interface/Base/Servers.aspx", "serverid", server,
+            "TextBoxServerName", server, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
+        browser.Open("Interface/Base/VirtualServers.aspx")
+        Dim target = Regex.Match(browser.Html, "__doPostBack\(&#39;([^&]*LinkButtonNew)&#39;").Groups(1).Value
+        browser.Post("__VIEWSTATE", "AdvancedDropDownList1", serverId, "__EVENTTARGET", target)
+        Dim virtualServer = NewName("Virtual")
+        browser.Post("save", "TextBoxServerName", virtualServer, "DropDownListDatacenter", datacenterId, "NumericTextBoxMemory", "512")
+        Assert.EndsWith("/Interface/Base/VirtualServers.aspx", browser.Url.AbsolutePath)
+        Dim id = Regex.Match(browser.Html, "virtualserverid=(\d+)""[^>]*>" & virtualServer & "<").Groups(1).Value
+        Edit(browser, "Interface/Base/EditVirtualServer.aspx?virtualserverid=" & id, "The virtual server has been saved.", "Interface/Base/VirtualServers.aspx", "TextBoxServerName", virtualServer & " renamed")
+        browser.Open("Interface/Base/EditVirtualServer.aspx?virtualserverid=" & id)
+        Assert.Contains("<option selected=""selected"" value=""" & datacenterId & """>", browser.Html)
 
         Dim network = NewName("Network")
         id = Create(browser, "Interface/Base/CreatePrivateNetwork.aspx", "/Interface/Base/PrivateNetworks.aspx", "privatenetworkid", network, "TextBoxName", network)
