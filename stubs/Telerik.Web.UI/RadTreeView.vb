@@ -2,8 +2,9 @@
 ' nested lists; with CheckBoxes, each node has a check box (named after the tree and the node's
 ' value) whose state comes back on postback. The nodes are not kept in view state: the page adds
 ' them on every request, before the posted data is loaded (in Init). With CheckChildNodes, a checked
-' node checks the nodes under it. With AutoPostBack (an attribute of the markup), a node's text is a
-' link that posts back and raises NodeClick with that node, which becomes the selected one.
+' node checks the nodes under it. With AutoPostBack (an attribute of the markup), or a NodeClick
+' handler, a node's text is a link that posts back and raises NodeClick with that node, which
+' becomes the selected one.
 Imports System.Collections.Specialized
 Imports System.Web.UI
 
@@ -29,7 +30,7 @@ Namespace Telerik.Web.UI
 
         Private ReadOnly Property AutoPostBack As Boolean
             Get
-                Return String.Equals(Me.Attributes("AutoPostBack"), "True", StringComparison.OrdinalIgnoreCase)
+                Return String.Equals(Me.Attributes("AutoPostBack"), "True", StringComparison.OrdinalIgnoreCase) OrElse NodeClickEvent IsNot Nothing
             End Get
         End Property
 
@@ -86,6 +87,7 @@ Namespace Telerik.Web.UI
             If nodes.Count = 0 Then Return
             writer.RenderBeginTag(HtmlTextWriterTag.Ul)
             For Each node As RadTreeNode In nodes
+                If Not node.Visible Then Continue For
                 writer.RenderBeginTag(HtmlTextWriterTag.Li)
                 writer.RenderBeginTag(HtmlTextWriterTag.Label)
                 If Me.CheckBoxes Then
