@@ -29,7 +29,7 @@ Public Class GamePagesTests
         Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Dim id = StoreService(gameId)
         browser = Site.SignIn()
-        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx"}
+        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx", "UpdateServices.aspx"}
             browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)
         Next
         browser.Open("Interface/GameHosting/UserGameServers.aspx")
