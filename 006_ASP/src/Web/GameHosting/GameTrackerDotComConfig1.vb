@@ -104,16 +104,7 @@ Namespace Web.GameHosting
             If Not String.IsNullOrEmpty(_game.GameTrackerGameType) AndAlso Me.DropDownListGames.Items.FindByValue(_game.GameTrackerGameType) Is Nothing Then
                 Me.DropDownListGames.Items.Add(New ListItem(_game.GameTrackerGameType, _game.GameTrackerGameType))
             End If
-            For Each setting As KeyValuePair(Of Control, String) In Me.Settings
-                Dim value As Object = CallByName(_game, setting.Value, CallType.Get)
-                If TypeOf setting.Key Is CheckBox Then
-                    DirectCast(setting.Key, CheckBox).Checked = CBool(value)
-                ElseIf TypeOf setting.Key Is ListControl Then
-                    DirectCast(setting.Key, ListControl).SelectedValue = If(CStr(value), String.Empty)
-                Else
-                    DirectCast(setting.Key, ITextControl).Text = CStr(value)
-                End If
-            Next
+            Web.Base.SettingsFields.Show(_game, Me.Settings)
             Me.RecordInformation1.LoadRecordInformation(_game)
         End Sub
 
@@ -127,15 +118,7 @@ Namespace Web.GameHosting
 
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
             If _game Is Nothing OrElse e.Item.Value <> "save" Then Return
-            For Each setting As KeyValuePair(Of Control, String) In Me.Settings
-                If TypeOf setting.Key Is CheckBox Then
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, CheckBox).Checked)
-                ElseIf TypeOf setting.Key Is ListControl Then
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, ListControl).SelectedValue)
-                Else
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, ITextControl).Text.Trim())
-                End If
-            Next
+            Web.Base.SettingsFields.Take(_game, Me.Settings)
             Me.RecordInformation1.SaveRecordInformation(_game)
             _game.Save()
             Me.TabToolBar1.ShowInformation("The game-tracker settings have been saved.")

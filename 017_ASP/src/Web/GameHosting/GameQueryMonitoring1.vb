@@ -140,19 +140,7 @@ Namespace Web.GameHosting
             If _game Is Nothing OrElse Me.IsPostBack Then Return
             ' A game never saved here takes the defaults that the fields' help names.
             Dim isNew As Boolean = _game.QueryInterval = 0 AndAlso _game.QueryIntervalRetry = 0 AndAlso _game.StatsCollectionInterval = 0
-            For Each setting As KeyValuePair(Of Control, String) In Me.Settings
-                Dim value As Object = CallByName(_game, setting.Value, CallType.Get)
-                If TypeOf setting.Key Is CheckBox Then
-                    DirectCast(setting.Key, CheckBox).Checked = CBool(value)
-                ElseIf TypeOf setting.Key Is TCAdmin.SDK.Web.UI.PlaceHolder Then
-                    DirectCast(setting.Key, TCAdmin.SDK.Web.UI.PlaceHolder).Flags = CLng(value)
-                ElseIf TypeOf setting.Key Is ListControl Then
-                    Dim list As ListControl = DirectCast(setting.Key, ListControl)
-                    If list.Items.FindByValue(If(CStr(value), String.Empty)) IsNot Nothing Then list.SelectedValue = If(CStr(value), String.Empty)
-                Else
-                    DirectCast(setting.Key, ITextControl).Text = CStr(value)
-                End If
-            Next
+            Web.Base.SettingsFields.Show(_game, Me.Settings)
             If isNew Then
                 Me.NumericTextBoxQueryInterval.Text = "300"
                 Me.NumericTextBoxQueryIntervalRetry.Text = "30"
@@ -165,19 +153,7 @@ Namespace Web.GameHosting
 
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
             If _game Is Nothing OrElse e.Item.Value <> "save" Then Return
-            For Each setting As KeyValuePair(Of Control, String) In Me.Settings
-                If TypeOf setting.Key Is CheckBox Then
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, CheckBox).Checked)
-                ElseIf TypeOf setting.Key Is TCAdmin.SDK.Web.UI.PlaceHolder Then
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, TCAdmin.SDK.Web.UI.PlaceHolder).Flags)
-                ElseIf TypeOf setting.Key Is ListControl Then
-                    CallByName(_game, setting.Value, CallType.Let, DirectCast(setting.Key, ListControl).SelectedValue)
-                Else
-                    Dim number As Integer
-                    Integer.TryParse(DirectCast(setting.Key, ITextControl).Text, number)
-                    CallByName(_game, setting.Value, CallType.Let, number)
-                End If
-            Next
+            Web.Base.SettingsFields.Take(_game, Me.Settings)
             If _game.StatsCollectionInterval < _game.QueryInterval Then
                 Me.TabToolBar1.ShowError("The stats collection interval must be equal or greater than the query interval.")
                 Return
