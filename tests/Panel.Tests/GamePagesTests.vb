@@ -27,6 +27,8 @@ Public Class GamePagesTests
     Public Sub EveryPageOfAServiceOpens()
         Dim browser = Site.SignIn()
         Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        browser.Open("Interface/GameHosting/CreateGameMod.aspx?gameid=" & gameId)
+        browser.Post("save", "TextBoxModName", "Mod of " & gameId)
         Dim id = StoreService(gameId)
         browser = Site.SignIn()
         For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx", "UpdateServices.aspx"}
@@ -34,6 +36,8 @@ Public Class GamePagesTests
         Next
         browser.Open("Interface/GameHosting/UserGameServers.aspx")
         Assert.Contains("serviceid=" & id & """", browser.Html)
+        browser.Open("Interface/GameHosting/ServiceMods.aspx?serviceid=" & id)
+        Assert.Contains(">Mod of " & gameId & "<", browser.Html)
         browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
         browser.PostBack("LinkButtonChangeDisplayName")
         browser.PostBack("LinkButtonApplyDisplayName", "TextBoxLabelDisplayName", "Renamed " & id)

@@ -4,7 +4,7 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's mods (~/Interface/GameHosting/UserControls/ServiceMods.ascx): the
     ''' mods of the game of the service of ?serviceid=, to install or uninstall. Which of them the
-    ''' service has is the monitor's to tell (not here yet): the grid stays empty.
+    ''' service has, and installing them in its folder, are the monitor's (not here yet).
     ''' </summary>
     Public Class ServiceMods1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -27,6 +27,14 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             Dim service As Service = Service.GetSelectedService()
             Me.PanelContainer.Visible = service IsNot Nothing AndAlso service.Game IsNot Nothing
+        End Sub
+
+        ''' <summary>The mods of the service's game, by group and name.</summary>
+        Private Sub GridMods_NeedDataSource(sender As Object, e As EventArgs) Handles GridMods.NeedDataSource
+            Dim service As Service = Service.GetSelectedService()
+            Dim mods As List(Of GameMod) = If(service Is Nothing, New List(Of GameMod)(), TCAdmin.SDK.Objects.ObjectBase.GetList(Of GameMod)().FindAll(Function(m) m.GameId = service.GameId))
+            Me.GridMods.DataSource = mods.OrderBy(Function(m) m.ModGroup).ThenBy(Function(m) m.Name).Select(Function(m) New With {
+                .ModId = m.Id, .Name = m.Name, .Comments = m.Comments, .HomePageUrl = m.HomePage, .HelpUrl = m.Help}).ToList()
         End Sub
 
         ''' <summary>A row's install and uninstall buttons; what they do to the service's files is the monitor's work (not here yet).</summary>

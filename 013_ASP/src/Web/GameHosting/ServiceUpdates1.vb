@@ -4,7 +4,7 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's updates (~/Interface/GameHosting/UserControls/ServiceUpdates.ascx):
     ''' the updates of the game of the service of ?serviceid=, to install. Which of them the service
-    ''' has is the monitor's to tell (not here yet): the grid stays empty.
+    ''' has, and installing them in its folder, are the monitor's (not here yet).
     ''' </summary>
     Public Class ServiceUpdates1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -28,7 +28,14 @@ Namespace Web.GameHosting
             Me.PanelContainer.Visible = service IsNot Nothing AndAlso service.Game IsNot Nothing
         End Sub
 
-        ''' <summary>A row's install and uninstall buttons; what they do to the service's files is the monitor's work (not here yet).</summary>
+        ''' <summary>The updates of the service's game, in their view order.</summary>
+        Private Sub GridUpdates_NeedDataSource(sender As Object, e As EventArgs) Handles GridUpdates.NeedDataSource
+            Dim service As Service = Service.GetSelectedService()
+            Dim updates As List(Of GameUpdate) = If(service Is Nothing, New List(Of GameUpdate)(), TCAdmin.SDK.Objects.ObjectBase.GetList(Of GameUpdate)().FindAll(Function(u) u.GameId = service.GameId))
+            Me.GridUpdates.DataSource = updates.OrderBy(Function(u) u.ViewOrder).Select(Function(u) New With {.UpdateId = u.Id, .Name = u.Name, .Comments = u.Comments}).ToList()
+        End Sub
+
+        ''' <summary>A row's install button; what it does to the service's files is the monitor's work (not here yet).</summary>
         Protected Sub LinkButton_Load(sender As Object, e As EventArgs)
         End Sub
 
