@@ -9,12 +9,17 @@ Public Class GameServicesTests
         Me.Site = site
     End Sub
 
-    ''' <summary>A (Linux) server, a game whose executable is run.sh with a config file whose form sets HostName, and a user; returns their ids, the config file's and the user's name.</summary>
+    ''' <summary>The (Linux) server these tests make once and share (the servers list shows only its first page).</summary>
+    Private Shared ServerName As String
+
+    ''' <summary>The shared server, a game whose executable is run.sh with a config file whose form sets HostName, and a user; returns their ids, the config file's and the user's name.</summary>
     Private Function Prepare(browser As Browser) As (ServerId As String, GameId As String, ConfigFileId As String, UserId As String, UserName As String)
         Dim name = "Game" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        browser.Open("Interface/Base/CreateServer.aspx")
-        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
-        Dim serverId = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<").Groups(1).Value
+        If ServerName Is Nothing Then
+            browser.Open("Interface/Base/CreateServer.aspx")
+            browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
+            ServerName = name
+        End If
         Dim gameId = GamesTests.CreateGame(browser, name, "DropDownOperatingSystem", "2", "CheckBoxShowInCreateList", "on", "NumericTextBoxGamePort", "27015",
             "TextBoxRelativeExecutable", "run.sh", "TextBoxDefaultCmdLine", "+port $[GamePort]")
         browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & gameId)
@@ -28,6 +33,7 @@ Public Class GameServicesTests
         Dim user = RolesTests.CreateRoleAndUser(browser, "d3b2aa93-7e2b-4e0d-8080-67d14b2fa8a9:22", "on")
         browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx?gameid=" & gameId)
         Dim userId = Regex.Match(browser.Html, "<option value=""(\d+)"">" & user.UserName & "<").Groups(1).Value
+        Dim serverId = Regex.Match(browser.Html, "<option (?:selected=""selected"" )?value=""(\d+)"">" & ServerName & "<").Groups(1).Value
         Return (serverId, gameId, fileId, userId, user.UserName)
     End Function
 
