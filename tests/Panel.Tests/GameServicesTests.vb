@@ -53,10 +53,10 @@ Public Class GameServicesTests
         Return Path.Combine(Site.Servers, serverId, "Services", serviceId)
     End Function
 
-    ''' <summary>Writes the game's executable, a script that prints its arguments and echoes each line of its input, into the service's folder.</summary>
-    Private Shared Sub WriteExecutable(folder As String)
+    ''' <summary>Writes the game's executable, a shell script with the lines given, into the service's folder.</summary>
+    Private Shared Sub WriteExecutable(folder As String, ParamArray lines As String())
         Dim script = Path.Combine(folder, "run.sh")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""started $*""" & vbLf & "while read line; do echo ""got $line""; done" & vbLf)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & String.Join(vbLf, lines) & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
     End Sub
 
@@ -81,7 +81,8 @@ Public Class GameServicesTests
         Assert.NotEmpty(port)
         Assert.Contains(">Stopped<", browser.Html)
 
-        WriteExecutable(serviceFolder)
+        ' It prints its arguments and echoes each line of its input.
+        WriteExecutable(serviceFolder, "echo ""started $*""", "while read line; do echo ""got $line""; done")
         browser.PostBack("LinkButtonStart")
         Assert.Matches("(?s)>Running<.*?\(PID \d+\)", browser.Html)
         WaitForLog(serviceFolder, "started +port " & port)
@@ -144,8 +145,7 @@ Public Class GameServicesTests
 
         ' An executable that ends by itself leaves the service stopped.
         Dim folder = Me.Folder(prepared.ServerId, id)
-        IO.File.WriteAllText(Path.Combine(folder, "run.sh"), "#!/bin/sh" & vbLf & "echo done" & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(folder, "run.sh")).WaitForExit()
+        WriteExecutable(folder, "echo done")
         browser.PostBack("LinkButtonStart")
         WaitForLog(folder, "done")
         Threading.Thread.Sleep(500)
