@@ -129,23 +129,7 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        Public Property SteamAccount As String
-            Get
-                Return GetValue("SteamAccount")
-            End Get
-            Set(value As String)
-                SetValue("SteamAccount", value)
-            End Set
-        End Property
 
-        Public Property SteamPassword As String
-            Get
-                Return GetValue("SteamPassword")
-            End Get
-            Set(value As String)
-                SetValue("SteamPassword", value)
-            End Set
-        End Property
 
         ''' <summary>The service's game, or Nothing.</summary>
         Public ReadOnly Property Game As Game
@@ -174,5 +158,11 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 Return String.Format("{0} - {1}:{2}", Me.GameShortName, Me.IpAddress, Me.GamePort)
             End Get
         End Property
+
+        ''' <summary>The grid of services shows its name, address, port and slots; the other settings are offered.</summary>
+        Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
+            Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
+            Return MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
+        End Function
     End Class
 End Namespace
