@@ -5,6 +5,8 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits System.Web.UI.WebControls.Button
 
         Public Property DefaultButton As Boolean
+        ''' <summary>Whether the button works for a user in demo mode; demo mode is not enforced here.</summary>
+        Public Property AvailableInDemoMode As Boolean
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)

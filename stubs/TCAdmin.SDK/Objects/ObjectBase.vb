@@ -156,7 +156,13 @@ Namespace TCAdmin.SDK.Objects
             Return Path.Combine(Utility.GetDataFolder(), objectType.FullName & ".xml")
         End Function
 
+        ''' <summary>The class whose file keeps the objects of this class: the base class of one marked StoredWithBaseClass.</summary>
+        Private Shared Function StoredType(objectType As Type) As Type
+            Return If(objectType.IsDefined(GetType(StoredWithBaseClassAttribute), False), StoredType(objectType.BaseType), objectType)
+        End Function
+
         Private Shared Function GetTable(objectType As Type) As SortedDictionary(Of Integer, Dictionary(Of String, String))
+            objectType = StoredType(objectType)
             Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = Nothing
             If Tables.TryGetValue(objectType, table) Then Return table
             Dim file As String = FilePath(objectType)
@@ -196,6 +202,7 @@ Namespace TCAdmin.SDK.Objects
         End Function
 
         Private Shared Sub WriteTable(objectType As Type, table As SortedDictionary(Of Integer, Dictionary(Of String, String)))
+            objectType = StoredType(objectType)
             Dim file As String = FilePath(objectType)
             Dim temporary As String = file & ".tmp"
             Using writer As XmlWriter = XmlWriter.Create(temporary, New XmlWriterSettings With {.Indent = True})

@@ -23,6 +23,8 @@ Namespace Web.Base
         Public Property ShowSubAdmins As Boolean = True
         Public Property ShowAdmins As Boolean = True
         Public Property SkipSecurityOnBind As Boolean
+        ''' <summary>False: the parent binds the list (DataBind) when it chooses.</summary>
+        Public Property AutoDataBind As Boolean = True
 
         Public Property ToolTip As String
             Get
@@ -30,6 +32,15 @@ Namespace Web.Base
             End Get
             Set(value As String)
                 Me.AdvancedDropDownList1.ToolTip = value
+            End Set
+        End Property
+
+        Public Property AutoPostBack As Boolean
+            Get
+                Return Me.AdvancedDropDownList1.DropDownList.AutoPostBack
+            End Get
+            Set(value As Boolean)
+                Me.AdvancedDropDownList1.DropDownList.AutoPostBack = value
             End Set
         End Property
 
@@ -47,7 +58,7 @@ Namespace Web.Base
             MyBase.OnLoad(e)
             Me.CheckBoxShowAllUsers.Visible = False
             Me.AdvancedDropDownList1.AutoDataBind = False
-            If Me.ViewState("Bound") Is Nothing Then Me.DataBind()
+            If Me.AutoDataBind AndAlso Me.ViewState("Bound") Is Nothing Then Me.DataBind()
         End Sub
 
         Public Overrides Sub DataBind()
