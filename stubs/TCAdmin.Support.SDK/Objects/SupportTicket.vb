@@ -104,12 +104,12 @@ Namespace TCAdmin.Support.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>A grid of a user's tickets shows its number, subject, department, status, priority and last reply.</summary>
+        ''' <summary>A grid of a user's tickets shows its number, subject, department, status, priority and last reply, in that order.</summary>
         Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
             Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
             Dim shown As String() = ShownColumns()
             columns.ForEach(Sub(c) c.Shown = shown.Contains(c.Name))
-            Return columns
+            Return columns.OrderBy(Function(c) If(c.Shown, Array.IndexOf(shown, c.Name), shown.Length)).ToList()
         End Function
 
         Protected Overridable Function ShownColumns() As String()
