@@ -7,7 +7,8 @@ Namespace Web.Base
     ''' administrators, sub administrators and the signed-in user left out as the Show properties
     ''' say. SelectedValue is the chosen UserId; a value set before the list is bound is chosen once
     ''' it is. The browser-side list loaded its users on demand, all of them once "Show all users"
-    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn.
+    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn. With
+    ''' AutoDataBind turned off the parent binds it.
     ''' </summary>
     Public Class Users2
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -18,13 +19,12 @@ Namespace Web.Base
 
         Private _selectedValue As String
 
+        Public Property AutoDataBind As Boolean = True
         Public Property EnableShowAll As Boolean = True
         Public Property ShowCurrentUser As Boolean = True
         Public Property ShowSubAdmins As Boolean = True
         Public Property ShowAdmins As Boolean = True
         Public Property SkipSecurityOnBind As Boolean
-        ''' <summary>False: the parent binds the list (DataBind) when it chooses.</summary>
-        Public Property AutoDataBind As Boolean = True
 
         Public Property ToolTip As String
             Get
