@@ -66,9 +66,10 @@ Public Class Site
         Return browser
     End Function
 
-    ''' <summary>Stops the program and starts it again, on the same port with the same data folder.</summary>
-    Public Sub Restart()
+    ''' <summary>Stops the program and starts it again, on the same port with the same data folder (given to whileStopped, run in between).</summary>
+    Public Sub Restart(Optional whileStopped As Action(Of String) = Nothing)
         Script("stop").WaitForExit(60000)
+        If whileStopped IsNot Nothing Then whileStopped(Data)
         Script("").WaitForExit(600000)
     End Sub
 

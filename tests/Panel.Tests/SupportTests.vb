@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Xml
 
 ''' <summary>J20: support tickets, a user's own and the staff's.</summary>
 <Collection("Site")>
@@ -105,6 +106,40 @@ Public Class SupportTests
         Dim other = SignInNewUser(admin, Nothing)
         other.Open("Interface/Support/MySupportTicket.aspx?ticketid=" & id)
         Assert.DoesNotContain("It is back.", other.Html)
+    End Sub
+
+    <Fact>
+    Public Sub TheAutoCloseTaskClosesATicketAnsweredLongerAgoThanTheSettingsSay()
+        Dim admin = Site.SignIn()
+        Dim user = SignInNewUser(admin, Nothing)
+        Dim old = "Old " & Guid.NewGuid().ToString("N"), recent = "Recent " & Guid.NewGuid().ToString("N")
+        Dim oldId = OpenTicket(user, old)
+        For Each id In {oldId, OpenTicket(user, recent)}
+            admin.Open("Interface/Support/SupportTicket.aspx?ticketid=" & id)
+            admin.Post("save", "TextBoxMessage", "Done.")
+        Next
+        ' The staff answered the old ticket three days ago.
+        Site.Restart(Sub(data)
+                         Dim file = Path.Combine(data, "TCAdmin.Support.SDK.Objects.SupportTicket.xml")
+                         Dim store As New XmlDocument()
+                         store.Load(file)
+                         store.SelectSingleNode("/Objects/Object[@Id='" & oldId & "']/Value[@Name='LastReplyOn']").InnerText = Date.UtcNow.AddDays(-3).ToString("o")
+                         store.Save(file)
+                     End Sub)
+        admin = Site.SignIn()
+        admin.Open("Interface/Support/SupportSettings.aspx")
+        admin.Post("save", "NumericTextBoxAutoCloseTickets", "2")
+
+        admin.Open("Interface/TaskScheduler/CreateRecurringTask.aspx")
+        admin.Post("ButtonApply", "DropDownListUserControls", "~/Interface/Support/UserControls/ProcessAutoClose.ascx")
+        admin.Post("save", "TextBoxName", "Auto close " & Guid.NewGuid().ToString("N"))
+        For attempt = 1 To 30
+            admin.Open("Interface/Support/ClosedSupportTickets.aspx")
+            If admin.Html.Contains(">" & old & "<") Then Exit For
+            Threading.Thread.Sleep(1000)
+        Next
+        Assert.Contains(">" & old & "<", admin.Html)
+        Assert.DoesNotContain(">" & recent & "<", admin.Html)
     End Sub
 
     <Fact>
