@@ -167,17 +167,21 @@ Namespace TCAdmin.Support.SDK.Objects
 
         Public ReadOnly Property UserName As String
             Get
-                Dim user As User = GetById(Of User)(Me.UserId)
-                Return If(user Is Nothing, String.Empty, user.UserName)
+                Return UserNameOf(Me.UserId)
             End Get
         End Property
 
         Public ReadOnly Property AssignedToName As String
             Get
-                Dim user As User = GetById(Of User)(Me.AssignedTo)
-                Return If(user Is Nothing, String.Empty, user.UserName)
+                Return UserNameOf(Me.AssignedTo)
             End Get
         End Property
+
+        ''' <summary>The user name of the user of this id; empty when there is none.</summary>
+        Private Shared Function UserNameOf(id As Integer) As String
+            Dim user As User = GetById(Of User)(id)
+            Return If(user Is Nothing, String.Empty, user.UserName)
+        End Function
 
         Protected Overrides Function ShownColumns() As String()
             Return {"TicketId", "Subject", "UserName", "Department", "Status", "Priority", "AssignedToName", "LastReplyOn"}
