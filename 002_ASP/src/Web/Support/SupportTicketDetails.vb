@@ -152,11 +152,12 @@ Namespace Web.Support
 
         Private Sub LoadOptions()
             BindDepartments(Me.DropDownListOptionsDepartment)
-            Me.DropDownListOptionsDepartment.SelectedValue = _ticket.SupportCategoryId.ToString()
+            ' A department or service since deleted (or none) is not among the choices.
+            If Me.DropDownListOptionsDepartment.Items.FindByValue(_ticket.SupportCategoryId.ToString()) IsNot Nothing Then Me.DropDownListOptionsDepartment.SelectedValue = _ticket.SupportCategoryId.ToString()
             Me.DropDownListOptionsPriority.SelectedValue = CInt(_ticket.Priority).ToString()
             Me.DropDownListOptionsStatus.SelectedValue = CInt(_ticket.Status).ToString()
             ShowServices(Me.DropDownListOptionsRelatedService, _ticket.UserId)
-            Me.DropDownListOptionsRelatedService.SelectedValue = _ticket.RelatedService
+            If Me.DropDownListOptionsRelatedService.Items.FindByValue(_ticket.RelatedService) IsNot Nothing Then Me.DropDownListOptionsRelatedService.SelectedValue = _ticket.RelatedService
             Me.TextBoxOptionsSubject.Text = _ticket.Subject
             Me.UsersAssignedTo.DataBind()
             ' The staff only, after a first choice of no one: the ticket is not assigned.
