@@ -5,7 +5,7 @@ Imports System.Web.UI
 
 Namespace Telerik.Web.UI
     Public Class RadTabStrip
-        Inherits SkinnedControl
+        Inherits RadDataBoundControl
 
         Public ReadOnly Property Tabs As New RadTabCollection()
         Public Property MultiPageID As String
