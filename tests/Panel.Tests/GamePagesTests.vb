@@ -8,18 +8,21 @@ Public Class GamePagesTests
     End Sub
 
     ''' <summary>
-    ''' Puts a service of the game for the administrator in the store (no page creates one before
-    ''' the monitor stand-in lands) and restarts the site so that it reads it; returns its id.
+    ''' Puts a service of the game for the administrator in the store while the site is stopped (no
+    ''' page creates one before the monitor stand-in lands); returns its id.
     ''' </summary>
     Private Function StoreService(gameId As String) As String
-        Dim file = IO.Path.Combine(Site.Data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
-        Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
-        Dim id = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1
-        Dim values = {"UserId", "1", "GameId", gameId, "Name", "Service " & id, "IpAddress", "127.0.0.1", "GamePort", "27015", "QueryPort", "27016", "Slots", "16"}
-        document.Root.Add(New XElement("Object", New XAttribute("Id", id),
-            Enumerable.Range(0, values.Length \ 2).Select(Function(i) New XElement("Value", New XAttribute("Name", values(2 * i)), values(2 * i + 1)))))
-        document.Save(file)
-        Site.Restart()
+        Dim id = 0
+        Site.Restart(
+            Sub(data)
+                Dim file = IO.Path.Combine(data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
+                Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
+                id = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1
+                Dim values = {"UserId", "1", "GameId", gameId, "Name", "Service " & id, "IpAddress", "127.0.0.1", "GamePort", "27015", "QueryPort", "27016", "Slots", "16"}
+                document.Root.Add(New XElement("Object", New XAttribute("Id", id),
+                    Enumerable.Range(0, values.Length \ 2).Select(Function(i) New XElement("Value", New XAttribute("Name", values(2 * i)), values(2 * i + 1)))))
+                document.Save(file)
+            End Sub)
         Return id.ToString()
     End Function
 
