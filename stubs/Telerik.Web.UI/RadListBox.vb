@@ -5,5 +5,6 @@ Namespace Telerik.Web.UI
         Inherits SkinnedControl
 
         Public Property CheckBoxes As Boolean
+        Public Property OnClientSelectedIndexChanged As String
     End Class
 End Namespace

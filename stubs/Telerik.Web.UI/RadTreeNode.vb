@@ -17,6 +17,10 @@ Namespace Telerik.Web.UI
         Public Property Selected As Boolean
         ''' <summary>Whether the node may be dragged in the browser; the stand-in drags none.</summary>
         Public Property AllowDrag As Boolean = True
+        ''' <summary>A node that is not visible is not drawn, nor are the nodes under it.</summary>
+        Public Property Visible As Boolean = True
+        ''' <summary>Whether the nodes under it show; the stand-in always draws them.</summary>
+        Public Property Expanded As Boolean
 
         ''' <summary>Nodes take no skin here.</summary>
         Public Sub ApplyStyleSheetSkin(page As System.Web.UI.Page)

@@ -87,6 +87,7 @@ Namespace Telerik.Web.UI
             If nodes.Count = 0 Then Return
             writer.RenderBeginTag(HtmlTextWriterTag.Ul)
             For Each node As RadTreeNode In nodes
+                If Not node.Visible Then Continue For
                 writer.RenderBeginTag(HtmlTextWriterTag.Li)
                 writer.RenderBeginTag(HtmlTextWriterTag.Label)
                 If Me.CheckBoxes Then

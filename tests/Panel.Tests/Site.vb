@@ -16,7 +16,8 @@ Public Class Site
     Public ReadOnly Password As String = Guid.NewGuid().ToString("N")
     Public ReadOnly MailPickup As String = NewFolder()
     Public ReadOnly Address As Uri
-    Private ReadOnly Data As String = NewFolder()
+    ''' <summary>The data folder (PANEL_DATA) of the object store.</summary>
+    Public ReadOnly Data As String = NewFolder()
     Private ReadOnly Root As DirectoryInfo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
     Private ReadOnly Port As Integer
     Private ReadOnly Output As New StringBuilder()

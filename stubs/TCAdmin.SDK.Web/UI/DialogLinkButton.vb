@@ -5,5 +5,7 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits LinkButton
 
         Public Property UseCustomOnClick As Boolean
+        ''' <summary>The dialog it opens (a dialog of the SDK's browser-side scripts, which are not in the files).</summary>
+        Public Property DialogName As String
     End Class
 End Namespace
