@@ -33,11 +33,12 @@ Public Class FtpTests
     <Fact>
     Public Sub AUsersFtpDetailsRefuseAnEmptyPathAndLastOverARestart()
         Dim browser = Site.SignIn()
-        Dim user = "ftp" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        browser.Open("Interface/Base/CreateUser.aspx")
-        browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user)
-        browser.Open("Interface/Base/Users.aspx")
-        Dim page = "Interface/TCAdminFtp/EditUser.aspx?userid=" & Regex.Match(browser.Html, "userid=(\d+)""[^>]*>" & user & "<").Groups(1).Value
+        Dim user = RolesTests.CreateRoleAndUser(browser).UserName
+        ' The user's id, from the store (the users list may show it on a later page).
+        Dim users = IO.File.ReadAllText(IO.Path.Combine(Site.Data, "TCAdmin.SDK.Objects.User.xml"))
+        Dim id = Regex.Match(users, "<Object Id=""(\d+)"">(?:(?!</Object>).)*>" & user & "<", RegexOptions.Singleline)
+        Assert.True(id.Success, user & " is not in the store")
+        Dim page = "Interface/TCAdminFtp/EditUser.aspx?userid=" & id.Groups(1).Value
 
         browser.Open(page)
         browser.Post(EditorSave, "TextBoxVirtualDirectoryName", "game", "TextBoxPhysicalPath", "/srv/game")

@@ -268,6 +268,8 @@ Namespace Web.Base
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Me.TabToolBar1.ButtonCancel.Visible = False
+            Me.TextBoxFilePath.ToolTip = Me.TextBoxFilePath.ToolTip.Replace("$[FilePathExamples]", "cfg/server.cfg;logs/*.log;*.dll -r")
+            Me.TextBoxSubDirectoryPath.ToolTip = Me.TextBoxSubDirectoryPath.ToolTip.Replace("$[SubDirectoryExamples]", "logs;cfg/maps")
             If Not Me.IsPostBack Then ShowSelected()
             BuildTree()
             ApplyVisibility()

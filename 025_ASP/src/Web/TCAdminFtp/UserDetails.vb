@@ -3,8 +3,9 @@ Imports TCAdmin.FtpServer.ModuleApi
 Namespace Web.TCAdminFtp
     ''' <summary>
     ''' Code-behind of a user's FTP details (~/Interface/TCAdminFtp/UserControls/UserDetails.ascx): the
-    ''' user's custom virtual directories, edited in the virtual directory editor and kept in the user's
-    ''' FTP account (the FTP server stand-in) when the editor saves or deletes one, and by Save.
+    ''' custom virtual directories of the user of ?userid= (else the signed-in user), edited in the
+    ''' virtual directory editor and kept in the user's FTP account (the FTP server stand-in) when the
+    ''' editor saves or deletes one, and by Save. A user the signed-in user may not manage gets no form.
     ''' </summary>
     Public Class UserDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -19,17 +20,19 @@ Namespace Web.TCAdminFtp
         Protected WithEvents RadMultiPageFileSystemPermissions As Telerik.Web.UI.RadMultiPage
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        ''' <summary>The user whose FTP account is shown, set by the page.</summary>
-        Public Property UserId As Integer
+        Private _user As TCAdmin.SDK.Objects.User
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Me.TabToolBar1.ButtonDelete.Visible = False
-            If Not Me.IsPostBack Then Me.VirtualFileSystem1.Directories = FtpAccount.GetByUserId(Me.UserId).VirtualDirectories
+            _user = Global.Web.Base.UserSelection.GetSelectedUser()
+            Me.PanelContainer.Visible = _user IsNot Nothing
+            If _user IsNot Nothing AndAlso Not Me.IsPostBack Then Me.VirtualFileSystem1.Directories = FtpAccount.GetByUserId(_user.Id).VirtualDirectories
         End Sub
 
         Private Sub SaveAccount() Handles VirtualFileSystem1.Changed
-            Dim account As FtpAccount = FtpAccount.GetByUserId(Me.UserId)
+            If _user Is Nothing Then Return
+            Dim account As FtpAccount = FtpAccount.GetByUserId(_user.Id)
             account.VirtualDirectories = Me.VirtualFileSystem1.Directories
             account.Save()
             Me.TabToolBar1.ShowInformation("The FTP account has been saved.")

@@ -7,10 +7,5 @@ Namespace Web.TCAdminFtp
         Inherits TCAdmin.SDK.Web.UI.Page
 
         Protected WithEvents UserDetails1 As Global.Web.TCAdminFtp.UserDetails
-
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            Me.UserDetails1.UserId = TCAdmin.SDK.Web.Session.GetCurrentUser().UserId
-            MyBase.OnLoad(e)
-        End Sub
     End Class
 End Namespace
