@@ -25,6 +25,8 @@ Namespace Web.TCAdminFtp
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             Me.TabToolBar1.ButtonDelete.Visible = False
+            ' The FTP settings tab is hidden, and so is its page.
+            Me.PageViewFtpSettings.Visible = Me.TabFtpSettings.Visible
             _user = Global.Web.Base.UserSelection.GetSelectedUser()
             Me.PanelContainer.Visible = _user IsNot Nothing
             If _user IsNot Nothing AndAlso Not Me.IsPostBack Then Me.VirtualFileSystem1.Directories = FtpAccount.GetByUserId(_user.Id).VirtualDirectories
