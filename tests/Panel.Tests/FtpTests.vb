@@ -25,7 +25,7 @@ Public Class FtpTests
         browser.Open("Interface/TCAdminFtp/EditMyDetails.aspx")
         Dim index = Array.IndexOf(TreeNodes(browser).Where(Function(t) Not t.StartsWith("Add ") AndAlso Not t.Contains("*")).ToArray(), name) - 1
         Assert.True(index >= 0, String.Join(", ", TreeNodes(browser)))
-        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "D" & index)
+        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "dir:" & index)
         Assert.Contains($"value=""/srv/{name}""", browser.Html)
         Assert.Contains("CheckBoxPermissionRead"" checked=""checked""", browser.Html)
     End Sub
@@ -42,7 +42,7 @@ Public Class FtpTests
 
         browser.Open(page)
         browser.Post(EditorSave, "TextBoxVirtualDirectoryName", "game", "TextBoxPhysicalPath", "/srv/game")
-        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "D0N1")
+        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "new:Name:0")
         browser.Post(EditorSave, "TextBoxFileNames", "")
         Assert.Contains("The file names are required.", browser.Html)
         browser.Post(EditorSave, "TextBoxFileNames", "*.cfg", "CheckBoxFilePermissionWrite", "on")
@@ -52,7 +52,7 @@ Public Class FtpTests
         browser = Site.SignIn()
         browser.Open(page)
         Assert.Equal({"New virtual directory", "game", "*.cfg"}, TreeNodes(browser).Take(3))
-        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "D0R0")
+        browser.PostBack("RadTreeViewVirtualDirectories", "__EVENTARGUMENT", "rule:0:0")
         Assert.Contains("CheckBoxFilePermissionWrite"" checked=""checked""", browser.Html)
         ' Each user has an account of its own.
         browser.Open("Interface/TCAdminFtp/EditMyDetails.aspx")

@@ -1,20 +1,18 @@
-Imports System.Text.RegularExpressions
 Imports System.Web.UI.WebControls
 Imports System.Xml.Linq
-Imports Telerik.Web.UI
 Imports TCAdmin.SDK.Resources.VirtualFileSystem
 
 Namespace Web.Base
     ''' <summary>
-    ''' Code-behind of the virtual directory editor (~/Interface/Base/UserControls/VirtualFileSystem.ascx):
-    ''' the tree lists the virtual directories (server, name, physical root path and default
-    ''' permissions), each with its permissions by file name, by file path and by subdirectory, and
-    ''' the nodes that add those; a click on a node shows its section on the right. The tool bar's Save
-    ''' keeps the section (a permissions section's path is required, with the page's message), Delete
-    ''' removes the node; both raise Changed, and the host keeps Directories. Permissions are basic
-    ''' (read, write, delete) or advanced (each right on files, and on directories where the section
-    ''' has them), as the section's mode list says. Directories is XML: &lt;VirtualDirectories&gt; with a
-    ''' &lt;Directory ServerId Name Path Mode Rights&gt; each, holding &lt;Rule Kind Paths Mode Rights&gt;.
+    ''' Code-behind of the virtual file system form (~/Interface/Base/UserControls/VirtualFileSystem.ascx):
+    ''' the virtual directories a user sees over FTP or in the file manager, each with its default
+    ''' permissions and its permissions by file name, by file path and by subdirectory. The tree on the
+    ''' left lists them; a click on a node shows its form on the right, and Save (or Delete) of the
+    ''' form changes the directories, which raises Changed for the host to keep them (Directories, as
+    ''' XML: a Directory element for each, with Rule elements). In RelativeMode the paths are relative
+    ''' to the service's root: there is one directory, the root, and no server to choose.
+    ''' CanAddNew offers New virtual directory; CanRemoveRoot lets the first directory be deleted.
+    ''' Browsing a server's files for a path can't be had here: the paths are typed.
     ''' </summary>
     Public Class VirtualFileSystem
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -110,213 +108,196 @@ Namespace Web.Base
         Protected WithEvents RadPaneRight As Telerik.Web.UI.RadPane
         Protected WithEvents RadSplitter1 As Telerik.Web.UI.RadSplitter
 
-        Private Const NewDirectory As String = "__NEWVIRTUALDIR"
-        ''' <summary>The sections by number: 0 a directory's default permissions, 1 to 3 its rules by file name, file path and subdirectory.</summary>
-        Private Shared ReadOnly Kinds As String() = {"", "FileName", "FilePath", "SubDirectory"}
-        Private Shared ReadOnly Prefixes As String() = {"", "File", "FilePath", "SubDirectoryPath"}
-        Private Shared ReadOnly Groups As String() = {"", "PermissionsByFile", "PermissionsByFilePath", "PermissionsBySubDirectoryPath"}
-        Private Shared ReadOnly Rights As String() = {"Read", "Write", "Delete", "ReadFiles", "WriteFiles", "RenameFiles", "DeleteFiles", "ListDirectories", "CreateDirectories", "RenameDirectories", "DeleteDirectories"}
-
-        ''' <summary>Raised when Save or Delete has changed Directories.</summary>
-        Public Event Changed As EventHandler
-
-        ''' <summary>Whether new virtual directories can be added (the "New virtual directory" node).</summary>
         Public Property CanAddNew As Boolean = True
-        ''' <summary>Whether a virtual directory itself can be deleted (else only its rules).</summary>
         Public Property CanRemoveRoot As Boolean = True
-        ''' <summary>Paths relative to a folder the host knows: no server or directory name is asked.</summary>
         Public Property RelativeMode As Boolean
 
-        ''' <summary>The virtual directories and their permissions, as XML (see the class).</summary>
+        ''' <summary>Raised when Save or Delete has changed the directories.</summary>
+        Public Event Changed As EventHandler
+
+        ''' <summary>The rights of each kind of form, as the check boxes name them after their prefix.</summary>
+        Private Shared ReadOnly DirectoryRights As String() = {"Read", "Write", "Delete", "ReadFiles", "WriteFiles", "RenameFiles", "DeleteFiles", "ListDirectories", "CreateDirectories", "RenameDirectories", "DeleteDirectories"}
+
+        ''' <summary>The form of each kind of rule: its check boxes' prefix, mode list, basic and advanced panels, paths box and validation group.</summary>
+        Private Function Form(kind As String) As Tuple(Of String, DropDownList, Panel, Panel, TextBox, String)
+            Select Case kind
+                Case "Name"
+                    Return Tuple.Create("CheckBoxFilePermission", CType(Me.DropDownListFileNamePermissionsMode, DropDownList), CType(Me.PanelBasicFilePermissions, Panel), CType(Me.PanelAdvancedFilePermissions, Panel), CType(Me.TextBoxFileNames, TextBox), "PermissionsByFile")
+                Case "FilePath"
+                    Return Tuple.Create("CheckBoxFilePathPermission", CType(Me.DropDownListFilePathPermissionsMode, DropDownList), CType(Me.PanelBasicFilePathPermissions, Panel), CType(Me.PanelAdvancedFilePathPermissions, Panel), CType(Me.TextBoxFilePath, TextBox), "PermissionsByFilePath")
+                Case "SubDirectory"
+                    Return Tuple.Create("CheckBoxSubDirectoryPathPermission", CType(Me.DropDownListSubDirectoryPathPermissionsMode, DropDownList), CType(Me.PanelBasicSubDirectoryPathPermissions, Panel), CType(Me.PanelAdvancedSubDirectoryPathPermissions, Panel), CType(Me.TextBoxSubDirectoryPath, TextBox), "PermissionsBySubDirectoryPath")
+                Case Else
+                    Return Tuple.Create("CheckBoxPermission", CType(Me.DropDownListDefaultPermissionsMode, DropDownList), CType(Me.PanelBasicPermissions, Panel), CType(Me.PanelAdvancedPermissions, Panel), CType(Nothing, TextBox), "VirtualDirectory")
+            End Select
+        End Function
+
+        ''' <summary>The virtual directories as XML; in RelativeMode, a root directory when none is set.</summary>
         Public Property Directories As String
             Get
-                Return If(CStr(Me.ViewState("Directories")), "<VirtualDirectories />")
+                Dim kept As String = CStr(Me.ViewState("Directories"))
+                If String.IsNullOrEmpty(kept) Then kept = If(Me.RelativeMode, "<VirtualFileSystem><Directory Name=""/"" PhysicalPath="""" /></VirtualFileSystem>", "<VirtualFileSystem />")
+                Return kept
             End Get
             Set(value As String)
-                Me.ViewState("Directories") = If(String.IsNullOrEmpty(value), Nothing, value)
+                Me.ViewState("Directories") = value
             End Set
         End Property
 
-        ''' <summary>The value of the chosen node: NewDirectory, Dn (directory n), DnRm (its rule m) or DnNk (a new rule of section k).</summary>
-        Private Property Selected As String
+        ''' <summary>The value of the node shown: "dir:N", "rule:N:M" or "new:KIND:N" (N: the directory, M: its rule), or the markup's __NEWVIRTUALDIR.</summary>
+        Private Property SelectedValue As String
             Get
-                Return If(CStr(Me.ViewState("Selected")), If(Me.CanAddNew, NewDirectory, "D0"))
+                Return If(CStr(Me.ViewState("Selected")), If(Me.CanAddNew, "__NEWVIRTUALDIR", "dir:0"))
             End Get
             Set(value As String)
                 Me.ViewState("Selected") = value
             End Set
         End Property
 
-        Private Function SectionPanel(section As Integer) As Panel
-            Return {Me.PanelPermissionsByDefault, Me.PanelPermissionsByFile, Me.PanelPermissionsByFilePath, Me.PanelPermissionsBySubDirectory}(section)
-        End Function
-
-        Private Function ModeList(section As Integer) As DropDownList
-            Return {Me.DropDownListDefaultPermissionsMode, Me.DropDownListFileNamePermissionsMode, Me.DropDownListFilePathPermissionsMode, Me.DropDownListSubDirectoryPathPermissionsMode}(section)
-        End Function
-
-        Private Function PathsBox(section As Integer) As TextBox
-            Return {Nothing, Me.TextBoxFileNames, Me.TextBoxFilePath, Me.TextBoxSubDirectoryPath}(section)
-        End Function
-
-        ''' <summary>The section's check box of a right; Nothing where the section has none.</summary>
-        Private Function RightBox(section As Integer, right As String) As CheckBox
-            Return TryCast(Me.FindControl("CheckBox" & Prefixes(section) & "Permission" & right), CheckBox)
-        End Function
-
-        Private Function IsAdvanced(section As Integer) As Boolean
-            Return ModeList(section).SelectedValue = CInt(PermissionMode.Advanced).ToString()
-        End Function
-
-        ''' <summary>The section of a node's value, with its directory and its stored element (Nothing for a new one); -1 when it names nothing stored.</summary>
-        Private Shared Function Locate(document As XElement, value As String, ByRef directory As XElement, ByRef item As XElement) As Integer
-            directory = Nothing
-            item = Nothing
-            Dim found As Match = Regex.Match(value, "^D(\d+)(?:([NR])(\d+))?$")
-            If Not found.Success Then Return If(value = NewDirectory, 0, -1)
-            directory = document.Elements("Directory").ElementAtOrDefault(CInt(found.Groups(1).Value))
-            If directory Is Nothing Then Return -1
-            If Not found.Groups(2).Success Then
-                item = directory
-                Return 0
-            End If
-            Dim number As Integer = CInt(found.Groups(3).Value)
-            If found.Groups(2).Value = "N" Then Return If(number >= 1 AndAlso number <= 3, number, -1)
-            item = directory.Elements("Rule").ElementAtOrDefault(number)
-            Return If(item Is Nothing, -1, Array.IndexOf(Kinds, CStr(item.@Kind)))
-        End Function
-
-        ''' <summary>Shows the chosen node's values in its section (empty for a new one).</summary>
-        Private Sub ShowSelected()
-            Dim directory As XElement = Nothing, item As XElement = Nothing
-            Dim section As Integer = Locate(XElement.Parse(Me.Directories), Me.Selected, directory, item)
-            If section < 0 Then
-                Me.Selected = Nothing
-                section = Math.Max(0, Locate(XElement.Parse(Me.Directories), Me.Selected, directory, item))
-            End If
-            If section = 0 Then
-                Me.Servers1.SelectedValue = item?.@ServerId
-                Me.TextBoxVirtualDirectoryName.Text = If(item?.@Name, String.Empty)
-                Me.TextBoxPhysicalPath.Text = If(item?.@Path, String.Empty)
-            Else
-                PathsBox(section).Text = If(item?.@Paths, String.Empty)
-            End If
-            ModeList(section).SelectedValue = If(item?.@Mode, CInt(PermissionMode.Basic).ToString())
-            Dim chosen As String() = If(item?.@Rights, String.Empty).Split(";"c)
-            For Each right As String In Rights
-                Dim box As CheckBox = RightBox(section, right)
-                If box IsNot Nothing Then box.Checked = chosen.Contains(right)
-            Next
-        End Sub
-
-        ''' <summary>Writes the section's values to the element.</summary>
-        Private Sub WriteSection(section As Integer, item As XElement)
-            If section = 0 Then
-                item.@ServerId = Me.Servers1.SelectedValue
-                item.@Name = Me.TextBoxVirtualDirectoryName.Text.Trim()
-                item.@Path = Me.TextBoxPhysicalPath.Text.Trim()
-            Else
-                item.@Paths = PathsBox(section).Text.Trim()
-            End If
-            item.@Mode = ModeList(section).SelectedValue
-            Dim shown As System.Web.UI.Control = Me.FindControl(If(IsAdvanced(section), "PanelAdvanced", "PanelBasic") & Prefixes(section) & "Permissions")
-            item.@Rights = String.Join(";", Rights.Where(Function(r)
-                                                             Dim box As CheckBox = RightBox(section, r)
-                                                             Return box IsNot Nothing AndAlso box.Checked AndAlso box.Parent Is shown
-                                                         End Function))
-        End Sub
-
-        ''' <summary>The tree: the "New virtual directory" node, then each directory with its rules and the nodes that add them.</summary>
-        Private Sub BuildTree()
-            Dim roots As RadTreeNodeCollection = Me.RadTreeViewVirtualDirectories.Nodes
-            Dim template As RadTreeNode = roots(0)
-            roots.RemoveRange(1, roots.Count - 1)
-            template.Visible = Me.CanAddNew
-            Dim i As Integer = 0
-            For Each directory As XElement In XElement.Parse(Me.Directories).Elements("Directory")
-                Dim node As New RadTreeNode(If(String.IsNullOrEmpty(directory.@Name), directory.@Path, directory.@Name), "D" & i) With {.Expanded = True}
-                Dim j As Integer = 0
-                For Each rule As XElement In directory.Elements("Rule")
-                    node.Nodes.Add(New RadTreeNode(rule.@Paths, "D" & i & "R" & j))
-                    j += 1
-                Next
-                For k As Integer = 1 To 3
-                    node.Nodes.Add(New RadTreeNode(template.Nodes(k - 1).Text, "D" & i & "N" & k))
-                Next
-                roots.Add(node)
-                i += 1
-            Next
-            For Each node As RadTreeNode In Me.RadTreeViewVirtualDirectories.GetAllNodes()
-                node.Selected = node.Value = Me.Selected
-            Next
-        End Sub
-
-        ''' <summary>Shows the chosen node's section, each section's basic or advanced rights, and Delete where there is something stored to delete.</summary>
-        Private Sub ApplyVisibility()
-            Dim directory As XElement = Nothing, item As XElement = Nothing
-            Dim section As Integer = Locate(XElement.Parse(Me.Directories), Me.Selected, directory, item)
-            For k As Integer = 0 To 3
-                SectionPanel(k).Visible = k = section
-                Me.FindControl("PanelBasic" & Prefixes(k) & "Permissions").Visible = Not IsAdvanced(k)
-                Me.FindControl("PanelAdvanced" & Prefixes(k) & "Permissions").Visible = IsAdvanced(k)
-            Next
-            Me.TRServerList.Visible = Not Me.RelativeMode
-            Me.TRVirtualDirectoryName.Visible = Not Me.RelativeMode
-            Me.TabToolBar1.ButtonDelete.Visible = item IsNot Nothing AndAlso (Me.CanRemoveRoot OrElse section > 0)
-        End Sub
-
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            Me.TabToolBar1.ButtonCancel.Visible = False
-            Me.TextBoxFilePath.ToolTip = Me.TextBoxFilePath.ToolTip.Replace("$[FilePathExamples]", "cfg/server.cfg;logs/*.log;*.dll -r")
-            Me.TextBoxSubDirectoryPath.ToolTip = Me.TextBoxSubDirectoryPath.ToolTip.Replace("$[SubDirectoryExamples]", "logs;cfg/maps")
-            If Not Me.IsPostBack Then ShowSelected()
+            Me.TRServerList.Visible = Not Me.RelativeMode
             BuildTree()
-            ApplyVisibility()
+            For Each link As System.Web.UI.Control In {Me.DialogLinkButtonPhysicalRoot, Me.DialogLinkButtonBrowseFilePath, Me.DialogLinkButtonBrowseSubDirectory}
+                link.Visible = False
+            Next
+            If Not Me.IsPostBack Then
+                Me.Servers1.DataBind()
+                ShowSelected()
+            End If
         End Sub
 
-        Private Sub RadTreeViewVirtualDirectories_NodeClick(sender As Object, e As RadTreeNodeEventArgs) Handles RadTreeViewVirtualDirectories.NodeClick
-            Me.Selected = e.Node.Value
+        Private Sub RadTreeViewVirtualDirectories_NodeClick(sender As Object, e As Telerik.Web.UI.RadTreeNodeEventArgs) Handles RadTreeViewVirtualDirectories.NodeClick
+            Me.SelectedValue = e.Node.Value
             ShowSelected()
         End Sub
 
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            Dim document As XElement = XElement.Parse(Me.Directories)
-            Dim directory As XElement = Nothing, item As XElement = Nothing
-            Dim section As Integer = Locate(document, Me.Selected, directory, item)
-            If section < 0 Then Return
-            If e.Item.Value = "save" Then
-                If section > 0 Then
-                    Me.Page.Validate(Groups(section))
-                    If Not Me.Page.IsValid Then Return
-                End If
-                If item Is Nothing Then
-                    item = New XElement(If(section = 0, "Directory", "Rule"))
-                    If section = 0 Then
-                        document.Add(item)
-                    Else
-                        item.@Kind = Kinds(section)
-                        directory.Add(item)
-                    End If
-                End If
-                WriteSection(section, item)
-                Dim index As Integer = document.Elements("Directory").ToList().IndexOf(If(section = 0, item, directory))
-                Me.Selected = "D" & index & If(section = 0, String.Empty, "R" & directory.Elements("Rule").ToList().IndexOf(item))
-            ElseIf e.Item.Value = "delete" AndAlso item IsNot Nothing Then
-                item.Remove()
-                Me.Selected = Nothing
-            Else
-                Return
+        ''' <summary>Fills the form of the selected node from the directories.</summary>
+        Private Sub ShowSelected()
+            Dim parts As String() = Me.SelectedValue.Split(":"c)
+            Dim root As XElement = XElement.Parse(Me.Directories)
+            Dim directory As XElement = If(parts.Length > 1 AndAlso parts(0) <> "__NEWVIRTUALDIR", root.Elements("Directory").ElementAtOrDefault(CInt(parts(If(parts(0) = "new", 2, 1)))), Nothing)
+            Dim kind As String = "Directory"
+            Dim shown As XElement = directory
+            If parts(0) = "rule" AndAlso directory IsNot Nothing Then
+                shown = directory.Elements("Rule").ElementAtOrDefault(CInt(parts(2)))
+                If shown IsNot Nothing Then kind = CStr(shown.Attribute("Kind"))
+            ElseIf parts(0) = "new" Then
+                kind = parts(1)
+                shown = Nothing
             End If
-            Me.Directories = document.ToString()
+            If kind = "Directory" Then
+                Me.TextBoxVirtualDirectoryName.Text = If(CStr(shown?.Attribute("Name")), String.Empty)
+                Me.TextBoxPhysicalPath.Text = If(CStr(shown?.Attribute("PhysicalPath")), String.Empty)
+                Me.Servers1.SelectedValue = CStr(shown?.Attribute("ServerId"))
+            Else
+                Form(kind).Item5.Text = If(CStr(shown?.Attribute("Paths")), String.Empty)
+            End If
+            Dim f = Form(kind)
+            f.Item2.SelectedValue = CInt([Enum].Parse(GetType(PermissionMode), If(CStr(shown?.Attribute("Mode")), "Basic"))).ToString()
+            Dim rights As String() = If(CStr(shown?.Attribute("Rights")), "Read").Split(","c)
+            For Each right As String In DirectoryRights
+                Dim box As CheckBox = TryCast(Me.FindControl(f.Item1 & right), CheckBox)
+                If box IsNot Nothing Then box.Checked = rights.Contains(right)
+            Next
+        End Sub
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            Dim parts As String() = Me.SelectedValue.Split(":"c)
+            Dim root As XElement = XElement.Parse(Me.Directories)
+            Dim directories As List(Of XElement) = root.Elements("Directory").ToList()
+            Dim directory As XElement = If(parts(0) = "__NEWVIRTUALDIR", Nothing, directories.ElementAtOrDefault(CInt(parts(If(parts(0) = "new", 2, 1)))))
+            Dim rule As XElement = If(parts(0) = "rule" AndAlso directory IsNot Nothing, directory.Elements("Rule").ElementAtOrDefault(CInt(parts(2))), Nothing)
+            Dim kind As String = If(rule IsNot Nothing, CStr(rule.Attribute("Kind")), If(parts(0) = "new", parts(1), "Directory"))
+            Select Case e.Item.Value
+                Case "delete"
+                    If rule IsNot Nothing Then
+                        rule.Remove()
+                    ElseIf directory IsNot Nothing AndAlso (Me.CanRemoveRoot OrElse directories.IndexOf(directory) > 0) Then
+                        directory.Remove()
+                    Else
+                        Return
+                    End If
+                    Me.SelectedValue = Nothing
+                Case "save"
+                    Dim f = Form(kind)
+                    Me.Page.Validate(f.Item6)
+                    If Not Me.Page.IsValid Then Return
+                    Dim saved As XElement = If(kind = "Directory", directory, rule)
+                    If saved Is Nothing Then
+                        saved = New XElement(If(kind = "Directory", "Directory", "Rule"))
+                        If kind = "Directory" Then root.Add(saved) Else directory.Add(saved)
+                    End If
+                    If kind = "Directory" Then
+                        If Not Me.RelativeMode OrElse directory Is Nothing Then
+                            saved.SetAttributeValue("Name", Me.TextBoxVirtualDirectoryName.Text.Trim())
+                            saved.SetAttributeValue("PhysicalPath", Me.TextBoxPhysicalPath.Text.Trim())
+                        End If
+                        If Not Me.RelativeMode Then saved.SetAttributeValue("ServerId", Me.Servers1.SelectedValue)
+                    Else
+                        saved.SetAttributeValue("Kind", kind)
+                        saved.SetAttributeValue("Paths", f.Item5.Text.Trim())
+                    End If
+                    Dim mode As PermissionMode = CType(CInt(f.Item2.SelectedValue), PermissionMode)
+                    saved.SetAttributeValue("Mode", mode.ToString())
+                    saved.SetAttributeValue("Rights", String.Join(",", DirectoryRights.Where(Function(r) TypeOf Me.FindControl(f.Item1 & r) Is CheckBox AndAlso CType(Me.FindControl(f.Item1 & r), CheckBox).Checked)))
+                    Dim index As Integer = root.Elements("Directory").ToList().IndexOf(If(kind = "Directory", saved, directory))
+                    Me.SelectedValue = If(kind = "Directory", "dir:" & index, "rule:" & index & ":" & directory.Elements("Rule").ToList().IndexOf(saved))
+                Case Else
+                    Return
+            End Select
+            Me.Directories = root.ToString(SaveOptions.DisableFormatting)
             ShowSelected()
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>The tree: New virtual directory (with CanAddNew), and each directory with its rules and the nodes that add one.</summary>
+        Private Sub BuildTree()
+            Dim tree As Telerik.Web.UI.RadTreeView = Me.RadTreeViewVirtualDirectories
+            Dim newDirectory As Telerik.Web.UI.RadTreeNode = tree.Nodes(0)
+            newDirectory.Visible = Me.CanAddNew
+            tree.Nodes.RemoveRange(1, tree.Nodes.Count - 1)
+            Dim addTexts As String() = newDirectory.Nodes.Select(Function(n) n.Text).ToArray()
+            Dim kinds As String() = {"Name", "FilePath", "SubDirectory"}
+            Dim d As Integer = 0
+            For Each directory As XElement In XElement.Parse(Me.Directories).Elements("Directory")
+                Dim node As New Telerik.Web.UI.RadTreeNode(CStr(directory.Attribute("Name")), "dir:" & d)
+                Dim r As Integer = 0
+                For Each rule As XElement In directory.Elements("Rule")
+                    node.Nodes.Add(New Telerik.Web.UI.RadTreeNode(CStr(rule.Attribute("Paths")), "rule:" & d & ":" & r))
+                    r += 1
+                Next
+                For k As Integer = 0 To kinds.Length - 1
+                    node.Nodes.Add(New Telerik.Web.UI.RadTreeNode(addTexts(k), "new:" & kinds(k) & ":" & d))
+                Next
+                tree.Nodes.Add(node)
+                d += 1
+            Next
+        End Sub
+
+        ''' <summary>Draws the tree of the directories and shows the form of the selected node's kind.</summary>
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             BuildTree()
-            ApplyVisibility()
+            Dim tree As Telerik.Web.UI.RadTreeView = Me.RadTreeViewVirtualDirectories
+            Dim selected As String = Me.SelectedValue
+            For Each node As Telerik.Web.UI.RadTreeNode In tree.GetAllNodes()
+                node.Selected = node.Value = selected
+            Next
+            Dim parts As String() = selected.Split(":"c)
+            Dim kind As String = If(parts(0) = "new", parts(1), If(parts(0) = "rule", CStr(XElement.Parse(Me.Directories).Elements("Directory").ElementAtOrDefault(CInt(parts(1)))?.Elements("Rule").ElementAtOrDefault(CInt(parts(2)))?.Attribute("Kind")), "Directory"))
+            Me.PanelPermissionsByDefault.Visible = kind = "Directory"
+            Me.PanelPermissionsByFile.Visible = kind = "Name"
+            Me.PanelPermissionsByFilePath.Visible = kind = "FilePath"
+            Me.PanelPermissionsBySubDirectory.Visible = kind = "SubDirectory"
+            Me.TRVirtualDirectoryName.Visible = Not (Me.RelativeMode AndAlso parts(0) = "dir")
+            Me.TabToolBar1.ButtonDelete.Visible = parts(0) = "rule" OrElse (parts(0) = "dir" AndAlso (Me.CanRemoveRoot OrElse parts(1) <> "0"))
+            For Each k As String In {"Directory", "Name", "FilePath", "SubDirectory"}
+                Dim f = Form(k)
+                Dim advanced As Boolean = f.Item2.SelectedValue = CInt(PermissionMode.Advanced).ToString()
+                f.Item3.Visible = Not advanced
+                f.Item4.Visible = advanced
+            Next
         End Sub
     End Class
 End Namespace

@@ -1,6 +1,5 @@
-' Stand-in for the SDK's virtual file system permission modes
-' (TCAdmin.SDK.Resources.VirtualFileSystem.PermissionMode), listed by the virtual directory editor:
-' basic rights (read, write, delete) or advanced ones (each right on files and on directories).
+' Stand-in for the SDK's permission modes of a virtual file system (TCAdmin.SDK.Resources.VirtualFileSystem.PermissionMode):
+' basic permissions (read, write, delete) or advanced ones (each file and directory right).
 Namespace TCAdmin.SDK.Resources.VirtualFileSystem
     Public Enum PermissionMode
         Basic = 0
