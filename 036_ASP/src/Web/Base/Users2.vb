@@ -35,6 +35,15 @@ Namespace Web.Base
             End Set
         End Property
 
+        Public Property AutoPostBack As Boolean
+            Get
+                Return Me.AdvancedDropDownList1.DropDownList.AutoPostBack
+            End Get
+            Set(value As Boolean)
+                Me.AdvancedDropDownList1.DropDownList.AutoPostBack = value
+            End Set
+        End Property
+
         Public Property SelectedValue As String
             Get
                 Return Me.AdvancedDropDownList1.DropDownList.SelectedValue
