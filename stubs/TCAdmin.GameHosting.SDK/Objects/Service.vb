@@ -131,23 +131,7 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        Public Property SteamAccount As String
-            Get
-                Return GetValue("SteamAccount")
-            End Get
-            Set(value As String)
-                SetValue("SteamAccount", value)
-            End Set
-        End Property
 
-        Public Property SteamPassword As String
-            Get
-                Return GetValue("SteamPassword")
-            End Get
-            Set(value As String)
-                SetValue("SteamPassword", value)
-            End Set
-        End Property
 
         ''' <summary>The service's game, or Nothing.</summary>
         Public ReadOnly Property Game As Game
@@ -329,9 +313,10 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             MyBase.Delete()
         End Sub
 
-        ''' <summary>A grid of services offers none of the members that ask the service's server (its folder, command line and process).</summary>
+        ''' <summary>The grid of services shows its name, address, port and slots; the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
         Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
-            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns()
+            Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
+            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
             columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
             Return columns
         End Function
