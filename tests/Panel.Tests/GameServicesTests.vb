@@ -127,6 +127,21 @@ Public Class GameServicesTests
     End Sub
 
     <Fact>
+    Public Sub AReinstallEmptiesTheFolderAndWritesTheConfigFilesFromTheirFormsAgain()
+        Dim browser = Site.SignIn()
+        Dim prepared = Prepare(browser)
+        Dim id = CreateService(browser, prepared, "Before")
+        Dim folder = Me.Folder(prepared.ServerId, id)
+        File.WriteAllText(Path.Combine(folder, "map.bsp"), "")
+        browser.Open("Interface/GameHosting/ServiceReinstall.aspx?serviceid=" & id)
+        browser.Change("ReinstallUsing", "RadioButtonConfigEditor")
+        browser.Post("save", "ConfigFile" & prepared.ConfigFileId & "$Item0$TextBox1", "After")
+        Assert.Contains("The service has been reinstalled.", browser.Html)
+        Assert.False(File.Exists(Path.Combine(folder, "map.bsp")))
+        Assert.StartsWith("hostname ""After""", File.ReadAllText(Path.Combine(folder, "cfg", "server.cfg")))
+    End Sub
+
+    <Fact>
     Public Sub StartAndStopChangeTheStateWhichLastsOverARestartAndEndsWithTheExecutable()
         Dim browser = Site.SignIn()
         Dim prepared = Prepare(browser)

@@ -230,6 +230,13 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Next
         End Sub
 
+        ''' <summary>Reinstalls the service: stops it, empties its folder and writes its config files again (as CreateFiles does).</summary>
+        Public Sub Reinstall(configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
+            [Stop]()
+            Me.Monitor.DeleteDirectory(Me.RootDirectory)
+            CreateFiles(configValues)
+        End Sub
+
         ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form.</summary>
         Public Sub WriteConfigFile(file As GameConfigFile, values As IDictionary(Of String, String))
             SaveConfigFile(file, ReplaceVariables(file.Template, values))

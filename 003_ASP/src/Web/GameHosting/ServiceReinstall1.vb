@@ -4,7 +4,8 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's reinstall (~/Interface/GameHosting/UserControls/ServiceReinstall.ascx):
     ''' whether the service of ?serviceid= is reinstalled with its default values or through the
-    ''' configuration editor, now or at a time. Reinstalling its files is the monitor's work (not here yet).
+    ''' configuration editor, now or at a time; reinstalling empties its folder on its server and writes its
+    ''' config files again (now: a reinstall at a time is not taken yet).
     ''' </summary>
     Public Class ServiceReinstall1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -31,11 +32,44 @@ Namespace Web.GameHosting
         Protected WithEvents RadMultiPageReinstall As Telerik.Web.UI.RadMultiPage
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
-        ''' <summary>Hides the control when ?serviceid= names no service of a game.</summary>
+        Private _service As Service
+
+        ''' <summary>
+        ''' Hides the control when ?serviceid= names no service of a game on a server; the configuration
+        ''' editor (offered when the game's config files have forms) draws their forms.
+        ''' </summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
-            Dim service As Service = Service.GetSelectedService()
-            Me.PanelContainer.Visible = service IsNot Nothing
+            _service = Service.GetSelectedService()
+            If _service IsNot Nothing AndAlso (_service.Game Is Nothing OrElse _service.Server Is Nothing) Then _service = Nothing
+            Me.PanelContainer.Visible = _service IsNot Nothing
+            If _service Is Nothing Then Return
+            Dim editorFiles As List(Of GameConfigFile) = TCAdmin.SDK.Objects.ObjectBase.GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = _service.GameId AndAlso f.EnableConfigurationEditor)
+            Me.RadioButtonDefaultValues.Enabled = editorFiles.Count > 0
+            Me.RadioButtonConfigEditor.Enabled = editorFiles.Count > 0
+            If Not Me.RadioButtonConfigEditor.Checked Then Return
+            For Each file As GameConfigFile In editorFiles.OrderBy(Function(f) f.ViewOrder)
+                Dim viewer As Web.Base.FormViewer = DirectCast(Me.LoadControl("~/Interface/Base/UserControls/DynamicForms/FormViewer.ascx"), Web.Base.FormViewer)
+                viewer.ID = "ConfigFile" & file.Id
+                Me.PlaceHolderReinstallSettings.Controls.Add(viewer)
+                viewer.LoadForm(TCAdmin.SDK.Objects.DynamicFormItem.FromXml(file.FormItems))
+            Next
+        End Sub
+
+        ''' <summary>Save reinstalls the service now: its folder emptied and its config files written again (from their forms' values with the configuration editor).</summary>
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" OrElse _service Is Nothing Then Return
+            Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
+            For Each viewer As Web.Base.FormViewer In Me.PlaceHolderReinstallSettings.Controls.OfType(Of Web.Base.FormViewer)()
+                Dim message As String = viewer.ValidateForm()
+                If message IsNot Nothing Then
+                    Me.TabToolBar1.ShowError(message)
+                    Return
+                End If
+                values(CInt(viewer.ID.Substring("ConfigFile".Length))) = viewer.GetValues()
+            Next
+            _service.Reinstall(values)
+            Me.TabToolBar1.ShowInformation("The service has been reinstalled.")
         End Sub
     End Class
 End Namespace
