@@ -43,7 +43,7 @@ Public Class GameServicesTests
         browser.Change("CreateGameServerUsing", "RadioButtonGameServerConfigEditor")
         browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", prepared.UserId,
             "ServersGameServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", prepared.ServerId,
-            "CheckBoxStartGameServerAfterCreation", Nothing, "ConfigFile" & prepared.ConfigFileId & "$Item0$TextBox1", hostName)
+            "CheckBoxStartGameServerAfterCreation", Nothing, "Form" & prepared.ConfigFileId & "$Item0$TextBox1", hostName)
         Assert.EndsWith("/Interface/GameHosting/ServiceHome.aspx", browser.Url.AbsolutePath)
         Return Regex.Match(browser.Url.Query, "serviceid=(\d+)").Groups(1).Value
     End Function
@@ -135,10 +135,26 @@ Public Class GameServicesTests
         File.WriteAllText(Path.Combine(folder, "map.bsp"), "")
         browser.Open("Interface/GameHosting/ServiceReinstall.aspx?serviceid=" & id)
         browser.Change("ReinstallUsing", "RadioButtonConfigEditor")
-        browser.Post("save", "ConfigFile" & prepared.ConfigFileId & "$Item0$TextBox1", "After")
+        browser.Post("save", "Form" & prepared.ConfigFileId & "$Item0$TextBox1", "After")
         Assert.Contains("The service has been reinstalled.", browser.Html)
         Assert.False(File.Exists(Path.Combine(folder, "map.bsp")))
         Assert.StartsWith("hostname ""After""", File.ReadAllText(Path.Combine(folder, "cfg", "server.cfg")))
+    End Sub
+
+    <Fact>
+    Public Sub TheGameSwitcherWritesTheOtherGamesConfigFilesInPlaceOfTheFirstOnes()
+        Dim browser = Site.SignIn()
+        Dim prepared = Prepare(browser)
+        Dim id = CreateService(browser, prepared, "Switched")
+        Dim other = GamesTests.CreateGame(browser, "Other" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & other)
+        browser.Post("save", "TextBoxRelativePath", "other.cfg", "CodeEditor1", "slots $[Slots]")
+        browser.Open("Interface/GameHosting/ServiceGameSwitcher.aspx?serviceid=" & id)
+        browser.Post("save", "DropDownListSwitchTo", other)
+        Assert.EndsWith("/Interface/GameHosting/ServiceHome.aspx", browser.Url.AbsolutePath)
+        Dim folder = Me.Folder(prepared.ServerId, id)
+        Assert.False(File.Exists(Path.Combine(folder, "cfg", "server.cfg")))
+        Assert.Matches("^slots \d+$", File.ReadAllText(Path.Combine(folder, "other.cfg")))
     End Sub
 
     <Fact>

@@ -3,8 +3,8 @@ Imports TCAdmin.GameHosting.SDK.Objects
 ''' <summary>
 ''' Code-behind of a service's game switcher (~/Interface/GameHosting/UserControls/ServiceGameSwitcher.ascx):
 ''' the games the service of ?serviceid= can switch to, and whether with their default values or
-''' through the configuration editor, now or at a time. Switching its files is the monitor's work
-''' (not here yet).
+''' through the configuration editor, now or at a time; switching empties its folder on its server
+''' and writes the new game's config files (now: a switch at a time is not taken yet).
 ''' </summary>
 Public Class ServiceGameSwitcher1
     Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -43,10 +43,46 @@ Public Class ServiceGameSwitcher1
         Next
     End Sub
 
-    ''' <summary>Hides the control when ?serviceid= names no service of a game.</summary>
+    Private _service As Service
+
+    ''' <summary>The game chosen to switch to, or Nothing.</summary>
+    Private ReadOnly Property SelectedGame As Game
+        Get
+            Dim id As Integer
+            Integer.TryParse(Me.DropDownListSwitchTo.SelectedValue, id)
+            Return TCAdmin.SDK.Objects.ObjectBase.GetById(Of Game)(id)
+        End Get
+    End Property
+
+    ''' <summary>Hides the control when ?serviceid= names no service on a server; the configuration editor (offered when the chosen game's config files have forms) draws their forms.</summary>
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        Dim service As Service = Service.GetSelectedService()
-        Me.PanelContainer.Visible = service IsNot Nothing
+        _service = Service.GetSelectedService()
+        If _service IsNot Nothing AndAlso _service.Server Is Nothing Then _service = Nothing
+        Me.PanelContainer.Visible = _service IsNot Nothing
+        Dim game As Game = Me.SelectedGame
+        If _service Is Nothing OrElse game Is Nothing Then Return
+        Dim forms As List(Of KeyValuePair(Of Integer, String)) = Service.GetConfigEditorForms(game.Id)
+        Me.RadioButtonDefaultValues.Enabled = forms.Count > 0
+        Me.RadioButtonConfigEditor.Enabled = forms.Count > 0
+        If Me.RadioButtonConfigEditor.Checked Then Web.Base.FormViewer.AddForms(Me.PlaceHolderSwitchSettings, forms)
+    End Sub
+
+    ''' <summary>Save switches the service to the game chosen now: its folder emptied and the game's config files written (from their forms' values with the configuration editor).</summary>
+    Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+        Dim game As Game = Me.SelectedGame
+        If e.Item.Value <> "save" OrElse _service Is Nothing Then Return
+        If game Is Nothing Then
+            Me.TabToolBar1.ShowError("Select the game to switch to.")
+            Return
+        End If
+        Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
+        Dim message As String = Web.Base.FormViewer.GetFormsValues(Me.PlaceHolderSwitchSettings, values)
+        If message IsNot Nothing Then
+            Me.TabToolBar1.ShowError(message)
+            Return
+        End If
+        _service.SwitchGame(game, values)
+        Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & _service.Id)
     End Sub
 End Class

@@ -219,6 +219,12 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 End Function)
         End Function
 
+        ''' <summary>The forms of a game's config files that have a configuration editor, by config file id, in their view order: what a service is created, reinstalled or switched with.</summary>
+        Public Shared Function GetConfigEditorForms(gameId As Integer) As List(Of KeyValuePair(Of Integer, String))
+            Return GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = gameId AndAlso f.EnableConfigurationEditor).OrderBy(Function(f) f.ViewOrder).
+                Select(Function(f) New KeyValuePair(Of Integer, String)(f.Id, f.FormItems)).ToList()
+        End Function
+
         ''' <summary>Makes the service's folder on its server and writes its game's config files there, each from its template with the values given for it (by config file id; none: the service's own).</summary>
         Public Sub CreateFiles(configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
             Me.Monitor.CreateDirectory(Me.RootDirectory)
@@ -235,6 +241,15 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             [Stop]()
             Me.Monitor.DeleteDirectory(Me.RootDirectory)
             CreateFiles(configValues)
+        End Sub
+
+        ''' <summary>Switches the service to another game: reinstalled with that game's files (as Reinstall does).</summary>
+        Public Sub SwitchGame(game As Game, configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
+            [Stop]()
+            Me.GameId = game.Id
+            Me.GameShortName = game.ShortName
+            Save()
+            Reinstall(configValues)
         End Sub
 
         ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form.</summary>

@@ -44,30 +44,21 @@ Namespace Web.GameHosting
             If _service IsNot Nothing AndAlso (_service.Game Is Nothing OrElse _service.Server Is Nothing) Then _service = Nothing
             Me.PanelContainer.Visible = _service IsNot Nothing
             If _service Is Nothing Then Return
-            Dim editorFiles As List(Of GameConfigFile) = TCAdmin.SDK.Objects.ObjectBase.GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = _service.GameId AndAlso f.EnableConfigurationEditor)
-            Me.RadioButtonDefaultValues.Enabled = editorFiles.Count > 0
-            Me.RadioButtonConfigEditor.Enabled = editorFiles.Count > 0
-            If Not Me.RadioButtonConfigEditor.Checked Then Return
-            For Each file As GameConfigFile In editorFiles.OrderBy(Function(f) f.ViewOrder)
-                Dim viewer As Web.Base.FormViewer = DirectCast(Me.LoadControl("~/Interface/Base/UserControls/DynamicForms/FormViewer.ascx"), Web.Base.FormViewer)
-                viewer.ID = "ConfigFile" & file.Id
-                Me.PlaceHolderReinstallSettings.Controls.Add(viewer)
-                viewer.LoadForm(TCAdmin.SDK.Objects.DynamicFormItem.FromXml(file.FormItems))
-            Next
+            Dim forms As List(Of KeyValuePair(Of Integer, String)) = Service.GetConfigEditorForms(_service.GameId)
+            Me.RadioButtonDefaultValues.Enabled = forms.Count > 0
+            Me.RadioButtonConfigEditor.Enabled = forms.Count > 0
+            If Me.RadioButtonConfigEditor.Checked Then Web.Base.FormViewer.AddForms(Me.PlaceHolderReinstallSettings, forms)
         End Sub
 
         ''' <summary>Save reinstalls the service now: its folder emptied and its config files written again (from their forms' values with the configuration editor).</summary>
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
             If e.Item.Value <> "save" OrElse _service Is Nothing Then Return
             Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
-            For Each viewer As Web.Base.FormViewer In Me.PlaceHolderReinstallSettings.Controls.OfType(Of Web.Base.FormViewer)()
-                Dim message As String = viewer.ValidateForm()
-                If message IsNot Nothing Then
-                    Me.TabToolBar1.ShowError(message)
-                    Return
-                End If
-                values(CInt(viewer.ID.Substring("ConfigFile".Length))) = viewer.GetValues()
-            Next
+            Dim message As String = Web.Base.FormViewer.GetFormsValues(Me.PlaceHolderReinstallSettings, values)
+            If message IsNot Nothing Then
+                Me.TabToolBar1.ShowError(message)
+                Return
+            End If
             _service.Reinstall(values)
             Me.TabToolBar1.ShowInformation("The service has been reinstalled.")
         End Sub

@@ -207,23 +207,11 @@ Namespace Web.GameHosting
             End If
             Me.NumericTextBoxGameServerPort.Enabled = Not Me.CheckBoxGameServerAutomaticPort.Checked
             If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = FreePort(game, Me.DropDownListGameServerIps.SelectedValue)
-            Dim editorFiles As List(Of GameConfigFile) = ConfigEditorFiles(game)
-            Me.RadioButtonGameServerDefaultValues.Enabled = editorFiles.Count > 0
-            Me.RadioButtonGameServerConfigEditor.Enabled = editorFiles.Count > 0
-            If Me.RadioButtonGameServerConfigEditor.Checked Then
-                For Each file As GameConfigFile In editorFiles
-                    Dim viewer As Global.Web.Base.FormViewer = DirectCast(Me.LoadControl("~/Interface/Base/UserControls/DynamicForms/FormViewer.ascx"), Global.Web.Base.FormViewer)
-                    viewer.ID = "ConfigFile" & file.Id
-                    Me.PlaceHolderCreateGameServerSettings.Controls.Add(viewer)
-                    viewer.LoadForm(DynamicFormItem.FromXml(file.FormItems))
-                Next
-            End If
+            Dim forms As List(Of KeyValuePair(Of Integer, String)) = Service.GetConfigEditorForms(game.Id)
+            Me.RadioButtonGameServerDefaultValues.Enabled = forms.Count > 0
+            Me.RadioButtonGameServerConfigEditor.Enabled = forms.Count > 0
+            If Me.RadioButtonGameServerConfigEditor.Checked Then Global.Web.Base.FormViewer.AddForms(Me.PlaceHolderCreateGameServerSettings, forms)
         End Sub
-
-        ''' <summary>The game's config files that have a configuration editor.</summary>
-        Private Shared Function ConfigEditorFiles(game As Game) As List(Of GameConfigFile)
-            Return ObjectBase.GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = game.Id AndAlso f.EnableConfigurationEditor).OrderBy(Function(f) f.ViewOrder).ToList()
-        End Function
 
         ''' <summary>The game's port, stepped by its increment past the ports that services on the IP have.</summary>
         Private Shared Function FreePort(game As Game, ipAddress As String) As Integer
@@ -262,10 +250,7 @@ Namespace Web.GameHosting
                 message = "Enter the game server's slots."
             End If
             Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
-            For Each viewer As Global.Web.Base.FormViewer In Me.PlaceHolderCreateGameServerSettings.Controls.OfType(Of Global.Web.Base.FormViewer)()
-                If message Is Nothing Then message = viewer.ValidateForm()
-                values(ToInteger(viewer.ID.Substring("ConfigFile".Length))) = viewer.GetValues()
-            Next
+            If message Is Nothing Then message = Global.Web.Base.FormViewer.GetFormsValues(Me.PlaceHolderCreateGameServerSettings, values)
             If message IsNot Nothing Then
                 Me.TabToolBar1.ShowError(message)
                 Return

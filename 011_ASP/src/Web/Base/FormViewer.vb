@@ -100,5 +100,25 @@ Namespace Web.Base
                 control.CanDisplay = IsShown(control)
             Next
         End Sub
+
+        ''' <summary>Adds to the place holder a form viewer for each form given by its key (the viewer's ID is "Form" and the key) and draws the form.</summary>
+        Public Shared Sub AddForms(holder As System.Web.UI.Control, forms As IEnumerable(Of KeyValuePair(Of Integer, String)))
+            For Each form As KeyValuePair(Of Integer, String) In forms
+                Dim viewer As FormViewer = DirectCast(holder.Page.LoadControl("~/Interface/Base/UserControls/DynamicForms/FormViewer.ascx"), FormViewer)
+                viewer.ID = "Form" & form.Key
+                holder.Controls.Add(viewer)
+                viewer.LoadForm(DynamicFormItem.FromXml(form.Value))
+            Next
+        End Sub
+
+        ''' <summary>Puts the values of the form viewers AddForms added to the place holder in values, by their form's key; returns the message of the first required value missing, else Nothing.</summary>
+        Public Shared Function GetFormsValues(holder As System.Web.UI.Control, values As Dictionary(Of Integer, Dictionary(Of String, String))) As String
+            For Each viewer As FormViewer In holder.Controls.OfType(Of FormViewer)()
+                Dim message As String = viewer.ValidateForm()
+                If message IsNot Nothing Then Return message
+                values(CInt(viewer.ID.Substring("Form".Length))) = viewer.GetValues()
+            Next
+            Return Nothing
+        End Function
     End Class
 End Namespace
