@@ -32,7 +32,6 @@ Public Class PageIconsTests
         Dim created = RolesTests.CreateRoleAndUser(Site.SignIn())
         Dim user = RolesTests.SignInAs(Site, created.UserName)
         Assert.EndsWith("/Interface/Base/Home.aspx", user.Url.AbsolutePath)
-        ' The configuration page is open to anyone (it asks for no sign-in).
-        Assert.Equal({"/Interface/Base/Users.aspx", "/Interface/Configuration/Default.aspx"}, Icons(user))
+        Assert.Equal({"/Interface/Base/Users.aspx"}, Icons(user))
     End Sub
 End Class
