@@ -1,9 +1,14 @@
+Imports TCAdmin.SDK.Objects
+Imports TCAdmin.GameHosting.SDK.Objects
+
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the create game and voice server form (~/Interface/GameHosting/UserControls/CreateGameVoiceServer.ascx,
     ''' built from its pieces CreateGameVoiceServer.N.ascx.*) on the create game voice server page: the
-    ''' owner, the game server's and the voice server's settings, and their billing. Creating the
-    ''' services is the game services' job, which comes later; here the form opens.
+    ''' owner, the game server's and the voice server's settings, and their billing. Save makes the
+    ''' TeamSpeak voice service for the existing user chosen as owner, on the voice server record
+    ''' chosen, on the port given or the record's next free one, and starts it when asked, then opens
+    ''' its home. The game server's part is the game services' job.
     ''' </summary>
     Public Class CreateGameVoiceServer1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -160,5 +165,52 @@ Namespace Web.GameHosting
         Protected WithEvents RadMultiPageCreateGameServer As Telerik.Web.UI.RadMultiPage
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
         Protected WithEvents RadScriptBlock As Telerik.Web.UI.RadScriptBlock
+
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            ' A TeamSpeak voice server is made on a voice server record, at the record's address.
+            Dim teamSpeak As Boolean = Me.RadioButtonCreateTeamSpeakServer.Checked
+            Me.TRVoiceServerDedicatedServer.Visible = teamSpeak
+            Me.TeamSpeakServerDedicatedServer.Visible = teamSpeak
+            Me.ServersVoiceServerDedicatedServer.Visible = Not teamSpeak
+            Me.TRVoiceServerIp.Visible = Not teamSpeak
+            ' The voice server's settings show once its Teamspeak server is chosen.
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            Me.PlaceHolderVoiceServerDetails.Visible = teamSpeak AndAlso server IsNot Nothing
+            Me.TRVoiceServerTypes.Visible = Not teamSpeak
+            Me.TRCodecs.Visible = server IsNot Nothing AndAlso server.Version = 2
+        End Sub
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" OrElse Not Me.RadioButtonCreateTeamSpeakServer.Checked Then Return
+            Dim owner As User = ObjectBase.GetById(Of User)(ToId(Me.UsersOwner.SelectedValue))
+            If owner Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the owner of the voice server.")
+                Return
+            End If
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            If server Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the Teamspeak server.")
+                Return
+            End If
+            Dim port As Integer = If(Me.CheckBoxVoiceServerAutomaticPort.Checked, TeamSpeakService.NextPort(server), CInt(If(Me.NumericTextBoxVoiceServerPort.Value, 0)))
+            If port <= 0 OrElse TeamSpeakService.Find(server.Id, port) IsNot Nothing Then
+                Me.TabToolBar1.ShowError(String.Format("The port {0} is not free on the Teamspeak server.", port))
+                Return
+            End If
+            Dim service As New TeamSpeakService With {.TeamSpeakId = server.Id, .Port = port, .UserId = owner.Id, .Name = server.Name,
+                .Slots = CInt(If(Me.NumericTextBoxVoiceServerSlots.Value, 0)), .IsPrivate = Me.CheckBoxVoiceServerPrivate.Checked,
+                .BillingId = Me.TextBoxVoiceServerBillingId.Text.Trim()}
+            service.Create()
+            If Me.CheckBoxStartVoiceServerAfterCreation.Checked Then service.VirtualServer.Start()
+            Me.Response.Redirect(String.Format("~/Interface/GameHosting/TeamSpeakServiceHome.aspx?tsid={0}&port={1}", server.Id, port), True)
+        End Sub
+
+        ''' <summary>The id a list's value names; 0 when it names none.</summary>
+        Private Shared Function ToId(value As String) As Integer
+            Dim id As Integer
+            Integer.TryParse(value, id)
+            Return id
+        End Function
     End Class
 End Namespace

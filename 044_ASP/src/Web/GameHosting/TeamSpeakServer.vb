@@ -2,13 +2,17 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the TeamSpeak server picker (~/Interface/GameHosting/UserControls/ObjectSelection/TeamSpeakServer.ascx):
     ''' a list of the dedicated TeamSpeak servers that voice servers are made on; SelectedValue is the
-    ''' chosen one. No such server is kept here (the voice servers' jobs come later), so the list is
-    ''' empty.
+    ''' chosen one: the enabled voice server records.
     ''' </summary>
     Public Class TeamSpeakServer
         Inherits TCAdmin.SDK.Web.UI.UserControl
 
         Protected WithEvents AdvancedDropDownList1 As Global.Web.Base.AdvancedDropDownList
+
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Me.AdvancedDropDownList1.DataSource = TCAdmin.SDK.Objects.ObjectBase.GetList(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)().FindAll(Function(s) s.Enabled)
+        End Sub
 
         Public Property AutoPostBack As Boolean
             Get

@@ -1,0 +1,65 @@
+Imports System.Net
+
+''' <summary>J16: voice server records, a user's voice services, their start and stop, and the server browser.</summary>
+<Collection("Site")>
+Public Class VoiceServersTests
+    Private ReadOnly Site As Site
+
+    Public Sub New(site As Site)
+        Me.Site = site
+    End Sub
+
+    Private Shared Function NewName(prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>Creates a voice server record through its create page; returns its id, read off the records list.</summary>
+    Private Shared Function CreateRecord(browser As Browser, name As String) As String
+        browser.Open("Interface/GameHosting/CreateTeamSpeakServer.aspx")
+        browser.Post("save", "TextBoxName", name, "TextBoxHostname", "127.0.0.1", "TextBoxSuperAdmin", "serveradmin", "TextBoxSuperAdminPassword", "secret")
+        Assert.EndsWith("/Interface/GameHosting/TeamSpeakServers.aspx", browser.Url.AbsolutePath)
+        Return Regex.Match(browser.Html, "tsid=(\d+)"">" & name & "<").Groups(1).Value
+    End Function
+
+    ''' <summary>Creates a user and a voice service for it on the record; returns the address of the service's home.</summary>
+    Private Shared Function CreateService(browser As Browser, recordId As String) As String
+        Dim user = RolesTests.CreateRoleAndUser(browser).UserName
+        browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx")
+        Dim userId = Regex.Match(browser.Html, "<option[^>]*value=""(\d+)"">" & user & "<").Groups(1).Value
+        Assert.NotEmpty(userId)
+        browser.Change("VoiceServerType", "RadioButtonCreateTeamSpeakServer")
+        browser.Change("TeamSpeakServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", recordId)
+        browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", userId, "NumericTextBoxVoiceServerSlots", "8", "CheckBoxStartVoiceServerAfterCreation", Nothing)
+        Assert.EndsWith("/Interface/GameHosting/TeamSpeakServiceHome.aspx", browser.Url.AbsolutePath)
+        Return browser.Url.PathAndQuery
+    End Function
+
+    <Fact>
+    Public Sub AVoiceServiceIsCreatedStartedAndStopped()
+        Dim browser = Site.SignIn()
+        Dim name = NewName("Voice")
+        Dim recordId = CreateRecord(browser, name)
+        Assert.NotEmpty(recordId)
+        Dim home = CreateService(browser, recordId)
+        Assert.Contains("Stopped", browser.Html)
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains("Running", browser.Html)
+
+        Site.Restart()
+        browser = Site.SignIn()
+        browser.Open(home)
+        Assert.Contains("Running", browser.Html)
+        browser.PostBack("LinkButtonStop")
+        Assert.Contains("Stopped", browser.Html)
+        Assert.Contains(name, browser.Open("Interface/GameHosting/VoiceServers.aspx"))
+    End Sub
+
+    <Fact>
+    Public Sub ARecordWithoutItsNameIsRefused()
+        Dim browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/CreateTeamSpeakServer.aspx")
+        browser.Post("save", "TextBoxHostname", "127.0.0.1", "TextBoxSuperAdmin", "serveradmin", "TextBoxSuperAdminPassword", "secret")
+        Assert.EndsWith("/Interface/GameHosting/CreateTeamSpeakServer.aspx", browser.Url.AbsolutePath)
+        Assert.Contains("The Teamspeak server's name is required.", WebUtility.HtmlDecode(browser.Html))
+    End Sub
+End Class
