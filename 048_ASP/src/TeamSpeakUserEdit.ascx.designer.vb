@@ -1,7 +1,7 @@
 Namespace ASP
 
     <Global.System.Runtime.CompilerServices.CompilerGlobalScope()>
-    Public Class interface_gamehosting_usercontrols_grid_teamspeakuseredit_ascx
+    Partial Public Class interface_gamehosting_usercontrols_grid_teamspeakuseredit_ascx
         Inherits Global.Web.GameHosting.TeamSpeakUserEdit
 
         Private Shared __initialized As Boolean

@@ -2,7 +2,7 @@ Namespace ASP
     ''' <summary>
     ''' Builds no controls; all behaviour comes from TeamSpeakUserEdit.
     ''' </summary>
-    Public Class interface_gamehosting_usercontrols_grid_teamspeakuseredit_ascx
+    Partial Public Class interface_gamehosting_usercontrols_grid_teamspeakuseredit_ascx
         Inherits Global.Web.GameHosting.TeamSpeakUserEdit
 
     End Class

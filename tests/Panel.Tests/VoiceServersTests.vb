@@ -23,7 +23,12 @@ Public Class VoiceServersTests
 
     ''' <summary>Creates a user and a voice service for it on the record; returns the address of the service's home.</summary>
     Private Shared Function CreateService(browser As Browser, recordId As String) As String
-        Dim user = RolesTests.CreateRoleAndUser(browser).UserName
+        Dim user = NewName("voice")
+        browser.Open("Interface/Base/CreateRole.aspx")
+        browser.Post("save", "TextBoxRoleName", user)
+        browser.Open("Interface/Base/CreateUser.aspx")
+        Dim roleId = Regex.Match(browser.Html, "<option[^>]*value=""(\d+)"">" & user & "<").Groups(1).Value
+        browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user, "DropDownListRole", roleId)
         browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx")
         Dim userId = Regex.Match(browser.Html, "<option[^>]*value=""(\d+)"">" & user & "<").Groups(1).Value
         Assert.NotEmpty(userId)
@@ -52,6 +57,44 @@ Public Class VoiceServersTests
         browser.PostBack("LinkButtonStop")
         Assert.Contains("Stopped", browser.Html)
         Assert.Contains(name, browser.Open("Interface/GameHosting/VoiceServers.aspx"))
+
+        Dim view = home.Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
+        browser.Open(view & "tokens")
+        browser.Post("ButtonSave", "TextBoxDescription", "for the guests")
+        Assert.Contains(">for the guests<", browser.Html)
+        browser.Open(view & "bans")
+        browser.Post("ButtonSave", "TextBoxIpAddress", "10.0.0.5", "NumericTextBoxIpBanTime", "30")
+        Assert.Contains(">10.0.0.5<", browser.Html)
+    End Sub
+
+    ''' <summary>Opens the browser's row of the given text in its editor.</summary>
+    Private Shared Sub OpenRow(browser As Browser, text As String)
+        browser.Open(WebUtility.HtmlDecode(Regex.Match(browser.Html, "href=""([^""]*itemid=\d+)"">" & text & "<").Groups(1).Value))
+    End Sub
+
+    <Fact>
+    Public Sub UsersAndBansEditedInTheBrowserAreKept()
+        Dim browser = Site.SignIn()
+        Dim view = CreateService(browser, CreateRecord(browser, NewName("Voice"))).Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
+        browser.Open(view & "users")
+        browser.Post("ButtonSave", "TextBoxUserName", "alice", "TextBoxPassword", "first")
+        OpenRow(browser, "alice")
+        browser.Post("ButtonSave", "TextBoxUserName", "alice2", "CheckBoxAdmin", "on")
+        browser.Open(view & "bans")
+        browser.Post("ButtonSave", "TextBoxIpAddress", "10.0.0.6", "NumericTextBoxIpBanTime", "0")
+        browser.Post("ButtonSave", "TextBoxIpAddress", "10.0.0.7", "NumericTextBoxIpBanTime", "5")
+        OpenRow(browser, "10.0.0.6")
+        browser.Post("ButtonDelete")
+
+        Site.Restart()
+        browser = Site.SignIn()
+        browser.Open(view & "users")
+        Assert.Contains(">alice2<", browser.Html)
+        Assert.DoesNotContain(">alice<", browser.Html)
+        Assert.Contains(">True<", browser.Html)
+        browser.Open(view & "bans")
+        Assert.Contains(">10.0.0.7<", browser.Html)
+        Assert.DoesNotContain(">10.0.0.6<", browser.Html)
     End Sub
 
     <Fact>
