@@ -105,4 +105,23 @@ Public Class VoiceServersTests
         Assert.EndsWith("/Interface/GameHosting/CreateTeamSpeakServer.aspx", browser.Url.AbsolutePath)
         Assert.Contains("The Teamspeak server's name is required.", WebUtility.HtmlDecode(browser.Html))
     End Sub
+    <Fact>
+    Public Sub ASuspendedServiceDoesNotStartAndADeletedOneIsGone()
+        Dim browser = Site.SignIn()
+        Dim name = NewName("Voice")
+        Dim home = CreateService(browser, CreateRecord(browser, name))
+        browser.PostBack("LinkButtonSuspendService")
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains("Stopped", browser.Html)
+        browser.PostBack("LinkButtonEnableService")
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains("Running", browser.Html)
+
+        browser.PostBack("LinkButtonDeleteService")
+        browser.Post("ButtonDeleteService")
+        Assert.EndsWith("/Interface/GameHosting/VoiceServers.aspx", browser.Url.AbsolutePath)
+        Assert.DoesNotContain(name, browser.Html)
+        browser.Open(home)
+        Assert.DoesNotContain("LinkButtonStart", browser.Html)
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Namespace Web.GameHosting
     ''' Code-behind of the voice service's information (~/Interface/GameHosting/UserControls/TeamSpeakServiceInformation.ascx)
     ''' on its home page: the voice service of ?tsid= and ?port= (nothing is drawn when there is
     ''' none): its owner (a link to the user for an administrator), id, connection info and status,
-    ''' and start, restart and stop through the voice server program.
+    ''' and start, restart and stop through the voice server program; its actions on the Actions tab.
     ''' </summary>
     Public Class TeamSpeakServiceInformation
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -52,6 +52,11 @@ Namespace Web.GameHosting
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
 
         Private _service As TeamSpeakService
+
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Me.PlaceHolderActions.Controls.Add(Me.LoadControl("~/Interface/GameHosting/UserControls/TeamSpeakServiceActions.ascx"))
+        End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)

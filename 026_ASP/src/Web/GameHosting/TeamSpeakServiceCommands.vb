@@ -17,10 +17,10 @@ Namespace Web.GameHosting
             Return TeamSpeakService.Find(teamSpeakId, port)
         End Function
 
-        ''' <summary>Carries the command out; False when the service or its virtual server is not there or the command is unknown.</summary>
+        ''' <summary>Carries the command out; False when the service or its virtual server is not there, the command is unknown, or it starts a suspended service.</summary>
         Public Function Execute(command As String, service As TeamSpeakService) As Boolean
             Dim server As VirtualVoiceServer = If(service Is Nothing, Nothing, service.VirtualServer)
-            If server Is Nothing Then Return False
+            If server Is Nothing OrElse (service.Suspended AndAlso command <> "Stop") Then Return False
             Select Case command
                 Case "Start", "Restart"
                     server.Stop()
