@@ -261,7 +261,8 @@ Namespace Web.GameHosting
         End Sub
 
         Private Sub LinkButtonApplyOwner_Click(sender As Object, e As EventArgs) Handles LinkButtonApplyOwner.Click
-            Dim owner As User = ObjectBase.GetById(Of User)(CInt("0" & Me.UsersOwner.SelectedValue))
+            Dim id As Integer
+            Dim owner As User = If(Integer.TryParse(Me.UsersOwner.SelectedValue, id), ObjectBase.GetById(Of User)(id), Nothing)
             If owner Is Nothing OrElse Not Me.TRServiceOwner.Visible Then Return
             _service.UserId = owner.Id
             _service.Save()
