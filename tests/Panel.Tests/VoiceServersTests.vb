@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Net.Http
 
 ''' <summary>J16: voice server records, a user's voice services, their start and stop, and the server browser.</summary>
 <Collection("Site")>
@@ -57,6 +58,9 @@ Public Class VoiceServersTests
         browser.PostBack("LinkButtonStop")
         Assert.Contains("Stopped", browser.Html)
         Assert.Contains(name, browser.Open("Interface/GameHosting/VoiceServers.aspx"))
+        Dim callback = home.Replace("TeamSpeakServiceHome.aspx", "CallBacks/TeamSpeakServiceManager.aspx") & "&command="
+        Assert.Equal("Running", browser.Open(callback & "Start"))
+        Assert.StartsWith("400 ", Assert.Throws(Of HttpRequestException)(Function() browser.Open(callback & "Launch")).Message)
 
         Dim view = home.Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
         browser.Open(view & "tokens")
