@@ -18,7 +18,8 @@ Public Class Site
     ''' <summary>The folder of the servers' disks (PANEL_SERVERS): server n's disk is its folder n.</summary>
     Public ReadOnly Servers As String = NewFolder()
     Public ReadOnly Address As Uri
-    Private ReadOnly Data As String = NewFolder()
+    ''' <summary>The data folder (PANEL_DATA) of the object store.</summary>
+    Public ReadOnly Data As String = NewFolder()
     Private ReadOnly Root As DirectoryInfo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
     Private ReadOnly Port As Integer
     Private ReadOnly Output As New StringBuilder()
@@ -66,9 +67,10 @@ Public Class Site
         Return browser
     End Function
 
-    ''' <summary>Stops the program and starts it again, on the same port with the same data folder.</summary>
-    Public Sub Restart()
+    ''' <summary>Stops the program and starts it again, on the same port with the same data folder (given to whileStopped, run in between).</summary>
+    Public Sub Restart(Optional whileStopped As Action(Of String) = Nothing)
         Script("stop").WaitForExit(60000)
+        If whileStopped IsNot Nothing Then whileStopped(Data)
         Script("").WaitForExit(600000)
     End Sub
 
