@@ -32,8 +32,8 @@ Namespace Web.GameHosting
             Dim userId As Integer = If(user Is Nothing, -1, user.Id)
             Me.GridTeamSpeakServers.DataKeyNames = New String() {"TeamSpeakId", "Port"}
             Me.GridTeamSpeakServers.Filter = Function(o) everyone OrElse DirectCast(o, TeamSpeakService).UserId = userId
-            Dim voiceGames As List(Of String) = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.IsVoiceServer).ConvertAll(Function(g) g.ShortName)
-            Me.GridVoiceServers.Filter = Function(o) voiceGames.Contains(DirectCast(o, Service).GameShortName) AndAlso (everyone OrElse DirectCast(o, Service).UserId = userId)
+            Dim voiceGames As List(Of Integer) = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.IsVoiceServer).ConvertAll(Function(g) g.Id)
+            Me.GridVoiceServers.Filter = Function(o) voiceGames.Contains(DirectCast(o, Service).GameId) AndAlso (everyone OrElse DirectCast(o, Service).UserId = userId)
         End Sub
     End Class
 End Namespace
