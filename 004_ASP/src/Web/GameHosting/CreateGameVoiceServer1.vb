@@ -1,12 +1,14 @@
-Imports TCAdmin.GameHosting.SDK.Objects
 Imports TCAdmin.SDK.Objects
+Imports TCAdmin.GameHosting.SDK.Objects
 
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the create game and voice server form (~/Interface/GameHosting/UserControls/CreateGameVoiceServer.ascx,
     ''' built from its pieces CreateGameVoiceServer.N.ascx.*) on the create game voice server page: the
-    ''' owner, the game server's and the voice server's settings, and their billing. Save creates the
-    ''' game service for an existing owner on the server chosen (the voice service is not created here).
+    ''' owner, the game server's and the voice server's settings, and their billing. Save makes, for
+    ''' the existing user chosen as owner, the TeamSpeak voice service when that is chosen (on the voice
+    ''' server record chosen, on the port given or the record's next free one), else the game service
+    ''' on the server chosen; starts it when asked, then opens its home.
     ''' </summary>
     Public Class CreateGameVoiceServer1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -167,13 +169,13 @@ Namespace Web.GameHosting
         ''' <summary>The game of the game server list, or Nothing.</summary>
         Private ReadOnly Property SelectedGame As Game
             Get
-                Return ObjectBase.GetById(Of Game)(ToInteger(Me.DropDownListGameServers.SelectedValue))
+                Return ObjectBase.GetById(Of Game)(ToId(Me.DropDownListGameServers.SelectedValue))
             End Get
         End Property
 
         Private ReadOnly Property SelectedServer As Server
             Get
-                Return ObjectBase.GetById(Of Server)(ToInteger(Me.ServersGameServerDedicatedServer.SelectedValue))
+                Return ObjectBase.GetById(Of Server)(ToId(Me.ServersGameServerDedicatedServer.SelectedValue))
             End Get
         End Property
 
@@ -223,16 +225,9 @@ Namespace Web.GameHosting
             Return port
         End Function
 
-        Private Shared Function ToInteger(text As String) As Integer
-            Dim value As Integer
-            Integer.TryParse(text, value)
-            Return value
-        End Function
-
-        ''' <summary>Save creates the game service for the owner on the server: its folder with its config files (from their forms' values with the configuration editor); it is started when asked, and its home opens.</summary>
-        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
-            If e.Item.Value <> "save" Then Return
-            Dim owner As User = ObjectBase.GetById(Of User)(ToInteger(Me.UsersOwner.SelectedValue))
+        ''' <summary>Creates the game service for the owner on the server: its folder with its config files (from their forms' values with the configuration editor); it is started when asked, and its home opens.</summary>
+        Private Sub CreateGameService()
+            Dim owner As User = ObjectBase.GetById(Of User)(ToId(Me.UsersOwner.SelectedValue))
             Dim server As Server = Me.SelectedServer
             Dim game As Game = Me.SelectedGame
             Dim message As String = Nothing
@@ -266,5 +261,56 @@ Namespace Web.GameHosting
             If Me.CheckBoxStartGameServerAfterCreation.Checked Then service.Start()
             Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & service.Id)
         End Sub
+
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            ' A TeamSpeak voice server is made on a voice server record, at the record's address.
+            Dim teamSpeak As Boolean = Me.RadioButtonCreateTeamSpeakServer.Checked
+            Me.TRVoiceServerDedicatedServer.Visible = teamSpeak
+            Me.TeamSpeakServerDedicatedServer.Visible = teamSpeak
+            Me.ServersVoiceServerDedicatedServer.Visible = Not teamSpeak
+            Me.TRVoiceServerIp.Visible = Not teamSpeak
+            ' The voice server's settings show once its Teamspeak server is chosen.
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            Me.PlaceHolderVoiceServerDetails.Visible = teamSpeak AndAlso server IsNot Nothing
+            Me.TRVoiceServerTypes.Visible = Not teamSpeak
+            Me.TRCodecs.Visible = server IsNot Nothing AndAlso server.Version = 2
+        End Sub
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" Then Return
+            If Not Me.RadioButtonCreateTeamSpeakServer.Checked Then
+                CreateGameService()
+                Return
+            End If
+            Dim owner As User = ObjectBase.GetById(Of User)(ToId(Me.UsersOwner.SelectedValue))
+            If owner Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the owner of the voice server.")
+                Return
+            End If
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            If server Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the Teamspeak server.")
+                Return
+            End If
+            Dim port As Integer = If(Me.CheckBoxVoiceServerAutomaticPort.Checked, TeamSpeakService.NextPort(server), CInt(If(Me.NumericTextBoxVoiceServerPort.Value, 0)))
+            If port <= 0 OrElse TeamSpeakService.Find(server.Id, port) IsNot Nothing Then
+                Me.TabToolBar1.ShowError(String.Format("The port {0} is not free on the Teamspeak server.", port))
+                Return
+            End If
+            Dim service As New TeamSpeakService With {.TeamSpeakId = server.Id, .Port = port, .UserId = owner.Id, .Name = server.Name,
+                .Slots = CInt(If(Me.NumericTextBoxVoiceServerSlots.Value, 0)), .IsPrivate = Me.CheckBoxVoiceServerPrivate.Checked,
+                .BillingId = Me.TextBoxVoiceServerBillingId.Text.Trim()}
+            service.Create()
+            If Me.CheckBoxStartVoiceServerAfterCreation.Checked Then service.VirtualServer.Start()
+            Me.Response.Redirect(String.Format("~/Interface/GameHosting/TeamSpeakServiceHome.aspx?tsid={0}&port={1}", server.Id, port), True)
+        End Sub
+
+        ''' <summary>The id a list's value names; 0 when it names none.</summary>
+        Private Shared Function ToId(value As String) As Integer
+            Dim id As Integer
+            Integer.TryParse(value, id)
+            Return id
+        End Function
     End Class
 End Namespace
