@@ -54,7 +54,7 @@ Namespace TCAdmin.TaskScheduler.SDK
             Dim task As New Task With {.Name = recurring.Name, .RecurringTaskId = recurring.Id}
             task.Save()
             For Each action As RecurringTaskAction In recurring.GetActions()
-                task.AddStep(action.Action, action.ActionType, action.ServerId)
+                task.AddStep(action.Action, action.ActionType, action.ServerId, action.Arguments)
             Next
             task.Execute()
             Return task

@@ -18,6 +18,16 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The game service whose task this is (a service task; 0: none).</summary>
+        Public Property ServiceId As Integer
+            Get
+                Return CInt(If(GetValue("ServiceId"), "0"))
+            End Get
+            Set(value As Integer)
+                SetValue("ServiceId", value)
+            End Set
+        End Property
+
         Public Property Enabled As Boolean
             Get
                 Return If(GetValue("Enabled"), "True") = "True"

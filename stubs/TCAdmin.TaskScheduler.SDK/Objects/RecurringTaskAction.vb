@@ -33,6 +33,16 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The settings of this action that its kind's work reads (a service task's service and choices).</summary>
+        Public Property Arguments As String
+            Get
+                Return GetValue("Arguments")
+            End Get
+            Set(value As String)
+                SetValue("Arguments", value)
+            End Set
+        End Property
+
         ''' <summary>The kind's name.</summary>
         Public ReadOnly Property Action As String
             Get

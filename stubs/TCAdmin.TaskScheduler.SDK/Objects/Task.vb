@@ -3,8 +3,8 @@
 ' the object store with its steps (TaskStep), in order. Execute runs the steps one after the other;
 ' each step's kind of work (ActionType) is carried out by the handler registered for it
 ' (RegisterAction: the servers' agent stand-in and the parts register theirs), else, for a kind keyed
-' by its settings control, by that control's shared Run(Date) where it has one (the support
-' auto-close); a step of a kind with neither is recorded in its log and completed. Cancel stops a
+' by its settings control, by that control's shared Run(TaskStep) or Run(Date) where it has one (a
+' service task, the support auto-close); a step of a kind with neither is recorded in its log and completed. Cancel stops a
 ' task before its next step.
 Imports TCAdmin.TaskScheduler.SDK.Resources.Objects
 
@@ -162,7 +162,8 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
 
         ''' <summary>
         ''' The work of a kind whose key is its settings control (~/....ascx) and whose control's class
-        ''' has a public shared Run(Date): that method, given the time (universal time); else Nothing.
+        ''' has a public shared Run(TaskStep) (given the step, with its arguments) or Run(Date) (given
+        ''' the time, universal time): that method; else Nothing.
         ''' </summary>
         Private Shared Function ControlAction(key As String) As Action(Of TaskStep)
             If key Is Nothing OrElse Not key.StartsWith("~/", StringComparison.Ordinal) Then Return Nothing
@@ -172,10 +173,21 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             Catch ex As Exception
                 Return Nothing
             End Try
+            Dim runStep As Reflection.MethodInfo = control.GetMethod("Run", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.FlattenHierarchy, Nothing, {GetType(TaskStep)}, Nothing)
+            If runStep IsNot Nothing Then Return Sub(taskStep) InvokeStep(runStep, taskStep)
             Dim run As Reflection.MethodInfo = control.GetMethod("Run", Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.FlattenHierarchy, Nothing, {GetType(Date)}, Nothing)
             If run Is Nothing Then Return Nothing
             Return Sub(taskStep) taskStep.AppendLog(taskStep.Name & ": done (" & Convert.ToString(run.Invoke(Nothing, New Object() {Date.UtcNow}), Globalization.CultureInfo.InvariantCulture) & ").")
         End Function
+
+        ''' <summary>Runs a control's shared Run(TaskStep) on the step, its error as the step's.</summary>
+        Private Shared Sub InvokeStep(run As Reflection.MethodInfo, taskStep As TaskStep)
+            Try
+                run.Invoke(Nothing, New Object() {taskStep})
+            Catch ex As Reflection.TargetInvocationException
+                Throw ex.InnerException
+            End Try
+        End Sub
 
         ''' <summary>Stops the task before its next step (a task that has ended stays as it is).</summary>
         Public Sub Cancel()

@@ -117,7 +117,29 @@ Namespace Web.GameHosting
             _service = Service.GetSelectedService()
             Me.PanelContainer.Visible = _service IsNot Nothing
             If _service Is Nothing Then Return
+            ShowScheduledTasks()
             If Not Me.IsPostBack Then ShowService()
+        End Sub
+
+        ''' <summary>
+        ''' The service's recurring tasks (a row opens its form through the task redirect, with the
+        ''' service's id), and the kinds of task New makes: a restart task, or a task that runs one of
+        ''' the game's scripts that may be scheduled.
+        ''' </summary>
+        Private Sub ShowScheduledTasks()
+            Dim id As Integer = _service.Id
+            Me.GridServiceScheduledTasks.DataKeyNames = {"Id", "ServiceId"}
+            Me.GridServiceScheduledTasks.Filter = Function(t) CType(t, TCAdmin.TaskScheduler.SDK.Objects.RecurringTask).ServiceId = id
+            If Me.IsPostBack Then Return
+            Me.DropDownListTaskType.Items.Add(New System.Web.UI.WebControls.ListItem("Restart Service", "~/Interface/GameHosting/CreateRestartServiceTask.aspx?serviceid=" & id))
+            Dim gameId As Integer = _service.GameId
+            For Each script As GameScript In ObjectBase.GetList(Of GameScript)().FindAll(Function(s) s.GameId = gameId AndAlso s.AllowScheduling)
+                Me.DropDownListTaskType.Items.Add(New System.Web.UI.WebControls.ListItem(If(String.IsNullOrEmpty(script.Name), script.Description, script.Name), "~/Interface/GameHosting/CreateServiceScriptTask.aspx?serviceid=" & id & "&scriptid=" & script.Id))
+            Next
+        End Sub
+
+        Private Sub LinkButtonNewTask_Click(sender As Object, e As EventArgs) Handles LinkButtonNewTask.Click
+            Me.Response.Redirect(Me.DropDownListTaskType.SelectedValue, True)
         End Sub
 
         ''' <summary>The service's name, owner, slots, addresses, server and notes.</summary>
