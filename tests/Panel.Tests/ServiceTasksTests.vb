@@ -17,7 +17,8 @@ Public Class ServiceTasksTests
         browser.Open("Interface/Base/CreateServer.aspx")
         Dim serverName = "Host " & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Post("save", "TextBoxServerName", serverName, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
-        Dim serverId = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & serverName & "<").Groups(1).Value
+        Dim servers = XDocument.Load(IO.Path.Combine(site.Data, "TCAdmin.SDK.Objects.Server.xml")).Root.Elements("Object")
+        Dim serverId = servers.First(Function(o) o.Elements("Value").Any(Function(v) v.Value = serverName)).Attribute("Id").Value
         Dim file = IO.Path.Combine(site.Data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
         Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
         Dim id = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1

@@ -21,6 +21,11 @@ Namespace Web.Base
             Threading.Tasks.Task.Run(Function() Request(url))
         End Sub
 
+        ''' <summary>Hands the job to the page and returns the page's address, for the browser to open (a download, an upload form).</summary>
+        Public Shared Function Hand(control As System.Web.UI.Control, kind As String, job As Object) As Uri
+            Return Prepare(control, kind, job)
+        End Function
+
         Private Shared Function Prepare(control As System.Web.UI.Control, kind As String, job As Object) As Uri
             Dim key As String = Guid.NewGuid().ToString("N")
             control.Page.Application(kind & ":" & key) = job

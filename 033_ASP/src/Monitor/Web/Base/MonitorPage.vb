@@ -2,7 +2,8 @@ Namespace Monitor.Web.Base
     ''' <summary>
     ''' The base of the public monitor pages that run the long work an interactive page hands over
     ''' (see Web.Base.MonitorJob): the job is kept in the application state under a random key, which
-    ''' the page gets in ?job= and takes out, so that each job runs once. Open without signing in (a
+    ''' the page gets in ?job= and takes out, so that each job runs once (a page with a form may keep
+    ''' it for its postbacks). Open without signing in (a
     ''' page runs only what was handed over), with no theme (there is no page header for its
     ''' stylesheets); the answer is plain text.
     ''' </summary>
@@ -20,14 +21,14 @@ Namespace Monitor.Web.Base
             Me.Theme = Nothing
         End Sub
 
-        ''' <summary>The job of ?job= handed over for this kind of page, or a 404 when there is none.</summary>
-        Protected Function TakeJob(kind As String) As Object
+        ''' <summary>The job of ?job= handed over for this kind of page (kept for the next request when asked), or a 404 when there is none.</summary>
+        Protected Function TakeJob(kind As String, Optional keep As Boolean = False) As Object
             Dim key As String = kind & ":" & Me.Request.QueryString("job")
             Me.Application.Lock()
             Try
                 Dim job As Object = Me.Application(key)
                 If job Is Nothing Then Throw New System.Web.HttpException(404, "No such job.")
-                Me.Application.Remove(key)
+                If Not keep Then Me.Application.Remove(key)
                 Me.Response.ContentType = "text/plain"
                 Return job
             Finally
