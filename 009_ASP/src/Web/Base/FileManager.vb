@@ -278,6 +278,12 @@ Namespace Web.Base
             Me.TabToolBar1.ButtonCancel.NavigateUrl = Me.Request.RawUrl
             Me.TabToolBar1.ButtonDelete.Visible = Not editing
             Me.TabToolBar1.ToolBar.Items.FindItemByValue("Upload").Visible = Not editing AndAlso Me.Allows("CheckBoxEnableUploads")
+            ' The SDK's prompt dialog (TCAdmin.ModalDialog, the markup's script) is not in the files: the
+            ' browser's own prompt asks New Folder and Rename for the name, into HiddenFieldRename.
+            Me.Page.ClientScript.RegisterStartupScript(GetType(FileManager), "Prompt", String.Format(
+                "document.addEventListener('click',function(e){{var n=e.target.name||'';if(!/\$(NewFolder|ImageButtonRename)$/.test(n))return;" &
+                "var v=prompt(/Rename$/.test(n)?{0}:{1},'');if(!v){{e.preventDefault();return;}}document.getElementById('{2}').value=v;}},true);",
+                HttpUtility.JavaScriptStringEncode(Me.Message_Rename, True), HttpUtility.JavaScriptStringEncode("Enter the folder's name:", True), Me.HiddenFieldRename.ClientID), True)
         End Sub
     End Class
 End Namespace
