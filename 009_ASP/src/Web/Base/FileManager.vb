@@ -175,12 +175,16 @@ Namespace Web.Base
         Protected Sub GridLinkButtonLoad(sender As Object, e As EventArgs)
         End Sub
 
-        Protected Sub GridImageButtonClick(sender As Object, e As EventArgs)
+        Protected Sub GridImageButtonClick(sender As Object, e As System.Web.UI.ImageClickEventArgs)
             OpenFolder(RelativePath(DirectCast(sender, System.Web.UI.WebControls.ImageButton).CommandArgument))
         End Sub
 
         Protected Sub GridLinkButtonClick(sender As Object, e As EventArgs)
             OpenFolder(RelativePath(DirectCast(sender, System.Web.UI.WebControls.LinkButton).CommandArgument))
+        End Sub
+
+        ''' <summary>A row's Rename and Cancel in its edit templates: the grid stand-in has no edit mode, so Rename asks by prompt (ImageButtonProcessAction).</summary>
+        Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
         End Sub
 
         ''' <summary>Whether the settings let the file be edited: its extension among the editable ones, its size within the limit (KB; none: any).</summary>
@@ -212,7 +216,7 @@ Namespace Web.Base
             End Select
         End Sub
 
-        Protected Sub ImageButtonProcessAction(sender As Object, e As EventArgs)
+        Protected Sub ImageButtonProcessAction(sender As Object, e As System.Web.UI.ImageClickEventArgs)
             Dim button As System.Web.UI.WebControls.ImageButton = DirectCast(sender, System.Web.UI.WebControls.ImageButton)
             Dim path As String = button.CommandArgument
             If RelativePath(path) Is Nothing OrElse Not button.Visible Then Return
