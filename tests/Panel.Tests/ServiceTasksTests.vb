@@ -8,27 +8,23 @@ Public Class ServiceTasksTests
     End Sub
 
     ''' <summary>
-    ''' A service of a new game on a new server, put in the store as the create form keeps it, its
-    ''' folder made; the site is restarted to read it. Returns its id and its folder on this machine.
+    ''' A service of a new game (with the game's fields given) on a new server for the administrator,
+    ''' made by the create game server form; returns its id and its folder on this machine.
     ''' </summary>
     Friend Shared Function CreateService(site As Site, ParamArray gameFields As String()) As (Id As String, Folder As String)
         Dim browser = site.SignIn()
-        Dim gameId = GamesTests.CreateGame(browser, "Tasked" & Guid.NewGuid().ToString("N").Substring(0, 8), gameFields)
+        Dim name = "Tasked" & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Open("Interface/Base/CreateServer.aspx")
-        Dim serverName = "Host " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        browser.Post("save", "TextBoxServerName", serverName, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
-        Dim servers = XDocument.Load(IO.Path.Combine(site.Data, "TCAdmin.SDK.Objects.Server.xml")).Root.Elements("Object")
-        Dim serverId = servers.First(Function(o) o.Elements("Value").Any(Function(v) v.Value = serverName)).Attribute("Id").Value
-        Dim file = IO.Path.Combine(site.Data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
-        Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
-        Dim id = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1
-        Dim values = {"UserId", "1", "GameId", gameId, "ServerId", serverId, "Name", "Service " & id, "IpAddress", "127.0.0.1", "GamePort", "27015"}
-        document.Root.Add(New XElement("Object", New XAttribute("Id", id),
-            Enumerable.Range(0, values.Length \ 2).Select(Function(i) New XElement("Value", New XAttribute("Name", values(2 * i)), values(2 * i + 1)))))
-        document.Save(file)
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(site.Servers, serverId, "Services", id.ToString())).FullName
-        site.Restart()
-        Return (id.ToString(), folder)
+        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
+        Dim gameId = GamesTests.CreateGame(browser, name, {"DropDownOperatingSystem", "2", "CheckBoxShowInCreateList", "on", "NumericTextBoxGamePort", "27015"}.Concat(gameFields).ToArray())
+        browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx?gameid=" & gameId)
+        Dim serverId = Regex.Match(browser.Html, "<option (?:selected=""selected"" )?value=""(\d+)"">" & name & "<").Groups(1).Value
+        Dim userId = Regex.Match(browser.Html, "<option (?:selected=""selected"" )?value=""(\d+)"">" & site.User & "<").Groups(1).Value
+        browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", userId,
+            "ServersGameServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", serverId, "CheckBoxStartGameServerAfterCreation", Nothing)
+        Assert.EndsWith("/Interface/GameHosting/ServiceHome.aspx", browser.Url.AbsolutePath)
+        Dim id = Regex.Match(browser.Url.Query, "serviceid=(\d+)").Groups(1).Value
+        Return (id, IO.Path.Combine(site.Servers, serverId, "Services", id))
     End Function
 
     <Fact>
