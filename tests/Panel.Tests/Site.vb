@@ -18,7 +18,7 @@ Public Class Site
     ''' <summary>The folder of the servers' disks (PANEL_SERVERS): server n's disk is its folder n.</summary>
     Public ReadOnly Servers As String = NewFolder()
     Public ReadOnly Address As Uri
-    Private ReadOnly Data As String = NewFolder()
+    Friend ReadOnly Data As String = NewFolder()
     Private ReadOnly Root As DirectoryInfo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
     Private ReadOnly Port As Integer
     Private ReadOnly Output As New StringBuilder()
