@@ -122,6 +122,26 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The service's id in the billing software.</summary>
+        Public Property BillingId As String
+            Get
+                Return GetValue("BillingId")
+            End Get
+            Set(value As String)
+                SetValue("BillingId", value)
+            End Set
+        End Property
+
+        ''' <summary>The service's status in the billing software.</summary>
+        Public Property BillingStatus As TCAdmin.SDK.Resources.Objects.BillingStatus
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.BillingStatus), If(GetValue("BillingStatus"), "Active")), TCAdmin.SDK.Resources.Objects.BillingStatus)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.BillingStatus)
+                SetValue("BillingStatus", value.ToString())
+            End Set
+        End Property
+
         Public Property CustomCommandLine As String
             Get
                 Return GetValue("CustomCommandLine")
@@ -162,6 +182,16 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 Return New AppData(GetValue("AppData"))
             End Get
         End Property
+
+        ''' <summary>The game's port, stepped by its increment past the ports that services on the IP have.</summary>
+        Public Shared Function GetFreePort(game As Game, ipAddress As String) As Integer
+            Dim taken As List(Of Integer) = GetList(Of Service)().FindAll(Function(s) s.IpAddress = ipAddress).Select(Function(s) s.GamePort).ToList()
+            Dim port As Integer = game.GamePort
+            While taken.Contains(port)
+                port += Math.Max(1, game.GamePortIncrement)
+            End While
+            Return port
+        End Function
 
         ''' <summary>The service of ?serviceid= of the current request, or Nothing.</summary>
         Public Shared Function GetSelectedService() As Service

@@ -206,7 +206,7 @@ Namespace Web.GameHosting
                 Me.NumericTextBoxGameServerSlots.Value = game.DefaultSlots
             End If
             Me.NumericTextBoxGameServerPort.Enabled = Not Me.CheckBoxGameServerAutomaticPort.Checked
-            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = FreePort(game, Me.DropDownListGameServerIps.SelectedValue)
+            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = Service.GetFreePort(game, Me.DropDownListGameServerIps.SelectedValue)
             Dim editorFiles As List(Of GameConfigFile) = ConfigEditorFiles(game)
             Me.RadioButtonGameServerDefaultValues.Enabled = editorFiles.Count > 0
             Me.RadioButtonGameServerConfigEditor.Enabled = editorFiles.Count > 0
@@ -223,16 +223,6 @@ Namespace Web.GameHosting
         ''' <summary>The game's config files that have a configuration editor.</summary>
         Private Shared Function ConfigEditorFiles(game As Game) As List(Of GameConfigFile)
             Return ObjectBase.GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = game.Id AndAlso f.EnableConfigurationEditor).OrderBy(Function(f) f.ViewOrder).ToList()
-        End Function
-
-        ''' <summary>The game's port, stepped by its increment past the ports that services on the IP have.</summary>
-        Private Shared Function FreePort(game As Game, ipAddress As String) As Integer
-            Dim taken As List(Of Integer) = ObjectBase.GetList(Of Service)().FindAll(Function(s) s.IpAddress = ipAddress).Select(Function(s) s.GamePort).ToList()
-            Dim port As Integer = game.GamePort
-            While taken.Contains(port)
-                port += Math.Max(1, game.GamePortIncrement)
-            End While
-            Return port
         End Function
 
         Private Shared Function ToInteger(text As String) As Integer
