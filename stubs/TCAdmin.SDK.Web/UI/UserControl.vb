@@ -14,9 +14,14 @@ Namespace TCAdmin.SDK.Web.UI
             End Get
         End Property
 
-        ''' <summary>The kind of tabs that other modules may add to the tab strip named by DynamicTabsTabStrip (none here).</summary>
+        ''' <summary>The kind of tabs that other modules add to the tab strip named by DynamicTabsTabStrip (DynamicTabs).</summary>
         Public Property DynamicTabsType As String
         Public Property DynamicTabsTabStrip As String
+
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            If Not String.IsNullOrEmpty(Me.DynamicTabsType) Then DynamicTabs.Add(Me)
+        End Sub
 
         ''' <summary>Before drawing: the translations of the control's own controls, in the request's language.</summary>
         Protected Overrides Sub OnPreRender(e As EventArgs)
