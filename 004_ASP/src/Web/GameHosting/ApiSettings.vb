@@ -71,7 +71,7 @@ Namespace Web.GameHosting
             Dim settings As SystemSettings = SystemSettings.GetSettings()
             If Me.PanelAdminSettings.Visible Then
                 LoadServers(Me.ListBoxServers, ObjectBase.GetList(Of Server)(), "[All Servers]", settings(ServersKey))
-                LoadServers(Me.ListBoxTeamspeakServers, New List(Of Server)(), "[All Teamspeak Servers]", settings(TeamSpeakServersKey))
+                LoadServers(Me.ListBoxTeamspeakServers, ObjectBase.GetList(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(), "[All Teamspeak Servers]", settings(TeamSpeakServersKey))
                 SelectSaved(Me.DropDownListServerSelection, settings(ServerSelectionKey))
                 SelectSaved(Me.DropDownListTeamspeakServerSelection, settings(TeamSpeakServerSelectionKey))
             ElseIf Me.PanelResellerSettings.Visible Then

@@ -78,13 +78,17 @@ Namespace Web.GameHosting
 
         Private Function CreateService() As List(Of String)
             Dim type As String = If(Param("service_type").Length = 0, "game", Param("service_type").ToLowerInvariant())
+            If type = "teamspeak" Then Return CreateTeamSpeakService()
             If type <> "game" AndAlso type <> "voice" Then Throw Refuse(400, "Unknown service type: " & type)
             CheckPackage(If(type = "game", "Game", "Voice"))
             Dim game As Game = ObjectBase.GetById(Of Game)(ToInteger(Param("game_id")))
             If game Is Nothing OrElse game.IsVoiceServer <> (type = "voice") Then Throw Refuse(400, "Give the game_id of a " & If(type = "voice", "voice server", "game") & ".")
             Dim slots As Integer = If(Param("slots").Length = 0, game.DefaultSlots, ToInteger(Param("slots")))
             If slots <= 0 Then Throw Refuse(400, "Give the slots as a number above 0.")
-            Dim server As Server = SelectServer()
+            Dim services As List(Of Service) = ObjectBase.GetList(Of Service)()
+            Dim server As Server = Pick(ObjectBase.GetList(Of Server)().FindAll(Function(s) s.Enabled AndAlso s.GetIps().Count > 0), ApiSettings.ServersKey, ApiSettings.ServerSelectionKey,
+                Function(s) services.Where(Function(v) v.ServerId = s.Id).Sum(Function(v) v.Slots),
+                Function(s) services.Where(Function(v) v.ServerId = s.Id).Select(Function(v) v.CreatedOn).DefaultIfEmpty(Date.MinValue).Max())
             Dim owner As User = GetOwner()
             Dim ip As String = server.GetIps()(0).IpAddress
             Dim port As Integer = Service.GetFreePort(game, ip)
@@ -94,9 +98,31 @@ Namespace Web.GameHosting
                 .QueryPort = If(game.QueryPort = 0, 0, game.QueryPort + portOffset), .RConPort = If(game.RConPort = 0, 0, game.RConPort + portOffset)}
             created.Save()
             created.CreateFiles(Nothing)
-            If Param("start") = "1" OrElse Param("start").ToLowerInvariant() = "true" Then created.Start()
+            If StartAsked() Then created.Start()
             Return New List(Of String) From {"UserId=" & owner.Id, "UserName=" & owner.UserName, "ServiceId=" & created.Id,
                 "ServerId=" & server.Id, "IpAddress=" & ip, "GamePort=" & port}
+        End Function
+
+        ''' <summary>A TeamSpeak service on a voice server record of the API settings' TeamSpeak servers, on its next free port.</summary>
+        Private Function CreateTeamSpeakService() As List(Of String)
+            CheckPackage("TeamSpeak")
+            Dim slots As Integer = ToInteger(Param("slots"))
+            If slots <= 0 Then Throw Refuse(400, "Give the slots as a number above 0.")
+            Dim services As List(Of TeamSpeakService) = ObjectBase.GetList(Of TeamSpeakService)()
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = Pick(ObjectBase.GetList(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)().FindAll(Function(s) s.Enabled), ApiSettings.TeamSpeakServersKey, ApiSettings.TeamSpeakServerSelectionKey,
+                Function(s) services.Where(Function(v) v.TeamSpeakId = s.Id).Sum(Function(v) v.Slots),
+                Function(s) services.Where(Function(v) v.TeamSpeakId = s.Id).Select(Function(v) v.CreatedOn).DefaultIfEmpty(Date.MinValue).Max())
+            Dim owner As User = GetOwner()
+            Dim created As New TeamSpeakService With {.TeamSpeakId = server.Id, .Port = TeamSpeakService.NextPort(server), .UserId = owner.Id,
+                .Name = server.Name, .Slots = slots, .BillingId = Param("billing_id")}
+            created.Create()
+            If StartAsked() Then created.VirtualServer.Start()
+            Return New List(Of String) From {"UserId=" & owner.Id, "UserName=" & owner.UserName, "TeamSpeakId=" & server.Id,
+                "Port=" & created.Port, "ConnectionInfo=" & created.ConnectionInfo}
+        End Function
+
+        Private Function StartAsked() As Boolean
+            Return Param("start") = "1" OrElse Param("start").ToLowerInvariant() = "true"
         End Function
 
         ''' <summary>A reseller's call needs the package its API settings give to services of the kind, active.</summary>
@@ -108,26 +134,25 @@ Namespace Web.GameHosting
         End Sub
 
         ''' <summary>
-        ''' The server for a new service among the API settings' servers (all when none is chosen) that
-        ''' are enabled and have an IP, by the settings' method: the fewest slots in use, or the longest
-        ''' time since a service was made on it. No server's CPU usage is recorded here: CPU load
-        ''' balancing takes the first of them.
+        ''' The server for a new service among the candidates that the API settings choose (all when
+        ''' none is chosen), by the settings' method: the fewest slots in use, or the longest time since
+        ''' a service was made on it. No server's CPU usage is recorded here: CPU load balancing takes
+        ''' the first of them.
         ''' </summary>
-        Private Function SelectServer() As Server
-            Dim chosen As String() = If(_settings(ApiSettings.ServersKey), String.Empty).Split(","c)
+        Private Function Pick(Of T As ObjectBase)(candidates As List(Of T), chosenKey As String, methodKey As String, slotsInUse As Func(Of T, Integer), lastCreated As Func(Of T, Date)) As T
+            Dim chosen As String() = If(_settings(chosenKey), String.Empty).Split(","c)
             Dim all As Boolean = chosen.Contains(ApiSettings.AllServers) OrElse chosen.All(Function(id) id.Length = 0)
-            Dim servers As List(Of Server) = ObjectBase.GetList(Of Server)().FindAll(Function(s) s.Enabled AndAlso s.GetIps().Count > 0 AndAlso (all OrElse chosen.Contains(s.Id.ToString())))
-            If servers.Count = 0 Then Throw Refuse(403, "No server is set for new services in the API settings.")
-            Dim services As List(Of Service) = ObjectBase.GetList(Of Service)()
+            candidates = candidates.FindAll(Function(c) all OrElse chosen.Contains(c.Id.ToString()))
+            If candidates.Count = 0 Then Throw Refuse(403, "No server is set for new services in the API settings.")
             Dim method As ServerSelectionMethod
-            [Enum].TryParse(_settings(ApiSettings.ServerSelectionKey), method)
+            [Enum].TryParse(_settings(methodKey), method)
             Select Case method
                 Case ServerSelectionMethod.LessSlots
-                    Return servers.OrderBy(Function(s) services.Where(Function(v) v.ServerId = s.Id).Sum(Function(v) v.Slots)).First()
+                    Return candidates.OrderBy(slotsInUse).First()
                 Case ServerSelectionMethod.RoundRobin
-                    Return servers.OrderBy(Function(s) services.Where(Function(v) v.ServerId = s.Id).Select(Function(v) v.CreatedOn).DefaultIfEmpty(Date.MinValue).Max()).First()
+                    Return candidates.OrderBy(lastCreated).First()
                 Case Else
-                    Return servers(0)
+                    Return candidates(0)
             End Select
         End Function
 
@@ -153,30 +178,39 @@ Namespace Web.GameHosting
             Return owner
         End Function
 
-        ''' <summary>The services of the billing id billing_id whose users the caller manages; none is refused.</summary>
-        Private Function GetBillingServices() As List(Of Service)
+        ''' <summary>The game and TeamSpeak services of the billing id billing_id whose users the caller manages; none is refused.</summary>
+        Private Function GetBillingServices() As List(Of ObjectBase)
             Dim billingId As String = Param("billing_id")
             If billingId.Length = 0 Then Throw Refuse(400, "Give the service's billing_id.")
-            Dim services As List(Of Service) = ObjectBase.GetList(Of Service)().FindAll(Function(s) s.BillingId = billingId AndAlso Manages(ObjectBase.GetById(Of User)(s.UserId)))
+            Dim services As New List(Of ObjectBase)(ObjectBase.GetList(Of Service)().FindAll(Function(s) s.BillingId = billingId AndAlso Manages(ObjectBase.GetById(Of User)(s.UserId))))
+            services.AddRange(ObjectBase.GetList(Of TeamSpeakService)().FindAll(Function(s) s.BillingId = billingId AndAlso Manages(ObjectBase.GetById(Of User)(s.UserId))))
             If services.Count = 0 Then Throw Refuse(404, "No service has the billing id " & billingId & ".")
             Return services
         End Function
 
-        ''' <summary>Suspends (stops) or unsuspends the services of the billing id.</summary>
+        ''' <summary>Suspends (stops) or unsuspends the services of the billing id: their billing status, and a TeamSpeak service's suspension.</summary>
         Private Function SetBillingStatus(status As BillingStatus) As List(Of String)
-            Dim services As List(Of Service) = GetBillingServices()
-            For Each service As Service In services
-                If status = BillingStatus.Suspended AndAlso service.Server IsNot Nothing Then service.Stop()
-                service.BillingStatus = status
-                service.Save()
+            Dim services As List(Of ObjectBase) = GetBillingServices()
+            For Each item As ObjectBase In services
+                Dim game As Service = TryCast(item, Service)
+                Dim voice As TeamSpeakService = TryCast(item, TeamSpeakService)
+                If game IsNot Nothing Then
+                    If status = BillingStatus.Suspended AndAlso game.Server IsNot Nothing Then game.Stop()
+                    game.BillingStatus = status
+                Else
+                    If status = BillingStatus.Suspended AndAlso voice.VirtualServer IsNot Nothing Then voice.VirtualServer.Stop()
+                    voice.Suspended = status = BillingStatus.Suspended
+                    voice.BillingStatus = status.ToString()
+                End If
+                item.Save()
             Next
             Return New List(Of String) From {"Services=" & services.Count}
         End Function
 
         Private Function DeleteService() As List(Of String)
-            Dim services As List(Of Service) = GetBillingServices()
-            For Each service As Service In services
-                service.Delete()
+            Dim services As List(Of ObjectBase) = GetBillingServices()
+            For Each item As ObjectBase In services
+                If TypeOf item Is Service Then DirectCast(item, Service).Delete() Else DirectCast(item, TeamSpeakService).Delete()
             Next
             Return New List(Of String) From {"Services=" & services.Count}
         End Function
