@@ -1,28 +1,8 @@
 ' Stand-in for a virtual voice server of the TeamSpeak server program (see VoiceServerHost): it
 ' runs or not; its users, tokens and bans are VoiceServerItem objects with its record id and port.
-Imports TCAdmin.SDK.Objects
-
 Namespace TCAdmin.GameHosting.SDK.TeamSpeak
     Public Class VirtualVoiceServer
-        Inherits ObjectBase
-
-        Public Property TeamSpeakId As Integer
-            Get
-                Return CInt(If(GetValue("TeamSpeakId"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("TeamSpeakId", value)
-            End Set
-        End Property
-
-        Public Property Port As Integer
-            Get
-                Return CInt(If(GetValue("Port"), "0"))
-            End Get
-            Set(value As Integer)
-                SetValue("Port", value)
-            End Set
-        End Property
+        Inherits VoiceServerItem
 
         Public Property Slots As Integer
             Get
@@ -53,6 +33,12 @@ Namespace TCAdmin.GameHosting.SDK.TeamSpeak
         Public Function GetItems(Of T As {VoiceServerItem, New})() As List(Of T)
             Return GetList(Of T)().FindAll(Function(i) i.TeamSpeakId = Me.TeamSpeakId AndAlso i.Port = Me.Port)
         End Function
+
+        Protected Overrides ReadOnly Property ShownColumns As String()
+            Get
+                Return {"TeamSpeakId", "Port", "Running"}
+            End Get
+        End Property
 
         ''' <summary>A new user, token or ban of this server, not saved yet.</summary>
         Public Function NewItem(Of T As {VoiceServerItem, New})() As T

@@ -1,6 +1,6 @@
-' Stand-in for what the TeamSpeak server program keeps in a virtual voice server (see
-' VoiceServerHost): a user, token or ban, with the voice server record's id and the port of its
-' virtual server; a grid of them shows some of their properties.
+' Stand-in for what the TeamSpeak server program keeps (see VoiceServerHost): a virtual voice
+' server, or a user, token or ban of one, with the voice server record's id and the virtual
+' server's port; a grid of them shows some of their properties.
 Imports TCAdmin.SDK.Objects
 
 Namespace TCAdmin.GameHosting.SDK.TeamSpeak
