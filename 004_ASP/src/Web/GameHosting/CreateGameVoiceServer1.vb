@@ -208,22 +208,12 @@ Namespace Web.GameHosting
                 Me.NumericTextBoxGameServerSlots.Value = game.DefaultSlots
             End If
             Me.NumericTextBoxGameServerPort.Enabled = Not Me.CheckBoxGameServerAutomaticPort.Checked
-            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = FreePort(game, Me.DropDownListGameServerIps.SelectedValue)
+            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = Service.GetFreePort(game, Me.DropDownListGameServerIps.SelectedValue)
             Dim forms As List(Of KeyValuePair(Of Integer, String)) = Service.GetConfigEditorForms(game.Id)
             Me.RadioButtonGameServerDefaultValues.Enabled = forms.Count > 0
             Me.RadioButtonGameServerConfigEditor.Enabled = forms.Count > 0
             If Me.RadioButtonGameServerConfigEditor.Checked Then Global.Web.Base.FormViewer.AddForms(Me.PlaceHolderCreateGameServerSettings, forms)
         End Sub
-
-        ''' <summary>The game's port, stepped by its increment past the ports that services on the IP have.</summary>
-        Private Shared Function FreePort(game As Game, ipAddress As String) As Integer
-            Dim taken As List(Of Integer) = ObjectBase.GetList(Of Service)().FindAll(Function(s) s.IpAddress = ipAddress).Select(Function(s) s.GamePort).ToList()
-            Dim port As Integer = game.GamePort
-            While taken.Contains(port)
-                port += Math.Max(1, game.GamePortIncrement)
-            End While
-            Return port
-        End Function
 
         ''' <summary>Creates the game service for the owner on the server: its folder with its config files (from their forms' values with the configuration editor); it is started when asked, and its home opens.</summary>
         Private Sub CreateGameService()
