@@ -3,7 +3,8 @@ Imports TCAdmin.GameHosting.SDK.Objects
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's maps (~/Interface/GameHosting/UserControls/ServiceMaps.ascx): the map
-    ''' packs of the game of the service of ?serviceid=, with the comments of the one chosen.
+    ''' packs of the game of the service of ?serviceid=, with the comments of the one chosen; save installs
+    ''' it in the service's folder.
     ''' </summary>
     Public Class ServiceMaps1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -47,7 +48,7 @@ Namespace Web.GameHosting
             ShowMapPack()
         End Sub
 
-        ''' <summary>The comments of the chosen map pack. Its maps, and installing them in the service's folder, are the monitor's (not here yet).</summary>
+        ''' <summary>The comments of the chosen map pack.</summary>
         Private Sub ShowMapPack()
             Dim id As Integer
             Integer.TryParse(Me.DropDownListMapPack.SelectedValue, id)
@@ -55,6 +56,23 @@ Namespace Web.GameHosting
             Me.LabelCommentsDisplay.Text = If(pack Is Nothing, String.Empty, System.Web.HttpUtility.HtmlEncode(pack.Comments))
             Me.TRComments.Visible = pack IsNot Nothing AndAlso Not String.IsNullOrEmpty(pack.Comments)
             Me.TRMapList.Visible = False
+        End Sub
+
+        ''' <summary>Save installs the chosen map pack in the service's folder, files already there overwritten when asked.</summary>
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            Dim service As Service = Service.GetSelectedService()
+            If e.Item.Value <> "save" OrElse service Is Nothing OrElse service.Server Is Nothing Then Return
+            Dim pack As GameMapPack = TCAdmin.SDK.Objects.ObjectBase.GetById(Of GameMapPack)(CInt(Val(Me.DropDownListMapPack.SelectedValue)))
+            If pack Is Nothing OrElse pack.GameId <> service.GameId Then
+                Me.TabToolBar1.ShowError("Select a map pack.")
+                Return
+            End If
+            Try
+                Dim maps As List(Of String) = service.InstallMapPack(pack, Me.CheckBoxOverwriteFiles.Checked)
+                Me.TabToolBar1.ShowInformation(String.Format("The map pack has been installed ({0} files).", maps.Count))
+            Catch ex As Exception When TypeOf ex Is NotSupportedException OrElse TypeOf ex Is IO.IOException
+                Me.TabToolBar1.ShowError(ex.Message)
+            End Try
         End Sub
     End Class
 End Namespace
