@@ -68,10 +68,13 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Save()
         End Sub
 
-        ''' <summary>Runs a script of the game in the service's folder (the service stopped first where the script says), its output appended to the service's log; returns its exit code.</summary>
+        ''' <summary>Runs a script of the game in the service's folder with the service's variables put in (a running service stopped meanwhile where the script says), its output appended to the service's log; returns its exit code.</summary>
         Public Function ExecuteScript(script As GameScript, values As IDictionary(Of String, String)) As Integer
-            If script.StopService Then [Stop]()
-            Return Me.Monitor.RunScript(ReplaceVariables(script.ScriptContents, values), Me.RootDirectory, Me.ConsoleLogFile)
+            Dim wasRunning As Boolean = Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
+            If script.StopService AndAlso wasRunning Then [Stop]()
+            Dim exitCode As Integer = Me.Monitor.RunScript(ReplaceVariables(script.ScriptContents, values), Me.RootDirectory, Me.ConsoleLogFile)
+            If script.StopService AndAlso wasRunning Then Start()
+            Return exitCode
         End Function
 
         ''' <summary>Moves the service to another server (at the IP given): its folder copied to that server's disk, the original deleted unless kept.</summary>

@@ -70,10 +70,7 @@ Namespace Web.GameHosting
             Dim service As Service = StepService(taskStep, settings)
             Dim script As GameScript = TCAdmin.SDK.Objects.ObjectBase.GetById(Of GameScript)(CInt(If(settings("scriptid"), "0")))
             If script Is Nothing Then Throw New InvalidOperationException("The script of the task does not exist.")
-            Dim wasRunning As Boolean = service.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
-            If script.StopService AndAlso wasRunning Then service.Stop()
-            Dim exitCode As Integer = service.Server.GetMonitor().RunScript(service.ReplaceVariables(script.ScriptContents, Nothing), service.RootDirectory, service.ConsoleLogFile)
-            If script.StopService AndAlso wasRunning Then service.Start()
+            Dim exitCode As Integer = service.ExecuteScript(script, Nothing)
             taskStep.AppendLog(String.Format("{0}: {1} ran (exit code {2}).", service.Name, script.Description, exitCode))
             If exitCode <> 0 AndAlso Not script.IgnoreExecutionErrors Then Throw New InvalidOperationException(String.Format("The script ended with exit code {0}.", exitCode))
         End Sub
