@@ -3,7 +3,11 @@
 ' links that change the page; both post back, and the page and sort are kept in view state. The
 ' rows are made again on every request from the data the NeedDataSource handler gives: on a
 ' postback before the postback events (so the controls in the rows get their posted data and
-' events) and again before the grid is drawn (so it shows the data as the events left it).
+' events) and again before the grid is drawn (so it shows the data as the events left it). With
+' MasterTableView.EditFormSettings.UserControlName set, the Edit command of a row (EditIndex) and
+' InitInsert (IsItemInserted) open that control as the row's form (GridEditFormItem), and its Update,
+' PerformInsert, Delete and Cancel commands close it again unless the handler cancels them or the
+' page is not valid.
 Imports System.Globalization
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
@@ -15,6 +19,8 @@ Namespace Telerik.Web.UI
 
         Private Shared ReadOnly ValueComparer As IComparer(Of Object) = Comparer(Of Object).Create(AddressOf CompareValues)
         Private _itemCount As Integer
+        Private _editForm As Control
+        Private _editFormKey As String
 
         Public Property ImagesPath As String
         Public Property GridLines As GridLines
@@ -57,6 +63,26 @@ Namespace Telerik.Web.UI
             End Get
             Set(value As String)
                 Me.ViewState("SortExpression") = value
+            End Set
+        End Property
+
+        ''' <summary>The index on the page of the row whose edit form is open; -1: none.</summary>
+        Public Property EditIndex As Integer
+            Get
+                Return CInt(If(Me.ViewState("EditIndex"), -1))
+            End Get
+            Set(value As Integer)
+                Me.ViewState("EditIndex") = value
+            End Set
+        End Property
+
+        ''' <summary>Whether the edit form of a new row is open.</summary>
+        Public Property IsItemInserted As Boolean
+            Get
+                Return CBool(If(Me.ViewState("IsItemInserted"), False))
+            End Get
+            Set(value As Boolean)
+                Me.ViewState("IsItemInserted") = value
             End Set
         End Property
 
@@ -135,6 +161,24 @@ Namespace Telerik.Web.UI
                 item.Initialize(view.Columns, view.DataKeyNames)
                 If keyName IsNot Nothing AndAlso selected.Contains(KeyText(item, keyName)) Then item.Selected = True
             Next
+            AddEditForm(view, list, first, count)
+        End Sub
+
+        ''' <summary>Adds the open edit form: first for a new row, else after its row; the same form control while the same row stays open.</summary>
+        Private Sub AddEditForm(view As GridTableView, list As List(Of Object), first As Integer, count As Integer)
+            Dim path As String = view.EditFormSettings.UserControlName
+            Dim index As Integer = If(Me.IsItemInserted, -1, Me.EditIndex)
+            Dim key As String = If(String.IsNullOrEmpty(path) OrElse (Not Me.IsItemInserted AndAlso (index < 0 OrElse index >= count)), Nothing, index.ToString(CultureInfo.InvariantCulture))
+            Dim isNew As Boolean = key <> _editFormKey OrElse _editForm Is Nothing
+            _editFormKey = key
+            If key Is Nothing Then
+                _editForm = Nothing
+                Return
+            End If
+            If isNew Then _editForm = Me.Page.LoadControl(path)
+            Dim item As New GridEditFormItem(If(index < 0, Nothing, list(first + index)), first + index, index)
+            Me.Controls.AddAt(index + 1, item)
+            item.Initialize(view.Columns.Count, _editForm, isNew)
         End Sub
 
         Private Shared Function KeyText(item As GridDataItem, keyName As String) As String
@@ -170,7 +214,23 @@ Namespace Telerik.Web.UI
             While control IsNot Nothing AndAlso Not TypeOf control Is GridDataItem
                 control = control.Parent
             End While
-            RaiseEvent ItemCommand(Me, New GridCommandEventArgs(DirectCast(control, GridDataItem), source, command))
+            Dim item As GridDataItem = DirectCast(control, GridDataItem)
+            Dim commandArgs As New GridCommandEventArgs(item, source, command)
+            Select Case command.CommandName
+                Case "Edit"
+                    Me.IsItemInserted = False
+                    Me.EditIndex = item.ItemIndex
+                Case "InitInsert"
+                    Me.IsItemInserted = True
+                    Me.EditIndex = -1
+            End Select
+            RaiseEvent ItemCommand(Me, commandArgs)
+            Dim closes As Boolean = command.CommandName = "Cancel" OrElse
+                ({"Update", "PerformInsert", "Delete"}.Contains(command.CommandName) AndAlso Me.Page.Validators.Cast(Of IValidator)().All(Function(v) v.IsValid) AndAlso Not commandArgs.Canceled)
+            If closes Then
+                Me.IsItemInserted = False
+                Me.EditIndex = -1
+            End If
             Return True
         End Function
 
@@ -199,7 +259,7 @@ Namespace Telerik.Web.UI
                 writer.RenderEndTag()
             End If
             writer.RenderBeginTag(HtmlTextWriterTag.Tbody)
-            If Me.MasterTableView.Items.Count = 0 Then
+            If Me.Controls.Count = 0 Then
                 writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgNoRecords")
                 writer.RenderBeginTag(HtmlTextWriterTag.Tr)
                 writer.AddAttribute(HtmlTextWriterAttribute.Colspan, Math.Max(1, columns.Count).ToString(CultureInfo.InvariantCulture))
@@ -264,5 +324,7 @@ Namespace Telerik.Web.UI
         ''' <summary>The row whose control raised the command.</summary>
         Public ReadOnly Property Item As GridDataItem
         Public ReadOnly Property CommandSource As Object
+        ''' <summary>Set by a handler of Update, PerformInsert or Delete to keep the edit form open.</summary>
+        Public Property Canceled As Boolean
     End Class
 End Namespace

@@ -7,7 +7,8 @@ Namespace Web.GameHosting
     ''' Code-behind of the mod form (~/Interface/GameHosting/UserControls/GameModDetails.ascx) on the
     ''' create and edit mod pages: a mod of the game of ?gameid= (?modid= to edit one), its files, how it
     ''' installs, who may install it, and which of the game's other mods and updates it needs or can't go
-    ''' with.
+    ''' with. The Add/Replace Lines and Remove Lines tabs list the lines of the mod edited, each edited in
+    ''' its grid's edit form (EditModAddLine, EditModRemoveLine), which keeps it with the mod.
     ''' </summary>
     Public Class GameModDetails
         Inherits GameItemDetails(Of GameMod)
@@ -75,10 +76,12 @@ Namespace Web.GameHosting
         Protected Overrides ReadOnly Property ListPage As String = "~/Interface/GameHosting/GameMods.aspx"
         Protected Overrides ReadOnly Property ValidationGroup As String = "Mod"
 
-        ''' <summary>Lists the game's other mods and its updates.</summary>
+        ''' <summary>Lists the game's other mods and its updates, and the mod's lines.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
             Dim modId As String = Me.Request.QueryString("modid")
+            ShowLines(Me.GridAddLines, GetType(ModAddLine), "EditModAddLine", CInt(Val(modId)))
+            ShowLines(Me.GridRemoveLines, GetType(ModRemoveLine), "EditModRemoveLine", CInt(Val(modId)))
             For Each other As GameMod In ObjectBase.GetList(Of GameMod)().FindAll(Function(m) m.GameId = Me.GameId AndAlso m.Id.ToString() <> modId)
                 Me.ListBoxRequiredMods.Items.Add(New ListItem(other.Name, other.Id.ToString()))
                 Me.ListBoxIncompatibleMods.Items.Add(New ListItem(other.Name, other.Id.ToString()))
@@ -142,6 +145,15 @@ Namespace Web.GameHosting
             item.UserAccess = Me.CheckBoxUserAccess.Checked
             item.ResellerAccess = Me.CheckBoxResellerAccess.Checked
             item.SubAdminAccess = Me.CheckBoxSubAdminAccess.Checked
+        End Sub
+
+        ''' <summary>A grid of the mod's lines of a kind, edited in the edit form of that name; a new mod has none yet.</summary>
+        Private Shared Sub ShowLines(grid As Global.Web.Base.Grid, lineType As Type, editForm As String, modId As Integer)
+            grid.DataSourceAssembly = "TCAdmin.GameHosting.SDK"
+            grid.DataSourceClass = lineType.FullName
+            grid.Filter = Function(o) DirectCast(o, ModLine).ModId = modId
+            grid.Grid.MasterTableView.EditFormSettings.UserControlName = "~/Interface/GameHosting/UserControls/" & editForm & ".ascx"
+            grid.CanAddNew = modId > 0
         End Sub
 
         Private Shared Sub SelectIds(list As ListBox, ids As String)

@@ -19,7 +19,9 @@ Namespace Web.Base
     ''' has New (CanAddNew, to AddNewUrl; $[name] in either address takes the request's query string
     ''' value of name), Refresh (EnableRefresh) and Grid Settings (EnableGridSettings). A page lists
     ''' only some of the objects by setting Filter. Like the markup, a page sets these on every
-    ''' request, before the grid loads (in its own OnInit or OnLoad).
+    ''' request, before the grid loads (in its own OnInit or OnLoad). A page that sets the grid's
+    ''' edit form (Grid.MasterTableView.EditFormSettings.UserControlName) gets an Edit link in each
+    ''' row and New opens that form for a new object.
     ''' </summary>
     Public Class Grid
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -147,6 +149,7 @@ Namespace Web.Base
             _objectType = GetDataSourceType(Me.DataSourceClass, Me.DataSourceAssembly)
             If _objectType Is Nothing Then Return
             If Me.EnableRowSelection Then view.Columns.Add(New GridClientSelectColumn With {.UniqueName = "Select"})
+            If Me.HasEditForm Then view.Columns.Add(New GridEditCommandColumn With {.UniqueName = "Edit"})
             Dim rowUrl As String = If(String.IsNullOrEmpty(Me.OnRowClickUrl), Nothing, ResolveAddress(Me.OnRowClickUrl))
             _shownColumns = GetShownColumns(_objectType, Me.DataSourceClass)
             For Each column As GridColumnInfo In _shownColumns
@@ -166,6 +169,18 @@ Namespace Web.Base
             WebGrid.DataSource = If(Me.Filter Is Nothing, items, items.FindAll(Me.Filter))
         End Sub
 
+        Private ReadOnly Property HasEditForm As Boolean
+            Get
+                Return Not String.IsNullOrEmpty(WebGrid.MasterTableView.EditFormSettings.UserControlName)
+            End Get
+        End Property
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "new" OrElse Not Me.HasEditForm Then Return
+            WebGrid.IsItemInserted = True
+            WebGrid.EditIndex = -1
+        End Sub
+
         Private Sub WebGrid_ItemCommand(sender As Object, e As GridCommandEventArgs) Handles WebGrid.ItemCommand
             RaiseEvent ItemCommand(Me, e)
         End Sub
@@ -174,8 +189,8 @@ Namespace Web.Base
             MyBase.OnPreRender(e)
             Dim shown As String = String.Join(",", _shownColumns.Select(Function(c) c.Name))
             HiddenFieldSelectedColumns.Value = shown
-            _buttonNew.Visible = Me.CanAddNew AndAlso Not String.IsNullOrEmpty(Me.AddNewUrl)
-            If _buttonNew.Visible Then _buttonNew.NavigateUrl = ResolveAddress(Me.AddNewUrl)
+            _buttonNew.Visible = Me.CanAddNew AndAlso (Not String.IsNullOrEmpty(Me.AddNewUrl) OrElse Me.HasEditForm)
+            If _buttonNew.Visible AndAlso Not String.IsNullOrEmpty(Me.AddNewUrl) Then _buttonNew.NavigateUrl = ResolveAddress(Me.AddNewUrl)
             _buttonRefresh.Visible = Me.EnableRefresh
             _buttonSettings.Visible = Me.EnableGridSettings AndAlso _objectType IsNot Nothing
             _buttonSettings.NavigateUrl = Me.ResolveUrl(String.Format("~/Interface/Base/GridSettingsDialog.aspx?class={0}&selected_columns={1}&ReturnUrl={2}",
