@@ -49,4 +49,60 @@ Public Class GameEditorsTests
         Assert.Contains("<td>AfterLine</td><td>sv_pure 2</td>", browser.Html)
         Assert.DoesNotContain("sv_cheats", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub APredefinedCommandLineIsOfferedToTheGamesServices()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("CmdLines"))
+        browser.Post("GridCmdLines$TabToolBar1$RadToolBar1$new")
+        browser.Post("ButtonApply", "TextDescription", "Eight players", "TextBoxCmdLine", "+maxplayers 8 +port $[GamePort]")
+        Assert.Contains("<td>Eight players</td>", browser.Html)
+
+        Dim serviceId = GamePagesTests.StoreService(Site, gameId)
+        browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/ServiceCmdLine.aspx?serviceid=" & serviceId)
+        Assert.Contains("<td>+maxplayers 8 +port $[GamePort]</td>", browser.Html)
+        browser.PostBack("GridPredefCmdLines\$WebGrid\$r0\$EditButton")
+        browser.Post("ButtonApply")
+        Dim commandLine As String = Nothing
+        Site.Restart(Sub(data) commandLine = XDocument.Load(IO.Path.Combine(data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")).Root.Elements("Object").
+            Single(Function(o) o.Attribute("Id").Value = serviceId).Elements("Value").Single(Function(v) v.Attribute("Name").Value = "CustomCommandLine").Value)
+        Assert.Equal("+maxplayers 8 +port $[GamePort]", commandLine)
+    End Sub
+
+    <Fact>
+    Public Sub ACustomCommandLineIsBuiltFromTheParameterTemplatesAndNeedsItsRequiredValues()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Params"))
+        browser.Open($"Interface/GameHosting/CreateGameCustomVariable.aspx?gameid={gameId}")
+        browser.Post("save", "TextBoxVariableName", "Map", "CheckBoxCmdLineParameter", "on", "CheckBoxRequired", "on", "TextBoxRequiredMessage", "Pick a map.",
+            "TextBoxLabel", "Map", "TextBoxCustomCmdLineTemplate", "+map ![Map]")
+        Dim serviceId = GamePagesTests.StoreService(Site, gameId)
+        browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/ServiceCmdLine.aspx?serviceid=" & serviceId)
+        browser.Post("GridCustomCmdLines$TabToolBar1$RadToolBar1$new")
+
+        ' Left empty, the required value keeps the form open with its message, and nothing is kept.
+        browser.Post("ButtonApply", "TextBoxDescription", "Dust")
+        Assert.Contains("Pick a map.", browser.Html)
+        Assert.Contains("ButtonApply", browser.Html)
+        browser.Post("ButtonApply", "TextBox1", "de_dust")
+        Assert.Contains("<td>Dust</td><td>+map de_dust</td>", browser.Html)
+        Assert.DoesNotContain("ButtonApply", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AModsLineIsItsOwnAndCancelKeepsNothing()
+        Dim browser = Site.SignIn()
+        OpenNewMod(browser)
+        browser.Post("GridRemoveLines$TabToolBar1$RadToolBar1$new")
+        browser.Post("ButtonApply", "TextBoxFile", "server.cfg", "TextBoxFindLine", "rcon_password x")
+        browser.Post("GridRemoveLines$TabToolBar1$RadToolBar1$new")
+        browser.Post("ButtonCancel", "TextBoxFindLine", "sv_lan 1")
+        Assert.Contains("rcon_password x", browser.Html)
+        Assert.DoesNotContain("sv_lan", browser.Html)
+
+        OpenNewMod(browser)
+        Assert.DoesNotContain("rcon_password", browser.Html)
+    End Sub
 End Class

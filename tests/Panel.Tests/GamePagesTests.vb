@@ -11,9 +11,9 @@ Public Class GamePagesTests
     ''' Puts a service of the game for the administrator in the store while the site is stopped (no
     ''' page creates one before the monitor stand-in lands); returns its id.
     ''' </summary>
-    Private Function StoreService(gameId As String) As String
+    Friend Shared Function StoreService(site As Site, gameId As String) As String
         Dim id = 0
-        Site.Restart(
+        site.Restart(
             Sub(data)
                 Dim file = IO.Path.Combine(data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
                 Dim document = If(IO.File.Exists(file), XDocument.Load(file), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.Service"))))
@@ -32,7 +32,7 @@ Public Class GamePagesTests
         Dim gameId = GamesTests.CreateGame(browser, "Served" & Guid.NewGuid().ToString("N").Substring(0, 8))
         browser.Open("Interface/GameHosting/CreateGameMod.aspx?gameid=" & gameId)
         browser.Post("save", "TextBoxModName", "Mod of " & gameId)
-        Dim id = StoreService(gameId)
+        Dim id = StoreService(Site, gameId)
         browser = Site.SignIn()
         For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx", "UpdateServices.aspx"}
             browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)

@@ -543,9 +543,15 @@ Partial Public Class GameDetails
         End Get
     End Property
 
-    ''' <summary>Fills the lists (on every request, before the posted values load).</summary>
+    ''' <summary>Fills the lists (on every request, before the posted values load) and sets the predefined command lines' grid on the game's (edited in its edit form, EditPredefCmdLine).</summary>
     Protected Overrides Sub OnInit(e As EventArgs)
         MyBase.OnInit(e)
+        Dim gameId As Integer = CInt(Val(Me.Request.QueryString("gameid")))
+        Me.GridCmdLines.DataSourceAssembly = "TCAdmin.GameHosting.SDK"
+        Me.GridCmdLines.DataSourceClass = GetType(PredefinedCommandLine).FullName
+        Me.GridCmdLines.Filter = Function(o) DirectCast(o, PredefinedCommandLine).GameId = gameId
+        Me.GridCmdLines.Grid.MasterTableView.EditFormSettings.UserControlName = "~/Interface/GameHosting/UserControls/EditPredefCmdLine.ascx"
+        Me.GridCmdLines.CanAddNew = gameId > 0
         For Each list As DropDownList In {Me.DropDownListQueryProtocol, Me.DropDownListRconProtocol}
             list.Items.Add(New ListItem(String.Empty, String.Empty))
             For Each protocol As String In TCAdmin.GameHosting.SDK.GameQuery.Protocols
