@@ -105,4 +105,21 @@ Public Class GameEditorsTests
         OpenNewMod(browser)
         Assert.DoesNotContain("rcon_password", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AQueryMonitoringRuleNeedsItsVariableAndIsKeptWithTheGame()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Rules"))
+        browser.Open("Interface/GameHosting/GameQueryMonitoring.aspx?gameid=" & gameId)
+        browser.Post("GridRules$TabToolBar1$RadToolBar1$new")
+        browser.Post("ButtonApply", "TextBoxRuleValue", "1")
+        Assert.Contains("The rule name is required.", browser.Html)
+        browser.Post("ButtonApply", "TextBoxRuleName", "sv_cheats", "DropDownListOperator", "<>")
+        Assert.Contains("<td>sv_cheats</td><td>&lt;&gt;</td><td>1</td>", browser.Html)
+
+        Site.Restart()
+        browser = Site.SignIn()
+        browser.Open("Interface/GameHosting/GameQueryMonitoring.aspx?gameid=" & gameId)
+        Assert.Contains("<td>sv_cheats</td>", browser.Html)
+    End Sub
 End Class

@@ -8,7 +8,8 @@ Namespace Web.GameHosting
     ''' Code-behind of a game's query monitoring settings (~/Interface/GameHosting/UserControls/GameQueryMonitoring.ascx):
     ''' how often the game's services are queried, the detections (query failure, slots, private,
     ''' branding, rules) with the actions they take and the mail templates they send, and the stats, kept with the game of
-    ''' ?gameid=. The queries themselves are the monitor's.
+    ''' ?gameid=; the rules grid lists the game's rules, each edited in its edit form (RuleBuilderEditRule).
+    ''' The queries themselves are the monitor's.
     ''' </summary>
     Public Class GameQueryMonitoring1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -137,7 +138,13 @@ Namespace Web.GameHosting
             MyBase.OnLoad(e)
             _game = Game.GetSelectedGame()
             Me.PanelContainer.Visible = _game IsNot Nothing
-            If _game Is Nothing OrElse Me.IsPostBack Then Return
+            If _game Is Nothing Then Return
+            Dim gameId As Integer = _game.Id
+            Me.GridRules.DataSourceAssembly = "TCAdmin.GameHosting.SDK"
+            Me.GridRules.DataSourceClass = GetType(QueryMonitoringRule).FullName
+            Me.GridRules.Filter = Function(o) DirectCast(o, QueryMonitoringRule).GameId = gameId
+            Me.GridRules.Grid.MasterTableView.EditFormSettings.UserControlName = "~/Interface/GameHosting/UserControls/RuleBuilderEditRule.ascx"
+            If Me.IsPostBack Then Return
             ' A game never saved here takes the defaults that the fields' help names.
             Dim isNew As Boolean = _game.QueryInterval = 0 AndAlso _game.QueryIntervalRetry = 0 AndAlso _game.StatsCollectionInterval = 0
             Web.Base.SettingsFields.Show(_game, Me.Settings)
