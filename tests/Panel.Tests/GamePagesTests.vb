@@ -34,7 +34,7 @@ Public Class GamePagesTests
         browser.Post("save", "TextBoxModName", "Mod of " & gameId)
         Dim id = StoreService(Site, gameId)
         browser = Site.SignIn()
-        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx", "UpdateServices.aspx"}
+        For Each page In {"GameServers.aspx", "UserGameServers.aspx", "ServiceLink.aspx", "ServiceQueryStatus.aspx", "ServiceGameTrackerBanners.aspx", "SteamAccount.aspx", "ServiceCmdLine.aspx", "ServiceBukGet.aspx", "ServiceMods.aspx", "ServiceUpdates.aspx", "ServiceLogViewer.aspx", "ServiceMaps.aspx", "ServiceWebConsole.aspx", "ServiceWebConsoleInput.aspx", "InstallMod.aspx", "ServiceMove.aspx", "ServiceReinstall.aspx", "ServiceGameSwitcher.aspx", "ServiceHome.aspx", "ServiceSettings.aspx", "ServiceConfigFiles.aspx", "ServiceExecuteScript.aspx", "FileManager.aspx", "UpdateServices.aspx", "CallBacks/GameAdmin.aspx"}
             browser.Open("Interface/GameHosting/" & page & "?serviceid=" & id)
         Next
         browser.Open("Interface/GameHosting/UserGameServers.aspx")
