@@ -92,9 +92,9 @@ Public Class GameEditorsTests
     End Sub
 
     <Fact>
-    Public Sub AModsLineIsItsOwnAndCancelKeepsNothing()
+    Public Sub AModsLineIsItsOwnGoesWithItAndCancelKeepsNothing()
         Dim browser = Site.SignIn()
-        OpenNewMod(browser)
+        Dim modUrl = OpenNewMod(browser)
         browser.Post("GridRemoveLines$TabToolBar1$RadToolBar1$new")
         browser.Post("ButtonApply", "TextBoxFile", "server.cfg", "TextBoxFindLine", "rcon_password x")
         browser.Post("GridRemoveLines$TabToolBar1$RadToolBar1$new")
@@ -104,6 +104,11 @@ Public Class GameEditorsTests
 
         OpenNewMod(browser)
         Assert.DoesNotContain("rcon_password", browser.Html)
+
+        ' Deleted with its mod (a later mod may take its id).
+        browser.Open(modUrl)
+        browser.Post("delete")
+        Site.Restart(Sub(data) Assert.DoesNotContain("rcon_password", IO.File.ReadAllText(IO.Path.Combine(data, "TCAdmin.GameHosting.SDK.Objects.ModRemoveLine.xml"))))
     End Sub
 
     <Fact>

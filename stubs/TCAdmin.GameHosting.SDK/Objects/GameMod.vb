@@ -219,5 +219,12 @@ Namespace TCAdmin.GameHosting.SDK.Objects
 
         ''' <summary>A grid of them shows the name, group and comments.</summary>
         Protected Overrides ReadOnly Property ShownColumns As String() = {"Name", "ModGroup", "Comments"}
+
+        ''' <summary>Deletes the mod and its file lines.</summary>
+        Public Shadows Sub Delete()
+            GetList(Of ModAddLine)().FindAll(Function(l) l.ModId = Me.Id).ForEach(Sub(l) l.Delete())
+            GetList(Of ModRemoveLine)().FindAll(Function(l) l.ModId = Me.Id).ForEach(Sub(l) l.Delete())
+            MyBase.Delete()
+        End Sub
     End Class
 End Namespace

@@ -98,7 +98,8 @@ Namespace Web.GameHosting
                     If _item Is Nothing Then Me.Response.Redirect(Me.ListUrl, True)
                     Me.TabToolBar1.ShowInformation("The changes have been saved.")
                 Case "delete"
-                    If _item IsNot Nothing Then _item.Delete()
+                    ' Late bound, so that an item's own Delete (a mod's deletes its lines) runs.
+                    If _item IsNot Nothing Then CObj(_item).Delete()
                     Me.Response.Redirect(Me.ListUrl, True)
             End Select
         End Sub
