@@ -10,7 +10,7 @@ Namespace Web.GameHosting
     ''' with the game and Delete deletes it.
     ''' </summary>
     Public Class RuleBuilderEditRule
-        Inherits TCAdmin.SDK.Web.UI.UserControl
+        Inherits GridEditForm(Of QueryMonitoringRule)
 
         Protected WithEvents LabelRuleName As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents TextBoxRuleName As TCAdmin.SDK.Web.UI.TextBox
@@ -29,16 +29,6 @@ Namespace Web.GameHosting
         Protected WithEvents DropDownListRuleDetectionUserTemplate As TCAdmin.SDK.Web.UI.DropDownList
         Protected WithEvents LabelRuleDetectionAdminTemplate As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents DropDownListRuleDetectionAdminTemplate As TCAdmin.SDK.Web.UI.DropDownList
-        Protected WithEvents ButtonApply As TCAdmin.SDK.Web.UI.Button
-        Protected WithEvents ButtonDelete As TCAdmin.SDK.Web.UI.Button
-        Protected WithEvents ButtonCancel As TCAdmin.SDK.Web.UI.Button
-
-        ''' <summary>The rule of the grid row the form edits; Nothing for a new one.</summary>
-        Private ReadOnly Property Rule As QueryMonitoringRule
-            Get
-                Return TryCast(DirectCast(Me.NamingContainer, Telerik.Web.UI.GridDataItem).DataItem, QueryMonitoringRule)
-            End Get
-        End Property
 
         ''' <summary>Lists the game's scripts and the mail templates.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
@@ -55,11 +45,7 @@ Namespace Web.GameHosting
             Next
         End Sub
 
-        Protected Overrides Sub OnDataBinding(e As EventArgs)
-            MyBase.OnDataBinding(e)
-            Dim rule As QueryMonitoringRule = Me.Rule
-            Me.ButtonDelete.Visible = rule IsNot Nothing
-            If rule Is Nothing Then Return
+        Protected Overrides Sub ShowItem(rule As QueryMonitoringRule)
             Me.TextBoxRuleName.Text = rule.RuleName
             SelectValue(Me.DropDownListOperator, rule.Operator)
             Me.TextBoxRuleValue.Text = rule.RuleValue
@@ -77,14 +63,12 @@ Namespace Web.GameHosting
             If list.Items.FindByValue(If(value, String.Empty)) IsNot Nothing Then list.SelectedValue = value
         End Sub
 
-        Private Sub ButtonApply_Click(sender As Object, e As EventArgs) Handles ButtonApply.Click
-            If Not Me.RequiredFieldValidatorRuleName.IsValid OrElse Not Me.RequiredFieldValidatorRuleValue.IsValid Then Return
-            Dim rule As QueryMonitoringRule = Me.Rule
-            If rule Is Nothing Then
-                Dim game As Game = Game.GetSelectedGame()
-                If game Is Nothing Then Return
-                rule = New QueryMonitoringRule With {.GameId = game.Id}
-            End If
+        Protected Overrides Function NewItem() As QueryMonitoringRule
+            Dim game As Game = Game.GetSelectedGame()
+            Return If(game Is Nothing, Nothing, New QueryMonitoringRule With {.GameId = game.Id})
+        End Function
+
+        Protected Overrides Sub SaveItem(rule As QueryMonitoringRule)
             rule.RuleName = Me.TextBoxRuleName.Text.Trim()
             rule.Operator = Me.DropDownListOperator.SelectedValue
             rule.RuleValue = Me.TextBoxRuleValue.Text
@@ -94,10 +78,6 @@ Namespace Web.GameHosting
             rule.UserTemplate = Me.DropDownListRuleDetectionUserTemplate.SelectedValue
             rule.AdminTemplate = Me.DropDownListRuleDetectionAdminTemplate.SelectedValue
             rule.Save()
-        End Sub
-
-        Private Sub ButtonDelete_Click(sender As Object, e As EventArgs) Handles ButtonDelete.Click
-            If Me.Rule IsNot Nothing Then Me.Rule.Delete()
         End Sub
     End Class
 End Namespace
