@@ -175,7 +175,10 @@ Namespace Telerik.Web.UI
                 _editForm = Nothing
                 Return
             End If
-            If isNew Then _editForm = Me.Page.LoadControl(path)
+            If isNew Then
+                _editForm = Me.Page.LoadControl(path)
+                _editForm.ID = "Form"
+            End If
             Dim item As New GridEditFormItem(If(index < 0, Nothing, list(first + index)), first + index, index)
             Me.Controls.AddAt(index + 1, item)
             item.Initialize(view.Columns.Count, _editForm, isNew)
