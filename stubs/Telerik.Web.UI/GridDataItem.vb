@@ -5,8 +5,13 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
-    Public Class GridDataItem
+    ''' <summary>A row of a grid (Telerik.Web.UI.GridItem); the data rows are GridDataItems.</summary>
+    Public MustInherit Class GridItem
         Inherits TableRow
+    End Class
+
+    Public Class GridDataItem
+        Inherits GridItem
         Implements INamingContainer, IDataItemContainer
 
         Private ReadOnly _keys As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
@@ -69,7 +74,7 @@ Namespace Telerik.Web.UI
                 _keys(name) = DataBinder.Eval(Me.DataItem, name)
             Next
             For Each column As GridColumn In columns
-                Dim cell As New TableCell()
+                Dim cell As New TableCell With {.Visible = column.Visible}
                 Me.Cells.Add(cell)
                 If Not String.IsNullOrEmpty(column.UniqueName) Then _cells(column.UniqueName) = cell
                 column.InitializeCell(cell, Me)

@@ -2,7 +2,7 @@
 ' a tab's text and the page view it shows; the tab strip draws it.
 Namespace Telerik.Web.UI
     Public Class RadTab
-        Inherits System.Web.UI.WebControls.WebControl
+        Inherits ControlItem
 
         ''' <summary>Whether choosing the tab posts back; the stand-in strip switches in the browser.</summary>
         Public Property PostBack As Boolean
