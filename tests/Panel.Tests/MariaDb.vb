@@ -27,8 +27,8 @@ Public Class MariaDb
         listener.Stop()
         Server = "127.0.0.1:" & port
         Dim data = Path.Combine(Folder, "data")
-        Run("mariadb-install-db", $"--no-defaults --user=root --datadir={data} --auth-root-authentication-method=normal --skip-test-db")
-        Daemon = Process.Start(New ProcessStartInfo("mariadbd", $"--no-defaults --user=root --datadir={data} --socket={Socket} --pid-file={Folder}/mariadb.pid " &
+        Run("mariadb-install-db", $"--no-defaults --user=root --datadir={data} --tmpdir={Folder} --auth-root-authentication-method=normal --skip-test-db")
+        Daemon = Process.Start(New ProcessStartInfo("mariadbd", $"--no-defaults --user=root --datadir={data} --tmpdir={Folder} --socket={Socket} --pid-file={Folder}/mariadb.pid " &
             $"--log-error={Folder}/error.log --skip-networking=0 --bind-address=127.0.0.1 --port={port} --skip-name-resolve") With {.UseShellExecute = False})
         Dim deadline = Date.Now.AddMinutes(1)
         Do Until File.Exists(Socket) AndAlso Answers()

@@ -10,7 +10,7 @@
 Imports System.IO
 
 Namespace TCAdmin.SDK
-    Public Class ServerMonitor
+    Partial Public Class ServerMonitor
         Private ReadOnly _server As Objects.Server
 
         Public Sub New(server As Objects.Server)
