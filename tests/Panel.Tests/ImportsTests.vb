@@ -72,4 +72,34 @@ Public Class ImportsTests
         browser.Open("Interface/GameHosting/GameServers.aspx")
         Assert.Single(Regex.Matches(browser.Html, "127\.0\.0\.1:27115"))
     End Sub
+
+    <Fact>
+    Public Sub VoiceServicesAreImportedFromMariaDbAndDeletedThere()
+        ' A voice server record in the store (the site reads it when it starts again).
+        Dim store = Path.Combine(Site.Data, "TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer.xml")
+        Dim document = If(File.Exists(store), XDocument.Load(store), New XDocument(New XElement("Objects", New XAttribute("Class", "TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer"))))
+        Dim recordId = document.Root.Elements("Object").Select(Function(o) CInt(o.Attribute("Id"))).DefaultIfEmpty(0).Max() + 1
+        document.Root.Add(New XElement("Object", New XAttribute("Id", recordId), New XElement("Value", New XAttribute("Name", "Name"), "Voice " & recordId),
+                                       New XElement("Value", New XAttribute("Name", "Hostname"), "127.0.0.1"), New XElement("Value", New XAttribute("Name", "Version"), "3")))
+        document.Save(store)
+        Site.Restart()
+        Dim database = "t" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Db.Sql($"CREATE DATABASE {database}; USE {database}; CREATE TABLE USERS (USER_ID INT PRIMARY KEY, USER_NAME VARCHAR(50)); INSERT INTO USERS VALUES (1, '{Site.User}'), (2, 'nobody{database}');" &
+               "CREATE TABLE VOICE_SERVERS (VOICE_SERVER_ID INT PRIMARY KEY, DISPLAY_NAME VARCHAR(50)); INSERT INTO VOICE_SERVERS VALUES (7, 'Old voice');" &
+               "CREATE TABLE VOICE_SERVICES (VOICE_SERVER_ID INT, SERVER_PORT INT, USER_ID INT, SLOTS INT, BILLING_ID VARCHAR(50)); INSERT INTO VOICE_SERVICES VALUES (7, 9987, 1, 32, 'V1'), (7, 9988, 2, 8, NULL);")
+
+        Dim browser = Site.SignIn()
+        Dim html = ListV1Services(browser, "ImportV1TeamSpeakServices.aspx", recordId.ToString(), "MYSQL", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
+        Assert.Contains($"Import the user nobody{database} first.", html)
+        browser.Post("ButtonImport", "r0$SelectCheckBox", "on", "r1$SelectCheckBox", "on")
+        Assert.Matches("Imported 9987 as voice service \d+\.", browser.Html)
+        Assert.Contains($"Skipped 9988: Import the user nobody{database} first.", browser.Html)
+        Assert.Equal("9988", Db.Sql("SELECT SERVER_PORT FROM VOICE_SERVICES", database).Trim())
+        ' Put back in the version-1 database, it is offered again, but the voice service kept over a restart has its port.
+        Db.Sql("INSERT INTO VOICE_SERVICES VALUES (7, 9987, 1, 32, 'V1');", database)
+        Site.Restart()
+        html = ListV1Services(Site.SignIn(), "ImportV1TeamSpeakServices.aspx", recordId.ToString(), "MYSQL", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User,
+                              "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
+        Assert.Contains("A voice service already uses this port.", html)
+    End Sub
 End Class

@@ -130,7 +130,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control6() As Global.System.Web.UI.HtmlControls.HtmlTableCell
             Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-            __ctrl.SetAttribute("class", "FieldName")
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label = Me.__BuildControlLabelV1DatabaseFile()
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(label)
@@ -150,7 +150,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control7() As Global.System.Web.UI.HtmlControls.HtmlTableCell
             Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-            __ctrl.SetAttribute("class", "FieldValue")
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim textBox As Global.TCAdmin.SDK.Web.UI.TextBox = Me.__BuildControlTextBoxV1DatabaseFile()
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(textBox)
@@ -177,7 +177,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control9() As Global.System.Web.UI.HtmlControls.HtmlTableCell
             Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-            __ctrl.SetAttribute("class", "FieldName")
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
             Return __ctrl
         End Function
 
@@ -197,7 +197,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control10() As Global.System.Web.UI.HtmlControls.HtmlTableCell
             Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-            __ctrl.SetAttribute("class", "FieldValue")
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label = Me.__BuildControlLabel64bit()
             Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(label)

@@ -27,13 +27,15 @@ Namespace TCAdmin.SDK.Import
             Return data.Tables(table)
         End Function
 
-        ''' <summary>Deletes the rows of a table of the version-1 database whose key column holds one of the keys.</summary>
-        Public Shared Sub DeleteRows(dbms As String, databaseFile As String, server As String, user As String, password As String, database As String, table As String, keyColumn As String, keys As IEnumerable(Of String))
+        ''' <summary>Deletes the rows of a table of the version-1 database, each given by the values of its key columns.</summary>
+        Public Shared Sub DeleteRows(dbms As String, databaseFile As String, server As String, user As String, password As String, database As String, table As String, rows As IEnumerable(Of Dictionary(Of String, String)))
             If dbms = "MYSQL" Then
                 Using connection As MySqlConnection = TCAdmin.SDK.Database.MySqlDatabase.Open(server, user, password, database)
-                    For Each key As String In keys
-                        Using command As New MySqlCommand(String.Format("DELETE FROM {0} WHERE {1} = @key", table, keyColumn), connection)
-                            command.Parameters.AddWithValue("@key", key)
+                    For Each key As Dictionary(Of String, String) In rows
+                        Using command As New MySqlCommand(String.Format("DELETE FROM {0} WHERE {1}", table, String.Join(" AND ", key.Keys.Select(Function(c, i) String.Format("{0} = @p{1}", c, i)))), connection)
+                            For Each column As String In key.Keys
+                                command.Parameters.AddWithValue("@p" & command.Parameters.Count, key(column))
+                            Next
                             command.ExecuteNonQuery()
                         End Using
                     Next
@@ -41,9 +43,8 @@ Namespace TCAdmin.SDK.Import
                 Return
             End If
             Dim data As DataSet = ReadExport(databaseFile)
-            Dim deleted As New HashSet(Of String)(keys)
             For Each row As DataRow In data.Tables(table).Select()
-                If deleted.Contains(Convert.ToString(row(keyColumn))) Then row.Delete()
+                If rows.Any(Function(key) key.All(Function(k) Convert.ToString(row(k.Key)) = k.Value)) Then row.Delete()
             Next
             data.WriteXml(databaseFile)
         End Sub

@@ -37,7 +37,7 @@ Namespace Monitor.Web.GameHosting
             MyBase.OnLoad(e)
             Dim services As DataTable = CType(TakeJob("GameHosting/ImportV1Services"), DataTable)
             Dim serverId As Integer = CInt(services.ExtendedProperties("ServerId"))
-            Dim imported As New List(Of String)()
+            Dim imported As New List(Of Dictionary(Of String, String))()
             For Each row As DataRow In services.Rows
                 Dim id As String = Value(row, "SERVICE_ID")
                 Dim warning As String = GetWarning(row, serverId)
@@ -54,17 +54,17 @@ Namespace Monitor.Web.GameHosting
                     .Slots = CInt(Val(Value(row, "SLOTS")))}
                 service.Save()
                 service.CreateFiles(Nothing)
-                imported.Add(id)
+                imported.Add(New Dictionary(Of String, String) From {{"SERVICE_ID", id}})
                 Me.Response.Write(String.Format("Imported {0} as service {1}." & vbLf, id, service.Id))
             Next
-            DeleteImported(services, "SERVICES", "SERVICE_ID", imported)
+            DeleteImported(services, "SERVICES", imported)
         End Sub
 
         ''' <summary>Deletes the imported rows from the version-1 database when the job asks to.</summary>
-        Friend Shared Sub DeleteImported(job As DataTable, table As String, keyColumn As String, keys As List(Of String))
-            If keys.Count = 0 OrElse Not CBool(job.ExtendedProperties("DeleteFromV1")) Then Return
+        Friend Shared Sub DeleteImported(job As DataTable, table As String, rows As List(Of Dictionary(Of String, String)))
+            If rows.Count = 0 OrElse Not CBool(job.ExtendedProperties("DeleteFromV1")) Then Return
             Dim source As String() = CType(job.ExtendedProperties("Source"), String())
-            TCAdmin.SDK.Import.V1Database.DeleteRows(source(0), source(1), source(2), source(3), source(4), source(5), table, keyColumn, keys)
+            TCAdmin.SDK.Import.V1Database.DeleteRows(source(0), source(1), source(2), source(3), source(4), source(5), table, rows)
         End Sub
     End Class
 End Namespace
