@@ -54,10 +54,10 @@ Public Class ImportsTests
         Db.Sql($"CREATE DATABASE {database}; USE {database}; CREATE TABLE USERS (USER_ID INT PRIMARY KEY, USER_NAME VARCHAR(50)); INSERT INTO USERS VALUES (1, '{Site.User}');" &
                "CREATE TABLE SERVERS (SERVER_ID INT PRIMARY KEY, DISPLAY_NAME VARCHAR(50)); INSERT INTO SERVERS VALUES (7, 'Old box'), (8, 'Other box');" &
                "CREATE TABLE SERVICES (SERVICE_ID INT PRIMARY KEY, SERVER_ID INT, USER_ID INT, SHORTNAME VARCHAR(50), SERVER_IP VARCHAR(50), SERVER_PORT INT, SLOTS INT, BILLING_ID VARCHAR(50));" &
-               $"INSERT INTO SERVICES VALUES (1, 7, 1, '{game.ToLowerInvariant()}', '127.0.0.1', 27115, 12, 'B1'), (2, 7, 1, 'nosuchgame', '127.0.0.1', 27215, 8, NULL), (3, 8, 1, 'x', '127.0.0.1', 1, 1, NULL);")
+               $"INSERT INTO SERVICES VALUES (1, 7, 1, '{game.ToLowerInvariant()}', '127.0.0.1', 27115, 12, 'B1'), (2, 7, 1, 'nosuchgame', '127.0.0.1', 27215, 8, NULL), (3, 8, 1, 'elsewhere', '127.0.0.1', 1, 1, NULL);")
         Dim html = ListV1Services(browser, "ImportV1Services.aspx", serverId, "MYSQL", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
         Assert.Contains("No game has the short name nosuchgame.", html)
-        Assert.DoesNotContain(">3<", html)
+        Assert.DoesNotContain("elsewhere", html)
 
         ' Kept in the version-1 database, the service is offered again, but a second import skips it.
         browser.Post("ButtonImport", "r0$SelectCheckBox", "on", "CheckBoxDeleteFromV1", Nothing)
