@@ -70,6 +70,25 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>A suspended service is stopped and can't be started until it is enabled again.</summary>
+        Public Property Suspended As Boolean
+            Get
+                Return GetValue("Suspended") = "True"
+            End Get
+            Set(value As Boolean)
+                SetValue("Suspended", value)
+            End Set
+        End Property
+
+        Public Property BillingStatus As String
+            Get
+                Return GetValue("BillingStatus")
+            End Get
+            Set(value As String)
+                SetValue("BillingStatus", value)
+            End Set
+        End Property
+
         Public Property BillingId As String
             Get
                 Return GetValue("BillingId")
@@ -122,8 +141,14 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             VoiceServerHost.Create(Me.TeamSpeakId, Me.Port, Me.Slots)
         End Sub
 
+        ''' <summary>Deletes the record and its virtual server.</summary>
         Public Shadows Sub Delete()
             VoiceServerHost.Delete(Me.TeamSpeakId, Me.Port)
+            MyBase.Delete()
+        End Sub
+
+        ''' <summary>Deletes the record only: the virtual server stays in the voice server program.</summary>
+        Public Sub Detach()
             MyBase.Delete()
         End Sub
 

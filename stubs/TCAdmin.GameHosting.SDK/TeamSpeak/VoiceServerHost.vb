@@ -1,51 +1,34 @@
-' Stand-in for the TeamSpeak server program and its query interface, which can't be had: each
-' virtual voice server (a voice server record's id and a port) is kept as a file
-' VoiceServers/<record id>-<port>.xml in the data folder, with whether it runs, its users, its
-' tokens and its bans. Nothing listens on the port.
-Imports System.Xml.Linq
+' Stand-in for the TeamSpeak server program and its query interface, which can't be had: its
+' virtual voice servers (VirtualVoiceServer, known by the voice server record's id and a port) and
+' their users, tokens and bans (VoiceServerItem) are kept in the object store. Nothing listens on
+' the port.
+Imports TCAdmin.SDK.Objects
 
 Namespace TCAdmin.GameHosting.SDK.TeamSpeak
     Public NotInheritable Class VoiceServerHost
         Private Sub New()
         End Sub
 
-        Private Shared ReadOnly Lock As New Object()
-
-        Private Shared Function FilePath(teamSpeakId As Integer, port As Integer) As String
-            Dim folder As String = IO.Path.Combine(TCAdmin.SDK.Utility.GetDataFolder(), "VoiceServers")
-            IO.Directory.CreateDirectory(folder)
-            Return IO.Path.Combine(folder, String.Format("{0}-{1}.xml", teamSpeakId, port))
-        End Function
-
-        ''' <summary>Makes the virtual server (stopped, no users, tokens or bans) unless it exists.</summary>
+        ''' <summary>Makes the virtual server (stopped, with no users, tokens or bans) unless it exists.</summary>
         Public Shared Sub Create(teamSpeakId As Integer, port As Integer, slots As Integer)
-            SyncLock Lock
-                Dim path As String = FilePath(teamSpeakId, port)
-                If IO.File.Exists(path) Then Return
-                Dim server As New VirtualVoiceServer(teamSpeakId, port, New XElement("VoiceServer", New XAttribute("Slots", slots), New XAttribute("Running", False)))
-                server.Save()
-            End SyncLock
+            If GetServer(teamSpeakId, port) IsNot Nothing Then Return
+            Dim server As New VirtualVoiceServer With {.TeamSpeakId = teamSpeakId, .Port = port, .Slots = slots}
+            server.Save()
         End Sub
 
         ''' <summary>The virtual server; Nothing when the program has none on that port.</summary>
         Public Shared Function GetServer(teamSpeakId As Integer, port As Integer) As VirtualVoiceServer
-            SyncLock Lock
-                Dim path As String = FilePath(teamSpeakId, port)
-                If Not IO.File.Exists(path) Then Return Nothing
-                Return New VirtualVoiceServer(teamSpeakId, port, XElement.Load(path))
-            End SyncLock
+            Return ObjectBase.GetList(Of VirtualVoiceServer)().Find(Function(s) s.TeamSpeakId = teamSpeakId AndAlso s.Port = port)
         End Function
 
+        ''' <summary>Deletes the virtual server with its users, tokens and bans.</summary>
         Public Shared Sub Delete(teamSpeakId As Integer, port As Integer)
-            SyncLock Lock
-                IO.File.Delete(FilePath(teamSpeakId, port))
-            End SyncLock
-        End Sub
-
-        Friend Shared Sub Write(teamSpeakId As Integer, port As Integer, data As XElement)
-            SyncLock Lock
-                data.Save(FilePath(teamSpeakId, port))
-            End SyncLock
+            Dim server As VirtualVoiceServer = GetServer(teamSpeakId, port)
+            If server Is Nothing Then Return
+            For Each item As VoiceServerItem In server.GetItems(Of VoiceServerUser)().Cast(Of VoiceServerItem)().Concat(server.GetItems(Of VoiceServerToken)()).Concat(server.GetItems(Of VoiceServerBan)())
+                item.Delete()
+            Next
+            server.Delete()
         End Sub
     End Class
 End Namespace
