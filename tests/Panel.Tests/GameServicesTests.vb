@@ -43,7 +43,7 @@ Public Class GameServicesTests
         browser.Change("CreateGameServerUsing", "RadioButtonGameServerConfigEditor")
         browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", prepared.UserId,
             "ServersGameServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", prepared.ServerId,
-            "CheckBoxStartGameServerAfterCreation", Nothing, "ConfigFile" & prepared.ConfigFileId & "$Item0$TextBox1", hostName)
+            "CheckBoxStartGameServerAfterCreation", Nothing, "Form" & prepared.ConfigFileId & "$Item0$TextBox1", hostName)
         Assert.EndsWith("/Interface/GameHosting/ServiceHome.aspx", browser.Url.AbsolutePath)
         Return Regex.Match(browser.Url.Query, "serviceid=(\d+)").Groups(1).Value
     End Function
@@ -53,10 +53,10 @@ Public Class GameServicesTests
         Return Path.Combine(Site.Servers, serverId, "Services", serviceId)
     End Function
 
-    ''' <summary>Writes the game's executable, a script that prints its arguments and echoes each line of its input, into the service's folder.</summary>
-    Private Shared Sub WriteExecutable(folder As String)
+    ''' <summary>Writes the game's executable, a shell script with the lines given, into the service's folder.</summary>
+    Private Shared Sub WriteExecutable(folder As String, ParamArray lines As String())
         Dim script = Path.Combine(folder, "run.sh")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""started $*""" & vbLf & "while read line; do echo ""got $line""; done" & vbLf)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & String.Join(vbLf, lines) & vbLf)
         Process.Start("chmod", "+x " & script).WaitForExit()
     End Sub
 
@@ -81,7 +81,8 @@ Public Class GameServicesTests
         Assert.NotEmpty(port)
         Assert.Contains(">Stopped<", browser.Html)
 
-        WriteExecutable(serviceFolder)
+        ' It prints its arguments and echoes each line of its input.
+        WriteExecutable(serviceFolder, "echo ""started $*""", "while read line; do echo ""got $line""; done")
         browser.PostBack("LinkButtonStart")
         Assert.Matches("(?s)>Running<.*?\(PID \d+\)", browser.Html)
         WaitForLog(serviceFolder, "started +port " & port)
@@ -126,6 +127,37 @@ Public Class GameServicesTests
     End Sub
 
     <Fact>
+    Public Sub AReinstallEmptiesTheFolderAndWritesTheConfigFilesFromTheirFormsAgain()
+        Dim browser = Site.SignIn()
+        Dim prepared = Prepare(browser)
+        Dim id = CreateService(browser, prepared, "Before")
+        Dim folder = Me.Folder(prepared.ServerId, id)
+        File.WriteAllText(Path.Combine(folder, "map.bsp"), "")
+        browser.Open("Interface/GameHosting/ServiceReinstall.aspx?serviceid=" & id)
+        browser.Change("ReinstallUsing", "RadioButtonConfigEditor")
+        browser.Post("save", "Form" & prepared.ConfigFileId & "$Item0$TextBox1", "After")
+        Assert.Contains("The service has been reinstalled.", browser.Html)
+        Assert.False(File.Exists(Path.Combine(folder, "map.bsp")))
+        Assert.StartsWith("hostname ""After""", File.ReadAllText(Path.Combine(folder, "cfg", "server.cfg")))
+    End Sub
+
+    <Fact>
+    Public Sub TheGameSwitcherWritesTheOtherGamesConfigFilesInPlaceOfTheFirstOnes()
+        Dim browser = Site.SignIn()
+        Dim prepared = Prepare(browser)
+        Dim id = CreateService(browser, prepared, "Switched")
+        Dim other = GamesTests.CreateGame(browser, "Other" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & other)
+        browser.Post("save", "TextBoxRelativePath", "other.cfg", "CodeEditor1", "slots $[Slots]")
+        browser.Open("Interface/GameHosting/ServiceGameSwitcher.aspx?serviceid=" & id)
+        browser.Post("save", "DropDownListSwitchTo", other)
+        Assert.EndsWith("/Interface/GameHosting/ServiceHome.aspx", browser.Url.AbsolutePath)
+        Dim folder = Me.Folder(prepared.ServerId, id)
+        Assert.False(File.Exists(Path.Combine(folder, "cfg", "server.cfg")))
+        Assert.Matches("^slots \d+$", File.ReadAllText(Path.Combine(folder, "other.cfg")))
+    End Sub
+
+    <Fact>
     Public Sub StartAndStopChangeTheStateWhichLastsOverARestartAndEndsWithTheExecutable()
         Dim browser = Site.SignIn()
         Dim prepared = Prepare(browser)
@@ -144,8 +176,7 @@ Public Class GameServicesTests
 
         ' An executable that ends by itself leaves the service stopped.
         Dim folder = Me.Folder(prepared.ServerId, id)
-        IO.File.WriteAllText(Path.Combine(folder, "run.sh"), "#!/bin/sh" & vbLf & "echo done" & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(folder, "run.sh")).WaitForExit()
+        WriteExecutable(folder, "echo done")
         browser.PostBack("LinkButtonStart")
         WaitForLog(folder, "done")
         Threading.Thread.Sleep(500)

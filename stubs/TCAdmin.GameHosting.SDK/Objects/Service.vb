@@ -131,23 +131,7 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        Public Property SteamAccount As String
-            Get
-                Return GetValue("SteamAccount")
-            End Get
-            Set(value As String)
-                SetValue("SteamAccount", value)
-            End Set
-        End Property
 
-        Public Property SteamPassword As String
-            Get
-                Return GetValue("SteamPassword")
-            End Get
-            Set(value As String)
-                SetValue("SteamPassword", value)
-            End Set
-        End Property
 
         ''' <summary>The service's game, or Nothing.</summary>
         Public ReadOnly Property Game As Game
@@ -235,6 +219,12 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 End Function)
         End Function
 
+        ''' <summary>The forms of a game's config files that have a configuration editor, by config file id, in their view order: what a service is created, reinstalled or switched with.</summary>
+        Public Shared Function GetConfigEditorForms(gameId As Integer) As List(Of KeyValuePair(Of Integer, String))
+            Return GetList(Of GameConfigFile)().FindAll(Function(f) f.GameId = gameId AndAlso f.EnableConfigurationEditor).OrderBy(Function(f) f.ViewOrder).
+                Select(Function(f) New KeyValuePair(Of Integer, String)(f.Id, f.FormItems)).ToList()
+        End Function
+
         ''' <summary>Makes the service's folder on its server and writes its game's config files there, each from its template with the values given for it (by config file id; none: the service's own).</summary>
         Public Sub CreateFiles(configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
             Me.Monitor.CreateDirectory(Me.RootDirectory)
@@ -244,6 +234,22 @@ Namespace TCAdmin.GameHosting.SDK.Objects
                 If configValues IsNot Nothing Then configValues.TryGetValue(file.Id, values)
                 WriteConfigFile(file, values)
             Next
+        End Sub
+
+        ''' <summary>Reinstalls the service: stops it, empties its folder and writes its config files again (as CreateFiles does).</summary>
+        Public Sub Reinstall(configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
+            [Stop]()
+            Me.Monitor.DeleteDirectory(Me.RootDirectory)
+            CreateFiles(configValues)
+        End Sub
+
+        ''' <summary>Switches the service to another game: reinstalled with that game's files (as Reinstall does).</summary>
+        Public Sub SwitchGame(game As Game, configValues As IDictionary(Of Integer, Dictionary(Of String, String)))
+            [Stop]()
+            Me.GameId = game.Id
+            Me.GameShortName = game.ShortName
+            Save()
+            Reinstall(configValues)
         End Sub
 
         ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form.</summary>
@@ -329,9 +335,10 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             MyBase.Delete()
         End Sub
 
-        ''' <summary>A grid of services offers none of the members that ask the service's server (its folder, command line and process).</summary>
+        ''' <summary>The grid of services shows its name, address, port and slots; the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
         Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
-            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns()
+            Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
+            Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
             columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
             Return columns
         End Function

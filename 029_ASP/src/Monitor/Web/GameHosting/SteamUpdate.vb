@@ -18,8 +18,7 @@ Namespace Monitor.Web.GameHosting
             If String.IsNullOrEmpty(game.SteamUpdateType) OrElse game.SteamUpdateType = "Disabled" Then Refuse("Steam updates are disabled for the service's game.")
             Dim running As Boolean = service.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
             If running Then service.Stop()
-            Dim login As String = If(String.IsNullOrEmpty(service.SteamAccount), game.SteamAccount, service.SteamAccount)
-            Report(service, SteamDownloader.Update(game.SteamStoreId, service.RootDirectory, game.SteamValidate, login))
+            Report(service, SteamDownloader.Update(game.SteamStoreId, service.RootDirectory, game.SteamValidate, game.SteamAccount))
             If running Then service.Start()
         End Sub
     End Class
