@@ -18,8 +18,13 @@ Public Class ImportsTests
         Dim name = "Server " & Guid.NewGuid().ToString("N")
         browser.Open("Interface/Base/CreateServer.aspx")
         browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "2")
-        Dim servers = XDocument.Load(Path.Combine(site.Data, "TCAdmin.SDK.Objects.Server.xml"))
-        Return servers.Root.Elements("Object").Single(Function(o) o.Elements("Value").Any(Function(v) CStr(v.Attribute("Name")) = "Name" AndAlso v.Value = name)).Attribute("Id").Value
+        Return StoredId(site, "TCAdmin.SDK.Objects.Server", "Name", name)
+    End Function
+
+    ''' <summary>The id of the stored object of the class whose value of the name given is the one given.</summary>
+    Private Shared Function StoredId(site As Site, className As String, valueName As String, value As String) As String
+        Dim stored = XDocument.Load(Path.Combine(site.Data, className & ".xml"))
+        Return stored.Root.Elements("Object").Single(Function(o) o.Elements("Value").Any(Function(v) CStr(v.Attribute("Name")) = valueName AndAlso v.Value = value)).Attribute("Id").Value
     End Function
 
     ''' <summary>Goes through the import page's steps to its list of the services of version-1 server 7 (the database given as its form's fields).</summary>
@@ -51,17 +56,26 @@ Public Class ImportsTests
         GamesTests.CreateGame(browser, game, "NumericTextBoxGamePort", "27015")
         Dim serverId = NewServer(Site, browser, "127.0.0.1")
         Dim database = "v" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Db.Sql($"CREATE DATABASE {database}; USE {database}; CREATE TABLE USERS (USER_ID INT PRIMARY KEY, USER_NAME VARCHAR(50)); INSERT INTO USERS VALUES (1, '{Site.User}');" &
+        Db.Sql($"CREATE DATABASE {database}; USE {database}; CREATE TABLE USERS (USER_ID INT PRIMARY KEY, USER_NAME VARCHAR(50), PASSWORD VARCHAR(50), PARENT_ID INT NULL); INSERT INTO USERS VALUES (1, '{database}', 'secret', NULL);" &
                "CREATE TABLE SERVERS (SERVER_ID INT PRIMARY KEY, DISPLAY_NAME VARCHAR(50)); INSERT INTO SERVERS VALUES (7, 'Old box'), (8, 'Other box');" &
                "CREATE TABLE SERVICES (SERVICE_ID INT PRIMARY KEY, SERVER_ID INT, USER_ID INT, SHORTNAME VARCHAR(50), SERVER_IP VARCHAR(50), SERVER_PORT INT, SLOTS INT, BILLING_ID VARCHAR(50));" &
                $"INSERT INTO SERVICES VALUES (1, 7, 1, '{game.ToLowerInvariant()}', '127.0.0.1', 27115, 12, 'B1'), (2, 7, 1, 'nosuchgame', '127.0.0.1', 27215, 8, NULL), (3, 8, 1, 'elsewhere', '127.0.0.1', 1, 1, NULL);")
-        Dim html = ListV1Services(browser, "ImportV1Services.aspx", serverId, "MYSQL", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
+        Dim mySql = {"TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database}
+        Dim html = ListV1Services(browser, "ImportV1Services.aspx", serverId, "MYSQL", mySql)
+        Assert.Contains($"Import the user {database} first.", html)
+        ' The owner comes with the users import, from the same database.
+        browser.Open("Interface/Base/ImportV1Users.aspx")
+        browser.Change("DropDownListV1DBMS", "MYSQL")
+        browser.Post("ButtonNext", mySql)
+        browser.Post("ButtonImport", "r0$SelectCheckBox", "on")
+        html = ListV1Services(browser, "ImportV1Services.aspx", serverId, "MYSQL", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
         Assert.Contains("No game has the short name nosuchgame.", html)
         Assert.DoesNotContain("elsewhere", html)
 
         ' Kept in the version-1 database, the service is offered again, but a second import skips it.
         browser.Post("ButtonImport", "r0$SelectCheckBox", "on", "CheckBoxDeleteFromV1", Nothing)
-        Assert.Matches("Imported 1 as service \d+\.", browser.Html)
+        Dim serviceId = Regex.Match(browser.Html, "Imported 1 as service (\d+)\.").Groups(1).Value
+        Assert.NotEmpty(serviceId)
         Assert.Contains("A service already uses this IP address and port.", browser.Html)
         browser.Post("ButtonImport", "r0$SelectCheckBox", "on")
         Assert.Contains("Skipped 1: A service already uses this IP address and port.", browser.Html)
@@ -69,8 +83,8 @@ Public Class ImportsTests
 
         Site.Restart()
         browser = Site.SignIn()
-        browser.Open("Interface/GameHosting/GameServers.aspx")
-        Assert.Single(Regex.Matches(browser.Html, "127\.0\.0\.1:27115"))
+        browser.Open("Interface/GameHosting/UserGameServers.aspx?userid=" & StoredId(Site, "TCAdmin.SDK.Objects.User", "UserName", database))
+        Assert.Contains("serviceid=" & serviceId & """>27115<", browser.Html)
     End Sub
 
     <Fact>
