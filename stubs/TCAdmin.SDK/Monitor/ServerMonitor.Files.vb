@@ -1,6 +1,6 @@
 ' Stand-in for the server monitor's file and script work (the rest of TCAdmin.SDK.ServerMonitor): the
 ' entries of a folder of the server with their sizes and times, a file's bytes read and written, a
-' file or folder renamed or deleted, and a script run in a folder of the server (by the shell of this
+' file or folder renamed, copied or deleted, an archive extracted, and a script run in a folder of the server (by the shell of this
 ' machine), its output appended to a log file of the server.
 Imports System.IO
 
@@ -55,5 +55,29 @@ Namespace TCAdmin.SDK
                 Return running.ExitCode
             End Using
         End Function
+
+        ''' <summary>Copies a file of the server to another path of the server, making its folder.</summary>
+        Public Sub CopyFile(source As String, destination As String)
+            Dim local As String = MapPath(destination)
+            Directory.CreateDirectory(Path.GetDirectoryName(local))
+            File.Copy(MapPath(source), local, True)
+        End Sub
+
+        ''' <summary>Extracts a zip archive of the server into a folder of the server, replacing the files it holds.</summary>
+        Public Sub ExtractArchive(archive As String, folder As String)
+            Dim target As String = Directory.CreateDirectory(MapPath(folder)).FullName
+            Using zip As Compression.ZipArchive = Compression.ZipFile.OpenRead(MapPath(archive))
+                For Each entry As Compression.ZipArchiveEntry In zip.Entries
+                    Dim local As String = Path.GetFullPath(Path.Combine(target, entry.FullName))
+                    If Not local.StartsWith(target & Path.DirectorySeparatorChar) Then Throw New ArgumentException("The archive " & archive & " names a file outside its folder.")
+                    If entry.Name.Length = 0 Then
+                        Directory.CreateDirectory(local)
+                    Else
+                        Directory.CreateDirectory(Path.GetDirectoryName(local))
+                        Compression.ZipFileExtensions.ExtractToFile(entry, local, True)
+                    End If
+                Next
+            End Using
+        End Sub
     End Class
 End Namespace
