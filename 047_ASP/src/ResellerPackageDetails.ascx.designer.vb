@@ -293,7 +293,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSharedSlotsNameCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelSharedSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(label)
@@ -313,7 +313,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSharedSlotsValueCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldValue")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim textBox As Global.TCAdmin.SDK.Web.UI.NumericTextBox = __BuildControlNumericTextBoxSharedSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(textBox)
@@ -352,7 +352,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGameSlotsNameCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelGameSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(label)
@@ -372,7 +372,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGameSlotsValueCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldValue")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim textBox As Global.TCAdmin.SDK.Web.UI.NumericTextBox = __BuildControlNumericTextBoxGameSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(textBox)
@@ -411,7 +411,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlVoiceSlotsNameCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelVoiceSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(label)
@@ -431,7 +431,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlVoiceSlotsValueCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldValue")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim textBox As Global.TCAdmin.SDK.Web.UI.NumericTextBox = __BuildControlNumericTextBoxVoiceSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(textBox)
@@ -470,7 +470,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTeamspeakSlotsNameCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldName")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelTeamspeakSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(label)
@@ -490,7 +490,7 @@ Public Class interface_gamehosting_usercontrols_resellerpackagedetails_ascx
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTeamspeakSlotsValueCell() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        cell.SetAttribute("class", "FieldValue")
+        CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim textBox As Global.TCAdmin.SDK.Web.UI.NumericTextBox = __BuildControlNumericTextBoxTeamspeakSlots()
         Dim parser As Global.System.Web.UI.IParserAccessor = cell
         parser.AddParsedSubObject(textBox)

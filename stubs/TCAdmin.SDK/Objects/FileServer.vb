@@ -64,6 +64,16 @@ Namespace TCAdmin.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>A setting that a module's part of the file server form keeps with it, by name (Nothing: not set).</summary>
+        Public Property Setting(name As String) As String
+            Get
+                Return GetValue(name)
+            End Get
+            Set(value As String)
+                SetValue(name, value)
+            End Set
+        End Property
+
         Public Overrides Function GetGridColumns() As List(Of GridColumnInfo)
             Dim columns As List(Of GridColumnInfo) = MyBase.GetGridColumns()
             Dim shown As String() = {"Name", "FtpIp", "FtpPort", "FtpUser"}

@@ -4,8 +4,9 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the file server form (~/Interface/Base/UserControls/FileServerDetails.ascx):
     ''' makes a new file server, or edits or deletes the file server of ?fileserverid=. The name and
-    ''' the FTP IP are required; an empty password box keeps the stored password. PlaceHolderUserControls holds the settings other modules add to a file
-    ''' server (none in this build).
+    ''' the FTP IP are required; an empty password box keeps the stored password. PlaceHolderUserControls holds the modules' parts of the form
+    ''' (the game hosting module's game and fast downloads, where compiled), which show and keep their
+    ''' settings with the file server (LoadSettings, SaveSettings).
     ''' </summary>
     Public Class FileServerDetails
         Inherits ObjectDetails(Of FileServer)
@@ -29,11 +30,35 @@ Namespace Web.Base
         Protected WithEvents PageViewFileServerInformation As Telerik.Web.UI.RadPageView
         Protected WithEvents RadMultiPageFileServerDetails As Telerik.Web.UI.RadMultiPage
 
+        ''' <summary>The modules' parts of the file server form.</summary>
+        Private Shared ReadOnly ModuleControlPaths As String() = {
+            "~/Interface/GameHosting/UserControls/FileServerDetails.ascx",
+            "~/Interface/GameHosting/UserControls/FileServerFastDownloadDetails.ascx"}
+
+        Private ReadOnly _moduleControls As New List(Of System.Web.UI.Control)()
+
         Public Sub New()
             MyBase.New("fileserverid", "~/Interface/Base/FileServers.aspx", "FileServer", "The file server has been saved.")
         End Sub
 
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            For Each path As String In ModuleControlPaths
+                Dim control As System.Web.UI.Control
+                Try
+                    control = Me.LoadControl(path)
+                Catch ex As System.Web.HttpException
+                    Continue For
+                End Try
+                control.ID = "ModuleControl" & _moduleControls.Count
+                Me.PlaceHolderUserControls.Controls.Add(control)
+                _moduleControls.Add(control)
+            Next
+        End Sub
+
         Protected Overrides Sub Show(fileServer As FileServer)
+            ' The modules' controls are in other parts: late bound.
+            _moduleControls.ForEach(Sub(c) CObj(c).LoadSettings(fileServer))
             Me.TextBoxName.Text = fileServer.Name
             Me.TextBoxFtpIp.Text = fileServer.FtpIp
             Me.NumericTextBoxFtpPort.Value = fileServer.FtpPort
@@ -48,6 +73,7 @@ Namespace Web.Base
             fileServer.FtpUser = Me.TextBoxFtpUser.Text.Trim()
             If Me.TextBoxFtpPassword.Text.Length > 0 Then fileServer.FtpPassword = Me.TextBoxFtpPassword.Text
             fileServer.CaseSensitive = Me.CheckBoxCaseSensitive.Checked
+            _moduleControls.ForEach(Sub(c) CObj(c).SaveSettings(fileServer))
         End Sub
     End Class
 End Namespace

@@ -20,10 +20,10 @@ Namespace Web.Base
 
         Public Property AutoPostBack As Boolean
             Get
-                Return Me.List.AutoPostBack
+                Return Me.DropDownList.AutoPostBack
             End Get
             Set(value As Boolean)
-                Me.List.AutoPostBack = value
+                Me.DropDownList.AutoPostBack = value
             End Set
         End Property
 
@@ -38,15 +38,15 @@ Namespace Web.Base
 
         Public Property SelectedValue As String
             Get
-                Return Me.List.SelectedValue
+                Return Me.DropDownList.SelectedValue
             End Get
             Set(value As String)
                 _selectedValue = value
-                If Me.List.Items.FindByValue(If(value, String.Empty)) IsNot Nothing Then Me.List.SelectedValue = value
+                If Me.DropDownList.Items.FindByValue(If(value, String.Empty)) IsNot Nothing Then Me.DropDownList.SelectedValue = value
             End Set
         End Property
 
-        Private ReadOnly Property List As System.Web.UI.WebControls.DropDownList
+        Public ReadOnly Property DropDownList As System.Web.UI.WebControls.DropDownList
             Get
                 Return CType(Me.AdvancedDropDownList1.FindControl("AdvancedDropDownList1"), System.Web.UI.WebControls.DropDownList)
             End Get

@@ -185,6 +185,9 @@ Namespace Web.GameHosting
         Protected WithEvents LabelFtpAccess As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents CheckBoxFtpSubAdminAccess As TCAdmin.SDK.Web.UI.CheckBox
 
+        ''' <summary>Set by the sub user form (SubUserDetails), which nothing loads; kept only.</summary>
+        Public Property SubUserMode As Boolean
+
         Public Property Permissions As String
             Get
                 Dim values As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
