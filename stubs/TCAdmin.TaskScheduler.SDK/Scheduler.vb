@@ -19,7 +19,10 @@ Namespace TCAdmin.TaskScheduler.SDK
 
         Public Shared Sub Start()
             SyncLock GetType(Scheduler)
-                If _timer Is Nothing Then _timer = New Threading.Timer(AddressOf Tick, Nothing, 1000, 5000)
+                If _timer Is Nothing Then
+                    AgentActions.Register()
+                    _timer = New Threading.Timer(AddressOf Tick, Nothing, 1000, 5000)
+                End If
             End SyncLock
         End Sub
 
@@ -54,7 +57,7 @@ Namespace TCAdmin.TaskScheduler.SDK
             Dim task As New Task With {.Name = recurring.Name, .RecurringTaskId = recurring.Id}
             task.Save()
             For Each action As RecurringTaskAction In recurring.GetActions()
-                task.AddStep(action.Action, action.ActionType, action.ServerId)
+                task.AddStep(action.Action, action.ActionType, action.ServerId, action.Arguments)
             Next
             task.Execute()
             Return task

@@ -28,4 +28,72 @@ Public Class ModuleExtensionsTests
         Assert.DoesNotMatch("id=""[^""]*CheckBoxEnableGameDownload""[^>]*checked", browser.Html)
         Assert.Contains("value=""http://127.0.0.1/fastdl""", browser.Html)
     End Sub
+
+    ''' <summary>Creates a server; returns its id and its disk's folder.</summary>
+    Private Function NewServer(browser As Browser) As (Id As String, Disk As String)
+        Dim name = "Host " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Open("Interface/Base/CreateServer.aspx")
+        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
+        Dim id = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<").Groups(1).Value
+        Return (id, IO.Path.Combine(Site.Servers, id))
+    End Function
+
+    ''' <summary>Opens a new recurring task, due now, with the action form on the kind of action given.</summary>
+    Private Shared Sub ChooseAction(browser As Browser, kind As String)
+        browser.Open("Interface/TaskScheduler/CreateRecurringTask.aspx")
+        browser.Change("DropDownListType", "0")
+        browser.Change("DropDownListUserControls", "~/Interface/Base/UserControls/" & kind & ".ascx")
+    End Sub
+
+    ''' <summary>Adds the chosen action on the server with its settings given as pairs and saves the task; returns the log of its run.</summary>
+    Private Shared Function RunAction(browser As Browser, serverId As String, ParamArray settings As String()) As String
+        Dim name = "Action " & Guid.NewGuid().ToString("N")
+        browser.Post("ButtonApply", {"Servers$AdvancedDropDownList1$AdvancedDropDownList1", serverId}.Concat(settings).ToArray())
+        browser.Post("save", "TextBoxName", name)
+        Assert.EndsWith("/Interface/TaskScheduler/RecurringTasks.aspx", browser.Url.AbsolutePath)
+        For attempt = 1 To 30
+            browser.Open("Interface/TaskScheduler/TaskManager.aspx")
+            Dim run = Regex.Match(browser.Html, "href=""#(\d+)""[^>]*>" & name & "</a>")
+            If run.Success Then Return browser.Open("Interface/TaskScheduler/TaskLog.aspx?taskid=" & run.Groups(1).Value)
+            Threading.Thread.Sleep(1000)
+        Next
+        Throw New Xunit.Sdk.XunitException(name & " did not run")
+    End Function
+
+    <Fact>
+    Public Sub ARecurringDeleteLogsActionDeletesTheServersOldLogs()
+        Dim browser = Site.SignIn()
+        Dim server = NewServer(browser)
+        Dim logs = IO.Directory.CreateDirectory(IO.Path.Combine(server.Disk, "Monitor", "Logs")).FullName
+        Dim old = IO.Path.Combine(logs, "old.log"), recent = IO.Path.Combine(logs, "recent.log")
+        IO.File.WriteAllText(old, "old")
+        IO.File.SetLastWriteTimeUtc(old, Date.UtcNow.AddDays(-10))
+        IO.File.WriteAllText(recent, "recent")
+        ChooseAction(browser, "ProcessDeleteLogs")
+        Dim log = RunAction(browser, server.Id, "NumericTextBoxDeleteDays", "7")
+        Assert.Contains("1 log files older than 7 days have been deleted.", log)
+        Assert.False(IO.File.Exists(old))
+        Assert.True(IO.File.Exists(recent))
+    End Sub
+
+    <Fact>
+    Public Sub ACompressActionZipsTheFilesItsSettingsNameAndDeletesThemWhenAsked()
+        Dim browser = Site.SignIn()
+        Dim server = NewServer(browser)
+        Dim files = IO.Directory.CreateDirectory(IO.Path.Combine(server.Disk, "files")).FullName
+        IO.File.WriteAllText(IO.Path.Combine(files, "a.cfg"), "a")
+        IO.File.WriteAllText(IO.Path.Combine(files, "b.cfg"), "b")
+        IO.File.WriteAllText(IO.Path.Combine(files, "c.txt"), "c")
+        ChooseAction(browser, "ProcessCompressConfig")
+        ' The custom files' row shows once that source is chosen.
+        Assert.DoesNotContain("TextBoxCustomFiles", browser.Html)
+        browser.Change("DropDownListSource", "1")
+        Dim log = RunAction(browser, server.Id, "TextBoxCustomFiles", "/files/*.cfg",
+                            "TextBoxSavePath", "/backup", "TextBoxCompressedFileName", "configs", "CheckBoxDeleteOriginalFiles", "on")
+        Assert.Contains("2 files have been compressed to /backup/configs.zip.", log)
+        Using archive = IO.Compression.ZipFile.OpenRead(IO.Path.Combine(server.Disk, "backup", "configs.zip"))
+            Assert.Equal({"a.cfg", "b.cfg"}, archive.Entries.Select(Function(e) e.Name).OrderBy(Function(n) n).ToArray())
+        End Using
+        Assert.Equal({"c.txt"}, IO.Directory.GetFiles(files).Select(Function(f) IO.Path.GetFileName(f)).ToArray())
+    End Sub
 End Class

@@ -1,6 +1,7 @@
 ' Stand-in for the task scheduler SDK's recurring task action
 ' (TCAdmin.TaskScheduler.SDK.Objects.RecurringTaskAction): one thing a recurring task does when it
-' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one),
+' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one;
+' with the settings of the kind's control, Arguments),
 ' kept in the object store, in order.
 Namespace TCAdmin.TaskScheduler.SDK.Objects
     Public Class RecurringTaskAction
@@ -30,6 +31,16 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Get
             Set(value As Integer)
                 SetValue("ServerId", value)
+            End Set
+        End Property
+
+        ''' <summary>The settings of the kind's settings control (name=value pairs), handed to the step that runs the action.</summary>
+        Public Property Arguments As String
+            Get
+                Return GetValue("Arguments")
+            End Get
+            Set(value As String)
+                SetValue("Arguments", value)
             End Set
         End Property
 

@@ -32,12 +32,12 @@ Namespace Web.TaskScheduler
             MyBase.New("rtaskid", "~/Interface/TaskScheduler/RecurringTasks.aspx", "RecurringTask", "The recurring task has been saved.")
         End Sub
 
-        ''' <summary>The actions of the form, in order: each its kind's key and its server's id.</summary>
-        Private Property Actions As List(Of Pair)
+        ''' <summary>The actions of the form, in order: each its kind's key, its server's id and its settings.</summary>
+        Private Property Actions As List(Of Triplet)
             Get
-                Return If(CType(Me.ViewState("Actions"), List(Of Pair)), New List(Of Pair)())
+                Return If(CType(Me.ViewState("Actions"), List(Of Triplet)), New List(Of Triplet)())
             End Get
-            Set(value As List(Of Pair))
+            Set(value As List(Of Triplet))
                 Me.ViewState("Actions") = value
             End Set
         End Property
@@ -58,7 +58,7 @@ Namespace Web.TaskScheduler
             Me.TextBoxName.Text = item.Name
             Me.CheckBoxEnabled.Checked = item.Enabled
             Me.Trigger1.LoadTrigger(item)
-            Me.Actions = item.GetActions().Select(Function(a) New Pair(a.ActionType, a.ServerId)).ToList()
+            Me.Actions = item.GetActions().Select(Function(a) New Triplet(a.ActionType, a.ServerId, a.Arguments)).ToList()
         End Sub
 
         Protected Overrides Sub Fill(item As RecurringTask)
@@ -71,8 +71,8 @@ Namespace Web.TaskScheduler
         ''' <summary>The form's actions replace the task's.</summary>
         Protected Overrides Sub Saved(item As RecurringTask)
             Deleting(item)
-            For Each action As Pair In Me.Actions
-                Dim stored As New RecurringTaskAction With {.RecurringTaskId = item.Id, .ActionType = CStr(action.First), .ServerId = CInt(action.Second)}
+            For Each action As Triplet In Me.Actions
+                Dim stored As New RecurringTaskAction With {.RecurringTaskId = item.Id, .ActionType = CStr(action.First), .ServerId = CInt(action.Second), .Arguments = CStr(action.Third)}
                 stored.Save()
             Next
         End Sub
@@ -83,14 +83,14 @@ Namespace Web.TaskScheduler
 
         ''' <summary>The grid lists the form's actions (not those stored) as actions numbered from 1.</summary>
         Private Sub GridActions_NeedDataSource(sender As Object, e As EventArgs)
-            Me.GridActions.Grid.DataSource = Me.Actions.Select(Function(a, i) New RecurringTaskAction With {.Id = i + 1, .ActionType = CStr(a.First), .ServerId = CInt(a.Second)}).ToList()
+            Me.GridActions.Grid.DataSource = Me.Actions.Select(Function(a, i) New RecurringTaskAction With {.Id = i + 1, .ActionType = CStr(a.First), .ServerId = CInt(a.Second), .Arguments = CStr(a.Third)}).ToList()
         End Sub
 
         ''' <summary>The commands of the action form's buttons.</summary>
         Protected Overrides Function OnBubbleEvent(source As Object, args As EventArgs) As Boolean
             Dim command As CommandEventArgs = TryCast(args, CommandEventArgs)
             If command Is Nothing OrElse Not TypeOf source Is Control OrElse Not IsWithin(CType(source, Control), _actionForm) Then Return False
-            Dim actions As List(Of Pair) = Me.Actions
+            Dim actions As List(Of Triplet) = Me.Actions
             Select Case command.CommandName
                 Case "Update"
                     Dim kind As RecurringActionType = _actionForm.ActionType
@@ -99,7 +99,7 @@ Namespace Web.TaskScheduler
                     ElseIf kind.RunsOnServer AndAlso _actionForm.ServerId = 0 Then
                         _actionForm.ShowError("Select the server where the action will be executed.")
                     Else
-                        actions.Add(New Pair(kind.UniqueKeyValue, _actionForm.ServerId))
+                        actions.Add(New Triplet(kind.UniqueKeyValue, _actionForm.ServerId, _actionForm.Arguments))
                     End If
                 Case "Delete"
                     Dim selected As List(Of Integer) = Me.GridActions.SelectedObjects.Select(Function(a) a.Id - 1).ToList()
