@@ -29,14 +29,59 @@ Public Class ModuleExtensionsTests
         Assert.Contains("value=""http://127.0.0.1/fastdl""", browser.Html)
     End Sub
 
-    ''' <summary>Creates a server; returns its id and its disk's folder.</summary>
+    <Fact>
+    Public Sub AMassEmailToServicesGoesToTheUsersOfTheServicesOnTheServerChosen()
+        Dim browser = Site.SignIn()
+        Dim servers = {NewServer(browser).Id, NewServer(browser).Id}
+        Dim users = New List(Of String)()
+        browser.Open("Interface/Base/CreateRole.aspx")
+        browser.Post("save", "TextBoxRoleName", "Players " & Guid.NewGuid().ToString("N"))
+        For Each server In servers
+            Dim name = "s" & Guid.NewGuid().ToString("N").Substring(0, 8)
+            browser.Open("Interface/Base/CreateUser.aspx")
+            browser.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "TextBoxPrimaryEmail", name & "@example.com")
+            users.Add(name)
+        Next
+        ' A service of each user, each on its server (the users found by name in the store).
+        Site.Restart(Sub(data)
+                         Dim people As New Xml.XmlDocument()
+                         people.Load(IO.Path.Combine(data, "TCAdmin.SDK.Objects.User.xml"))
+                         users = users.Select(Function(u) people.SelectSingleNode("/Objects/Object[Value[@Name='UserName']='" & u & "']/@Id").Value).ToList()
+                         Dim file = IO.Path.Combine(data, "TCAdmin.GameHosting.SDK.Objects.Service.xml")
+                         Dim store As New Xml.XmlDocument()
+                         If IO.File.Exists(file) Then store.Load(file) Else store.LoadXml("<Objects />")
+                         For i = 0 To 1
+                             Dim service = store.CreateElement("Object")
+                             service.SetAttribute("Id", (9000 + CInt(servers(i))).ToString())
+                             service.InnerXml = $"<Value Name=""UserId"">{users(i)}</Value><Value Name=""ServerId"">{servers(i)}</Value>"
+                             store.DocumentElement.AppendChild(service)
+                         Next
+                         store.Save(file)
+                     End Sub)
+        browser = Site.SignIn()
+        browser.Open("Interface/Base/MassEmail.aspx")
+        browser.Post("save", "DropDownListEmailType", "service")
+        ' No game chosen (a browser posts nothing for a list with nothing chosen).
+        browser.Post("save", "ListBoxServers", servers(0), "ListBoxGames", Nothing, "TextBoxSubject", "Maintenance", "TextBoxTextBody", "The server restarts tonight.", "CheckBoxDisableEmail", "on")
+        Assert.Contains("The message has been given to 1 users.", browser.Html)
+        Array.ForEach(servers, Sub(id) DeleteServer(browser, id))
+    End Sub
+
+    ''' <summary>Creates a server; returns its id and its disk's folder. The test deletes it at its end (DeleteServer), as the servers list shows a page of them.</summary>
     Private Function NewServer(browser As Browser) As (Id As String, Disk As String)
         Dim name = "Host " & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Open("Interface/Base/CreateServer.aspx")
         browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
-        Dim id = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<").Groups(1).Value
+        ' The servers list shows a page of them; the new server picker of the virtual servers lists all.
+        browser.Open("Interface/Base/VirtualServers.aspx")
+        Dim id = Regex.Match(browser.Html, "value=""(\d+)""[^>]*>" & name & "<").Groups(1).Value
         Return (id, IO.Path.Combine(Site.Servers, id))
     End Function
+
+    Private Shared Sub DeleteServer(browser As Browser, id As String)
+        browser.Open("Interface/Base/EditServer.aspx?serverid=" & id)
+        browser.Post("delete")
+    End Sub
 
     ''' <summary>Opens a new recurring task, due now, with the action form on the kind of action given.</summary>
     Private Shared Sub ChooseAction(browser As Browser, kind As String)
@@ -74,6 +119,7 @@ Public Class ModuleExtensionsTests
         Assert.Contains("1 log files older than 7 days have been deleted.", log)
         Assert.False(IO.File.Exists(old))
         Assert.True(IO.File.Exists(recent))
+        DeleteServer(browser, server.Id)
     End Sub
 
     <Fact>
@@ -95,5 +141,6 @@ Public Class ModuleExtensionsTests
             Assert.Equal({"a.cfg", "b.cfg"}, archive.Entries.Select(Function(e) e.Name).OrderBy(Function(n) n).ToArray())
         End Using
         Assert.Equal({"c.txt"}, IO.Directory.GetFiles(files).Select(Function(f) IO.Path.GetFileName(f)).ToArray())
+        DeleteServer(browser, server.Id)
     End Sub
 End Class
