@@ -34,7 +34,7 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>The settings of the kind's settings control (name=value pairs), handed to the step that runs the action.</summary>
+        ''' <summary>The settings of this action that its kind's work reads (a service task's service and choices; the name=value pairs of the kind's settings control), handed to the step that runs it.</summary>
         Public Property Arguments As String
             Get
                 Return GetValue("Arguments")
