@@ -1,9 +1,14 @@
+Imports TCAdmin.SDK.Objects
+Imports TCAdmin.GameHosting.SDK.Objects
+
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the create game and voice server form (~/Interface/GameHosting/UserControls/CreateGameVoiceServer.ascx,
     ''' built from its pieces CreateGameVoiceServer.N.ascx.*) on the create game voice server page: the
-    ''' owner, the game server's and the voice server's settings, and their billing. Creating the
-    ''' services is the game services' job, which comes later; here the form opens.
+    ''' owner, the game server's and the voice server's settings, and their billing. Save makes, for
+    ''' the existing user chosen as owner, the TeamSpeak voice service when that is chosen (on the voice
+    ''' server record chosen, on the port given or the record's next free one), else the game service
+    ''' on the server chosen; starts it when asked, then opens its home.
     ''' </summary>
     Public Class CreateGameVoiceServer1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -160,5 +165,142 @@ Namespace Web.GameHosting
         Protected WithEvents RadMultiPageCreateGameServer As Telerik.Web.UI.RadMultiPage
         Protected WithEvents PanelContainer As TCAdmin.SDK.Web.UI.Panel
         Protected WithEvents RadScriptBlock As Telerik.Web.UI.RadScriptBlock
+
+        ''' <summary>The game of the game server list, or Nothing.</summary>
+        Private ReadOnly Property SelectedGame As Game
+            Get
+                Return ObjectBase.GetById(Of Game)(ToId(Me.DropDownListGameServers.SelectedValue))
+            End Get
+        End Property
+
+        Private ReadOnly Property SelectedServer As Server
+            Get
+                Return ObjectBase.GetById(Of Server)(ToId(Me.ServersGameServerDedicatedServer.SelectedValue))
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' A game service is created on the server chosen: the games offered for creation (the game of
+        ''' ?gameid= chosen), the server's IPs, the port (the game's first free one on that IP when
+        ''' automatic) and the game's slots; the configuration editor shows the forms of the game's config files.
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
+            Me.TRGameServerDedicatedServer.Visible = True
+            If Not Me.IsPostBack Then
+                Me.ServersGameServerDedicatedServer.DataBind()
+                Me.DropDownListGameServers.DataSource = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.ShowInCreateList AndAlso Not g.IsVoiceServer)
+                Me.DropDownListGameServers.DataBind()
+                Dim gameId As String = Me.Request.QueryString("gameid")
+                If Me.DropDownListGameServers.Items.FindByValue(If(gameId, String.Empty)) IsNot Nothing Then Me.DropDownListGameServers.SelectedValue = gameId
+            End If
+            Dim server As Server = Me.SelectedServer
+            Dim game As Game = Me.SelectedGame
+            Me.PlaceHolderGameServerDetails.Visible = server IsNot Nothing
+            If server Is Nothing OrElse game Is Nothing Then Return
+            Me.TRGameServerIp.Visible = True
+            Me.TRGameServerPort.Visible = True
+            Dim shown As String = server.Id & "/" & game.Id
+            If CStr(Me.ViewState("Shown")) <> shown Then
+                Me.ViewState("Shown") = shown
+                Me.DropDownListGameServerIps.DataSource = server.GetIps()
+                Me.DropDownListGameServerIps.DataBind()
+                Me.NumericTextBoxGameServerSlots.Value = game.DefaultSlots
+            End If
+            Me.NumericTextBoxGameServerPort.Enabled = Not Me.CheckBoxGameServerAutomaticPort.Checked
+            If Me.CheckBoxGameServerAutomaticPort.Checked Then Me.NumericTextBoxGameServerPort.Value = Service.GetFreePort(game, Me.DropDownListGameServerIps.SelectedValue)
+            Dim forms As List(Of KeyValuePair(Of Integer, String)) = Service.GetConfigEditorForms(game.Id)
+            Me.RadioButtonGameServerDefaultValues.Enabled = forms.Count > 0
+            Me.RadioButtonGameServerConfigEditor.Enabled = forms.Count > 0
+            If Me.RadioButtonGameServerConfigEditor.Checked Then Global.Web.Base.FormViewer.AddForms(Me.PlaceHolderCreateGameServerSettings, forms)
+        End Sub
+
+        ''' <summary>Creates the game service for the owner on the server: its folder with its config files (from their forms' values with the configuration editor); it is started when asked, and its home opens.</summary>
+        Private Sub CreateGameService()
+            Dim owner As User = ObjectBase.GetById(Of User)(ToId(Me.UsersOwner.SelectedValue))
+            Dim server As Server = Me.SelectedServer
+            Dim game As Game = Me.SelectedGame
+            Dim message As String = Nothing
+            If owner Is Nothing Then
+                message = "Select the owner of the service."
+            ElseIf server Is Nothing Then
+                message = "Select the server of the game server."
+            ElseIf game Is Nothing Then
+                message = "Select a game server."
+            ElseIf String.IsNullOrEmpty(Me.DropDownListGameServerIps.SelectedValue) Then
+                message = "The server has no IP address."
+            ElseIf Not Me.NumericTextBoxGameServerPort.Value.HasValue Then
+                message = "Enter the game server's port."
+            ElseIf Not Me.NumericTextBoxGameServerSlots.Value.HasValue Then
+                message = "Enter the game server's slots."
+            End If
+            Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
+            If message Is Nothing Then message = Global.Web.Base.FormViewer.GetFormsValues(Me.PlaceHolderCreateGameServerSettings, values)
+            If message IsNot Nothing Then
+                Me.TabToolBar1.ShowError(message)
+                Return
+            End If
+            Dim portOffset As Integer = CInt(Me.NumericTextBoxGameServerPort.Value.Value) - game.GamePort
+            Dim service As New Service With {.UserId = owner.Id, .ServerId = server.Id, .GameId = game.Id, .GameShortName = game.ShortName,
+                .Name = game.Name, .IpAddress = Me.DropDownListGameServerIps.SelectedValue, .GamePort = game.GamePort + portOffset,
+                .QueryPort = If(game.QueryPort = 0, 0, game.QueryPort + portOffset), .RConPort = If(game.RConPort = 0, 0, game.RConPort + portOffset),
+                .Slots = CInt(Me.NumericTextBoxGameServerSlots.Value.Value), .Private = Me.CheckBoxGameServerPrivate.Checked,
+                .Branded = Me.CheckBoxGameServerBranded.Checked}
+            service.Save()
+            service.CreateFiles(values)
+            If Me.CheckBoxStartGameServerAfterCreation.Checked Then service.Start()
+            Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & service.Id)
+        End Sub
+
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            ' A TeamSpeak voice server is made on a voice server record, at the record's address.
+            Dim teamSpeak As Boolean = Me.RadioButtonCreateTeamSpeakServer.Checked
+            Me.TRVoiceServerDedicatedServer.Visible = teamSpeak
+            Me.TeamSpeakServerDedicatedServer.Visible = teamSpeak
+            Me.ServersVoiceServerDedicatedServer.Visible = Not teamSpeak
+            Me.TRVoiceServerIp.Visible = Not teamSpeak
+            ' The voice server's settings show once its Teamspeak server is chosen.
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            Me.PlaceHolderVoiceServerDetails.Visible = teamSpeak AndAlso server IsNot Nothing
+            Me.TRVoiceServerTypes.Visible = Not teamSpeak
+            Me.TRCodecs.Visible = server IsNot Nothing AndAlso server.Version = 2
+        End Sub
+
+        Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
+            If e.Item.Value <> "save" Then Return
+            If Not Me.RadioButtonCreateTeamSpeakServer.Checked Then
+                CreateGameService()
+                Return
+            End If
+            Dim owner As User = ObjectBase.GetById(Of User)(ToId(Me.UsersOwner.SelectedValue))
+            If owner Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the owner of the voice server.")
+                Return
+            End If
+            Dim server As TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer = ObjectBase.GetById(Of TCAdmin.GameHosting.SDK.Objects.TeamSpeakServer)(ToId(Me.TeamSpeakServerDedicatedServer.SelectedValue))
+            If server Is Nothing Then
+                Me.TabToolBar1.ShowError("Select the Teamspeak server.")
+                Return
+            End If
+            Dim port As Integer = If(Me.CheckBoxVoiceServerAutomaticPort.Checked, TeamSpeakService.NextPort(server), CInt(If(Me.NumericTextBoxVoiceServerPort.Value, 0)))
+            If port <= 0 OrElse TeamSpeakService.Find(server.Id, port) IsNot Nothing Then
+                Me.TabToolBar1.ShowError(String.Format("The port {0} is not free on the Teamspeak server.", port))
+                Return
+            End If
+            Dim service As New TeamSpeakService With {.TeamSpeakId = server.Id, .Port = port, .UserId = owner.Id, .Name = server.Name,
+                .Slots = CInt(If(Me.NumericTextBoxVoiceServerSlots.Value, 0)), .IsPrivate = Me.CheckBoxVoiceServerPrivate.Checked,
+                .BillingId = Me.TextBoxVoiceServerBillingId.Text.Trim()}
+            service.Create()
+            If Me.CheckBoxStartVoiceServerAfterCreation.Checked Then service.VirtualServer.Start()
+            Me.Response.Redirect(String.Format("~/Interface/GameHosting/TeamSpeakServiceHome.aspx?tsid={0}&port={1}", server.Id, port), True)
+        End Sub
+
+        ''' <summary>The id a list's value names; 0 when it names none.</summary>
+        Private Shared Function ToId(value As String) As Integer
+            Dim id As Integer
+            Integer.TryParse(value, id)
+            Return id
+        End Function
     End Class
 End Namespace

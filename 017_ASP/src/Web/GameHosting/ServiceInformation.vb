@@ -117,7 +117,29 @@ Namespace Web.GameHosting
             _service = Service.GetSelectedService()
             Me.PanelContainer.Visible = _service IsNot Nothing
             If _service Is Nothing Then Return
+            ShowScheduledTasks()
             If Not Me.IsPostBack Then ShowService()
+        End Sub
+
+        ''' <summary>
+        ''' The service's recurring tasks (a row opens its form through the task redirect, with the
+        ''' service's id), and the kinds of task New makes: a restart task, or a task that runs one of
+        ''' the game's scripts that may be scheduled.
+        ''' </summary>
+        Private Sub ShowScheduledTasks()
+            Dim id As Integer = _service.Id
+            Me.GridServiceScheduledTasks.DataKeyNames = {"Id", "ServiceId"}
+            Me.GridServiceScheduledTasks.Filter = Function(t) CType(t, TCAdmin.TaskScheduler.SDK.Objects.RecurringTask).ServiceId = id
+            If Me.IsPostBack Then Return
+            Me.DropDownListTaskType.Items.Add(New System.Web.UI.WebControls.ListItem("Restart Service", "~/Interface/GameHosting/CreateRestartServiceTask.aspx?serviceid=" & id))
+            Dim gameId As Integer = _service.GameId
+            For Each script As GameScript In ObjectBase.GetList(Of GameScript)().FindAll(Function(s) s.GameId = gameId AndAlso s.AllowScheduling)
+                Me.DropDownListTaskType.Items.Add(New System.Web.UI.WebControls.ListItem(If(String.IsNullOrEmpty(script.Name), script.Description, script.Name), "~/Interface/GameHosting/CreateServiceScriptTask.aspx?serviceid=" & id & "&scriptid=" & script.Id))
+            Next
+        End Sub
+
+        Private Sub LinkButtonNewTask_Click(sender As Object, e As EventArgs) Handles LinkButtonNewTask.Click
+            Me.Response.Redirect(Me.DropDownListTaskType.SelectedValue, True)
         End Sub
 
         ''' <summary>The service's name, owner, slots, addresses, server and notes.</summary>
@@ -138,10 +160,15 @@ Namespace Web.GameHosting
             Dim server As Server = ObjectBase.GetById(Of Server)(_service.ServerId)
             Me.PlaceHolderServer.Visible = server IsNot Nothing
             If server IsNot Nothing Then Me.HyperLinkServer.Text = server.Name
-            ' FTP and fast download access, the service's status and its current use are the monitor's (not here yet).
+            ' FTP and fast download access and the service's current use are the monitor's (not here yet).
             Me.PlaceHolderFtpAccess.Visible = False
             Me.PlaceHolderFastDownloadAccess.Visible = False
-            Me.TRStartedOn.Visible = False
+            Dim running As Boolean = server IsNot Nothing AndAlso _service.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running
+            Me.LabelServiceStatusDisplay.Text = CInt(If(running, TCAdmin.SDK.Resources.Objects.ServiceStatus.Running, TCAdmin.SDK.Resources.Objects.ServiceStatus.Stopped)).ToString()
+            Me.LabelServicePid.Text = If(running AndAlso _service.ProcessId <> 0, String.Format(" (PID {0})", _service.ProcessId), String.Empty)
+            Me.TRStartedOn.Visible = running
+            Me.LabelStartedOnDisplay.Text = _service.StartedOn.ToLocalTime().ToString()
+            Me.TRServiceCommands.Visible = server IsNot Nothing
             Me.DivCurrentStats.Visible = False
             Me.TextBoxLabelNotes.Text = System.Web.HttpUtility.HtmlEncode(_service.Notes)
         End Sub
@@ -170,8 +197,17 @@ Namespace Web.GameHosting
             ShowService()
         End Sub
 
-        ''' <summary>Start, restart and stop (told apart by CommandName): running the service is the monitor's work (not here yet).</summary>
+        ''' <summary>Start, restart and stop (told apart by CommandName), carried out by the monitor of the service's server.</summary>
         Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
+            Select Case DirectCast(sender, System.Web.UI.WebControls.LinkButton).CommandName
+                Case "Start"
+                    _service.Start()
+                Case "Restart"
+                    _service.Restart()
+                Case "Stop"
+                    _service.Stop()
+            End Select
+            ShowService()
         End Sub
     End Class
 End Namespace
