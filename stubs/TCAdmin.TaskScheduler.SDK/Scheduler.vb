@@ -19,7 +19,10 @@ Namespace TCAdmin.TaskScheduler.SDK
 
         Public Shared Sub Start()
             SyncLock GetType(Scheduler)
-                If _timer Is Nothing Then _timer = New Threading.Timer(AddressOf Tick, Nothing, 1000, 5000)
+                If _timer Is Nothing Then
+                    AgentActions.Register()
+                    _timer = New Threading.Timer(AddressOf Tick, Nothing, 1000, 5000)
+                End If
             End SyncLock
         End Sub
 
