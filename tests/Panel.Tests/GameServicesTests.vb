@@ -13,7 +13,7 @@ Public Class GameServicesTests
     Private Shared ServerName As String
 
     ''' <summary>The shared server, a game whose executable is run.sh with a config file whose form sets HostName, and a user; returns their ids, the config file's and the user's name.</summary>
-    Private Function Prepare(browser As Browser) As (ServerId As String, GameId As String, ConfigFileId As String, UserId As String, UserName As String)
+    Friend Shared Function Prepare(browser As Browser) As (ServerId As String, GameId As String, ConfigFileId As String, UserId As String, UserName As String)
         Dim name = "Game" & Guid.NewGuid().ToString("N").Substring(0, 8)
         If ServerName Is Nothing Then
             browser.Open("Interface/Base/CreateServer.aspx")
@@ -38,7 +38,7 @@ Public Class GameServicesTests
     End Function
 
     ''' <summary>Creates the service of the prepared game on its server for its user, with the configuration editor's host name; returns its id from its home's address.</summary>
-    Private Function CreateService(browser As Browser, prepared As (ServerId As String, GameId As String, ConfigFileId As String, UserId As String, UserName As String), hostName As String) As String
+    Friend Shared Function CreateService(browser As Browser, prepared As (ServerId As String, GameId As String, ConfigFileId As String, UserId As String, UserName As String), hostName As String) As String
         browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx?gameid=" & prepared.GameId)
         browser.Change("CreateGameServerUsing", "RadioButtonGameServerConfigEditor")
         browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", prepared.UserId,

@@ -115,7 +115,8 @@ Namespace Web.GameHosting
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             _service = Service.GetSelectedService()
-            Me.PanelContainer.Visible = _service IsNot Nothing
+            ' Without a service the control is not shown at all: its render method reads the service's game.
+            Me.Visible = _service IsNot Nothing
             If _service Is Nothing Then Return
             ShowScheduledTasks()
             If Not Me.IsPostBack Then ShowService()
