@@ -18,4 +18,24 @@ Public Class ServiceHomeTests
         browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=999999")
         Assert.DoesNotContain("An error occurred", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub ASuspendedServiceIsNotStartedAndADeletedOneLosesItsFolder()
+        Dim browser = Site.SignIn()
+        Dim prepared = GameServicesTests.Prepare(browser)
+        Dim id = GameServicesTests.CreateService(browser, prepared, "Actions")
+        Dim folder = Path.Combine(Site.Servers, prepared.ServerId, "Services", id)
+        Assert.True(Directory.Exists(folder))
+        browser.PostBack("LinkButtonSuspendService")
+        Assert.Contains("LinkButtonEnableService", browser.Html)
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains(">Stopped<", browser.Html)
+
+        browser.PostBack("LinkButtonDeleteService")
+        browser.Post("ButtonDeleteService")
+        Assert.EndsWith("/Interface/GameHosting/GameServers.aspx", browser.Url.AbsolutePath)
+        Assert.False(Directory.Exists(folder))
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
+        Assert.DoesNotContain("LinkButtonStart", browser.Html)
+    End Sub
 End Class

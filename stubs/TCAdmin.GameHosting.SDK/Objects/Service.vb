@@ -14,6 +14,50 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
+        Public ReadOnly Property ServiceId As Integer
+            Get
+                Return Me.Id
+            End Get
+        End Property
+
+        ''' <summary>A suspended service is not started.</summary>
+        Public Property Suspended As Boolean
+            Get
+                Return GetValue("Suspended") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("Suspended", value)
+            End Set
+        End Property
+
+        Public Property Startup As TCAdmin.SDK.Resources.Objects.ServiceStartup
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ServiceStartup), If(GetValue("Startup"), "Automatic")), TCAdmin.SDK.Resources.Objects.ServiceStartup)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ServiceStartup)
+                SetValue("Startup", value.ToString())
+            End Set
+        End Property
+
+        Public Property Priority As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ProcessPriorityClass), If(GetValue("Priority"), "Normal")), TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+                SetValue("Priority", value.ToString())
+            End Set
+        End Property
+
+        ''' <summary>The processor cores the service runs on, e.g. "0,2" (empty: all).</summary>
+        Public Property Affinity As String
+            Get
+                Return GetValue("Affinity")
+            End Get
+            Set(value As String)
+                SetValue("Affinity", value)
+            End Set
+        End Property
+
         Public Property UserId As Integer
             Get
                 Return CInt(If(GetValue("UserId"), "0"))
@@ -321,9 +365,9 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder.</summary>
+        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder; a suspended service is not started.</summary>
         Public Sub Start()
-            If Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
+            If Me.Suspended OrElse Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
             Dim game As Game = Me.Game
             Dim executable As String = GetPath(game.RelativeExecutable)
             Me.ProcessId = If(String.IsNullOrEmpty(game.RelativeExecutable) OrElse Not Me.Monitor.FileExists(executable), 0,

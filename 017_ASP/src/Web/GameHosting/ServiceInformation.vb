@@ -106,10 +106,11 @@ Namespace Web.GameHosting
         Protected ReadOnly Property Message_SteamUpdateAvailable As String = "A game update is available."
         Protected ReadOnly Property Message_BandwidthPerSecond As String = "{0}/s"
 
-        ''' <summary>The tool tip manager that the Steam update notice shows its tool tip with.</summary>
+        ''' <summary>The tool tip manager that the Steam update notice shows its tool tip with, and the service's actions on the Actions tab.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
             Me.Controls.Add(New Telerik.Web.UI.RadToolTipManager With {.ID = "ToolTipManager"})
+            Me.PlaceHolderActions.Controls.Add(Me.LoadControl("~/Interface/GameHosting/UserControls/ServiceActions.ascx"))
         End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
