@@ -38,4 +38,22 @@ Public Class ServiceHomeTests
         browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
         Assert.DoesNotContain("LinkButtonStart", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AStartedServicesPidColumnShowsItsProcess()
+        Dim browser = Site.SignIn()
+        Dim prepared = GameServicesTests.Prepare(browser)
+        Dim id = GameServicesTests.CreateService(browser, prepared, "Columns")
+        Dim script = Path.Combine(Site.Servers, prepared.ServerId, "Services", id, "run.sh")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "sleep 30" & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        browser.PostBack("LinkButtonStart")
+        Dim pid = Regex.Match(browser.Html, "\(PID (\d+)\)").Groups(1).Value
+        Assert.NotEmpty(pid)
+        Dim user = RolesTests.SignInAs(Site, prepared.UserName)
+        user.Open("Interface/GameHosting/UserGameServers.aspx")
+        Assert.Matches("<span id=""[^""]*LabelPid[^>]*>" & pid & "</span>", user.Html)
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
+        browser.PostBack("LinkButtonStop")
+    End Sub
 End Class

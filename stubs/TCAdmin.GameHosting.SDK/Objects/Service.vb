@@ -409,11 +409,20 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             MyBase.Delete()
         End Sub
 
-        ''' <summary>The grid of services shows its name, address, port and slots; the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
+        ''' <summary>The grid of services shows its name, address, port and slots, and the columns of its running process (PID, players, CPU, memory; memory share, limit and bandwidth offered); the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
         Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
             Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
             Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
             columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
+            ' The process columns show what the service's server's monitor knows of its running process.
+            Const folder As String = "~/Interface/GameHosting/UserControls/Grid/GridColumns/"
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Pid", "PID", True, folder & "ServicePid.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Players", "Players", True, folder & "ServicePlayers.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Cpu", "CPU", True, folder & "ServiceCpu.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Memory", "Memory", True, folder & "ServiceMemory.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("MemoryPercent", "Memory %", False, folder & "ServiceMemoryPercent.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("MemoryLimit", "Memory Limit", False, folder & "ServiceMemoryLimit.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Bandwidth", "Bandwidth", False, folder & "ServiceBandwidth.ascx"))
             Return columns
         End Function
     End Class
