@@ -1,6 +1,7 @@
 ' Stand-in for the task scheduler SDK's recurring task action
 ' (TCAdmin.TaskScheduler.SDK.Objects.RecurringTaskAction): one thing a recurring task does when it
-' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one),
+' runs (its kind: ActionType, a RecurringActionType's key; on a server where the kind asks for one;
+' with the settings of the kind's control, Arguments),
 ' kept in the object store, in order.
 Namespace TCAdmin.TaskScheduler.SDK.Objects
     Public Class RecurringTaskAction
@@ -33,7 +34,7 @@ Namespace TCAdmin.TaskScheduler.SDK.Objects
             End Set
         End Property
 
-        ''' <summary>The settings of this action that its kind's work reads (a service task's service and choices).</summary>
+        ''' <summary>The settings of this action that its kind's work reads (a service task's service and choices; the name=value pairs of the kind's settings control), handed to the step that runs it.</summary>
         Public Property Arguments As String
             Get
                 Return GetValue("Arguments")
