@@ -14,6 +14,50 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
+        Public ReadOnly Property ServiceId As Integer
+            Get
+                Return Me.Id
+            End Get
+        End Property
+
+        ''' <summary>A suspended service is not started.</summary>
+        Public Property Suspended As Boolean
+            Get
+                Return GetValue("Suspended") = Boolean.TrueString
+            End Get
+            Set(value As Boolean)
+                SetValue("Suspended", value)
+            End Set
+        End Property
+
+        Public Property Startup As TCAdmin.SDK.Resources.Objects.ServiceStartup
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ServiceStartup), If(GetValue("Startup"), "Automatic")), TCAdmin.SDK.Resources.Objects.ServiceStartup)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ServiceStartup)
+                SetValue("Startup", value.ToString())
+            End Set
+        End Property
+
+        Public Property Priority As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ProcessPriorityClass), If(GetValue("Priority"), "Normal")), TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+                SetValue("Priority", value.ToString())
+            End Set
+        End Property
+
+        ''' <summary>The processor cores the service runs on, e.g. "0,2" (empty: all).</summary>
+        Public Property Affinity As String
+            Get
+                Return GetValue("Affinity")
+            End Get
+            Set(value As String)
+                SetValue("Affinity", value)
+            End Set
+        End Property
+
         Public Property UserId As Integer
             Get
                 Return CInt(If(GetValue("UserId"), "0"))
@@ -321,9 +365,9 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder.</summary>
+        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder; a suspended service is not started.</summary>
         Public Sub Start()
-            If Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
+            If Me.Suspended OrElse Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
             Dim game As Game = Me.Game
             Dim executable As String = GetPath(game.RelativeExecutable)
             Me.ProcessId = If(String.IsNullOrEmpty(game.RelativeExecutable) OrElse Not Me.Monitor.FileExists(executable), 0,
@@ -365,11 +409,20 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             MyBase.Delete()
         End Sub
 
-        ''' <summary>The grid of services shows its name, address, port and slots; the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
+        ''' <summary>The grid of services shows its name, address, port and slots, and the columns of its running process (PID, players, CPU, memory; memory share, limit and bandwidth offered); the other settings are offered, but none of the members that ask the service's server (its folder, command line and process).</summary>
         Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
             Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
             Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
             columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
+            ' The process columns show what the service's server's monitor knows of its running process.
+            Const folder As String = "~/Interface/GameHosting/UserControls/Grid/GridColumns/"
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Pid", "PID", True, folder & "ServicePid.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Players", "Players", True, folder & "ServicePlayers.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Cpu", "CPU", True, folder & "ServiceCpu.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Memory", "Memory", True, folder & "ServiceMemory.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("MemoryPercent", "Memory %", False, folder & "ServiceMemoryPercent.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("MemoryLimit", "Memory Limit", False, folder & "ServiceMemoryLimit.ascx"))
+            columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Bandwidth", "Bandwidth", False, folder & "ServiceBandwidth.ascx"))
             Return columns
         End Function
     End Class
