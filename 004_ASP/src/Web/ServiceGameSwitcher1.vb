@@ -4,7 +4,8 @@ Imports TCAdmin.GameHosting.SDK.Objects
 ''' Code-behind of a service's game switcher (~/Interface/GameHosting/UserControls/ServiceGameSwitcher.ascx):
 ''' the games the service of ?serviceid= can switch to, and whether with their default values or
 ''' through the configuration editor, now or at a time; switching empties its folder on its server
-''' and writes the new game's config files (now: a switch at a time is not taken yet).
+''' and writes the new game's config files. The switch is a task of the service, run now or by the
+''' scheduler at the time chosen.
 ''' </summary>
 Public Class ServiceGameSwitcher1
     Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -68,7 +69,9 @@ Public Class ServiceGameSwitcher1
         If Me.RadioButtonConfigEditor.Checked Then Web.Base.FormViewer.AddForms(Me.PlaceHolderSwitchSettings, forms)
     End Sub
 
-    ''' <summary>Save switches the service to the game chosen now: its folder emptied and the game's config files written (from their forms' values with the configuration editor).</summary>
+    Public Const Kind As String = "~/Interface/GameHosting/UserControls/ServiceGameSwitcher.ascx"
+
+    ''' <summary>Save switches the service to the game chosen, now (then back to its home) or at the time chosen: its folder emptied and the game's config files written (from their forms' values with the configuration editor).</summary>
     Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
         Dim game As Game = Me.SelectedGame
         If e.Item.Value <> "save" OrElse _service Is Nothing Then Return
@@ -82,7 +85,24 @@ Public Class ServiceGameSwitcher1
             Me.TabToolBar1.ShowError(message)
             Return
         End If
-        _service.SwitchGame(game, values)
-        Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & _service.Id)
+        Dim runAt As Date? = If(Me.RadioButtonSwitchTime.Checked, Me.DateTimeSwitchTime.SelectedDate, Nothing)
+        message = Web.GameHosting.ServiceReinstall1.CreateTask(_service, "Switch Game", Kind, New Specialized.NameValueCollection From {{"gameid", game.Id.ToString()}}, values, runAt)
+        If message IsNot Nothing Then
+            Me.TabToolBar1.ShowError(message)
+        ElseIf runAt.HasValue Then
+            Me.TabToolBar1.ShowInformation("The game switch has been scheduled.")
+        Else
+            Me.Response.Redirect("~/Interface/GameHosting/ServiceHome.aspx?serviceid=" & _service.Id)
+        End If
+    End Sub
+
+    ''' <summary>A game switch's step: the service switched by its server's monitor to the game kept, with the values kept.</summary>
+    Public Shared Sub Run(taskStep As TCAdmin.TaskScheduler.SDK.Objects.TaskStep)
+        Dim settings As Specialized.NameValueCollection = Nothing
+        Dim service As Service = Web.GameHosting.ServiceTaskDetails.StepService(taskStep, settings)
+        Dim game As Game = TCAdmin.SDK.Objects.ObjectBase.GetById(Of Game)(CInt(If(settings("gameid"), "0")))
+        If game Is Nothing Then Throw New InvalidOperationException("The game to switch to does not exist.")
+        service.SwitchGame(game, Web.GameHosting.ServiceReinstall1.StepValues(settings))
+        taskStep.AppendLog(service.Name & ": switched to " & game.Name & ".")
     End Sub
 End Class

@@ -1,11 +1,14 @@
+Imports System.Collections.Specialized
 Imports TCAdmin.GameHosting.SDK.Objects
+Imports TCAdmin.TaskScheduler.SDK.Objects
 
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's reinstall (~/Interface/GameHosting/UserControls/ServiceReinstall.ascx):
     ''' whether the service of ?serviceid= is reinstalled with its default values or through the
     ''' configuration editor, now or at a time; reinstalling empties its folder on its server and writes its
-    ''' config files again (now: a reinstall at a time is not taken yet).
+    ''' config files again. The reinstall is a task of the service (CreateTask), run now or by the
+    ''' scheduler at the time chosen.
     ''' </summary>
     Public Class ServiceReinstall1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -50,7 +53,9 @@ Namespace Web.GameHosting
             If Me.RadioButtonConfigEditor.Checked Then Web.Base.FormViewer.AddForms(Me.PlaceHolderReinstallSettings, forms)
         End Sub
 
-        ''' <summary>Save reinstalls the service now: its folder emptied and its config files written again (from their forms' values with the configuration editor).</summary>
+        Public Const Kind As String = "~/Interface/GameHosting/UserControls/ServiceReinstall.ascx"
+
+        ''' <summary>Save reinstalls the service, now or at the time chosen: its folder emptied and its config files written again (from their forms' values with the configuration editor).</summary>
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
             If e.Item.Value <> "save" OrElse _service Is Nothing Then Return
             Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
@@ -59,8 +64,58 @@ Namespace Web.GameHosting
                 Me.TabToolBar1.ShowError(message)
                 Return
             End If
-            _service.Reinstall(values)
-            Me.TabToolBar1.ShowInformation("The service has been reinstalled.")
+            Dim runAt As Date? = If(Me.RadioButtonReinstallTime.Checked, Me.DateTimeReinstallTime.SelectedDate, Nothing)
+            message = CreateTask(_service, "Reinstall", Kind, New NameValueCollection(), values, runAt)
+            If message IsNot Nothing Then
+                Me.TabToolBar1.ShowError(message)
+            Else
+                Me.TabToolBar1.ShowInformation(If(runAt.HasValue, "The reinstall has been scheduled.", "The service has been reinstalled."))
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' A task of the service with one step of the kind given (this control's, or the game switcher's),
+        ''' whose arguments keep the service, the settings given and the config files' values (each as
+        ''' "(config file id).(variable)"). Without a time, or at one that has passed, it runs now (runAt is
+        ''' cleared), else the scheduler runs it then. Returns the error of a step that failed, else Nothing.
+        ''' </summary>
+        Public Shared Function CreateTask(service As Service, action As String, actionKind As String, settings As NameValueCollection, values As Dictionary(Of Integer, Dictionary(Of String, String)), ByRef runAt As Date?) As String
+            Dim arguments As NameValueCollection = System.Web.HttpUtility.ParseQueryString(String.Empty)
+            arguments.Add(settings)
+            arguments("serviceid") = service.Id.ToString()
+            For Each file As KeyValuePair(Of Integer, Dictionary(Of String, String)) In values
+                For Each value As KeyValuePair(Of String, String) In file.Value
+                    arguments(file.Key & "." & value.Key) = value.Value
+                Next
+            Next
+            If runAt.HasValue AndAlso runAt.Value <= Date.Now Then runAt = Nothing
+            Dim task As New Task With {.Name = action & " " & service.Name, .ServerId = service.ServerId, .ServiceId = service.Id}
+            If runAt.HasValue Then task.ScheduledTime = runAt.Value.ToUniversalTime()
+            Dim taskStep As TaskStep = task.AddStep(action & " Service", actionKind, service.ServerId, arguments.ToString())
+            If runAt.HasValue Then Return Nothing
+            task.Execute()
+            Return If(task.Status = TCAdmin.TaskScheduler.SDK.Resources.Objects.TaskStatus.Error, TCAdmin.SDK.Objects.ObjectBase.GetById(Of TaskStep)(taskStep.Id).CurrentAction, Nothing)
+        End Function
+
+        ''' <summary>The config files' values that a step's settings keep (CreateTask), by config file id.</summary>
+        Public Shared Function StepValues(settings As NameValueCollection) As Dictionary(Of Integer, Dictionary(Of String, String))
+            Dim values As New Dictionary(Of Integer, Dictionary(Of String, String))()
+            For Each key As String In settings.AllKeys
+                Dim parts As String() = If(key, String.Empty).Split(New Char() {"."c}, 2)
+                Dim fileId As Integer
+                If parts.Length < 2 OrElse Not Integer.TryParse(parts(0), fileId) Then Continue For
+                If Not values.ContainsKey(fileId) Then values(fileId) = New Dictionary(Of String, String)()
+                values(fileId)(parts(1)) = settings(key)
+            Next
+            Return values
+        End Function
+
+        ''' <summary>A reinstall's step: the service reinstalled by its server's monitor with the values kept.</summary>
+        Public Shared Sub Run(taskStep As TaskStep)
+            Dim settings As NameValueCollection = Nothing
+            Dim service As Service = ServiceTaskDetails.StepService(taskStep, settings)
+            service.Reinstall(StepValues(settings))
+            taskStep.AppendLog(service.Name & ": reinstalled.")
         End Sub
     End Class
 End Namespace

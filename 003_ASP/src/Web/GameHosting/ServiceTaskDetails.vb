@@ -109,7 +109,7 @@ Namespace Web.GameHosting
         Protected MustOverride Sub SaveSettings(settings As NameValueCollection)
 
         ''' <summary>The settings of a step of a service task, and its service (an error when it is gone).</summary>
-        Protected Shared Function StepService(taskStep As TaskStep, ByRef settings As NameValueCollection) As Service
+        Public Shared Function StepService(taskStep As TaskStep, ByRef settings As NameValueCollection) As Service
             settings = HttpUtility.ParseQueryString(If(taskStep.Arguments, String.Empty))
             Dim found As Service = TCAdmin.SDK.Objects.ObjectBase.GetById(Of Service)(CInt(If(settings("serviceid"), "0")))
             If found Is Nothing Then Throw New InvalidOperationException("The service of the task does not exist.")

@@ -197,16 +197,18 @@ Namespace Web.GameHosting
             ShowService()
         End Sub
 
-        ''' <summary>Start, restart and stop (told apart by CommandName), carried out by the monitor of the service's server.</summary>
+        ''' <summary>
+        ''' Start, restart and stop (told apart by CommandName): a task of the service with one step, of
+        ''' the restart task's kind, that the monitor of the service's server carries out; the task
+        ''' manager lists it. A step that fails shows its error.
+        ''' </summary>
         Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
-            Select Case DirectCast(sender, System.Web.UI.WebControls.LinkButton).CommandName
-                Case "Start"
-                    _service.Start()
-                Case "Restart"
-                    _service.Restart()
-                Case "Stop"
-                    _service.Stop()
-            End Select
+            Dim command As String = DirectCast(sender, System.Web.UI.WebControls.LinkButton).CommandName
+            Dim task As New TCAdmin.TaskScheduler.SDK.Objects.Task With {.Name = command & " " & _service.Name, .ServerId = _service.ServerId, .ServiceId = _service.Id}
+            Dim taskStep As TCAdmin.TaskScheduler.SDK.Objects.TaskStep = task.AddStep(command & " Service", "~/Interface/GameHosting/UserControls/RestartServiceTaskDetails.ascx", _service.ServerId, "serviceid=" & _service.Id & "&action=" & command.ToLowerInvariant())
+            task.Execute()
+            _service = Service.GetSelectedService()
+            If task.Status = TCAdmin.TaskScheduler.SDK.Resources.Objects.TaskStatus.Error Then Me.Message1.ShowError(ObjectBase.GetById(Of TCAdmin.TaskScheduler.SDK.Objects.TaskStep)(taskStep.Id).CurrentAction)
             ShowService()
         End Sub
     End Class
