@@ -5,10 +5,11 @@ Namespace Web.GameHosting
     ''' Code-behind of the game guide (~/Interface/GameHosting/UserControls/GameGuide.ascx) on the create
     ''' game guide page: a new game in five steps (Back and Next): the guide's introduction, the server
     ''' and folder of the game's files, its executable and command line, its main configuration file,
-    ''' and its ports and query protocol; Finish creates the game, named after its folder, and opens it
-    ''' for editing. The folders, executables and configuration files are read from the chosen
-    ''' server's game files by the server's own service, which can't be had here: the lists stay
-    ''' empty, and the guide says no game folder was found.
+    ''' and its ports and query protocol; Finish creates the game, named after its folder, with the
+    ''' chosen configuration file (its contents as the template), and opens it for editing. The game
+    ''' folders are the folders in the server's game files path (its GameFilesPath setting, else
+    ''' GameFiles at its disk's root), read through the server's monitor; the executables and
+    ''' configuration files are the files in the chosen folder.
     ''' </summary>
     Public Class GameGuide
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -60,6 +61,50 @@ Namespace Web.GameHosting
             End Set
         End Property
 
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            AddHandler Me.Servers1.DropDownList.SelectedIndexChanged, AddressOf Servers1_SelectedIndexChanged
+        End Sub
+
+        Private ReadOnly Property Monitor As TCAdmin.SDK.ServerMonitor
+            Get
+                Return TCAdmin.SDK.Objects.ObjectBase.GetById(Of TCAdmin.SDK.Objects.Server)(CInt(Me.Servers1.SelectedValue)).GetMonitor()
+            End Get
+        End Property
+
+        ''' <summary>Lists the game folders of the chosen server, under its game files path.</summary>
+        Private Sub Servers1_SelectedIndexChanged(sender As Object, e As EventArgs)
+            Me.DropDownListGameFolder.Items.Clear()
+            Me.LabelGameFilesPath.Text = String.Empty
+            If String.IsNullOrEmpty(Me.Servers1.SelectedValue) Then Return
+            Dim server = TCAdmin.SDK.Objects.ObjectBase.GetById(Of TCAdmin.SDK.Objects.Server)(CInt(Me.Servers1.SelectedValue))
+            Dim monitor = server.GetMonitor()
+            Dim path As String = If(server.Setting("GameFilesPath"), monitor.Combine(monitor.GetRoot(), "GameFiles"))
+            Me.LabelGameFilesPath.Text = monitor.Combine(path, String.Empty)
+            If Not monitor.DirectoryExists(path) Then Return
+            Me.DropDownListGameFolder.DataSource = monitor.GetDirectories(path, False).Select(Function(name) New With {.Name = name, .FullName = monitor.Combine(path, name)}).ToList()
+            Me.DropDownListGameFolder.DataBind()
+        End Sub
+
+        ''' <summary>Lists the files of the chosen game folder, by their paths in it, as its executables and configuration files.</summary>
+        Private Sub ListGameFiles()
+            Dim folder As String = Me.DropDownListGameFolder.SelectedValue
+            Dim files = Me.Monitor.FindFiles(folder).Select(Function(f) f.Substring(folder.Length).TrimStart("\"c, "/"c)).OrderBy(Function(f) f, StringComparer.OrdinalIgnoreCase).ToList()
+            For Each list As TCAdmin.SDK.Web.UI.DropDownList In {Me.DropDownListExecutable, Me.DropDownListConfigFile}
+                list.Items.Clear()
+                For Each file As String In files
+                    list.Items.Add(file)
+                Next
+            Next
+            Me.DropDownListConfigFile_SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>Shows the chosen configuration file's contents.</summary>
+        Private Sub DropDownListConfigFile_SelectedIndexChanged(sender As Object, e As EventArgs) Handles DropDownListConfigFile.SelectedIndexChanged
+            Dim file As String = Me.DropDownListConfigFile.SelectedValue
+            Me.TextBoxConfigFileContents.Text = If(String.IsNullOrEmpty(file), String.Empty, Me.Monitor.ReadFile(Me.Monitor.Combine(Me.DropDownListGameFolder.SelectedValue, file)))
+        End Sub
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
             If Me.IsPostBack Then Return
@@ -78,6 +123,7 @@ Namespace Web.GameHosting
                 Me.Message1.ShowError("No game folder was found on the selected server.")
                 Return
             End If
+            If Me.CurrentStep = 2 Then Me.ListGameFiles()
             Me.CurrentStep = Math.Min(LastStep, Me.CurrentStep + 1)
         End Sub
 
@@ -88,6 +134,10 @@ Namespace Web.GameHosting
                 .GamePort = CInt(If(Me.NumericTextBoxGamePort.Value, 0)), .QueryPort = CInt(If(Me.NumericTextBoxQueryPort.Value, 0)),
                 .RConPort = CInt(If(Me.NumericTextBoxRConPort.Value, 0)), .QueryProtocol = Me.DropDownListQueryProtocol.SelectedValue}
             game.Save()
+            If Not String.IsNullOrEmpty(Me.DropDownListConfigFile.SelectedValue) Then
+                Dim configFile As New GameConfigFile With {.GameId = game.Id, .RelativePath = Me.DropDownListConfigFile.SelectedValue, .Template = Me.TextBoxConfigFileContents.Text}
+                configFile.Save()
+            End If
             Me.Response.Redirect("~/Interface/GameHosting/EditGame.aspx?gameid=" & game.Id, True)
         End Sub
 

@@ -3,7 +3,7 @@ Namespace Web.Base
     ''' Code-behind of the server picker (~/Interface/Base/UserControls/ObjectSelection/Servers.ascx):
     ''' a list of the stored servers, bound when first drawn when AutoDataBind is set (else when its
     ''' host binds it); SelectedValue is the chosen ServerId, and a value set before the list is bound is
-    ''' chosen once it is, if that server is there.
+    ''' chosen once it is, if that server is there; with AddEmptyItem="true" the list starts with an empty item.
     ''' </summary>
     Public Class ServerSelection
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -61,6 +61,7 @@ Namespace Web.Base
         Public Overrides Sub DataBind()
             Me.AdvancedDropDownList1.DataSource = TCAdmin.SDK.Objects.ObjectBase.GetList(Of TCAdmin.SDK.Objects.Server)()
             Me.AdvancedDropDownList1.DataBind()
+            If Me.Attributes("AddEmptyItem") = "true" Then Me.DropDownList.Items.Insert(0, String.Empty)
             Me.ViewState("Bound") = True
             Me.SelectedValue = _selectedValue
         End Sub
