@@ -73,4 +73,19 @@ Public Class GamesTests
         browser.Post("ButtonQuery", "TextBoxGameServerIp", "127.0.0.1", "NumericTextBoxQueryPort", "27015")
         Assert.Contains("The game server 127.0.0.1:27015 did not respond.", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AMailTemplateChosenOnTheGameFormIsKept()
+        Dim browser = Site.SignIn()
+        Dim name = "Mail" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim templateId = MailTemplatesTests.CreateTemplate(browser, name, "Installed", "Your server is ready.")
+        Dim id = CreateGame(browser, name, "DropDownListInstallUserTemplate", templateId)
+        Dim chosen = Function(list As String) Regex.Match(browser.Html, list & """[^>]*>(?:(?!</select>)[\s\S])*<option selected=""selected"" value=""(\d*)"">").Groups(1).Value
+        Assert.Equal(templateId, chosen("DropDownListInstallUserTemplate"))
+        Assert.Contains(">" & name & "</option>", browser.Html)
+        browser.Post("save", "DropDownListInstallUserTemplate", "", "DropDownListReinstallAdminTemplate", templateId)
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        Assert.Equal("", chosen("DropDownListInstallUserTemplate"))
+        Assert.Equal(templateId, chosen("DropDownListReinstallAdminTemplate"))
+    End Sub
 End Class

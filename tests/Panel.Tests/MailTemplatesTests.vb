@@ -10,7 +10,7 @@ Public Class MailTemplatesTests
     End Sub
 
     ''' <summary>Makes a template through the list's New (based on none) and returns its id, from its row link.</summary>
-    Private Shared Function CreateTemplate(browser As Browser, name As String, subject As String, text As String) As String
+    Friend Shared Function CreateTemplate(browser As Browser, name As String, subject As String, text As String) As String
         browser.Open("Interface/Base/MailTemplates.aspx")
         browser.PostBack("LinkButtonNew", "DropDownListBaseTemplates", "")
         browser.Post("save", "TextBoxTemplateName", name, "TextBoxSubject", subject, "TextBoxTextBody", text)

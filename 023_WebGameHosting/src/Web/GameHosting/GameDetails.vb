@@ -552,6 +552,13 @@ Partial Public Class GameDetails
                 list.Items.Add(protocol)
             Next
         Next
+        Dim mailTemplates As List(Of CustomMailTemplate) = ObjectBase.GetList(Of CustomMailTemplate)()
+        For Each list As DropDownList In {Me.DropDownListInstallUserTemplate, Me.DropDownListInstallAdminTemplate, Me.DropDownListReinstallUserTemplate, Me.DropDownListReinstallAdminTemplate}
+            list.Items.Add(New ListItem(String.Empty, String.Empty))
+            list.DataSource = mailTemplates
+            list.AppendDataBoundItems = True
+            list.DataBind()
+        Next
         Dim templates As List(Of Game) = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.IsGameTemplate)
         For Each list As DropDownList In Me.TemplateLists
             list.Items.Add(New ListItem(String.Empty, String.Empty))
