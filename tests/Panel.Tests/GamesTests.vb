@@ -88,4 +88,24 @@ Public Class GamesTests
         Assert.Equal("", chosen("DropDownListInstallUserTemplate"))
         Assert.Equal(templateId, chosen("DropDownListReinstallAdminTemplate"))
     End Sub
+
+    <Fact>
+    Public Sub AGameTakesTheSettingsAndItemsOfTheTemplatesChosen()
+        Dim browser = Site.SignIn()
+        Dim name = "Tpl" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim templateId = CreateGame(browser, name, "CheckBoxIsGameTemplate", "on", "NumericTextBoxGamePort", "27100", "TextBoxDefaultCmdLine", "+template")
+        browser.Open("Interface/GameHosting/CreateGameScript.aspx?gameid=" & templateId)
+        browser.Post("save", "TextBoxDescription", name & " script")
+        Dim id = CreateGame(browser, name & "b", "NumericTextBoxGamePort", "27015", "TextBoxDefaultCmdLine", "+own",
+            "DropDownListGamePortsTemplate", templateId, "DropDownListScriptsTemplate", templateId)
+        Assert.Contains("value=""27100""", browser.Html)
+        Assert.Contains("+own", browser.Html)
+        Assert.Matches("<input id=""[^""]*CheckBoxIsGameTemplate""(?![^>]*checked)", browser.Html)
+        ' Saved again with the same choice, the game keeps its own changes and takes no second copy.
+        browser.Post("save", "NumericTextBoxGamePort", "27200")
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        Assert.Contains("value=""27200""", browser.Html)
+        browser.Open("Interface/GameHosting/GameScripts.aspx?gameid=" & id)
+        Assert.Single(Regex.Matches(browser.Html, ">" & name & " script<"))
+    End Sub
 End Class

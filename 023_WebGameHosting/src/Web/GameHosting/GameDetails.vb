@@ -10,7 +10,7 @@ Imports TCAdmin.SDK.Objects
 ''' NewGameMode it creates a game (CreateGame.aspx); without it, it edits the game of ?gameid=
 ''' (EditGame.aspx) and can delete it or export it (for the game import dialog). Each settings tab's boxes are kept in the game's property of
 ''' the same name; the templates tab names, for each group of settings, a game template
-''' (IsGameTemplate) whose settings the game takes. The service information tab belongs to a game
+''' (IsGameTemplate) whose settings (or sub-items) the game takes, copied when it is chosen. The service information tab belongs to a game
 ''' service's settings and is not shown for a game; with ServiceMode (ServiceSettings.aspx) the form
 ''' shows only that tab, for the service of ?serviceid=, and saves it to the service.
 ''' </summary>
@@ -678,15 +678,94 @@ Partial Public Class GameDetails
         Next
         record.FileManagerSettings = Me.FileManagerSettings1.Settings
         record.FeaturePermissions = Me.GamePermissions1.Permissions
+        Dim previous As System.Collections.Specialized.NameValueCollection = System.Web.HttpUtility.ParseQueryString(If(record.Templates, String.Empty))
         Dim templates As System.Collections.Specialized.NameValueCollection = System.Web.HttpUtility.ParseQueryString(String.Empty)
+        Dim taken As New List(Of KeyValuePair(Of DropDownList, Game))
         For Each list As DropDownList In Me.TemplateLists
-            If list.SelectedValue <> String.Empty Then templates(list.ID) = list.SelectedValue
+            If list.SelectedValue = String.Empty Then Continue For
+            templates(list.ID) = list.SelectedValue
+            Dim template As Game = ObjectBase.GetById(Of Game)(CInt(list.SelectedValue))
+            If list.SelectedValue <> previous(list.ID) AndAlso template IsNot Nothing Then taken.Add(New KeyValuePair(Of DropDownList, Game)(list, template))
         Next
         record.Templates = templates.ToString()
+        For Each pair As KeyValuePair(Of DropDownList, Game) In taken
+            CopyTemplateSettings(pair.Key, pair.Value, record)
+        Next
         Me.RecordInformation1.SaveRecordInformation(record)
         record.Save()
+        For Each pair As KeyValuePair(Of DropDownList, Game) In taken
+            CopyTemplateItems(pair.Key, pair.Value, record)
+        Next
         If Me.NewGameMode Then Me.Response.Redirect("~/Interface/GameHosting/EditGame.aspx?gameid=" & record.Id, True)
         Me.TabToolBar1.ShowInformation("The game has been saved.")
+    End Sub
+
+    ''' <summary>The settings tab (or the settings named) each list of the templates tab takes from its template game.</summary>
+    Private ReadOnly Property TemplateSettings As Dictionary(Of DropDownList, Object)
+        Get
+            Return New Dictionary(Of DropDownList, Object) From {
+                {Me.DropDownListFileAndDirectoriesTemplate, Me.PageViewFilesAndDirectories}, {Me.DropDownListGamePortsTemplate, Me.PageViewGamePorts},
+                {Me.DropDownListGeneralSettingsTemplate, Me.PageViewGeneralSettings}, {Me.DropDownListCommandLinesTemplate, Me.PageViewCmdLines},
+                {Me.DropDownListSteamTemplate, Me.PageViewSteamSettings}, {Me.DropDownListPunkbusterTemplate, Me.PageViewPunkbusterSettings},
+                {Me.DropDownListFileManagerTemplate, Me.PageViewFileManager}, {Me.DropDownListTextConsoleTemplate, Me.PageViewTextConsole},
+                {Me.DropDownListWebConsoleTemplate, Me.PageViewWebConsole}, {Me.DropDownListFeaturePermissionsTemplate, Me.PageViewFeaturePermissions},
+                {Me.DropDownListIdentityTemplate, Me.PageViewIdentity}, {Me.DropDownListFastDownloadTemplate, Me.PageViewFastDownload},
+                {Me.DropDownListQueryMonitoring, {"QueryInterval", "QueryIntervalRetry", "QueryMaxRestarts", "AdditionalSlotsAllowed", "StatsCollectionInterval",
+                    "DetailedStatsMaxDays", "HistoricalStatsMaxDays", "EnableQueryFailureDetection", "EnableSlotDetection", "EnablePrivateDetection",
+                    "EnableBrandDetection", "EnableRuleDetection", "EnableLiveStats", "EnableStats", "QueryFailureActions", "MaxQueryFailuresActions",
+                    "SlotDetectionActions", "PrivateDetectionActions", "BrandDetectionActions", "QueryFailureUserTemplate", "QueryFailureAdminTemplate",
+                    "MaxQueryFailuresUserTemplate"}},
+                {Me.DropDownListBukGet, GetType(Game).GetProperties().Select(Function(p) p.Name).Where(Function(n) n.StartsWith("BukGet")).ToArray()},
+                {Me.DropDownListGameTrackerDotCom, GetType(Game).GetProperties().Select(Function(p) p.Name).Where(Function(n) n.StartsWith("GameTracker")).ToArray()}}
+        End Get
+    End Property
+
+    ''' <summary>The game's sub-items each list of the templates tab copies from its template game.</summary>
+    Private ReadOnly Property TemplateItems As Dictionary(Of DropDownList, Type())
+        Get
+            Return New Dictionary(Of DropDownList, Type()) From {
+                {Me.DropDownListCustomVariablesConfigFilesTemplate, {GetType(CustomVariable), GetType(GameConfigFile)}}, {Me.DropDownListScriptsTemplate, {GetType(GameScript)}},
+                {Me.DropDownListModsTemplate, {GetType(GameMod)}}, {Me.DropDownListMapPacksTemplate, {GetType(GameMapPack)}}, {Me.DropDownListUpdatesTemplate, {GetType(GameUpdate)}},
+                {Me.DropDownListKeysTemplate, {GetType(GameKey)}}, {Me.DropDownListMailTemplate, {GetType(GameMailTemplate)}}, {Me.DropDownListLinksTemplate, {GetType(GameLink)}},
+                {Me.DropDownListFileSystemPermissionsTemplate, {GetType(GameFileSystem)}}}
+        End Get
+    End Property
+
+    ''' <summary>Gives the game the settings of the template game chosen in a list of the templates tab: those of its tab, or those it names.</summary>
+    Private Sub CopyTemplateSettings(list As DropDownList, template As Game, record As Game)
+        Dim group As Object = Nothing
+        If Not Me.TemplateSettings.TryGetValue(list, group) Then Return
+        Dim names As IEnumerable(Of String) = TryCast(group, String())
+        If names Is Nothing Then
+            Dim view As Control = DirectCast(group, Control)
+            Dim inView As Func(Of Control, Boolean) = Function(c)
+                                                          Do While c IsNot Nothing AndAlso c IsNot view
+                                                              c = c.Parent
+                                                          Loop
+                                                          Return c IsNot Nothing
+                                                      End Function
+            names = Me.Settings.Where(Function(s) inView(s.Key)).Select(Function(s) s.Value).
+                Concat(Me.RadioGroups.Where(Function(g) inView(g.Value(0))).Select(Function(g) g.Key)).ToList()
+            If view Is Me.PageViewFileManager Then record.FileManagerSettings = template.FileManagerSettings
+            If view Is Me.PageViewFeaturePermissions Then record.FeaturePermissions = template.FeaturePermissions
+        End If
+        For Each name As String In names
+            CallByName(record, name, CallType.Set, CallByName(template, name, CallType.Get))
+        Next
+    End Sub
+
+    ''' <summary>Gives the (saved) game copies of the sub-items of the template game chosen in a list of the templates tab.</summary>
+    Private Sub CopyTemplateItems(list As DropDownList, template As Game, record As Game)
+        Dim types As Type() = Nothing
+        If Not Me.TemplateItems.TryGetValue(list, types) Then Return
+        For Each itemType As Type In types
+            Dim gameId As Reflection.PropertyInfo = itemType.GetProperty("GameId")
+            For Each item As ObjectBase In ObjectBase.GetList(itemType).Where(Function(i) CInt(gameId.GetValue(i)) = template.Id)
+                item.Id = 0
+                gameId.SetValue(item, record.Id)
+                item.Save()
+            Next
+        Next
     End Sub
 
     ''' <summary>Shows only the service information tab, with the service's game, slots, addresses and command line.</summary>
