@@ -133,4 +133,13 @@ Public Class GameItemsTests
         Assert.Contains("value=""*.cfg;*.ini""", browser.Html)
         Assert.Matches("<input id=""[^""]*CheckBoxFilePermissionWrite""[^>]*checked", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub TheDefaultVariablesAreListedReadOnly()
+        Dim browser = Site.SignIn()
+        Dim gameId = GamesTests.CreateGame(browser, NewName("Defaults"))
+        browser.Open("Interface/GameHosting/GameCustomVariables.aspx?gameid=" & gameId)
+        ' Plain cells, with no link to a form.
+        Assert.Contains("<td>QueryPort</td><td>The game server&#39;s query port.</td>", browser.Html)
+    End Sub
 End Class

@@ -1,7 +1,7 @@
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the custom variables list (~/Interface/GameHosting/UserControls/GameCustomVariables.ascx):
-    ''' the custom variables of the game of ?gameid=, and the default variables every game server has.
+    ''' the custom variables of the game of ?gameid=, and (read-only) the default variables every game server has.
     ''' </summary>
     Public Class GameCustomVariables1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -18,6 +18,7 @@ Namespace Web.GameHosting
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
+            TCAdmin.SDK.Objects.DefaultVariable.GetDefaultVariables()
             ShowGameItems(Me.GridCustomVariables, "~/Interface/GameHosting/EditGameCustomVariable.aspx?gameid={0}&variableid={1}")
         End Sub
     End Class
