@@ -58,8 +58,8 @@ Public Class GamesTests
         browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", exported.Replace(">" & name & "<", ">" & name & " copy<"))
         Assert.Contains("The game " & name & " copy has been imported.", browser.Html)
 
-        browser.Open("Interface/GameHosting/Games.aspx")
-        Dim copyId = Regex.Match(browser.Html, "gameid=(\d+)"">" & name & " copy<").Groups(1).Value
+        ' The games list shows its first page only; the copy's id is read from the store.
+        Dim copyId = Regex.Match(IO.File.ReadAllText(IO.Path.Combine(Site.Data, "TCAdmin.GameHosting.SDK.Objects.Game.xml")), "<Object Id=""(\d+)"">(?:(?!</Object>).)*>" & name & " copy<", RegexOptions.Singleline).Groups(1).Value
         Assert.NotEqual(id, copyId)
         browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & copyId)
         Assert.Contains("value=""64""", browser.Html)
@@ -72,5 +72,40 @@ Public Class GamesTests
         browser.Open("Interface/GameHosting/GameQueryTool.aspx")
         browser.Post("ButtonQuery", "TextBoxGameServerIp", "127.0.0.1", "NumericTextBoxQueryPort", "27015")
         Assert.Contains("The game server 127.0.0.1:27015 did not respond.", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AMailTemplateChosenOnTheGameFormIsKept()
+        Dim browser = Site.SignIn()
+        Dim name = "Mail" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim templateId = MailTemplatesTests.CreateTemplate(browser, name, "Installed", "Your server is ready.")
+        Dim id = CreateGame(browser, name, "DropDownListInstallUserTemplate", templateId)
+        Dim chosen = Function(list As String) Regex.Match(browser.Html, list & """[^>]*>(?:(?!</select>)[\s\S])*<option selected=""selected"" value=""(\d*)"">").Groups(1).Value
+        Assert.Equal(templateId, chosen("DropDownListInstallUserTemplate"))
+        Assert.Contains(">" & name & "</option>", browser.Html)
+        browser.Post("save", "DropDownListInstallUserTemplate", "", "DropDownListReinstallAdminTemplate", templateId)
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        Assert.Equal("", chosen("DropDownListInstallUserTemplate"))
+        Assert.Equal(templateId, chosen("DropDownListReinstallAdminTemplate"))
+    End Sub
+
+    <Fact>
+    Public Sub AGameTakesTheSettingsAndItemsOfTheTemplatesChosen()
+        Dim browser = Site.SignIn()
+        Dim name = "Tpl" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim templateId = CreateGame(browser, name, "CheckBoxIsGameTemplate", "on", "NumericTextBoxGamePort", "27100", "TextBoxDefaultCmdLine", "+template")
+        browser.Open("Interface/GameHosting/CreateGameScript.aspx?gameid=" & templateId)
+        browser.Post("save", "TextBoxDescription", name & " script")
+        Dim id = CreateGame(browser, name & "b", "NumericTextBoxGamePort", "27015", "TextBoxDefaultCmdLine", "+own",
+            "DropDownListGamePortsTemplate", templateId, "DropDownListScriptsTemplate", templateId)
+        Assert.Contains("value=""27100""", browser.Html)
+        Assert.Contains("+own", browser.Html)
+        Assert.Matches("<input id=""[^""]*CheckBoxIsGameTemplate""(?![^>]*checked)", browser.Html)
+        ' Saved again with the same choice, the game keeps its own changes and takes no second copy.
+        browser.Post("save", "NumericTextBoxGamePort", "27200")
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
+        Assert.Contains("value=""27200""", browser.Html)
+        browser.Open("Interface/GameHosting/GameScripts.aspx?gameid=" & id)
+        Assert.Single(Regex.Matches(browser.Html, ">" & name & " script<"))
     End Sub
 End Class
