@@ -85,6 +85,9 @@ Public Class ImportsTests
         browser = Site.SignIn()
         browser.Open("Interface/GameHosting/UserGameServers.aspx?userid=" & StoredId(Site, "TCAdmin.SDK.Objects.User", "UserName", database))
         Assert.Contains("serviceid=" & serviceId & """>27115<", browser.Html)
+        ' With its version-1 billing id.
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & serviceId)
+        Assert.Matches("<input[^>]*value=""B1""[^>]*TextBoxBillingId", browser.PostBack("LinkButtonSetBillingInfo"))
     End Sub
 
     <Fact>

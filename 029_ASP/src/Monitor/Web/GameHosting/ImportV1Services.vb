@@ -9,8 +9,8 @@ Namespace Monitor.Web.GameHosting
     ''' USER_NAME, and in its extended properties the server to put them on, the version-1 database and
     ''' whether to delete them there): each becomes a service of the game of its short name for the user
     ''' of that name (imported before by the users import), on the server, at its IP address and port,
-    ''' with its folder; one already there, or whose game or user is missing, is skipped. Answers with a
-    ''' line a service.
+    ''' with its billing id and its folder; one already there, or whose game or user is missing, is
+    ''' skipped. Answers with a line a service.
     ''' </summary>
     Public Class ImportV1Services
         Inherits Global.Monitor.Web.Base.MonitorPage
@@ -51,7 +51,7 @@ Namespace Monitor.Web.GameHosting
                 Dim service As New Service With {.UserId = TCAdmin.SDK.Objects.User.GetUserByUserName(Value(row, "USER_NAME")).Id, .ServerId = serverId, .GameId = game.Id,
                     .GameShortName = game.ShortName, .Name = game.Name, .IpAddress = Value(row, "SERVER_IP"), .GamePort = game.GamePort + portOffset,
                     .QueryPort = If(game.QueryPort = 0, 0, game.QueryPort + portOffset), .RConPort = If(game.RConPort = 0, 0, game.RConPort + portOffset),
-                    .Slots = CInt(Val(Value(row, "SLOTS")))}
+                    .Slots = CInt(Val(Value(row, "SLOTS"))), .BillingId = Value(row, "BILLING_ID")}
                 service.Save()
                 service.CreateFiles(Nothing)
                 imported.Add(New Dictionary(Of String, String) From {{"SERVICE_ID", id}})
