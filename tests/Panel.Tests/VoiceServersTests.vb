@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Net
 Imports System.Net.Http
 
@@ -22,8 +23,8 @@ Public Class VoiceServersTests
         Return Regex.Match(browser.Html, "tsid=(\d+)"">" & name & "<").Groups(1).Value
     End Function
 
-    ''' <summary>Creates a user and a voice service for it on the record; returns the address of the service's home.</summary>
-    Private Shared Function CreateService(browser As Browser, recordId As String) As String
+    ''' <summary>Creates a user and a voice service for it on the record (with the create form's fields given); returns the address of the service's home.</summary>
+    Private Shared Function CreateService(browser As Browser, recordId As String, ParamArray more As String()) As String
         Dim user = NewName("voice")
         browser.Open("Interface/Base/CreateRole.aspx")
         browser.Post("save", "TextBoxRoleName", user)
@@ -35,7 +36,7 @@ Public Class VoiceServersTests
         Assert.NotEmpty(userId)
         browser.Change("VoiceServerType", "RadioButtonCreateTeamSpeakServer")
         browser.Change("TeamSpeakServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", recordId)
-        browser.Post("save", "UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", userId, "NumericTextBoxVoiceServerSlots", "8", "CheckBoxStartVoiceServerAfterCreation", Nothing)
+        browser.Post("save", {"UsersOwner$AdvancedDropDownList1$AdvancedDropDownList1", userId, "NumericTextBoxVoiceServerSlots", "8", "CheckBoxStartVoiceServerAfterCreation", Nothing}.Concat(more).ToArray())
         Assert.EndsWith("/Interface/GameHosting/TeamSpeakServiceHome.aspx", browser.Url.AbsolutePath)
         Return browser.Url.PathAndQuery
     End Function
@@ -63,6 +64,12 @@ Public Class VoiceServersTests
         Assert.StartsWith("400 ", Assert.Throws(Of HttpRequestException)(Function() browser.Open(callback & "Launch")).Message)
 
         Dim view = home.Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
+        ' The voice server's view counts its running virtual servers (not a stopped one) and their channels.
+        CreateService(browser, recordId)
+        browser.Open(view & "global")
+        Assert.Contains("LabelGlobalTotalServicesDisplay"">1<", browser.Html)
+        Assert.Contains("LabelGlobalTotalChannelsDisplay"">1<", browser.Html)
+        Assert.Contains("<td>Default Channel</td>", browser.Open(view & "channels"))
         browser.Open(view & "tokens")
         browser.Post("ButtonSave", "TextBoxDescription", "for the guests")
         Assert.Contains(">for the guests<", browser.Html)
@@ -77,9 +84,12 @@ Public Class VoiceServersTests
     End Sub
 
     <Fact>
-    Public Sub UsersAndBansEditedInTheBrowserAreKept()
+    Public Sub SettingsUsersAndBansEditedInTheBrowserAreKept()
         Dim browser = Site.SignIn()
-        Dim view = CreateService(browser, CreateRecord(browser, NewName("Voice"))).Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
+        Dim home = CreateService(browser, CreateRecord(browser, NewName("Voice")), "TextBoxVoiceServerUploadQuota", "500", "DropDownListVoiceServerStartup", "1")
+        Dim view = home.Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
+        browser.Open(view & "settings")
+        browser.Post("save", "TextBoxServiceWelcome", "Welcome aboard", "TextBoxDownloadQuota", "300")
         browser.Open(view & "users")
         browser.Post("ButtonSave", "TextBoxUserName", "alice", "TextBoxPassword", "first")
         OpenRow(browser, "alice")
@@ -99,6 +109,13 @@ Public Class VoiceServersTests
         browser.Open(view & "bans")
         Assert.Contains(">10.0.0.7<", browser.Html)
         Assert.DoesNotContain(">10.0.0.6<", browser.Html)
+        ' The create form's quota and startup, and the settings saved in the browser.
+        browser.Open(view & "settings")
+        Assert.Contains("value=""Welcome aboard""", browser.Html)
+        Assert.Contains("value=""500""", browser.Html)
+        Assert.Contains("value=""300""", browser.Html)
+        Dim stored = XDocument.Load(Path.Combine(Site.Data, "TCAdmin.GameHosting.SDK.Objects.TeamSpeakService.xml")).Root.Elements("Object").Select(Function(o) o.Elements("Value").ToDictionary(Function(v) CStr(v.Attribute("Name")), Function(v) v.Value))
+        Assert.Equal("Manual", stored.Single(Function(o) home.EndsWith($"tsid={o("TeamSpeakId")}&port={o("Port")}"))("Startup"))
     End Sub
 
     <Fact>

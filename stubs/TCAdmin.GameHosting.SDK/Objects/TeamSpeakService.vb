@@ -70,6 +70,24 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        Public Property Startup As TCAdmin.SDK.Resources.Objects.ServiceStartup
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ServiceStartup), If(GetValue("Startup"), "Automatic")), TCAdmin.SDK.Resources.Objects.ServiceStartup)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ServiceStartup)
+                SetValue("Startup", value.ToString())
+            End Set
+        End Property
+
+        Public Property Priority As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass
+            Get
+                Return CType([Enum].Parse(GetType(TCAdmin.SDK.Resources.Objects.ProcessPriorityClass), If(GetValue("Priority"), "Normal")), TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+            End Get
+            Set(value As TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+                SetValue("Priority", value.ToString())
+            End Set
+        End Property
+
         ''' <summary>A suspended service is stopped and can't be started until it is enabled again.</summary>
         Public Property Suspended As Boolean
             Get

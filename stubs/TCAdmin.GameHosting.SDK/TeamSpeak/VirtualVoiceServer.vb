@@ -1,5 +1,6 @@
 ' Stand-in for a virtual voice server of the TeamSpeak server program (see VoiceServerHost): it
-' runs or not; its users, tokens and bans are VoiceServerItem objects with its record id and port.
+' runs or not, has its slots and settings; its users, tokens and bans are VoiceServerItem objects
+' with its record id and port; its channels are the same few for every virtual server.
 Namespace TCAdmin.GameHosting.SDK.TeamSpeak
     Public Class VirtualVoiceServer
         Inherits VoiceServerItem
@@ -11,6 +12,22 @@ Namespace TCAdmin.GameHosting.SDK.TeamSpeak
             Set(value As Integer)
                 SetValue("Slots", value)
             End Set
+        End Property
+
+        ''' <summary>Its other settings by name: WelcomeMessage, Password, UploadQuota, DownloadQuota, and a version-2 server's ServerType, WebPostPostUrl, WebPostLinkUrl and Codecs.</summary>
+        Public Property Setting(name As String) As String
+            Get
+                Return GetText("Setting." & name)
+            End Get
+            Set(value As String)
+                SetText("Setting." & name, value)
+            End Set
+        End Property
+
+        Public ReadOnly Property Channels As VoiceServerGroup()
+            Get
+                Return VoiceServerGroup.Channels
+            End Get
         End Property
 
         Public ReadOnly Property Running As Boolean

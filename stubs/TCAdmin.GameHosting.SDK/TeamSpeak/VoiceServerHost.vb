@@ -9,10 +9,17 @@ Namespace TCAdmin.GameHosting.SDK.TeamSpeak
         Private Sub New()
         End Sub
 
-        ''' <summary>Makes the virtual server (stopped, with no users, tokens or bans) unless it exists.</summary>
+        ''' <summary>Makes the virtual server (stopped, with no users, tokens or bans, with the record's default settings of its voice services) unless it exists.</summary>
         Public Shared Sub Create(teamSpeakId As Integer, port As Integer, slots As Integer)
             If GetServer(teamSpeakId, port) IsNot Nothing Then Return
             Dim server As New VirtualVoiceServer With {.TeamSpeakId = teamSpeakId, .Port = port, .Slots = slots}
+            Dim record As Objects.TeamSpeakServer = ObjectBase.GetById(Of Objects.TeamSpeakServer)(teamSpeakId)
+            If record IsNot Nothing Then
+                For Each name As String In {"UploadQuota", "DownloadQuota", "WebPostPostUrl", "WebPostLinkUrl"}
+                    server.Setting(name) = record.Setting(name)
+                Next
+                server.Setting("WelcomeMessage") = record.Setting(If(record.Version = 3, "TS3WelcomeMessage", "WelcomeMessage"))
+            End If
             server.Save()
         End Sub
 

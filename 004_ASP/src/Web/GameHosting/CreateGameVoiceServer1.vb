@@ -7,7 +7,8 @@ Namespace Web.GameHosting
     ''' built from its pieces CreateGameVoiceServer.N.ascx.*) on the create game voice server page: the
     ''' owner, the game server's and the voice server's settings, and their billing. Save makes, for
     ''' the existing user chosen as owner, the TeamSpeak voice service when that is chosen (on the voice
-    ''' server record chosen, on the port given or the record's next free one), else the game service
+    ''' server record chosen, on the port given or the record's next free one, with its startup and
+    ''' priority, its virtual server with the quotas and codecs given), else the game service
     ''' on the server chosen; starts it when asked, then opens its home.
     ''' </summary>
     Public Class CreateGameVoiceServer1
@@ -290,8 +291,16 @@ Namespace Web.GameHosting
             End If
             Dim service As New TeamSpeakService With {.TeamSpeakId = server.Id, .Port = port, .UserId = owner.Id, .Name = server.Name,
                 .Slots = CInt(If(Me.NumericTextBoxVoiceServerSlots.Value, 0)), .IsPrivate = Me.CheckBoxVoiceServerPrivate.Checked,
-                .BillingId = Me.TextBoxVoiceServerBillingId.Text.Trim()}
+                .BillingId = Me.TextBoxVoiceServerBillingId.Text.Trim(), .Startup = CType(CInt(Me.DropDownListVoiceServerStartup.SelectedValue), TCAdmin.SDK.Resources.Objects.ServiceStartup),
+                .Priority = CType(CInt(Me.DropDownListVoiceServerPriority.SelectedValue), TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)}
             service.Create()
+            ' The quotas given (else the record's defaults) and a version-2 server's codecs are its virtual server's.
+            Dim virtualServer As TCAdmin.GameHosting.SDK.TeamSpeak.VirtualVoiceServer = service.VirtualServer
+            For Each quota As KeyValuePair(Of String, TCAdmin.SDK.Web.UI.TextBox) In New Dictionary(Of String, TCAdmin.SDK.Web.UI.TextBox) From {{"UploadQuota", Me.TextBoxVoiceServerUploadQuota}, {"DownloadQuota", Me.TextBoxVoiceServerDownloadQuota}}
+                If quota.Value.Text.Trim().Length > 0 Then virtualServer.Setting(quota.Key) = quota.Value.Text.Trim()
+            Next
+            If server.Version = 2 Then virtualServer.Setting("Codecs") = Me.PlaceHolderCodecs.Flags.ToString()
+            virtualServer.Save()
             If Me.CheckBoxStartVoiceServerAfterCreation.Checked Then service.VirtualServer.Start()
             Me.Response.Redirect(String.Format("~/Interface/GameHosting/TeamSpeakServiceHome.aspx?tsid={0}&port={1}", server.Id, port), True)
         End Sub

@@ -7,10 +7,12 @@ Namespace Web.GameHosting
     ''' Code-behind of the voice server browser (~/Interface/GameHosting/UserControls/TeamSpeakServerBrowser.ascx,
     ''' built from its pieces TeamSpeakServerBrowser.N.ascx.*) on the browser and status pages: the
     ''' voice service of ?tsid= and ?port= (nothing is drawn when there is none), as the voice
-    ''' server program has it. The tree on the left opens a view (?view=): the voice server (global),
-    ''' the virtual server (service: status, start, restart, stop), its settings (name, slots,
-    ''' private; saved with the tool bar), its users, tokens and bans (each a grid whose row opens it
-    ''' in its editor above the grid, which without a row makes a new one), and its channels. In
+    ''' server program has it. The tree on the left opens a view (?view=): the voice server (global:
+    ''' its running virtual servers and their channels counted), the virtual server (service: status,
+    ''' start, restart, stop), its settings (name, slots, private with the service; welcome message,
+    ''' password, quotas and a version-2 server's type, web post and codecs with the virtual server;
+    ''' saved with the tool bar), its users, tokens and bans (each a grid whose row opens it in its
+    ''' editor above the grid, which without a row makes a new one), and its channels (listed). In
     ''' SingleMode (the status page) it shows the one virtual server, without the voice server's view.
     ''' </summary>
     Public Class TeamSpeakServerBrowser1
@@ -195,6 +197,15 @@ Namespace Web.GameHosting
             End Get
         End Property
 
+        ''' <summary>The settings view's text boxes, kept as the virtual server's settings of those names.</summary>
+        Private ReadOnly Property SettingBoxes As Dictionary(Of String, TCAdmin.SDK.Web.UI.TextBox)
+            Get
+                Return New Dictionary(Of String, TCAdmin.SDK.Web.UI.TextBox) From {
+                    {"WelcomeMessage", Me.TextBoxServiceWelcome}, {"UploadQuota", Me.TextBoxUploadQuota}, {"DownloadQuota", Me.TextBoxDownloadQuota},
+                    {"WebPostPostUrl", Me.TextBoxWebPostPostUrl}, {"WebPostLinkUrl", Me.TextBoxWebPostLinkUrl}}
+            End Get
+        End Property
+
         ''' <summary>Set by the status page: only the virtual server's views.</summary>
         Public Property SingleMode As Boolean
 
@@ -249,6 +260,21 @@ Namespace Web.GameHosting
                 Me.TextBoxServiceName.Text = _service.Name
                 Me.NumericTextBoxServiceSlots.Value = _service.Slots
                 Me.CheckBoxServicePrivate.Checked = _service.IsPrivate
+                Dim server As VirtualVoiceServer = _service.VirtualServer
+                If server IsNot Nothing Then
+                    For Each box As KeyValuePair(Of String, TCAdmin.SDK.Web.UI.TextBox) In Me.SettingBoxes
+                        box.Value.Text = server.Setting(box.Key)
+                    Next
+                    If Me.DropDownListServiceType.Items.FindByValue(server.Setting("ServerType")) IsNot Nothing Then Me.DropDownListServiceType.SelectedValue = server.Setting("ServerType")
+                    Me.PlaceHolderCodecs.Flags = CLng(Val(server.Setting("Codecs")))
+                End If
+            End If
+            If _view = "channels" Then
+                Dim rows As New System.Text.StringBuilder()
+                For Each channel As VoiceServerGroup In If(_service.VirtualServer Is Nothing, New VoiceServerGroup() {}, _service.VirtualServer.Channels)
+                    rows.AppendFormat("<tr><td>{0}</td><td>{1}</td></tr>", channel.Id, System.Web.HttpUtility.HtmlEncode(channel.Name))
+                Next
+                Me.PlaceHolderChannels.Controls.Add(New System.Web.UI.LiteralControl("<table class=""rgMasterTable""><thead><tr><th class=""rgHeader"">Id</th><th class=""rgHeader"">Name</th></tr></thead><tbody>" & rows.ToString() & "</tbody></table>"))
             End If
         End Sub
 
@@ -274,6 +300,18 @@ Namespace Web.GameHosting
             _service.Slots = CInt(If(Me.NumericTextBoxServiceSlots.Value, 0))
             _service.IsPrivate = Me.CheckBoxServicePrivate.Checked
             _service.Save()
+            Dim server As VirtualVoiceServer = _service.VirtualServer
+            If server IsNot Nothing Then
+                server.Slots = _service.Slots
+                For Each box As KeyValuePair(Of String, TCAdmin.SDK.Web.UI.TextBox) In Me.SettingBoxes
+                    server.Setting(box.Key) = box.Value.Text.Trim()
+                Next
+                server.Setting("ServerType") = Me.DropDownListServiceType.SelectedValue
+                server.Setting("Codecs") = Me.PlaceHolderCodecs.Flags.ToString()
+                ' An empty password box keeps the password (it is not shown again).
+                If Me.TextBoxServicePassword.Text.Length > 0 Then server.Setting("Password") = Me.TextBoxServicePassword.Text
+                server.Save()
+            End If
             Me.TabToolBar1.ShowInformation("The changes have been saved.")
         End Sub
 
@@ -292,7 +330,9 @@ Namespace Web.GameHosting
             Me.PlaceHolderTS3ServiceInfo.Visible = version3
             Me.PlaceHolderTokens.Visible = Me.PlaceHolderTokens.Visible AndAlso version3
             Me.LabelGlobalVersionDisplay.Text = If(record Is Nothing, String.Empty, record.Version.ToString())
-            Me.LabelGlobalTotalServicesDisplay.Text = ObjectBase.GetList(Of TeamSpeakService)().FindAll(Function(s) s.TeamSpeakId = _service.TeamSpeakId).Count.ToString()
+            Dim running As List(Of VirtualVoiceServer) = ObjectBase.GetList(Of VirtualVoiceServer)().FindAll(Function(v) v.TeamSpeakId = _service.TeamSpeakId AndAlso v.Running)
+            Me.LabelGlobalTotalServicesDisplay.Text = running.Count.ToString()
+            Me.LabelGlobalTotalChannelsDisplay.Text = running.Sum(Function(v) v.Channels.Length).ToString()
             Me.LabelVirtualServerIdDisplay.Text = _service.Id.ToString()
             Me.LabelServiceStatusDisplay.Text = GetStatus(_service)
             Me.LabelServiceTotalUsersOnlineDisplay.Text = "0"
