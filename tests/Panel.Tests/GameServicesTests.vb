@@ -93,9 +93,14 @@ Public Class GameServicesTests
         Dim output = Regex.Match(browser.Html, "<iframe [^>]*src=""([^""]*StreamConsole\.aspx\?serviceid=" & id & ")""").Groups(1).Value
         browser.Open(output.TrimStart("/"c))
         Assert.Equal("started +port " & port & vbLf & "got status" & vbLf, browser.Html)
-        browser.Open("Interface/GameHosting/ServiceLogViewer.aspx?serviceid=" & id)
-        browser.PostBack("LinkButtonStreamFile")
-        Assert.Equal("started +port " & port & vbLf & "got status" & vbLf, browser.Html)
+        ' Stream and New Window (which posts into a new window) hand the log over to StreamFile.aspx.
+        For Each link In {"LinkButtonStreamFile", "LinkButtonStreamFileNewWindow"}
+            browser.Open("Interface/GameHosting/ServiceLogViewer.aspx?serviceid=" & id)
+            Assert.Matches("onclick=""var f=document.forms\[0\];f.target=&#39;_blank&#39;;__doPostBack\(&#39;[^&]*\$LinkButtonStreamFileNewWindow&#39;", browser.Html)
+            browser.PostBack(link)
+            Assert.EndsWith("/Public/FileSystem/StreamFile.aspx", browser.Url.AbsolutePath)
+            Assert.Equal("started +port " & port & vbLf & "got status" & vbLf, browser.Html)
+        Next
 
         browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
         browser.PostBack("LinkButtonStop")
@@ -124,6 +129,39 @@ Public Class GameServicesTests
         Assert.Contains("hostname &quot;Second&quot;", browser.Html)
         browser.Post("save", "TextBoxEditor", "hostname ""Third""")
         Assert.Equal("hostname ""Third""", IO.File.ReadAllText(file))
+
+        ' The values last saved from the form are kept with the service: shown where the file gives none.
+        IO.File.WriteAllText(file, "")
+        browser.Open("Interface/GameHosting/ServiceConfigFiles.aspx?serviceid=" & id)
+        browser.PostBack("LinkButtonConfigEditor")
+        Assert.Matches("<input (?=[^>]*value=""Second"")[^>]*FormViewer1\$Item0\$TextBox1""", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub TheServiceSettingsKeepItsOwnerStartupAndFoldersWhichItsStartUses()
+        Dim browser = Site.SignIn()
+        Dim prepared = Prepare(browser)
+        Dim id = CreateService(browser, prepared, "Settled")
+        Dim settings = "Interface/GameHosting/ServiceSettings.aspx?serviceid=" & id
+        browser.Open(settings)
+        Dim owner = "<option selected=""selected"" value=""" & prepared.UserId & """>" & prepared.UserName & "<"
+        Assert.Contains(owner, browser.Html)
+        Assert.Contains("<option selected=""selected"" value=""127.0.0.1"">", browser.Html)
+        Assert.Contains("value=""/Services/" & id & "/run.sh""", browser.Html)
+        Dim home = "/Homes/" & id
+        browser.Post("save", "DropDownListStartup", "1", "TextBoxRootDir", home, "TextBoxExecutable", home & "/bin/run.sh", "TextBoxWorkingDir", home & "/bin")
+        Assert.Contains("The service has been saved.", browser.Html)
+        browser.Open(settings)
+        Assert.Contains(owner, browser.Html)
+        Assert.Contains("<option selected=""selected"" value=""1"">Manual<", browser.Html)
+        Assert.Contains("value=""" & home & "/bin/run.sh""", browser.Html)
+
+        ' The start runs that executable in that working folder, its output in the root folder's log.
+        Dim folder = Path.Combine(Site.Servers, prepared.ServerId, "Homes", id)
+        WriteExecutable(Directory.CreateDirectory(Path.Combine(folder, "bin")).FullName, "echo ""in $(pwd)""")
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
+        browser.PostBack("LinkButtonStart")
+        WaitForLog(folder, home & "/bin" & vbLf)
     End Sub
 
     <Fact>

@@ -2,8 +2,8 @@
 ' server of a user, kept in the object store, with its game and server, the game's short name, the
 ' address players connect to and the settings of its pages (name, slots, command line). The game
 ' server itself can't be had here: the monitor stand-in of its server (TCAdmin.SDK.ServerMonitor)
-' keeps the service's folder (its config files, its console log) and runs the game's executable
-' when it is in that folder.
+' keeps the service's folder (its config files, its console log) and runs the service's executable
+' (its game's in that folder, unless its settings give another) when it is there.
 Namespace TCAdmin.GameHosting.SDK.Objects
     Public Class Service
         Inherits TCAdmin.SDK.Objects.ObjectBase
@@ -248,11 +248,37 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>The service's folder on its server: Services/(its id) on the server's disk.</summary>
-        Public ReadOnly Property RootDirectory As String
+        ''' <summary>The service's folder on its server: the one its settings give, else Services/(its id) on the server's disk.</summary>
+        Public Property RootDirectory As String
             Get
+                If Not String.IsNullOrEmpty(GetValue("RootDirectory")) Then Return GetValue("RootDirectory")
                 Return Me.Monitor.Combine(Me.Monitor.Combine(Me.Monitor.GetRoot(), "Services"), Me.Id.ToString(Globalization.CultureInfo.InvariantCulture))
             End Get
+            Set(value As String)
+                SetValue("RootDirectory", value)
+            End Set
+        End Property
+
+        ''' <summary>The executable the service runs: the one its settings give, else its game's in its folder (empty: none).</summary>
+        Public Property Executable As String
+            Get
+                If Not String.IsNullOrEmpty(GetValue("Executable")) Then Return GetValue("Executable")
+                Return If(Me.Game Is Nothing OrElse String.IsNullOrEmpty(Me.Game.RelativeExecutable), String.Empty, GetPath(Me.Game.RelativeExecutable))
+            End Get
+            Set(value As String)
+                SetValue("Executable", value)
+            End Set
+        End Property
+
+        ''' <summary>The folder the executable runs in: the one its settings give, else its game's working folder in the service's folder.</summary>
+        Public Property WorkingDirectory As String
+            Get
+                If Not String.IsNullOrEmpty(GetValue("WorkingDirectory")) Then Return GetValue("WorkingDirectory")
+                Return GetPath(If(Me.Game Is Nothing, Nothing, Me.Game.RelativeWorkingDir))
+            End Get
+            Set(value As String)
+                SetValue("WorkingDirectory", value)
+            End Set
         End Property
 
         ''' <summary>A path in the service's folder, from a path relative to it (a game's setting or a config file's).</summary>
@@ -326,10 +352,22 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Reinstall(configValues)
         End Sub
 
-        ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form.</summary>
+        ''' <summary>Writes a config file of the game in the service's folder from its template and the values of its form, which the service keeps (none given: none kept).</summary>
         Public Sub WriteConfigFile(file As GameConfigFile, values As IDictionary(Of String, String))
             SaveConfigFile(file, ReplaceVariables(file.Template, values))
+            Dim kept As System.Collections.Specialized.NameValueCollection = System.Web.HttpUtility.ParseQueryString(String.Empty)
+            For Each value As KeyValuePair(Of String, String) In If(values, New Dictionary(Of String, String)())
+                kept(value.Key) = value.Value
+            Next
+            SetValue("ConfigValues" & file.Id, If(kept.Count = 0, Nothing, kept.ToString()))
+            Save()
         End Sub
+
+        ''' <summary>The values of its form that a config file of the game was last written with (empty: none kept).</summary>
+        Public Function GetConfigValues(file As GameConfigFile) As Dictionary(Of String, String)
+            Dim kept As System.Collections.Specialized.NameValueCollection = System.Web.HttpUtility.ParseQueryString(If(GetValue("ConfigValues" & file.Id), String.Empty))
+            Return kept.AllKeys.ToDictionary(Function(key) key, Function(key) kept(key))
+        End Function
 
         ''' <summary>The text of a config file of the game in the service's folder (empty when it is not there).</summary>
         Public Function ReadConfigFile(file As GameConfigFile) As String
@@ -365,13 +403,12 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder; a suspended service is not started.</summary>
+        ''' <summary>Starts the service: runs its executable in its working folder with its command line when the executable is there; a suspended service is not started.</summary>
         Public Sub Start()
             If Me.Suspended OrElse Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
-            Dim game As Game = Me.Game
-            Dim executable As String = GetPath(game.RelativeExecutable)
-            Me.ProcessId = If(String.IsNullOrEmpty(game.RelativeExecutable) OrElse Not Me.Monitor.FileExists(executable), 0,
-                Me.Monitor.StartProcess(executable, Me.CommandLine, GetPath(game.RelativeWorkingDir), Me.ConsoleLogFile))
+            Dim executable As String = Me.Executable
+            Me.ProcessId = If(String.IsNullOrEmpty(executable) OrElse Not Me.Monitor.FileExists(executable), 0,
+                Me.Monitor.StartProcess(executable, Me.CommandLine, Me.WorkingDirectory, Me.ConsoleLogFile))
             SetValue("Status", "Running")
             SetValue("StartedOn", Date.UtcNow)
             Save()
@@ -413,7 +450,7 @@ Namespace TCAdmin.GameHosting.SDK.Objects
         Public Overrides Function GetGridColumns() As List(Of TCAdmin.SDK.Objects.GridColumnInfo)
             Dim shown As String() = {"Name", "IpAddress", "GamePort", "Slots"}
             Dim columns As List(Of TCAdmin.SDK.Objects.GridColumnInfo) = MyBase.GetGridColumns().ConvertAll(Function(c) New TCAdmin.SDK.Objects.GridColumnInfo(c.Name, c.HeaderText, shown.Contains(c.Name)))
-            columns.RemoveAll(Function(c) {"RootDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
+            columns.RemoveAll(Function(c) {"RootDirectory", "Executable", "WorkingDirectory", "ConsoleLogFile", "CommandLine", "ProcessId", "StartedOn", "Status"}.Contains(c.Name))
             ' The process columns show what the service's server's monitor knows of its running process.
             Const folder As String = "~/Interface/GameHosting/UserControls/Grid/GridColumns/"
             columns.Add(New TCAdmin.SDK.Objects.GridColumnInfo("Pid", "PID", True, folder & "ServicePid.ascx"))

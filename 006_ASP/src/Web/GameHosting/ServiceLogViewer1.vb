@@ -5,7 +5,7 @@ Namespace Web.GameHosting
     ''' Code-behind of a service's log viewer (~/Interface/GameHosting/UserControls/ServiceLogViewer.ascx):
     ''' the log files (by the game's log extensions, else .log) in the folder of the service of
     ''' ?serviceid= and its subfolders, read through the monitor of the service's server; a row's
-    ''' buttons download the file or show its text.
+    ''' buttons download the file or show its text (in this window or a new one).
     ''' </summary>
     Public Class ServiceLogViewer1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -54,18 +54,21 @@ Namespace Web.GameHosting
             Return paths
         End Function
 
+        ''' <summary>New Window posts the form back into a new window, where the answer opens the file.</summary>
         Protected Sub GridLinkButtonLoad(sender As Object, e As EventArgs)
+            Dim button As TCAdmin.SDK.Web.UI.LinkButton = DirectCast(sender, TCAdmin.SDK.Web.UI.LinkButton)
+            If button.CommandName = "StreamNewWindow" Then button.OnClientClick = "var f=document.forms[0];f.target='_blank';" & Me.Page.ClientScript.GetPostBackEventReference(button, String.Empty) & ";f.target='';return false;"
         End Sub
 
-        ''' <summary>Download sends the log file as an attachment; Stream and New Window show its text.</summary>
+        ''' <summary>Download sends the log file as an attachment; Stream and New Window hand it over to ~/Public/FileSystem/StreamFile.aspx, which shows its text (in this window, or in the new one).</summary>
         Protected Sub GridLinkButtonClick(sender As Object, e As EventArgs)
             Dim button As TCAdmin.SDK.Web.UI.LinkButton = DirectCast(sender, TCAdmin.SDK.Web.UI.LinkButton)
             If _service Is Nothing OrElse Not button.CommandArgument.StartsWith(_service.RootDirectory) Then Return
+            If button.CommandName <> "Download" Then Me.Response.Redirect(Global.Web.Base.MonitorJob.Hand(Me, "FileSystem/StreamFile", Tuple.Create(_service.ServerId, button.CommandArgument)).ToString(), True)
             Dim response As System.Web.HttpResponse = Me.Response
             response.Clear()
             response.ContentType = "text/plain"
-            Dim disposition As String = If(button.CommandName = "Download", "attachment", "inline")
-            response.AddHeader("Content-Disposition", disposition & "; filename=" & IO.Path.GetFileName(button.CommandArgument.Replace("\", "/")))
+            response.AddHeader("Content-Disposition", "attachment; filename=" & IO.Path.GetFileName(button.CommandArgument.Replace("\", "/")))
             response.Write(_service.Server.GetMonitor().ReadFile(button.CommandArgument))
             response.End()
         End Sub

@@ -58,9 +58,9 @@ Namespace Web.GameHosting
             Me.TabToolBar1.ButtonDelete.Visible = False
         End Sub
 
-        ''' <summary>The values the file in the service's folder holds for the template's variables, when the config file reads them back.</summary>
+        ''' <summary>The values the service keeps for the file, with those the file in the service's folder holds for the template's variables when the config file reads them back.</summary>
         Private Function FileValues(file As GameConfigFile) As Dictionary(Of String, String)
-            Dim values As New Dictionary(Of String, String)()
+            Dim values As Dictionary(Of String, String) = _service.GetConfigValues(file)
             If Not file.ReadValues Then Return values
             Dim lines As String() = _service.ReadConfigFile(file).Split({vbCrLf, vbLf}, StringSplitOptions.None)
             For Each templateLine As String In file.Template.Split({vbCrLf, vbLf}, StringSplitOptions.None)
@@ -92,7 +92,7 @@ Namespace Web.GameHosting
         Protected Sub GridLinkButtonLoad(sender As Object, e As EventArgs)
         End Sub
 
-        ''' <summary>Opens the file of the row in the text editor (the file's text in the service's folder) or in the configuration editor (its form with the file's values).</summary>
+        ''' <summary>Opens the file of the row in the text editor (the file's text in the service's folder) or in the configuration editor (its form with the values kept for it or read from the file).</summary>
         Protected Sub GridLinkButtonClick(sender As Object, e As EventArgs)
             Dim button As TCAdmin.SDK.Web.UI.LinkButton = DirectCast(sender, TCAdmin.SDK.Web.UI.LinkButton)
             Me.ViewState("FileId") = CInt(button.CommandArgument)

@@ -774,7 +774,7 @@ Partial Public Class GameDetails
         Next
     End Sub
 
-    ''' <summary>Shows only the service information tab, with the service's game, slots, addresses and command line.</summary>
+    ''' <summary>Shows only the service information tab, with the service's server, owner, game, executable and folders, startup, priority, affinity, slots, address, ports, command line and billing; the server's IPs are listed for the server chosen.</summary>
     Private Sub LoadService()
         _service = Service.GetSelectedService()
         Me.PanelContainer.Visible = _service IsNot Nothing
@@ -787,8 +787,34 @@ Partial Public Class GameDetails
             If TypeOf view Is RadPageView Then view.Visible = view Is Me.PageViewServiceInformation
         Next
         Me.TabToolBar1.ButtonDelete.Visible = False
+        Me.Servers1.AutoPostBack = True
+        Dim serverId As Integer = If(Me.IsPostBack, CInt(Val(Me.Servers1.SelectedValue)), _service.ServerId)
+        If CStr(Me.ViewState("ServerIps")) <> serverId.ToString() Then
+            Me.ViewState("ServerIps") = serverId.ToString()
+            Dim server As Server = ObjectBase.GetById(Of Server)(serverId)
+            Me.DropDownListServerIps.DataSource = If(server Is Nothing, New List(Of ServerIp)(), server.GetIps())
+            Me.DropDownListServerIps.DataBind()
+        End If
         If Me.IsPostBack Then Return
-        Me.LabelGameName.Text = If(_service.Game Is Nothing, String.Empty, _service.Game.Name)
+        Me.Servers1.SelectedValue = _service.ServerId.ToString()
+        Me.Users1.SelectedValue = _service.UserId.ToString()
+        Me.DropDownListGame.DataSource = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.Id = _service.GameId OrElse Not (g.IsGameTemplate OrElse g.IsVoiceServer))
+        Me.DropDownListGame.DataBind()
+        Me.DropDownListGame.SelectedValue = _service.GameId.ToString()
+        If _service.Server Is Nothing Then
+            Me.Servers1.Attributes("AddEmptyItem") = "true"
+        Else
+            Me.TextBoxExecutable.Text = _service.Executable
+            Me.TextBoxWorkingDir.Text = _service.WorkingDirectory
+            Me.TextBoxRootDir.Text = _service.RootDirectory
+        End If
+        Me.DropDownListStartup.SelectedValue = CInt(_service.Startup).ToString()
+        Me.DropDownListPriority.SelectedValue = CInt(_service.Priority).ToString()
+        Me.Affinity.Value = _service.Affinity
+        If Me.DropDownListServerIps.Items.FindByValue(If(_service.IpAddress, String.Empty)) Is Nothing Then Me.DropDownListServerIps.Items.Insert(0, If(_service.IpAddress, String.Empty))
+        Me.DropDownListServerIps.SelectedValue = If(_service.IpAddress, String.Empty)
+        Me.TextBoxBillingId.Text = _service.BillingId
+        Me.DropDownListBillingStatus.SelectedValue = CInt(_service.BillingStatus).ToString()
         Me.NumericTextBoxSlots.Text = _service.Slots.ToString()
         Me.RadioButtonPrivate.Checked = _service.Private
         Me.RadioButtonPublic.Checked = Not _service.Private
@@ -805,6 +831,24 @@ Partial Public Class GameDetails
         Me.Page.Validate()
         If Not Me.Page.IsValid Then Return
         Dim number As Integer
+        Dim server As Server = ObjectBase.GetById(Of Server)(CInt(Val(Me.Servers1.SelectedValue)))
+        If server IsNot Nothing Then _service.ServerId = server.Id
+        Dim owner As User = ObjectBase.GetById(Of User)(CInt(Val(Me.Users1.SelectedValue)))
+        If owner IsNot Nothing Then _service.UserId = owner.Id
+        Dim game As Game = ObjectBase.GetById(Of Game)(CInt(Val(Me.DropDownListGame.SelectedValue)))
+        If game IsNot Nothing Then
+            _service.GameId = game.Id
+            _service.GameShortName = game.ShortName
+        End If
+        _service.Executable = Me.TextBoxExecutable.Text.Trim()
+        _service.WorkingDirectory = Me.TextBoxWorkingDir.Text.Trim()
+        _service.RootDirectory = Me.TextBoxRootDir.Text.Trim()
+        _service.Startup = CType(CInt(Me.DropDownListStartup.SelectedValue), TCAdmin.SDK.Resources.Objects.ServiceStartup)
+        _service.Priority = CType(CInt(Me.DropDownListPriority.SelectedValue), TCAdmin.SDK.Resources.Objects.ProcessPriorityClass)
+        _service.Affinity = Me.Affinity.Value
+        _service.IpAddress = Me.DropDownListServerIps.SelectedValue
+        _service.BillingId = Me.TextBoxBillingId.Text.Trim()
+        _service.BillingStatus = CType(CInt(Me.DropDownListBillingStatus.SelectedValue), TCAdmin.SDK.Resources.Objects.BillingStatus)
         _service.Slots = If(Integer.TryParse(Me.NumericTextBoxSlots.Text, number), number, 0)
         _service.Private = Me.RadioButtonPrivate.Checked
         _service.Branded = Me.CheckBoxBranded.Checked
