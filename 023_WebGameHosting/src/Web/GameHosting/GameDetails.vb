@@ -800,7 +800,7 @@ Partial Public Class GameDetails
         Me.Users1.SelectedValue = _service.UserId.ToString()
         Me.DropDownListGame.DataSource = ObjectBase.GetList(Of Game)().FindAll(Function(g) g.Id = _service.GameId OrElse Not (g.IsGameTemplate OrElse g.IsVoiceServer))
         Me.DropDownListGame.DataBind()
-        Me.DropDownListGame.SelectedValue = _service.GameId.ToString()
+        If Me.DropDownListGame.Items.FindByValue(_service.GameId.ToString()) IsNot Nothing Then Me.DropDownListGame.SelectedValue = _service.GameId.ToString()
         If _service.Server Is Nothing Then
             Me.Servers1.Attributes("AddEmptyItem") = "true"
         Else
