@@ -61,4 +61,24 @@ Public Class BillingApiTests
         browser.Open(services)
         Assert.Contains("serviceid=" & serviceId & """", browser.Html)
     End Sub
+
+    <Fact>
+    Public Sub AServiceSuspendedByBillingIsNotStartedUntilUnsuspended()
+        Dim browser = Site.SignIn()
+        Dim prepared = GameServicesTests.Prepare(browser)
+        Dim client = "client" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim created = CallApi("api_user", Site.User, "api_password", Site.Password, "command", "CreateService", "client_id", client,
+            "user_name", client, "user_password", "Secret-" & client, "role_id", RolesTests.CreateRoleAndUser(browser).RoleId, "game_id", prepared.GameId, "billing_id", "order-" & client)
+        Assert.StartsWith("Result=OK", created.Text)
+        Dim home = "Interface/GameHosting/ServiceHome.aspx?serviceid=" & Regex.Match(created.Text, "ServiceId=(\d+)").Groups(1).Value
+        Assert.Contains("Services=1", CallApi("api_user", Site.User, "api_password", Site.Password, "command", "SuspendService", "billing_id", "order-" & client).Text)
+        browser.Open(home)
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains(">Stopped<", browser.Html)
+        Assert.Contains("The service is suspended and can't be started.", Net.WebUtility.HtmlDecode(browser.Html))
+        CallApi("api_user", Site.User, "api_password", Site.Password, "command", "UnsuspendService", "billing_id", "order-" & client)
+        browser.PostBack("LinkButtonStart")
+        Assert.Contains(">Running<", browser.Html)
+        browser.PostBack("LinkButtonStop")
+    End Sub
 End Class

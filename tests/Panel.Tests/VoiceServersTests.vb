@@ -61,6 +61,9 @@ Public Class VoiceServersTests
         Dim callback = home.Replace("TeamSpeakServiceHome.aspx", "CallBacks/TeamSpeakServiceManager.aspx") & "&command="
         Assert.Equal("Running", browser.Open(callback & "Start"))
         Assert.StartsWith("400 ", Assert.Throws(Of HttpRequestException)(Function() browser.Open(callback & "Launch")).Message)
+        ' Another user's voice service is refused.
+        Dim other = RolesTests.SignInAs(Site, RolesTests.CreateRoleAndUser(browser).UserName)
+        Assert.StartsWith("403 ", Assert.Throws(Of HttpRequestException)(Function() other.Open(callback & "Stop")).Message)
 
         Dim view = home.Replace("TeamSpeakServiceHome.aspx", "TeamSpeakServerBrowser.aspx") & "&view="
         browser.Open(view & "tokens")

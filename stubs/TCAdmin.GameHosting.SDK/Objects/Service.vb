@@ -221,13 +221,33 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             Return port
         End Function
 
-        ''' <summary>The service of ?serviceid= of the current request, or Nothing.</summary>
+        ''' <summary>The service of ?serviceid= of the current request, or Nothing; a signed-in user who may not open it gets 403 (CheckAccess).</summary>
         Public Shared Function GetSelectedService() As Service
             Dim context As System.Web.HttpContext = System.Web.HttpContext.Current
             Dim id As Integer
             If context Is Nothing OrElse Not Integer.TryParse(context.Request.QueryString("serviceid"), id) Then Return Nothing
-            Return GetById(Of Service)(id)
+            Dim found As Service = GetById(Of Service)(id)
+            If found IsNot Nothing Then CheckAccess(found.UserId)
+            Return found
         End Function
+
+        ''' <summary>
+        ''' Ends the request with 403 when the signed-in user may not open a (game or voice) service of
+        ''' this owner: only the staff (administrators, sub administrators), the owner, the users above
+        ''' it (its reseller) and its sub users may. With no one signed in, the page's own checks decide.
+        ''' </summary>
+        Public Shared Sub CheckAccess(ownerId As Integer)
+            Dim user As TCAdmin.SDK.Objects.User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            If user Is Nothing OrElse user.UserType = TCAdmin.SDK.Objects.UserType.Admin OrElse user.UserType = TCAdmin.SDK.Objects.UserType.SubAdmin OrElse user.Id = ownerId Then Return
+            Dim owner As TCAdmin.SDK.Objects.User = GetById(Of TCAdmin.SDK.Objects.User)(ownerId)
+            If owner IsNot Nothing AndAlso (owner.IsChildOf(user) OrElse (user.IsSubUser AndAlso user.OwnerId = owner.Id)) Then Return
+            Dim response As System.Web.HttpResponse = System.Web.HttpContext.Current.Response
+            response.Clear()
+            response.StatusCode = 403
+            response.ContentType = "text/plain"
+            response.Write("The service is not yours.")
+            response.End()
+        End Sub
 
         Public ReadOnly Property GameShortNameAndConnectionInfo As String
             Get
@@ -365,9 +385,10 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Get
         End Property
 
-        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder; a suspended service is not started.</summary>
+        ''' <summary>Starts the service: runs its game's executable in its working folder with its command line when the executable is in the service's folder; a service suspended (also by its billing status) is not started: an error says so.</summary>
         Public Sub Start()
-            If Me.Suspended OrElse Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
+            If Me.Suspended OrElse Me.BillingStatus = TCAdmin.SDK.Resources.Objects.BillingStatus.Suspended Then Throw New InvalidOperationException("The service is suspended and can't be started.")
+            If Me.Status = TCAdmin.SDK.Resources.Objects.ServiceStatus.Running Then Return
             Dim game As Game = Me.Game
             Dim executable As String = GetPath(game.RelativeExecutable)
             Me.ProcessId = If(String.IsNullOrEmpty(game.RelativeExecutable) OrElse Not Me.Monitor.FileExists(executable), 0,

@@ -4,7 +4,7 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of a service's web console input (~/Interface/GameHosting/UserControls/ServiceWebConsoleInput.ascx):
     ''' the command box of the service of ?serviceid=: a command entered goes to the console (the
-    ''' input) of the service's running executable.
+    ''' input) of the service's running executable; when none runs, a message says it was not sent.
     ''' </summary>
     Public Class ServiceWebConsoleInput1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -24,7 +24,12 @@ Namespace Web.GameHosting
         Private Sub TextBoxCommand_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCommand.TextChanged
             Dim service As Service = Service.GetSelectedService()
             If service Is Nothing OrElse Me.TextBoxCommand.Text.Length = 0 Then Return
-            service.SendConsoleInput(Me.TextBoxCommand.Text)
+            If Not service.SendConsoleInput(Me.TextBoxCommand.Text) Then
+                ' Nothing runs to take it: said below the command box.
+                Dim message As New TCAdmin.SDK.Web.UI.Message()
+                message.ShowError("The service is not running: the command was not sent.")
+                Me.PanelContainer.Controls.Add(message)
+            End If
             Me.TextBoxCommand.Text = String.Empty
         End Sub
     End Class

@@ -9,12 +9,14 @@ Namespace Web.GameHosting
     ''' server program, and the service's status as they show it.
     ''' </summary>
     Public Module TeamSpeakServiceCommands
-        ''' <summary>The voice service of "id|port"; Nothing when there is none.</summary>
+        ''' <summary>The voice service of "id|port"; Nothing when there is none. A signed-in user who may not open it gets 403 (as a game service's, Service.CheckAccess).</summary>
         Public Function FindService(argument As String) As TeamSpeakService
             Dim parts As String() = If(argument, String.Empty).Split("|"c)
             Dim teamSpeakId, port As Integer
             If parts.Length <> 2 OrElse Not Integer.TryParse(parts(0), teamSpeakId) OrElse Not Integer.TryParse(parts(1), port) Then Return Nothing
-            Return TeamSpeakService.Find(teamSpeakId, port)
+            Dim found As TeamSpeakService = TeamSpeakService.Find(teamSpeakId, port)
+            If found IsNot Nothing Then Service.CheckAccess(found.UserId)
+            Return found
         End Function
 
         ''' <summary>Carries the command out; False when the service or its virtual server is not there, the command is unknown, or it starts a suspended service.</summary>

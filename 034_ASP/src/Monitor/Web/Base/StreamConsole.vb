@@ -5,7 +5,7 @@ Namespace Monitor.Web.Base
     ''' Code-behind of ~/Public/FileSystem/StreamConsole.aspx, the output frame of a service's web
     ''' console: the console output of the service of ?serviceid= (what its executable wrote to its
     ''' console log, read through the monitor of its server) as plain text, read again every few
-    ''' seconds; for the service's owner or an administrator.
+    ''' seconds; for those who may open the service (Service.CheckAccess).
     ''' </summary>
     Public Class StreamConsole
         Inherits TCAdmin.SDK.Web.UI.Page
@@ -17,11 +17,14 @@ Namespace Monitor.Web.Base
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
+            ' Another user's service answers 403 (Service.GetSelectedService); none, or one without its server, 404.
             Dim service As Service = Service.GetSelectedService()
-            If service Is Nothing OrElse service.Server Is Nothing Then Throw New System.Web.HttpException(404, "No such service.")
-            Dim user As TCAdmin.SDK.Objects.User = TCAdmin.SDK.Web.Session.GetCurrentUser()
-            If user.UserType <> TCAdmin.SDK.Resources.Objects.UserType.Admin AndAlso user.Id <> service.UserId Then Throw New System.Web.HttpException(403, "The service is not yours.")
             Me.Response.ContentType = "text/plain"
+            If service Is Nothing OrElse service.Server Is Nothing Then
+                Me.Response.StatusCode = 404
+                Me.Response.Write("No such service.")
+                Me.Response.End()
+            End If
             Me.Response.AddHeader("Refresh", "5")
             Me.Response.Write(service.GetConsoleOutput())
             Me.Response.End()
