@@ -119,9 +119,11 @@ Public Class ServiceActionsTests
         Assert.DoesNotContain("LinkButtonInstall", browser.Html)
 
         CreateItem(browser, "CreateGameScript", service.GameId, "TextBoxDescription", "Show", "CodeEditor1", "cat bin/patch.txt; echo "" on port $[GamePort]""; exit 3")
-        browser.Open("Interface/GameHosting/GameScripts.aspx?gameid=" & service.GameId)
-        Dim scriptId = Regex.Match(browser.Html, "scriptid=(\d+)").Groups(1).Value
-        browser.Open("Interface/GameHosting/ServiceExecuteScript.aspx?serviceid=" & service.Id & "&scriptid=" & scriptId)
+        ' The service home lists it among its custom actions; its link leads to its run.
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & service.Id)
+        Assert.Contains(">[ Show ]<", browser.Html)
+        browser.PostBack("LinkButtonCustomAction")
+        Assert.EndsWith("/Interface/GameHosting/ServiceExecuteScript.aspx", browser.Url.AbsolutePath)
         browser.Post("save")
         Assert.Contains("The script ended with exit code 3", browser.Html)
         Assert.Matches("patched on port \d+\n$", File.ReadAllText(Path.Combine(service.Folder, "Console.log")))

@@ -30,13 +30,42 @@ Public Class ServiceHomeTests
         Assert.Contains("LinkButtonEnableService", browser.Html)
         browser.PostBack("LinkButtonStart")
         Assert.Contains(">Stopped<", browser.Html)
+        Assert.Contains("The service is suspended and can't be started.", Net.WebUtility.HtmlDecode(browser.Html))
+        ' A command for its console, which nothing runs to take, is not sent: the page says so.
+        browser.Open("Interface/GameHosting/ServiceWebConsoleInput.aspx?serviceid=" & id)
+        browser.Change("TextBoxCommand", "status")
+        Assert.Contains("The service is not running: the command was not sent.", browser.Html)
 
+        browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
         browser.PostBack("LinkButtonDeleteService")
         browser.Post("ButtonDeleteService")
         Assert.EndsWith("/Interface/GameHosting/GameServers.aspx", browser.Url.AbsolutePath)
         Assert.False(Directory.Exists(folder))
         browser.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & id)
         Assert.DoesNotContain("LinkButtonStart", browser.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AUserOpensHisServiceWithoutTheAdministratorsActionsAndAnothersIsRefused()
+        Dim admin = Site.SignIn()
+        Dim dana = GameServicesTests.Prepare(admin)
+        Dim danas = GameServicesTests.CreateService(admin, dana, "Dana")
+        ' carl's role opens the service home, its config files and file manager.
+        Const hosting = "d3b2aa93-7e2b-4e0d-8080-67d14b2fa8a9:"
+        Dim carl = RolesTests.CreateRoleAndUser(admin, hosting & "22", "on", hosting & "23", "on", hosting & "25", "on", hosting & "33", "on").UserName
+        admin.Open("Interface/GameHosting/CreateGameVoiceServer.aspx?gameid=" & dana.GameId)
+        Dim carls = GameServicesTests.CreateService(admin, (dana.ServerId, dana.GameId, dana.ConfigFileId, Regex.Match(admin.Html, "<option value=""(\d+)"">" & carl & "<").Groups(1).Value, carl), "Carl")
+
+        Dim user = RolesTests.SignInAs(Site, carl)
+        user.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & carls)
+        Assert.Contains("LinkButtonStart", user.Html)
+        For Each action In {"LinkButtonDetachService", "LinkButtonDeleteService", "LinkButtonChangeOwner", "LinkButtonSuspendService", "LinkButtonSetBillingInfo"}
+            Assert.DoesNotContain(action, user.Html)
+        Next
+        For Each page In {"Interface/GameHosting/ServiceHome.aspx", "Interface/GameHosting/ServiceConfigFiles.aspx", "Interface/GameHosting/FileManager.aspx", "Public/FileSystem/StreamConsole.aspx"}
+            Assert.StartsWith("403 ", Assert.Throws(Of Net.Http.HttpRequestException)(Function() user.Open(page & "?serviceid=" & danas)).Message)
+        Next
+        Assert.StartsWith("404 ", Assert.Throws(Of Net.Http.HttpRequestException)(Function() user.Open("Public/FileSystem/StreamConsole.aspx")).Message)
     End Sub
 
     <Fact>

@@ -8,8 +8,10 @@ Namespace Web.GameHosting
     ''' panel's button does the work: change the advanced settings (startup, priority, affinity), the
     ''' slots, the owner or the billing information, suspend (stops it; it is not started while
     ''' suspended) or enable it, delete it (stops it and removes its folder) or detach it (the record
-    ''' goes, the folder stays); reinstall and move lead to their pages. The e-mail, permission repair
-    ''' and custom script actions, and a deletion at a later time, are not offered here.
+    ''' goes, the folder stays); reinstall and move lead to their pages. The custom actions are the
+    ''' game's custom action scripts that the user's type may run, each a link to the execute script
+    ''' page that runs it. The e-mail and permission repair actions, and a deletion at a later time,
+    ''' are not offered here.
     ''' </summary>
     Public Class ServiceActions
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -121,6 +123,20 @@ Namespace Web.GameHosting
             If _service Is Nothing Then Return
             Me.HyperLinkReinstall.NavigateUrl = String.Format(Me.HyperLinkReinstall.NavigateUrl, _service.Id)
             Me.HyperLinkMove.NavigateUrl = String.Format(Me.HyperLinkMove.NavigateUrl, _service.Id)
+            If Not Me.IsPostBack Then BindCustomActions()
+        End Sub
+
+        ''' <summary>The game's scripts run as custom actions, for the user's type (the mods here have no scripts of their own).</summary>
+        Private Sub BindCustomActions()
+            Dim user As User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            Dim gameId As Integer = _service.GameId
+            Me.RepeaterCustomActions.DataSource = ObjectBase.GetList(Of GameScript)().FindAll(
+                Function(s) s.GameId = gameId AndAlso s.ServiceEvent = TCAdmin.GameHosting.SDK.Resources.Objects.ServiceEvent.CustomAction AndAlso
+                    (user.UserType = UserType.Admin OrElse (user.UserType = UserType.SubAdmin AndAlso s.SubAdminAccess) OrElse
+                     (user.UserType = UserType.Reseller AndAlso s.ResellerAccess) OrElse (user.UserType = UserType.User AndAlso s.UserAccess))).
+                OrderBy(Function(s) s.ExecutionOrder).Select(Function(s) New With {.ScriptId = s.Id, .ModId = 0, .Name = If(String.IsNullOrEmpty(s.Name), s.Description, s.Name),
+                    .Description = s.Description, .CustomPrompt = s.CustomPrompt, .PromptVariables = s.PromptVariables}).ToList()
+            Me.RepeaterCustomActions.DataBind()
         End Sub
 
         Private Sub OpenPanel(sender As Object, e As EventArgs)
@@ -192,7 +208,7 @@ Namespace Web.GameHosting
             Me.Response.Redirect("~/Interface/GameHosting/GameServers.aspx", True)
         End Sub
 
-        ''' <summary>A custom action's link (the custom actions are not listed here).</summary>
+        ''' <summary>A custom action's link (nothing to do when it loads).</summary>
         Protected Sub CustomActionLoad(sender As Object, e As EventArgs)
         End Sub
 
@@ -207,7 +223,6 @@ Namespace Web.GameHosting
             If _service Is Nothing Then Return
             Me.PlaceHolderSendEmail.Visible = False
             Me.PlaceHolderRepairPermissions.Visible = False
-            Me.PlaceHolderCustomActions.Visible = False
             Me.RadioButtonDeleteTime.Visible = False
             Me.DateTimeDeletionTime.Visible = False
             Me.TRSuspendService.Visible = Not _service.Suspended
