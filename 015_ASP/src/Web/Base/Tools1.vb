@@ -2,8 +2,8 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the tools control (~/Interface/Base/UserControls/Tools.ascx): its one tool
     ''' converts the panel's database to MySQL. Save copies what the object store holds into the
-    ''' MySQL database named on the form (with the statistical data when asked) and tells how many
-    ''' rows were copied.
+    ''' MySQL database named on the form (with the statistical data when asked), then sends the user
+    ''' to the configuration utility, where the panel is set to use that database (LabelInformation).
     ''' </summary>
     Public Class Tools1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -42,15 +42,14 @@ Namespace Web.Base
 
         Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
             If e.Item.Value <> "save" OrElse Me.DropDownListTool.SelectedValue <> "1" Then Return
-            Dim rows As Integer
             Try
-                rows = TCAdmin.SDK.Database.MySqlDatabase.CopyStore(Me.TextBoxMySqlServer.Text.Trim(), Me.TextBoxMySqlUser.Text.Trim(), Me.TextBoxMySqlPassword.Text,
-                                                                   Me.TextBoxMySqlDatabase.Text.Trim(), Me.CheckBoxLoadStats.Checked)
+                TCAdmin.SDK.Database.MySqlDatabase.CopyStore(Me.TextBoxMySqlServer.Text.Trim(), Me.TextBoxMySqlUser.Text.Trim(), Me.TextBoxMySqlPassword.Text,
+                                                            Me.TextBoxMySqlDatabase.Text.Trim(), Me.CheckBoxLoadStats.Checked)
             Catch ex As ApplicationException
                 Me.TabToolBar1.ShowError(ex.Message)
                 Return
             End Try
-            Me.TabToolBar1.ShowInformation(String.Format("The database was converted: {0} rows were copied to the MySQL database {1}.", rows, Me.TextBoxMySqlDatabase.Text.Trim()))
+            Me.Response.Redirect("~/Interface/Configuration/Default.aspx", True)
         End Sub
     End Class
 End Namespace

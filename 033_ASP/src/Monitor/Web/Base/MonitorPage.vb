@@ -21,13 +21,20 @@ Namespace Monitor.Web.Base
             Me.Theme = Nothing
         End Sub
 
-        ''' <summary>The job of ?job= handed over for this kind of page (kept for the next request when asked), or a 404 when there is none.</summary>
+        ''' <summary>The job of ?job= handed over for this kind of page (kept for the next request when asked); a 404 ends the request when there is none.</summary>
         Protected Function TakeJob(kind As String, Optional keep As Boolean = False) As Object
             Dim key As String = kind & ":" & Me.Request.QueryString("job")
             Me.Application.Lock()
             Try
                 Dim job As Object = Me.Application(key)
-                If job Is Nothing Then Throw New System.Web.HttpException(404, "No such job.")
+                If job Is Nothing Then
+                    ' Answered here, as an HttpException(404) would reach customErrors, which answers 500.
+                    Me.Response.Clear()
+                    Me.Response.StatusCode = 404
+                    Me.Response.ContentType = "text/plain"
+                    Me.Response.Write("No such job.")
+                    Me.Response.End()
+                End If
                 If Not keep Then Me.Application.Remove(key)
                 Me.Response.ContentType = "text/plain"
                 Return job

@@ -24,12 +24,7 @@ Namespace Monitor.Web.Base
 
         ''' <summary>Takes the job of ?job= (kept for the page's postbacks when asked).</summary>
         Protected Sub TakeFile(keep As Boolean)
-            Dim job As Tuple(Of Integer, String) = Nothing
-            Try
-                job = CType(TakeJob("FileSystem/" & _kind, keep), Tuple(Of Integer, String))
-            Catch ex As System.Web.HttpException
-                Refuse()
-            End Try
+            Dim job As Tuple(Of Integer, String) = CType(TakeJob("FileSystem/" & _kind, keep), Tuple(Of Integer, String))
             Dim server As Server = ObjectBase.GetById(Of Server)(job.Item1)
             If server Is Nothing Then Refuse()
             Me.Monitor = server.GetMonitor()
