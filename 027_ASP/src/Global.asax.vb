@@ -176,6 +176,17 @@ Public Class global_asax
 
     Sub Application_Error(ByVal sender As Object, ByVal e As EventArgs)
         ' Fires when an error occurs
+        ' An object store that can't be read is shown by the error page that reads nothing from it
+        ' (any other error by Web.config's customErrors).
+        Dim storeError As Exception = Server.GetLastError()
+        Do Until storeError Is Nothing OrElse TypeOf storeError Is TCAdmin.SDK.Objects.StoreException
+            storeError = storeError.InnerException
+        Loop
+        If storeError Is Nothing Then Return
+        Response.Clear()
+        Response.StatusCode = 500
+        Server.Execute("~/Interface/Base/ErrorHandlerNoDatabase.aspx", False)
+        Server.ClearError()
     End Sub
 
     Sub Session_Start(ByVal sender As Object, ByVal e As EventArgs)

@@ -165,8 +165,12 @@ Namespace TCAdmin.SDK.Objects
             objectType = StoredType(objectType)
             Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = Nothing
             If Tables.TryGetValue(objectType, table) Then Return table
-            Dim file As String = FilePath(objectType)
-            table = If(IO.File.Exists(file), ReadTable(LoadFile(file)), New SortedDictionary(Of Integer, Dictionary(Of String, String))())
+            Try
+                Dim file As String = FilePath(objectType)
+                table = If(IO.File.Exists(file), ReadTable(LoadFile(file)), New SortedDictionary(Of Integer, Dictionary(Of String, String))())
+            Catch ex As Exception
+                Throw New StoreException(String.Format("The store of {0} can't be read: {1}", objectType.FullName, ex.Message), ex)
+            End Try
             Tables(objectType) = table
             Return table
         End Function

@@ -15,4 +15,8 @@ Public Class ErrorHandlerNoDatabase
     ''' <summary>Skips the language of the sign-in, which is read from the store.</summary>
     Protected Overrides Sub InitializeCulture()
     End Sub
+
+    ''' <summary>Skips the page base's translations, custom theme and page title, which are read from the store.</summary>
+    Protected Overrides Sub OnPreRender(e As EventArgs)
+    End Sub
 End Class
