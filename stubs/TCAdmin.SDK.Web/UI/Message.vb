@@ -1,6 +1,6 @@
 ' Stand-in for the SDK's message box control (TCAdmin.SDK.Web.UI.Message): shows one error or
-' information text in a div, and nothing while it has none. A message tells of the request it is
-' set in only: it is not kept for the next postback.
+' information text in a div, as HTML as the code writes it (<br/> between lines), and nothing while
+' it has none. A message tells of the request it is set in only: it is not kept for the next postback.
 Imports System.Web.UI
 
 Namespace TCAdmin.SDK.Web.UI
@@ -28,7 +28,7 @@ Namespace TCAdmin.SDK.Web.UI
             If String.IsNullOrEmpty(Me.Text) Then Return
             Me.CssClass = If(Me.IsError, "Message ErrorMessage", "Message InformationMessage")
             Me.RenderBeginTag(writer)
-            writer.WriteEncodedText(Me.Text)
+            writer.Write(Me.Text)
             Me.RenderEndTag(writer)
         End Sub
     End Class

@@ -114,7 +114,7 @@ Namespace Web.Base
             Integer.TryParse(Me.DropDownListUserRole.SelectedValue, roleId)
             job.ExtendedProperties("RoleId") = roleId
             job.ExtendedProperties("OwnerId") = If(UserSelection.IsAdministrator(Me.CurrentUser), 0, Me.CurrentUser.UserId)
-            Me.Message1.ShowInformation(MonitorJob.Run(Me, "ImportV1Users", job))
+            Me.Message1.ShowInformation(MonitorJob.Run(Me, "ImportV1Users", job).Replace(vbLf, "<br/>"))
             SetWarnings()
         End Sub
 
