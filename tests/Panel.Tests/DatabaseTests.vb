@@ -34,8 +34,8 @@ Public Class DatabaseTests
         Dim database = NewV1Database($"(1, '{name}', 'secret1', 'Main', 'User', '{name}@example.com', 'B1', NULL)",
                                      $"(2, '{name}s', 'secret2', 'Sub', 'User', '{name}s@example.com', NULL, 1)")
         Dim html = ImportFromMariaDb(Site.SignIn(), database, 1)
-        Assert.Contains($"Imported {name}.", html)
-        Assert.Contains($"Imported {name}s.", html)
+        ' One line a user: the message draws the <br/> between them.
+        Assert.Contains($"Imported {name}.<br/>Imported {name}s.<br/>", html)
 
         Dim browser As New Browser(Site.Address)
         browser.Open("Interface/Base/Login.aspx")
@@ -54,10 +54,11 @@ Public Class DatabaseTests
         browser.Open("Interface/Base/Tools.aspx")
         browser.Post("save", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", "wrong", "TextBoxMySqlDatabase", database)
         Assert.Contains("Access denied", browser.Html)
-        ' A second conversion replaces the tables of the first.
+        ' A conversion goes on to the configuration utility; a second one replaces the tables of the first.
         For attempt = 1 To 2
+            browser.Open("Interface/Base/Tools.aspx")
             browser.Post("save", "TextBoxMySqlServer", Db.Server, "TextBoxMySqlUser", Db.User, "TextBoxMySqlPassword", Db.Password, "TextBoxMySqlDatabase", database)
-            Assert.Contains("InformationMessage", browser.Html)
+            Assert.EndsWith("/Interface/Configuration/Default.aspx", browser.Url.AbsolutePath)
         Next
         Dim users = Db.Sql("SELECT UserName, LastName, UserType FROM `TCAdmin.SDK.Objects.User` ORDER BY Id", database).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal($"{Site.User}{vbTab}NULL{vbTab}Admin", users.First())

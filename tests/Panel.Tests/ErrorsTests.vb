@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Net
 Imports System.Net.Http
 Imports System.Text
@@ -38,6 +39,40 @@ Public Class ErrorsTests
             Assert.Contains("An error occurred while processing your request.", html)
             Assert.Matches("(?s)Exception:</span></div>\s*<pre id=""[^""]*ExceptionDetails"">System.FormatException: .*ObjectStateFormatter", html)
             Assert.Matches("(?s)Environment Information:.*URL: /Interface/Base/Login.aspx", html)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreadableStoreShowsTheNoDatabasePage()
+        Dim store = Path.Combine(Site.Data, "TCAdmin.SDK.Objects.Language.xml")
+        Dim kept As String = Nothing
+        Site.Restart(Sub(data)
+                         If File.Exists(store) Then kept = File.ReadAllText(store)
+                         File.WriteAllText(store, "not XML")
+                     End Sub)
+        Try
+            Using client As New HttpClient() With {.BaseAddress = Site.Address}
+                Dim response = client.GetAsync("Interface/Base/Login.aspx").Result
+                Dim html = response.Content.ReadAsStringAsync().Result
+                Assert.Equal(HttpStatusCode.InternalServerError, response.StatusCode)
+                Assert.Contains("action=""/Interface/Base/ErrorHandlerNoDatabase.aspx""", html)
+                Assert.Contains("An error occurred while processing your request. Data at the root level is invalid.", html)
+            End Using
+        Finally
+            Site.Restart(Sub(data)
+                             If kept Is Nothing Then File.Delete(store) Else File.WriteAllText(store, kept)
+                         End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub APublicPageWithoutItsJobAnswers404()
+        Using client As New HttpClient() With {.BaseAddress = Site.Address}
+            For Each page In {"Public/ImportV1Users.aspx", "Public/MassEmail.aspx?job=none", "Public/GameHosting/ImportV1Services.aspx", "Public/GameHosting/ImportV1TeamSpeakServices.aspx?job=none"}
+                Dim response = client.GetAsync(page).Result
+                Assert.Equal(HttpStatusCode.NotFound, response.StatusCode)
+                Assert.Equal("No such job.", response.Content.ReadAsStringAsync().Result)
+            Next
         End Using
     End Sub
 

@@ -39,7 +39,7 @@ Public Class FileManagerTests
         Dim browser = Site.SignIn()
         browser.Open("Interface/GameHosting/FileManager.aspx?serviceid=" & service.Id)
         browser.Post("NewFolder")
-        Assert.Contains("Enter the folder&#39;s name.", browser.Html)
+        Assert.Contains("Enter the folder's name.", browser.Html)
         browser.Post("NewFolder", "HiddenFieldRename", "maps")
         Assert.True(IO.Directory.Exists(IO.Path.Combine(service.Folder, "maps")))
 

@@ -72,7 +72,7 @@ Public Class GamePagesTests
 
         browser.Open("Interface/GameHosting/GameTrackerDotComConfig.aspx?gameid=" & id)
         browser.PostBack("LinkButtonDownloadGames")
-        Assert.Contains("The game-tracker site can&#39;t be reached.", browser.Html)
+        Assert.Contains("The game-tracker site can't be reached.", browser.Html)
         browser.Post("save", "CheckBoxEnableIntegration", "on", "TextBoxCustom350x20BannerForumCode", "[img]/b/$[IpAddress]/$[Port][/img]")
         Assert.Contains("The game-tracker settings have been saved.", browser.Html)
         browser.Open("Interface/GameHosting/GameTrackerDotComConfig.aspx?gameid=" & id)

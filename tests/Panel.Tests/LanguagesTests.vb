@@ -36,7 +36,7 @@ Public Class LanguagesTests
         Dim browser = Site.SignIn()
         browser.Open("Interface/Base/CreateLanguage.aspx")
         browser.Post("save", "TextBoxName", "")
-        Assert.Contains("The language&#39;s name is required.", browser.Html)
+        Assert.Contains("The language's name is required.", browser.Html)
 
         Dim name = "Deutsch " & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim id = CreateLanguage(browser, name)
@@ -46,6 +46,9 @@ Public Class LanguagesTests
         Assert.Contains("The language has been saved.", browser.Html)
 
         browser.Open("Interface/Base/TranslateOther.aspx?langid=" & id)
+        ClickNode(browser, "Message_Confirm")
+        Assert.Contains("Are you sure you want to run this script?", browser.Html)
+        browser.Change("DropDownListResources", "TCAdmin.SDK.Web.Resources.UI.MasterPage")
         ClickNode(browser, "MyAccount")
         Assert.Contains("My Account", browser.Html)
         browser.Post("save", "TextBoxTranslatedText", "Mein Konto")
