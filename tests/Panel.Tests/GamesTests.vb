@@ -75,6 +75,36 @@ Public Class GamesTests
     End Sub
 
     <Fact>
+    Public Sub AGameToolRunsOverTwoServicesAsATaskWithAStepEach()
+        Dim browser = Site.SignIn()
+        Dim prepared = GameServicesTests.Prepare(browser)
+        Dim ids = {GameServicesTests.CreateService(browser, prepared, "One"), GameServicesTests.CreateService(browser, prepared, "Two")}
+        Dim files = IO.Directory.CreateDirectory(IO.Path.Combine(Site.Servers, prepared.ServerId, "Files")).FullName
+        IO.File.WriteAllText(IO.Path.Combine(files, "tools.txt"), "patched")
+        browser.Open("Interface/GameHosting/CreateGameUpdate.aspx?gameid=" & prepared.GameId)
+        browser.Post("save", "TextBoxUpdateName", "Tools patch", "TextBoxLinFile", "/Files/tools.txt", "TextBoxExtractPath", "bin")
+
+        browser.Open("Interface/GameHosting/GameTools.aspx")
+        browser.Change("DropDownListTool", "2")
+        browser.Change("DropDownList2Game", prepared.GameId)
+        browser.Post("save", "ListBox2Servers", prepared.ServerId, "ListBox2Updates", Nothing)
+        Assert.Contains("The tool has run; its task is in the task manager.", browser.Html)
+        For Each id In ids
+            Assert.Equal("patched", IO.File.ReadAllText(IO.Path.Combine(Site.Servers, prepared.ServerId, "Services", id, "bin", "tools.txt")))
+        Next
+        ' The update is not reinstallable: the services that have it are left out.
+        browser.Post("save", "ListBox2Servers", prepared.ServerId, "ListBox2Updates", Nothing)
+        Assert.Contains("No service matches the choices.", browser.Html)
+
+        browser.Open("Interface/TaskScheduler/TaskManager.aspx")
+        If browser.Html.Contains("Servers1$AdvancedDropDownList1$AdvancedDropDownList1") Then browser.PostBack("LinkButtonApply", "Servers1$AdvancedDropDownList1$AdvancedDropDownList1", prepared.ServerId)
+        Dim tasks = Regex.Matches(browser.Html, "href=""#(\d+)""[^>]*>Batch update</a>").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+        Assert.Single(tasks)
+        browser.Open("Interface/TaskScheduler/TaskLog.aspx?taskid=" & tasks(0))
+        Assert.Equal(2, Regex.Matches(browser.Html, ">Update [^<]* - 127\.0\.0\.1:\d+</span></div>\s*\[[^\]]*\] [^<]*: the update Tools patch has been installed\.<").Count)
+    End Sub
+
+    <Fact>
     Public Sub AMailTemplateChosenOnTheGameFormIsKept()
         Dim browser = Site.SignIn()
         Dim name = "Mail" & Guid.NewGuid().ToString("N").Substring(0, 8)

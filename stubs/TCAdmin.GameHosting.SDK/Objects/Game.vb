@@ -27,6 +27,14 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
+        ''' <summary>The name and, where the game names one, its operating system: "Name (Linux)", as the game lists of the tools show it.</summary>
+        Public ReadOnly Property NameWithOperatingSystem As String
+            Get
+                Dim system As TCAdmin.SDK.Resources.Objects.OperatingSystem = CType(Me.OperatingSystem, TCAdmin.SDK.Resources.Objects.OperatingSystem)
+                Return If([Enum].IsDefined(GetType(TCAdmin.SDK.Resources.Objects.OperatingSystem), system), Me.Name & " (" & system.ToString() & ")", Me.Name)
+            End Get
+        End Property
+
         Public Property ShortName As String
             Get
                 Return GetValue("ShortName")
