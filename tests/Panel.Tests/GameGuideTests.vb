@@ -37,7 +37,14 @@ Public Class GameGuideTests
         Assert.Contains("value=""" & name & """", browser.Html)
         Assert.Contains("value=""run.sh""", browser.Html)
         Assert.Contains("value=""27020""", browser.Html)
-        browser.Open("Interface/GameHosting/GameConfigFiles.aspx?gameid=" & Regex.Match(browser.Url.Query, "gameid=(\d+)").Groups(1).Value)
+        Assert.Contains("<option selected=""selected"" value=""2"">Linux</option>", browser.Html)
+        Dim gameId = Regex.Match(browser.Url.Query, "gameid=(\d+)").Groups(1).Value
+        ' The create game server form offers it on its server, with the game's default slots.
+        browser.Open("Interface/GameHosting/CreateGameVoiceServer.aspx?gameid=" & gameId)
+        browser.Change("ServersGameServerDedicatedServer$AdvancedDropDownList1$AdvancedDropDownList1", serverId)
+        Assert.Contains("<option selected=""selected"" value=""" & gameId & """>" & name & "<", browser.Html)
+        Assert.Matches("NumericTextBoxGameServerSlots""[^>]*value=""16""|value=""16""[^>]*NumericTextBoxGameServerSlots""", browser.Html)
+        browser.Open("Interface/GameHosting/GameConfigFiles.aspx?gameid=" & gameId)
         Assert.Contains("cfg/server.cfg", browser.Html)
     End Sub
 End Class

@@ -62,6 +62,7 @@ Public Class GamePagesTests
 
         browser.Open("Interface/GameHosting/GameQueryMonitoring.aspx?gameid=" & id)
         Assert.Contains("value=""300""", browser.Html)
+        Assert.Contains(">Restart</label>", browser.Html)
         browser.Post("save", "NumericTextBoxQueryInterval", "120", "CheckBoxEnableQueryFailureDetection", "on", "NumericTextBoxStatsCollectionInterval", "60")
         Assert.Contains("The stats collection interval must be equal or greater than the query interval.", browser.Html)
         browser.Post("save", "NumericTextBoxQueryInterval", "120", "CheckBoxEnableQueryFailureDetection", "on", "NumericTextBoxStatsCollectionInterval", "600")

@@ -27,6 +27,7 @@ Public Class GamesTests
         Dim id = CreateGame(browser, name, "NumericTextBoxGamePort", "27015", "TextBoxDefaultCmdLine", "+map start", "SteamUpdate", "RadioButtonSteamUpdateSteamCmd")
         browser.Open("Interface/GameHosting/Games.aspx")
         Assert.Contains("gameid=" & id & """>" & name & "<", browser.Html)
+        Assert.Contains("gameid=" & id & """>Windows<", browser.Html)
 
         browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
         Assert.Contains("value=""27015""", browser.Html)
@@ -34,6 +35,12 @@ Public Class GamesTests
         Assert.Matches("<input id=""[^""]*RadioButtonSteamUpdateSteamCmd""[^>]*checked", browser.Html)
         browser.Post("save", "TextBoxName", name & " edited")
         Assert.Contains("The game has been saved.", browser.Html)
+        ' The external download's fields show once it is enabled; its licence is the licence agreement page's.
+        Assert.DoesNotContain("TextBoxExternalDownloadLicense", browser.Html)
+        browser.Change("CheckBoxEnableExternalDownload", "on")
+        browser.Post("save", "TextBoxExternalDownloadUrl", "http://files.example/game.zip", "TextBoxExternalDownloadLicense", "Agree to the terms.")
+        Assert.Contains("TextBoxExternalDownloadLicense", browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id))
+        Assert.Contains("Agree to the terms.", browser.Open("Interface/GameHosting/GameLicenseAgreement.aspx?gameid=" & id))
         browser.Open("Interface/GameHosting/Games.aspx")
         Assert.Contains(">" & name & " edited<", browser.Html)
 
@@ -43,11 +50,27 @@ Public Class GamesTests
         Assert.DoesNotContain(">" & name & " edited<", browser.Html)
     End Sub
 
+    ''' <summary>The lines of the script of the game's scripts page with that description, as its form shows them.</summary>
+    Private Shared Function ScriptLines(browser As Browser, gameId As String, description As String) As String()
+        browser.Open("Interface/GameHosting/GameScripts.aspx?gameid=" & gameId)
+        browser.Open(Net.WebUtility.HtmlDecode(Regex.Match(browser.Html, "href=""/([^""]*scriptid=\d+)"">" & description & "<").Groups(1).Value))
+        Return Regex.Split(Net.WebUtility.HtmlDecode(Regex.Match(browser.Html, "<textarea[^>]*CodeEditor1[^>]*>\r?\n?([^<]*)</textarea>").Groups(1).Value), "\r?\n")
+    End Function
+
     <Fact>
     Public Sub AnExportedGameIsImportedAgain()
         Dim browser = Site.SignIn()
         Dim name = "Export" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim id = CreateGame(browser, name, "NumericTextBoxMaxSlots", "64", "CheckBoxEnableWebConsole", "on")
+        ' Its sub-items: a config file, a script of three lines (kept as three lines) and a mod.
+        browser.Open("Interface/GameHosting/CreateGameConfigFile.aspx?gameid=" & id)
+        browser.Post("save", "TextBoxRelativePath", "cfg/export.cfg", "CodeEditor1", "hostname exported")
+        browser.Open("Interface/GameHosting/CreateGameScript.aspx?gameid=" & id)
+        browser.Post("save", "TextBoxDescription", "Lines", "CodeEditor1", "echo one" & vbCrLf & "echo two" & vbCrLf & "echo three")
+        Assert.Equal({"echo one", "echo two", "echo three"}, ScriptLines(browser, id, "Lines"))
+        browser.Open("Interface/GameHosting/CreateGameMod.aspx?gameid=" & id)
+        browser.Post("save", "TextBoxModName", name & " mod")
+        browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & id)
         Dim exported = browser.Post("export")
         Assert.Contains(">" & name & "<", exported)
 
@@ -55,7 +78,10 @@ Public Class GamesTests
         browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", "<NotAGame />")
         Assert.Contains("The file is not an exported game.", browser.Html)
         browser.Open("Interface/GameHosting/GameImportDialog.aspx")
-        browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", exported.Replace(">" & name & "<", ">" & name & " copy<"))
+        Assert.Contains(">ConfigFiles</label>", browser.Html)
+        Assert.Contains(">Scripts</label>", browser.Html)
+        browser.PostFile("ButtonImport", "FileUploadGameConfiguration", "game.xml", exported.Replace(">" & name & "<", ">" & name & " copy<"),
+            "PlaceHolderImportFeatures_2", "on", "PlaceHolderImportFeatures_32", "on")
         Assert.Contains("The game " & name & " copy has been imported.", browser.Html)
 
         ' The games list shows its first page only; the copy's id is read from the store.
@@ -64,6 +90,12 @@ Public Class GamesTests
         browser.Open("Interface/GameHosting/EditGame.aspx?gameid=" & copyId)
         Assert.Contains("value=""64""", browser.Html)
         Assert.Matches("<input id=""[^""]*CheckBoxEnableWebConsole""[^>]*checked", browser.Html)
+        ' With the features ticked only: its config file and script, not its mod.
+        browser.Open("Interface/GameHosting/GameConfigFiles.aspx?gameid=" & copyId)
+        Assert.Contains("cfg/export.cfg", browser.Html)
+        Assert.Equal({"echo one", "echo two", "echo three"}, ScriptLines(browser, copyId, "Lines"))
+        browser.Open("Interface/GameHosting/GameMods.aspx?gameid=" & copyId)
+        Assert.DoesNotContain(name & " mod", browser.Html)
     End Sub
 
     <Fact>

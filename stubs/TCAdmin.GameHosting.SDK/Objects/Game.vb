@@ -2,10 +2,11 @@
 ' that game services are created from, kept in the object store, with the settings of the game
 ' form (~/Interface/GameHosting/UserControls/GameDetails.ascx). Deleting a game deletes the stored
 ' objects that belong to it (those of this assembly with its GameId, and its custom variables). Export
-' and Import write and read a game's settings as XML for the game import dialog.
+' and Import write and read a game's settings and sub-items as XML for the game import dialog.
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Xml
+Imports TCAdmin.GameHosting.SDK.Resources.Objects
 Imports TCAdmin.SDK.Objects
 
 Namespace TCAdmin.GameHosting.SDK.Objects
@@ -45,12 +46,13 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             End Set
         End Property
 
-        Public Property OperatingSystem As Integer
+        ''' <summary>The system the game runs on, kept as its number (the game form's list and its readers use the number).</summary>
+        Public Property OperatingSystem As TCAdmin.SDK.Resources.Objects.OperatingSystem
             Get
-                Return CInt(If(GetValue("OperatingSystem"), "0"))
+                Return CType(CInt(If(GetValue("OperatingSystem"), "0")), TCAdmin.SDK.Resources.Objects.OperatingSystem)
             End Get
-            Set(value As Integer)
-                SetValue("OperatingSystem", value)
+            Set(value As TCAdmin.SDK.Resources.Objects.OperatingSystem)
+                SetValue("OperatingSystem", CInt(value))
             End Set
         End Property
 
@@ -1664,33 +1666,112 @@ Namespace TCAdmin.GameHosting.SDK.Objects
             MyBase.Delete()
         End Sub
 
-        ''' <summary>The game's settings as an XML document (a Game element with a Setting element for each setting that is set).</summary>
+        ''' <summary>The kinds of a game's sub-items that Export writes and Import brings, by the import feature they belong to.</summary>
+        Private Shared ReadOnly FeatureItems As New Dictionary(Of ImportFeatures, Type()) From {
+            {ImportFeatures.ConfigFiles, {GetType(GameConfigFile)}}, {ImportFeatures.CustomVariables, {GetType(CustomVariable)}},
+            {ImportFeatures.Mods, {GetType(GameMod), GetType(ModAddLine), GetType(ModRemoveLine)}}, {ImportFeatures.MapPacks, {GetType(GameMapPack)}},
+            {ImportFeatures.Scripts, {GetType(GameScript)}}, {ImportFeatures.Updates, {GetType(GameUpdate)}}, {ImportFeatures.Keys, {GetType(GameKey)}},
+            {ImportFeatures.Links, {GetType(GameLink)}}, {ImportFeatures.MailTemplates, {GetType(GameMailTemplate)}},
+            {ImportFeatures.FileSystemPermissions, {GetType(GameFileSystem)}}, {ImportFeatures.QueryMonitoringRules, {GetType(QueryMonitoringRule)}}}
+
+        ''' <summary>The properties of sub-items that hold ids of other sub-items of the game (separated by commas), and the kind of those.</summary>
+        Private Shared ReadOnly ItemReferences As Tuple(Of Type, String, Type)() = {
+            Tuple.Create(GetType(ModLine), "ModId", GetType(GameMod)), Tuple.Create(GetType(GameMod), "RequiredMods", GetType(GameMod)),
+            Tuple.Create(GetType(GameMod), "IncompatibleMods", GetType(GameMod)), Tuple.Create(GetType(GameMod), "RequiredUpdates", GetType(GameUpdate)),
+            Tuple.Create(GetType(QueryMonitoringRule), "Scripts", GetType(GameScript))}
+
+        ''' <summary>The game as an XML document: a Game element with a Setting element for each setting that is set, and an Item element (its type, id and a Value element a value) for each of its sub-items.</summary>
         Public Function Export() As String
             Dim document As New XmlDocument()
             Dim root As XmlElement = document.AppendChild(document.CreateElement("Game"))
-            For Each setting As PropertyInfo In Settings()
-                Dim value As Object = setting.GetValue(Me)
-                If value Is Nothing Then Continue For
-                Dim element As XmlElement = root.AppendChild(document.CreateElement("Setting"))
-                element.SetAttribute("Name", setting.Name)
-                element.InnerText = Convert.ToString(value, CultureInfo.InvariantCulture)
+            WriteValues(root, "Setting", Me, Settings())
+            For Each itemType As Type In FeatureItems.Values.SelectMany(Function(types) types)
+                For Each item As ObjectBase In GetItems(itemType, Me.Id)
+                    Dim element As XmlElement = root.AppendChild(document.CreateElement("Item"))
+                    element.SetAttribute("Type", itemType.Name)
+                    element.SetAttribute("Id", item.Id.ToString(CultureInfo.InvariantCulture))
+                    WriteValues(element, "Value", item, ItemValues(itemType))
+                Next
             Next
             Return document.OuterXml
         End Function
 
-        ''' <summary>Takes the settings of a game exported by Export; a document that is no such export throws a FormatException.</summary>
-        Public Sub Import(exported As String)
-            Dim document As New XmlDocument()
+        ''' <summary>
+        ''' Takes the features given of a game exported by Export, and saves the game: its settings (a new game
+        ''' always takes them) and the sub-items of each kind given, which replace the game's own of that kind; the ids
+        ''' of other sub-items that they hold point at the copies. A document that is no such export throws a FormatException.
+        ''' </summary>
+        Public Sub Import(exported As String, features As ImportFeatures)
+            Dim document As New XmlDocument With {.PreserveWhitespace = True}
             Try
                 document.LoadXml(exported)
             Catch ex As XmlException
                 Throw New FormatException("The file is not an exported game.", ex)
             End Try
             If document.DocumentElement.Name <> "Game" Then Throw New FormatException("The file is not an exported game.")
-            For Each element As XmlElement In document.DocumentElement.SelectNodes("Setting")
-                Dim setting As PropertyInfo = Settings().FirstOrDefault(Function(p) p.Name = element.GetAttribute("Name"))
-                If setting IsNot Nothing Then setting.SetValue(Me, Convert.ChangeType(element.InnerText, setting.PropertyType, CultureInfo.InvariantCulture))
+            If Me.Id = 0 OrElse features.HasFlag(ImportFeatures.Settings) Then ReadValues(document.DocumentElement, "Setting", Me, Settings())
+            Me.Save()
+            Dim copies As New Dictionary(Of Type, Dictionary(Of String, String))()
+            Dim imported As New List(Of ObjectBase)()
+            For Each itemType As Type In FeatureItems.Where(Function(f) features.HasFlag(f.Key)).SelectMany(Function(f) f.Value)
+                For Each item As ObjectBase In GetItems(itemType, Me.Id)
+                    item.Delete()
+                Next
+                copies(itemType) = New Dictionary(Of String, String)()
+                For Each element As XmlElement In document.DocumentElement.SelectNodes("Item[@Type='" & itemType.Name & "']")
+                    Dim item As ObjectBase = DirectCast(Activator.CreateInstance(itemType), ObjectBase)
+                    ReadValues(element, "Value", item, ItemValues(itemType))
+                    itemType.GetProperty("GameId").SetValue(item, Me.Id)
+                    item.Save()
+                    copies(itemType)(element.GetAttribute("Id")) = item.Id.ToString(CultureInfo.InvariantCulture)
+                    imported.Add(item)
+                Next
             Next
+            For Each item As ObjectBase In imported
+                For Each reference As Tuple(Of Type, String, Type) In ItemReferences.Where(Function(r) r.Item1.IsInstanceOfType(item) AndAlso copies.ContainsKey(r.Item3))
+                    Dim ids As Dictionary(Of String, String) = copies(reference.Item3)
+                    Dim p As PropertyInfo = item.GetType().GetProperty(reference.Item2)
+                    Dim value As String = Convert.ToString(p.GetValue(item), CultureInfo.InvariantCulture)
+                    If Not String.IsNullOrEmpty(value) Then SetText(item, p, String.Join(",", value.Split(","c).Select(Function(id) If(ids.ContainsKey(id), ids(id), id))))
+                Next
+                item.Save()
+            Next
+        End Sub
+
+        ''' <summary>The stored sub-items of that kind of the game.</summary>
+        Private Shared Function GetItems(itemType As Type, gameId As Integer) As List(Of ObjectBase)
+            Dim gameIdProperty As PropertyInfo = itemType.GetProperty("GameId")
+            Return GetList(itemType).FindAll(Function(i) CInt(gameIdProperty.GetValue(i)) = gameId)
+        End Function
+
+        ''' <summary>The values of a sub-item that Export writes: its properties of a plain type that can be set, but its id and its game's.</summary>
+        Private Shared Function ItemValues(itemType As Type) As IEnumerable(Of PropertyInfo)
+            Return itemType.GetProperties(BindingFlags.Public Or BindingFlags.Instance).Where(Function(p) p.CanRead AndAlso p.CanWrite AndAlso p.Name <> "Id" AndAlso p.Name <> "GameId" AndAlso
+                (p.PropertyType.IsPrimitive OrElse p.PropertyType.IsEnum OrElse p.PropertyType Is GetType(String)))
+        End Function
+
+        ''' <summary>Writes an element of that name for each property that is set: its name in the Name attribute, its value as the text.</summary>
+        Private Shared Sub WriteValues(parent As XmlElement, elementName As String, source As Object, properties As IEnumerable(Of PropertyInfo))
+            For Each p As PropertyInfo In properties
+                Dim value As Object = p.GetValue(source)
+                If value Is Nothing Then Continue For
+                Dim element As XmlElement = parent.AppendChild(parent.OwnerDocument.CreateElement(elementName))
+                element.SetAttribute("Name", p.Name)
+                element.InnerText = Convert.ToString(value, CultureInfo.InvariantCulture)
+            Next
+        End Sub
+
+        ''' <summary>Sets the property that each element of that name names to the element's text.</summary>
+        Private Shared Sub ReadValues(parent As XmlElement, elementName As String, target As Object, properties As IEnumerable(Of PropertyInfo))
+            For Each element As XmlElement In parent.SelectNodes(elementName)
+                Dim p As PropertyInfo = properties.FirstOrDefault(Function(x) x.Name = element.GetAttribute("Name"))
+                If p IsNot Nothing Then SetText(target, p, element.InnerText)
+            Next
+        End Sub
+
+        ''' <summary>Sets a property from its text (an enum by its name or number).</summary>
+        Private Shared Sub SetText(target As Object, p As PropertyInfo, text As String)
+            p.SetValue(target, If(p.PropertyType.IsEnum, [Enum].Parse(p.PropertyType, text), Convert.ChangeType(text, p.PropertyType, CultureInfo.InvariantCulture)))
         End Sub
 
         ''' <summary>The game's own settings: the properties it declares that can be set.</summary>

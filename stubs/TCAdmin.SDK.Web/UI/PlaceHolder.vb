@@ -1,5 +1,5 @@
 ' Stand-in for the SDK's place holder (TCAdmin.SDK.Web.UI.PlaceHolder). Given FlagColumns, it shows
-' one check box a flag in a table of that many columns: the members of the enum named by FlagType,
+' one check box a flag in a table of that many columns: the members of the enum named by FlagType (or by the parent's Init),
 ' or, with no FlagType, the sixteen bits 1 to 32768; Flags is the sum of the checked ones. Given
 ' RequiredPermissions, it shows only to a signed-in user who meets one of its groups "(...)": each
 ' "{module,permission,flags[,custom flags]}" of the group asks that the user be of a type the flags
@@ -11,7 +11,18 @@ Namespace TCAdmin.SDK.Web.UI
         Inherits System.Web.UI.WebControls.PlaceHolder
 
         Public Property FlagColumns As Integer
+        Private _flagType As String
+
+        ''' <summary>The enum ("type, assembly") whose members the check boxes name; set after this control's Init, it draws them again.</summary>
         Public Property FlagType As String
+            Get
+                Return _flagType
+            End Get
+            Set(value As String)
+                _flagType = value
+                If _flagBoxes.Count > 0 Then MakeFlagBoxes()
+            End Set
+        End Property
         Public Property RequiredPermissions As String
         ''' <summary>What the flags are for (the stand-in shows it on none of them).</summary>
         Public Property ToolTip As String
@@ -33,6 +44,12 @@ Namespace TCAdmin.SDK.Web.UI
             MyBase.OnInit(e)
             If Not String.IsNullOrEmpty(Me.RequiredPermissions) Then Me.Visible = HasRequiredPermissions(TCAdmin.SDK.Web.Session.GetCurrentUser(), Me.RequiredPermissions)
             If Me.FlagColumns <= 0 Then Return
+            MakeFlagBoxes()
+        End Sub
+
+        Private Sub MakeFlagBoxes()
+            Me.Controls.Clear()
+            _flagBoxes.Clear()
             Dim names As New List(Of KeyValuePair(Of Long, String))()
             If String.IsNullOrEmpty(Me.FlagType) Then
                 For bit As Integer = 0 To 15

@@ -30,9 +30,10 @@ Namespace Web.GameHosting
         Protected WithEvents LabelRuleDetectionAdminTemplate As TCAdmin.SDK.Web.UI.Label
         Protected WithEvents DropDownListRuleDetectionAdminTemplate As TCAdmin.SDK.Web.UI.DropDownList
 
-        ''' <summary>Lists the game's scripts and the mail templates.</summary>
+        ''' <summary>Lists the game's scripts and the mail templates; the actions are named.</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
+            Me.PlaceHolderActions.FlagType = GetType(TCAdmin.GameHosting.SDK.Resources.Objects.QueryMonitoringActions).AssemblyQualifiedName
             Dim gameId As Integer = CInt(Val(Me.Request.QueryString("gameid")))
             For Each script As GameScript In ObjectBase.GetList(Of GameScript)().FindAll(Function(s) s.GameId = gameId)
                 Me.ListBoxScript.Items.Add(New ListItem(script.Description, script.Id.ToString()))

@@ -122,9 +122,12 @@ Namespace Web.GameHosting
             End Get
         End Property
 
-        ''' <summary>Fills the mail template lists (on every request, before the posted values load).</summary>
+        ''' <summary>Fills the mail template lists and names the actions (on every request, before the posted values load).</summary>
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)
+            For Each actions As TCAdmin.SDK.Web.UI.PlaceHolder In Me.Settings.Keys.OfType(Of TCAdmin.SDK.Web.UI.PlaceHolder)()
+                actions.FlagType = GetType(TCAdmin.GameHosting.SDK.Resources.Objects.QueryMonitoringActions).AssemblyQualifiedName
+            Next
             Dim templates As List(Of CustomMailTemplate) = ObjectBase.GetList(Of CustomMailTemplate)()
             For Each list As ListControl In Me.Settings.Keys.OfType(Of ListControl)()
                 list.Items.Add(New ListItem(String.Empty, String.Empty))

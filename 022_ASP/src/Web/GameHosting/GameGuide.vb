@@ -5,7 +5,8 @@ Namespace Web.GameHosting
     ''' Code-behind of the game guide (~/Interface/GameHosting/UserControls/GameGuide.ascx) on the create
     ''' game guide page: a new game in five steps (Back and Next): the guide's introduction, the server
     ''' and folder of the game's files, its executable and command line, its main configuration file,
-    ''' and its ports and query protocol; Finish creates the game, named after its folder, with the
+    ''' and its ports and query protocol; Finish creates the game, named after its folder, for the server's
+    ''' system, with the game form's default slots, offered for creation, with the
     ''' chosen configuration file (its contents as the template), and opens it for editing. The game
     ''' folders are the folders in the server's game files path (its GameFilesPath setting, else
     ''' GameFiles at its disk's root), read through the server's monitor; the executables and
@@ -132,7 +133,9 @@ Namespace Web.GameHosting
             Dim game As New Game With {.Name = folder, .ShortName = folder.ToLowerInvariant(), .FilesFolderName = folder,
                 .RelativeExecutable = Me.DropDownListExecutable.SelectedValue, .DefaultCommandLine = Me.TextBoxCommandLine.Text,
                 .GamePort = CInt(If(Me.NumericTextBoxGamePort.Value, 0)), .QueryPort = CInt(If(Me.NumericTextBoxQueryPort.Value, 0)),
-                .RConPort = CInt(If(Me.NumericTextBoxRConPort.Value, 0)), .QueryProtocol = Me.DropDownListQueryProtocol.SelectedValue}
+                .RConPort = CInt(If(Me.NumericTextBoxRConPort.Value, 0)), .QueryProtocol = Me.DropDownListQueryProtocol.SelectedValue,
+                .OperatingSystem = TCAdmin.SDK.Objects.ObjectBase.GetById(Of TCAdmin.SDK.Objects.Server)(CInt(Me.Servers1.SelectedValue)).OperatingSystem,
+                .MinSlots = 1, .MaxSlots = 32, .DefaultSlots = 16, .ShowInCreateList = True}
             game.Save()
             If Not String.IsNullOrEmpty(Me.DropDownListConfigFile.SelectedValue) Then
                 Dim configFile As New GameConfigFile With {.GameId = game.Id, .RelativePath = Me.DropDownListConfigFile.SelectedValue, .Template = Me.TextBoxConfigFileContents.Text}

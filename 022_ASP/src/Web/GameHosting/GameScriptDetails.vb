@@ -52,7 +52,7 @@ Namespace Web.GameHosting
         Protected WithEvents RadScriptBlock1 As Telerik.Web.UI.RadScriptBlock
 
         ''' <summary>The engines a script can be written for.</summary>
-        Private Shared ReadOnly ScriptEngines As String() = {"Batch", "Shell", "IronPython", "VBScript"}
+        Public Shared ReadOnly ScriptEngines As String() = {"Batch", "Shell", "IronPython", "VBScript"}
 
         Protected Overrides ReadOnly Property ItemIdParameter As String = "scriptid"
         Protected Overrides ReadOnly Property ListPage As String = "~/Interface/GameHosting/GameScripts.aspx"

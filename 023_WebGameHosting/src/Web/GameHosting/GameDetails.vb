@@ -558,6 +558,9 @@ Partial Public Class GameDetails
                 list.Items.Add(protocol)
             Next
         Next
+        For Each engine As String In GameScriptDetails.ScriptEngines
+            Me.DropDownListExternalDownloadScriptEngine.Items.Add(engine)
+        Next
         Dim mailTemplates As List(Of CustomMailTemplate) = ObjectBase.GetList(Of CustomMailTemplate)()
         For Each list As DropDownList In {Me.DropDownListInstallUserTemplate, Me.DropDownListInstallAdminTemplate, Me.DropDownListReinstallUserTemplate, Me.DropDownListReinstallAdminTemplate}
             list.Items.Add(New ListItem(String.Empty, String.Empty))
@@ -633,6 +636,17 @@ Partial Public Class GameDetails
         Return Nothing
     End Function
 
+    ''' <summary>The external download's fields show while it is enabled; the file integrity verifier's check box shows, and its options while it is ticked.</summary>
+    Protected Overrides Sub OnPreRender(e As EventArgs)
+        MyBase.OnPreRender(e)
+        Me.PlaceHolderExternalDownload.Visible = Me.CheckBoxEnableExternalDownload.Checked
+        Me.PlaceHolderFileIntegrityOptions.Visible = True
+        For Each item As Control In {Me.LabelFileIntegrityVerifyMethod, Me.RadioButtonIntegrityCrc32, Me.RadioButtonIntegrityFileSize,
+                Me.CheckBoxIntegrityVerifyAfterCreate, Me.CheckBoxIntegrityVerifyAfterReinstall, Me.CheckBoxIntegrityVerifyAfterModMapUpdate}
+            item.Visible = Me.CheckBoxEnableFileIntegrity.Checked
+        Next
+    End Sub
+
     Private Sub TabToolBar1_ButtonClick(sender As Object, e As Telerik.Web.UI.RadToolBarEventArgs) Handles TabToolBar1.ButtonClick
         If Me.ServiceMode Then
             If _service IsNot Nothing AndAlso e.Item.Value = "save" Then SaveService()
@@ -671,10 +685,10 @@ Partial Public Class GameDetails
                 value = DirectCast(setting.Key, ITextControl).Text.Trim()
             End If
             Dim target As Reflection.PropertyInfo = GetType(Game).GetProperty(setting.Value)
-            If target.PropertyType Is GetType(Integer) Then
+            If target.PropertyType Is GetType(Integer) OrElse target.PropertyType.IsEnum Then
                 Dim number As Integer
                 Integer.TryParse(CStr(value), number)
-                value = number
+                value = If(target.PropertyType.IsEnum, [Enum].ToObject(target.PropertyType, number), number)
             End If
             target.SetValue(record, value)
         Next

@@ -6,8 +6,8 @@ Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the game import dialog (~/Interface/GameHosting/GameImportDialog.aspx): reads a
     ''' game exported from its form (the Export button of the game form; Game.Export) from the file
-    ''' chosen, and saves it as a new game or over the settings of the game chosen. A version-1
-    ''' configuration can't be read here: the dialog says so.
+    ''' chosen, and saves it as a new game or over the game chosen, with the features ticked (its
+    ''' settings and kinds of sub-items, ImportFeatures). A version-1 configuration can't be read here: the dialog says so.
     ''' </summary>
     Public Class GameImportDialog
         Inherits TCAdmin.SDK.Web.UI.Page
@@ -30,6 +30,11 @@ Namespace Web.GameHosting
         Protected WithEvents ButtonImport As TCAdmin.SDK.Web.UI.Button
         Protected WithEvents Message1 As TCAdmin.SDK.Web.UI.Message
         Protected WithEvents PanelImport As TCAdmin.SDK.Web.UI.Panel
+
+        Protected Overrides Sub OnInit(e As EventArgs)
+            MyBase.OnInit(e)
+            Me.PlaceHolderImportFeatures.FlagType = GetType(TCAdmin.GameHosting.SDK.Resources.Objects.ImportFeatures).AssemblyQualifiedName
+        End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
@@ -58,13 +63,12 @@ Namespace Web.GameHosting
             End If
             Try
                 Using reader As New StreamReader(Me.FileUploadGameConfiguration.FileContent)
-                    target.Import(reader.ReadToEnd())
+                    target.Import(reader.ReadToEnd(), CType(Me.PlaceHolderImportFeatures.Flags, TCAdmin.GameHosting.SDK.Resources.Objects.ImportFeatures))
                 End Using
             Catch ex As FormatException
                 Me.Message1.ShowError(ex.Message)
                 Return
             End Try
-            target.Save()
             Me.Message1.ShowInformation(String.Format("The game {0} has been imported.", target.Name))
         End Sub
     End Class
