@@ -62,6 +62,8 @@ Public Class NetworkTests
         Edit(browser, "Interface/Base/EditVirtualServer.aspx?virtualserverid=" & id, "The virtual server has been saved.", "Interface/Base/VirtualServers.aspx", "TextBoxServerName", virtualServer & " renamed")
         browser.Open("Interface/Base/EditVirtualServer.aspx?virtualserverid=" & id)
         Assert.Contains("<option selected=""selected"" value=""" & datacenterId & """>", browser.Html)
+        ' Saved with no owner picked, it has none.
+        Assert.Contains("<option selected=""selected"" value=""0""></option>", browser.Html)
 
         Dim network = NewName("Network")
         id = Create(browser, "Interface/Base/CreatePrivateNetwork.aspx", "/Interface/Base/PrivateNetworks.aspx", "privatenetworkid", network, "TextBoxName", network)

@@ -41,6 +41,26 @@ Public Class ServersTests
     End Sub
 
     <Fact>
+    Public Sub AServerSavedWithoutOwnerHasNoneAndADeletedServersIdIsNotGivenAgain()
+        Dim browser = Site.SignIn()
+        Dim user = "owner" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Open("Interface/Base/CreateRole.aspx")
+        browser.Post("save", "TextBoxRoleName", "Role of " & user)
+        browser.Open("Interface/Base/CreateUser.aspx")
+        browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user)
+        Dim id = CreateServer(browser, "Unowned " & user, "127.0.0.1")
+        browser.Open("Interface/Base/EditServer.aspx?serverid=" & id)
+        Assert.Contains("<option selected=""selected"" value=""0""></option>", browser.Html)
+        Assert.Matches("<option value=""\d+"">" & user & "<", browser.Html)
+
+        browser.Post("delete")
+        Site.Restart()
+        browser = Site.SignIn()
+        Dim newId = CreateServer(browser, "Next " & user, "127.0.0.1")
+        Assert.True(CInt(newId) > CInt(id), $"server {newId} was given the id of the deleted server {id}")
+    End Sub
+
+    <Fact>
     Public Sub AServerIpBelongsToItsServer()
         Dim browser = Site.SignIn()
         Dim first = CreateServer(browser, "First " & Guid.NewGuid().ToString("N").Substring(0, 8), "127.0.0.1")

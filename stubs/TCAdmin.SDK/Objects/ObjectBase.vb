@@ -1,7 +1,8 @@
 ' Stand-in for the SDK's stored objects (TCAdmin.SDK.Objects.ObjectBase): each object is a bag of
 ' named values with an Id; the objects of one class are kept in one XML file named after the class
 ' in the data folder (Utility.GetDataFolder). A file is read once and written again on every save or
-' delete; one lock guards all classes. Each object keeps notes and who created and last changed it
+' delete; one lock guards all classes. The highest id given in a class is kept in its file (LastId),
+' so that an id is never given again, even after its object is deleted. Each object keeps notes and who created and last changed it
 ' and when (set on save, from the signed-in user of the web session), and says which of its
 ' properties a grid of its class shows.
 Imports System.Globalization
@@ -12,6 +13,7 @@ Namespace TCAdmin.SDK.Objects
     Public MustInherit Class ObjectBase
         Private Shared ReadOnly StoreLock As New Object()
         Private Shared ReadOnly Tables As New Dictionary(Of Type, SortedDictionary(Of Integer, Dictionary(Of String, String)))
+        Private Shared ReadOnly LastIds As New Dictionary(Of Type, Integer)
 
         Private _values As New Dictionary(Of String, String)()
 
@@ -82,7 +84,10 @@ Namespace TCAdmin.SDK.Objects
             SetValue(If(Me.Id = 0, "CreatedBy", "ModifiedBy"), If(userId, 0))
             SyncLock StoreLock
                 Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = GetTable(Me.GetType())
-                If Me.Id = 0 Then Me.Id = If(table.Count = 0, 1, table.Keys.Max() + 1)
+                Dim stored As Type = StoredType(Me.GetType())
+                Dim lastId As Integer = Math.Max(LastIds(stored), If(table.Count = 0, 0, table.Keys.Max()))
+                If Me.Id = 0 Then Me.Id = lastId + 1
+                LastIds(stored) = Math.Max(lastId, Me.Id)
                 table(Me.Id) = New Dictionary(Of String, String)(_values)
                 WriteTable(Me.GetType(), table)
             End SyncLock
@@ -166,8 +171,12 @@ Namespace TCAdmin.SDK.Objects
             Dim table As SortedDictionary(Of Integer, Dictionary(Of String, String)) = Nothing
             If Tables.TryGetValue(objectType, table) Then Return table
             Dim file As String = FilePath(objectType)
-            table = If(IO.File.Exists(file), ReadTable(LoadFile(file)), New SortedDictionary(Of Integer, Dictionary(Of String, String))())
+            Dim document As XmlDocument = If(IO.File.Exists(file), LoadFile(file), Nothing)
+            table = If(document Is Nothing, New SortedDictionary(Of Integer, Dictionary(Of String, String))(), ReadTable(document))
             Tables(objectType) = table
+            Dim lastId As Integer
+            If document IsNot Nothing Then Integer.TryParse(document.DocumentElement.GetAttribute("LastId"), lastId)
+            LastIds(objectType) = lastId
             Return table
         End Function
 
@@ -208,6 +217,7 @@ Namespace TCAdmin.SDK.Objects
             Using writer As XmlWriter = XmlWriter.Create(temporary, New XmlWriterSettings With {.Indent = True})
                 writer.WriteStartElement("Objects")
                 writer.WriteAttributeString("Class", objectType.FullName)
+                writer.WriteAttributeString("LastId", LastIds(objectType).ToString(CultureInfo.InvariantCulture))
                 For Each entry As KeyValuePair(Of Integer, Dictionary(Of String, String)) In table
                     writer.WriteStartElement("Object")
                     writer.WriteAttributeString("Id", entry.Key.ToString(CultureInfo.InvariantCulture))

@@ -7,8 +7,9 @@ Namespace Web.Base
     ''' administrators, sub administrators and the signed-in user left out as the Show properties
     ''' say. SelectedValue is the chosen UserId; a value set before the list is bound is chosen once
     ''' it is. The browser-side list loaded its users on demand, all of them once "Show all users"
-    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn. With
-    ''' AutoDataBind turned off the parent binds it.
+    ''' was ticked; the stand-in list holds them all from the start, so that box is not drawn. As the
+    ''' browser-side list started empty, the list starts with an empty entry (value 0: no user), chosen
+    ''' until a user is. With AutoDataBind turned off the parent binds it.
     ''' </summary>
     Public Class Users2
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -68,6 +69,7 @@ Namespace Web.Base
                 (Me.ShowAdmins OrElse u.UserType <> UserType.Admin) AndAlso (Me.ShowSubAdmins OrElse u.UserType <> UserType.SubAdmin) AndAlso
                 (Me.ShowCurrentUser OrElse current Is Nothing OrElse u.Id <> current.Id))
             Me.AdvancedDropDownList1.DataBind()
+            Me.AdvancedDropDownList1.DropDownList.Items.Insert(0, New System.Web.UI.WebControls.ListItem(String.Empty, "0"))
             Me.ViewState("Bound") = True
             Me.SelectedValue = _selectedValue
         End Sub
