@@ -22,7 +22,7 @@ Public Class ImportsTests
     End Function
 
     ''' <summary>The id of the stored object of the class whose value of the name given is the one given.</summary>
-    Private Shared Function StoredId(site As Site, className As String, valueName As String, value As String) As String
+    Friend Shared Function StoredId(site As Site, className As String, valueName As String, value As String) As String
         Dim stored = XDocument.Load(Path.Combine(site.Data, className & ".xml"))
         Return stored.Root.Elements("Object").Single(Function(o) o.Elements("Value").Any(Function(v) CStr(v.Attribute("Name")) = valueName AndAlso v.Value = value)).Attribute("Id").Value
     End Function

@@ -46,6 +46,40 @@ Public Class PackagesTests
     End Sub
 
     <Fact>
+    Public Sub APackageKeepsItsMailTemplateAndGameHostingTabsAndItsHomeSendsTheMail()
+        Dim browser = Site.SignIn()
+        Dim name = "p" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Open("Interface/Base/CreateRole.aspx")
+        browser.Post("save", "TextBoxRoleName", "Role of " & name)
+        browser.Open("Interface/Base/CreateUser.aspx")
+        browser.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "TextBoxPrimaryEmail", name & "@example.com")
+        Dim userId = ImportsTests.StoredId(Site, "TCAdmin.SDK.Objects.User", "UserName", name)
+        Dim templateId = MailTemplatesTests.CreateTemplate(browser, "Package " & name, "Package for $[User.UserName]", "Ready.")
+
+        ' The reseller package keeps its template and its game hosting tab's slots.
+        Dim packageId = CreatePackage(browser, "Silver " & name)
+        browser.Open("Interface/Base/EditResellerPackage.aspx?packageid=" & packageId)
+        browser.Post("save", "DropDownListMailTemplate", templateId, "NumericTextBoxSharedSlots", "24")
+        browser.Open("Interface/Base/EditResellerPackage.aspx?packageid=" & packageId)
+        Assert.Contains("<option selected=""selected"" value=""" & templateId & """>Package " & name & "<", browser.Html)
+        Assert.Matches("<input[^>]*value=""24""[^>]*NumericTextBoxSharedSlots""", browser.Html)
+
+        ' The user package keeps its game hosting tab's field; its home sums up the slots and sends the template.
+        browser.Open("Interface/Base/CreateUserPackage.aspx?userid=" & userId)
+        browser.Post("save", "DropDownListPackage", packageId, "CheckBoxUseIpsForGameServers", "on")
+        Dim userPackageId = Regex.Match(browser.Html, "userpackageid=(\d+)""").Groups(1).Value
+        browser.Open("Interface/Base/EditUserPackage.aspx?userpackageid=" & userPackageId)
+        Assert.Matches("<input[^>]*CheckBoxUseIpsForGameServers""[^>]*checked=""checked""", browser.Html)
+        browser.Open("Interface/Base/UserPackageHome.aspx?userpackageid=" & userPackageId)
+        Assert.Contains("24 left", browser.Html)
+        browser.PostBack("LinkButtonSendEmail")
+        Assert.Contains("The e-mail has been sent.", browser.Html)
+        Dim mail = IO.Directory.GetFiles(Site.MailPickup).Select(Function(f) IO.File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains("To: " & name & "@example.com"))
+        Assert.NotNull(mail)
+        Assert.Contains("Subject: Package for " & name, mail)
+    End Sub
+
+    <Fact>
     Public Sub OnlyAnEnabledPackageIsGivenToAUser()
         Dim browser = Site.SignIn()
         Dim off = "Off " & Guid.NewGuid().ToString("N"), enabled = "On " & Guid.NewGuid().ToString("N")

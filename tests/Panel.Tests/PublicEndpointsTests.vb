@@ -37,8 +37,9 @@ Public Class PublicEndpointsTests
             IO.File.WriteAllText(Path.Combine(serviceFolder, file), file)
         Next
         Assert.Contains("2 files synchronized", monitor.Open("Public/GameHosting/FastDownloadSync.aspx?serviceid=" & ids(2)))
-        Assert.Equal({"a.bsp"}, Directory.GetFiles(OnServer(ids(1), "FastDownload", ids(2), "maps")).Select(AddressOf Path.GetFileName))
-        Assert.True(IO.File.Exists(OnServer(ids(1), "FastDownload", ids(2), "motd.txt")))
+        ' Into the server's fast download save path, as its form kept it (the form's C:\TCAFiles\FastDownloads).
+        Assert.Equal({"a.bsp"}, Directory.GetFiles(OnServer(ids(1), "TCAFiles", "FastDownloads", ids(2), "maps")).Select(AddressOf Path.GetFileName))
+        Assert.True(IO.File.Exists(OnServer(ids(1), "TCAFiles", "FastDownloads", ids(2), "motd.txt")))
 
         Assert.Contains("Steam update of app 740", monitor.Open("Public/GameHosting/SteamUpdate.aspx?serviceid=" & ids(2)))
         monitor.Open("Public/GameHosting/PunkbusterUpdate.aspx?serviceid=" & ids(2))

@@ -1,6 +1,8 @@
 ' Stand-in for the SDK's dynamic tabs: the tabs that modules add to a control whose DynamicTabsType
 ' names them. The SDK's module registry can't be had; the web root's App_Data/DynamicTabs.txt lists
-' them, one a line: the type, the tab's text and the user control it shows, split by |.
+' them, one a line: the type, the tab's text and the user control it shows, split by |. The control
+' keeps the tabs' user controls (DynamicTabControls), so that a form can show and keep their settings
+' with its record.
 Imports System.Web
 
 Namespace TCAdmin.SDK.Web.UI
@@ -20,6 +22,7 @@ Namespace TCAdmin.SDK.Web.UI
                 Dim tab As System.Web.UI.Control = control.LoadControl(parts(2))
                 tab.ID = "DynamicTab" & strip.Tabs.Count
                 view.Controls.Add(tab)
+                control.DynamicTabControls.Add(tab)
                 multiPage.Controls.Add(view)
                 strip.Tabs.Add(New Telerik.Web.UI.RadTab With {.Text = parts(1), .PageViewID = view.ID})
             Next

@@ -17,6 +17,8 @@ Namespace TCAdmin.SDK.Web.UI
         ''' <summary>The kind of tabs that other modules add to the tab strip named by DynamicTabsTabStrip (DynamicTabs).</summary>
         Public Property DynamicTabsType As String
         Public Property DynamicTabsTabStrip As String
+        ''' <summary>The user controls of the module tabs added (DynamicTabs).</summary>
+        Public ReadOnly Property DynamicTabControls As New List(Of System.Web.UI.Control)()
 
         Protected Overrides Sub OnInit(e As EventArgs)
             MyBase.OnInit(e)

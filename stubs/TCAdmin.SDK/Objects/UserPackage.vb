@@ -1,6 +1,7 @@
 ' Stand-in for the SDK's user package (TCAdmin.SDK.Objects.UserPackage) and its status
 ' (TCAdmin.SDK.Resources.Objects.PackageStatus): a reseller package given to a user, kept in the
-' object store, with its status and its id and status in the billing software.
+' object store, with its status, its id and status in the billing software, and the settings of the
+' modules' tabs of its form.
 Namespace TCAdmin.SDK.Objects
     Public Class UserPackage
         Inherits ObjectBase
@@ -61,6 +62,16 @@ Namespace TCAdmin.SDK.Objects
             End Get
             Set(value As Resources.Objects.BillingStatus)
                 SetValue("BillingStatus", value.ToString())
+            End Set
+        End Property
+
+        ''' <summary>A setting that a module's tab of the user package form keeps with it, by name (Nothing: not set).</summary>
+        Public Property Setting(name As String) As String
+            Get
+                Return GetValue(name)
+            End Get
+            Set(value As String)
+                SetValue(name, value)
             End Set
         End Property
     End Class

@@ -1,8 +1,13 @@
+Imports System.Web.UI
+Imports TCAdmin.SDK.Objects
+
 Namespace Web.GameHosting
     ''' <summary>
     ''' Code-behind of the game hosting module's server settings (~/Interface/GameHosting/UserControls/ServerDetails.ascx):
-    ''' the module's part of a server's form. The server form of the first commit (Web.Base.ServerDetails)
-    ''' has no place that loads a module's control, and no page loads this one: it holds its fields only.
+    ''' the module's tab of a server's form, whose settings it keeps with the server by name (the field's
+    ''' name without its kind: GameFilesPath, which the create game guide reads, FastDownloadSavePath,
+    ''' which the fast download sync reads...). An unset one shows the markup's value; the folder
+    ''' template, required, shows the folder a service has here (Services/$[ServiceId]) until it is set.
     ''' </summary>
     Public Class ServerDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -65,5 +70,24 @@ Namespace Web.GameHosting
         Protected WithEvents TRDefaultAffinity As System.Web.UI.HtmlControls.HtmlTableRow
         Protected WithEvents PanelGameHosting As TCAdmin.SDK.Web.UI.Panel
         Protected WithEvents RadScriptBlock1 As Telerik.Web.UI.RadScriptBlock
+
+        ''' <summary>The fields kept with the server, by the name of the setting.</summary>
+        Private Function Settings() As Dictionary(Of Control, String)
+            Return Global.Web.Base.SettingsFields.Named(CheckBoxGameHostingEnabled, CheckBoxGameMonitorEnabled, CheckBoxDisableNewServices, TextBoxGameFilesPath,
+                TextBoxUserFilesPath, TextBoxFolderTemplate, CheckBoxEnableSharing, DropDownListShareMethod, ServersFileSource, CheckBoxKeepLocalCopyOfFiles,
+                CheckBoxEnableFastDownload, ServersFastDownload, TextBoxFastDownloadSavePath, TextBoxFastDownloadFolderTemplate, TextBoxFastDownloadUrl,
+                CheckBoxIncludeVirtualInLoadBalancing, NumericTextBoxServiceLimit, NumericTextBoxSlotLimit, CheckBoxSeparateVoiceServices, NumericTextBoxVoiceServiceLimit,
+                CheckBoxSeparateVoiceSlots, NumericTextBoxVoiceSlotLimit, NumericTextBoxExtractSpeed, NumericTextBoxFileCopySpeed, ListBoxAllowedGames,
+                CheckBoxSkipSuspendedServices, DefaultAffinity)
+        End Function
+
+        Public Sub LoadSettings(server As Server)
+            If server.Setting("FolderTemplate") Is Nothing Then Me.TextBoxFolderTemplate.Text = "Services/$[ServiceId]"
+            Global.Web.Base.SettingsFields.ShowSettings(server, Settings())
+        End Sub
+
+        Public Sub SaveSettings(server As Server)
+            Global.Web.Base.SettingsFields.TakeSettings(server, Settings())
+        End Sub
     End Class
 End Namespace

@@ -4,8 +4,9 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the reseller package form (~/Interface/Base/UserControls/ResellerPackageDetails.ascx).
     ''' With NewPackageMode it creates a package; without it, it edits the package of ?packageid= and
-    ''' can delete it. A disabled package is not given to users. The mail template list stays empty
-    ''' while the store has no mail templates.
+    ''' can delete it. A disabled package is not given to users. The mail template list holds the
+    ''' stored mail templates after a blank choice (none); the package keeps the one chosen. The modules'
+    ''' tabs of the form show and keep their settings with the package (LoadSettings, SaveSettings).
     ''' </summary>
     Public Class ResellerPackageDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -43,8 +44,17 @@ Namespace Web.Base
                 End If
             End If
             Me.TabToolBar1.ButtonDelete.Visible = Not Me.NewPackageMode
-            If Me.IsPostBack OrElse _package Is Nothing Then Return
+            If Me.IsPostBack Then Return
+            Me.DropDownListMailTemplate.DataTextField = "Name"
+            Me.DropDownListMailTemplate.DataValueField = "UniqueKeyValue"
+            Me.DropDownListMailTemplate.DataSource = ObjectBase.GetList(Of CustomMailTemplate)()
+            Me.DropDownListMailTemplate.DataBind()
+            Me.DropDownListMailTemplate.Items.Insert(0, New System.Web.UI.WebControls.ListItem(String.Empty, "0"))
+            ' The modules' tabs are in other parts: late bound.
+            Me.DynamicTabControls.ForEach(Sub(c) CObj(c).LoadSettings(If(_package, New Package())))
+            If _package Is Nothing Then Return
             Me.TextBoxName.Text = _package.Name
+            UserDetails.SelectValue(Me.DropDownListMailTemplate, _package.MailTemplateId.ToString())
             Me.CheckBoxEnabled.Checked = _package.Enabled
             Me.RecordInformation1.LoadRecordInformation(_package)
         End Sub
@@ -65,7 +75,9 @@ Namespace Web.Base
             If Not Me.Page.IsValid Then Return
             Dim package As Package = If(_package, New Package())
             package.Name = Me.TextBoxName.Text.Trim()
+            package.MailTemplateId = CInt(Me.DropDownListMailTemplate.SelectedValue)
             package.Enabled = Me.CheckBoxEnabled.Checked
+            Me.DynamicTabControls.ForEach(Sub(c) CObj(c).SaveSettings(package))
             Me.RecordInformation1.SaveRecordInformation(package)
             package.Save()
             If Me.NewPackageMode Then Me.Response.Redirect(ListUrl, True)

@@ -7,7 +7,8 @@ Namespace Web.Base
     ''' signed-in user); without it, it edits the user package of ?userpackageid= and can delete it.
     ''' Either needs a user the signed-in user manages. Only an enabled package is given out: the list
     ''' offers the enabled packages (and the one the user package has), and a save is refused when the
-    ''' chosen package is gone or was disabled meanwhile.
+    ''' chosen package is gone or was disabled meanwhile. The modules' tabs of the form show and keep
+    ''' their settings with the user package (LoadSettings, SaveSettings).
     ''' </summary>
     Public Class UserPackageDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -62,6 +63,8 @@ Namespace Web.Base
             End If
             Me.DropDownListPackage.DataSource = packages
             Me.DropDownListPackage.DataBind()
+            ' The modules' tabs are in other parts: late bound.
+            Me.DynamicTabControls.ForEach(Sub(c) CObj(c).LoadSettings(If(_userPackage, New UserPackage())))
             If _userPackage Is Nothing Then Return
             UserDetails.SelectValue(Me.DropDownListPackage, _userPackage.PackageId.ToString())
             UserDetails.SelectValue(Me.DropDownListStatus, CInt(_userPackage.Status).ToString())
@@ -98,6 +101,7 @@ Namespace Web.Base
             userPackage.Status = CType(CInt(Me.DropDownListStatus.SelectedValue), TCAdmin.SDK.Resources.Objects.PackageStatus)
             userPackage.BillingId = Me.TextBoxBillingId.Text.Trim()
             userPackage.BillingStatus = CType(CInt(Me.DropDownListBillingStatus.SelectedValue), TCAdmin.SDK.Resources.Objects.BillingStatus)
+            Me.DynamicTabControls.ForEach(Sub(c) CObj(c).SaveSettings(userPackage))
             Me.RecordInformation1.SaveRecordInformation(userPackage)
             userPackage.Save()
             If Me.NewUserPackageMode Then Me.Response.Redirect(Me.ListUrl, True)

@@ -4,8 +4,9 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the user package home (~/Interface/Base/UserControls/UserPackageInformation.ascx):
     ''' the user package of ?userpackageid= (of a user the signed-in user manages), its package's name
-    ''' on the first tab, its status and its record information, whose notes Save keeps, and its
-    ''' actions (UserPackageActions.ascx) on the Actions tab.
+    ''' on the first tab, its status and its record information, whose notes Save keeps, the game hosting
+    ''' module's summary of its slots (~/Interface/GameHosting/UserControls/UserPackageSummary.ascx) on the
+    ''' Summary tab, and its actions (UserPackageActions.ascx) on the Actions tab.
     ''' </summary>
     Public Class UserPackageInformation
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -36,6 +37,9 @@ Namespace Web.Base
             Dim actions As System.Web.UI.Control = Me.LoadControl("~/Interface/Base/UserControls/UserPackageActions.ascx")
             actions.ID = "UserPackageActions1"
             Me.PlaceHolderActions.Controls.Add(actions)
+            Dim summary As System.Web.UI.Control = Me.LoadControl("~/Interface/GameHosting/UserControls/UserPackageSummary.ascx")
+            summary.ID = "UserPackageSummary1"
+            Me.PlaceHolderSummary.Controls.Add(summary)
         End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)

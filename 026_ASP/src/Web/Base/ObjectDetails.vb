@@ -7,7 +7,8 @@ Namespace Web.Base
     ''' it, it edits or deletes the object whose id the query string value of the id key gives, and
     ''' draws nothing when there is none. Save checks the form's validation group, fills the object
     ''' and saves it, then goes back to the list for a new object or says the saved message; cancel
-    ''' goes back to the list.
+    ''' goes back to the list. The modules' tabs of the form (DynamicTabControls) show and keep their
+    ''' settings with the object (their LoadSettings and SaveSettings).
     ''' </summary>
     Public MustInherit Class ObjectDetails(Of T As {ObjectBase, New})
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -80,6 +81,8 @@ Namespace Web.Base
             If Me.IsPostBack Then Return
             Dim item As T = If(Me.Item, NewItem())
             Show(item)
+            ' The modules' tabs are in other parts: late bound.
+            Me.DynamicTabControls.ForEach(Sub(c) CObj(c).LoadSettings(item))
             Me.RecordInformation1.LoadRecordInformation(item)
         End Sub
 
@@ -91,6 +94,7 @@ Namespace Web.Base
                     If Not Me.Page.IsValid Then Return
                     Dim item As T = If(Me.Item, NewItem())
                     Fill(item)
+                    Me.DynamicTabControls.ForEach(Sub(c) CObj(c).SaveSettings(item))
                     Me.RecordInformation1.SaveRecordInformation(item)
                     item.Save()
                     Saved(item)

@@ -5,10 +5,10 @@ Imports TCAdmin.SDK.Resources.Objects
 Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the user package actions (~/Interface/Base/UserControls/UserPackageActions.ascx),
-    ''' on the Actions tab of the user package home: suspend an active package, enable a suspended one,
+    ''' on the Actions tab of the user package home: send the package's user a mail template (the
+    ''' reseller package's own template chosen first), suspend an active package, enable a suspended one,
     ''' delete it (back to its user's packages). The "all" actions act on the package's related
-    ''' services too; those belong to the hosting modules, and the base store holds none. The e-mail
-    ''' template list stays empty while the store has no mail templates.
+    ''' services too; those belong to the hosting modules, and the base store holds none.
     ''' </summary>
     Public Class UserPackageActions
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -50,6 +50,24 @@ Namespace Web.Base
             MyBase.OnLoad(e)
             _userPackage = UserSelection.GetSelectedUserPackage()
             Me.Visible = _userPackage IsNot Nothing
+            If _userPackage Is Nothing OrElse Me.IsPostBack Then Return
+            Me.DropDownListEmailTemplates.DataSource = ObjectBase.GetList(Of CustomMailTemplate)().FindAll(Function(t) t.Enabled)
+            Me.DropDownListEmailTemplates.DataBind()
+            Dim package As Package = ObjectBase.GetById(Of Package)(_userPackage.PackageId)
+            If package IsNot Nothing AndAlso Me.DropDownListEmailTemplates.Items.FindByValue(package.MailTemplateId.ToString()) IsNot Nothing Then Me.DropDownListEmailTemplates.SelectedValue = package.MailTemplateId.ToString()
+        End Sub
+
+        Private Sub LinkButtonSendEmail_Click(sender As Object, e As EventArgs) Handles LinkButtonSendEmail.Click
+            Dim id As Integer
+            Integer.TryParse(Me.DropDownListEmailTemplates.SelectedValue, id)
+            Dim template As CustomMailTemplate = ObjectBase.GetById(Of CustomMailTemplate)(id)
+            Dim user As User = If(_userPackage Is Nothing, Nothing, ObjectBase.GetById(Of User)(_userPackage.UserId))
+            If user Is Nothing OrElse template Is Nothing Then Return
+            Try
+                If template.Send(user) Then Me.Message1.ShowInformation("The e-mail has been sent.")
+            Catch ex As Exception
+                Me.Message1.ShowError("The e-mail could not be sent: " & ex.Message)
+            End Try
         End Sub
 
         Private Sub SetStatus(status As PackageStatus, message As String)
@@ -77,6 +95,8 @@ Namespace Web.Base
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
             If _userPackage Is Nothing Then Return
+            ' The send row shows when there is a template to send.
+            Me.PlaceHolderSendEmail.Visible = Me.PlaceHolderSendEmail.Visible AndAlso Me.DropDownListEmailTemplates.Items.Count > 0
             Dim active As Boolean = _userPackage.Status = PackageStatus.Active
             For Each row As HtmlTableRow In {TRUserPackageSuspendUserPackage, TRBelowUserPackageSuspendUserPackage, TRUserPackageSuspendAll, TRBelowUserPackageSuspendAll}
                 row.Visible = active
