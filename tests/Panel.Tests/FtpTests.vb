@@ -14,14 +14,6 @@ Public Class FtpTests
         Return Regex.Matches(tree, ">([^<>]+)</a>").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()
     End Function
 
-    ''' <summary>The id of the stored object (TCAdmin.SDK.Objects.CLASS) whose value of that name is the one given; the lists may show it on a later page.</summary>
-    Private Function StoredId(className As String, name As String, value As String) As String
-        Dim stored = IO.File.ReadAllText(IO.Path.Combine(Site.Data, "TCAdmin.SDK.Objects." & className & ".xml"))
-        Dim found = Regex.Match(stored, "<Object Id=""(\d+)"">(?:(?!</Object>).)*<Value Name=""" & name & """>" & Regex.Escape(value) & "<", RegexOptions.Singleline)
-        Assert.True(found.Success, value & " is not in the store")
-        Return found.Groups(1).Value
-    End Function
-
     <Fact>
     Public Sub MyFtpDetailsAreSavedAndShown()
         Dim browser = Site.SignIn()
@@ -47,8 +39,8 @@ Public Class FtpTests
         browser.Post("save", "TextBoxRoleName", role)
         Dim user = "ftp" & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Open("Interface/Base/CreateUser.aspx")
-        browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user, "DropDownListRole", StoredId("Role", "Name", role))
-        Dim page = "Interface/TCAdminFtp/EditUser.aspx?userid=" & StoredId("User", "UserName", user)
+        browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user, "DropDownListRole", ImportsTests.StoredId(Site, "TCAdmin.SDK.Objects.Role", "Name", role))
+        Dim page = "Interface/TCAdminFtp/EditUser.aspx?userid=" & ImportsTests.StoredId(Site, "TCAdmin.SDK.Objects.User", "UserName", user)
 
         browser.Open(page)
         browser.Post(EditorSave, "TextBoxVirtualDirectoryName", "game", "TextBoxPhysicalPath", "/srv/game")

@@ -61,7 +61,7 @@ Public Class MailTemplatesTests
         browser.Post("save", "TextBoxRoleName", "Mail " & name)
         browser.Open("Interface/Base/CreateUser.aspx")
         browser.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "TextBoxPrimaryEmail", name & "@example.com")
-        Dim userId = Regex.Match(browser.Html, "userid=(\d+)""[^>]*>" & name & "<").Groups(1).Value
+        Dim userId = ImportsTests.StoredId(Site, "TCAdmin.SDK.Objects.User", "UserName", name)
 
         Dim id = CreateTemplate(browser, "Notice " & name, "Old subject", "Old text.")
         browser.Open("Interface/Base/EditMailTemplate.aspx?templateid=" & id)

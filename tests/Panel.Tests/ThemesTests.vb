@@ -80,7 +80,7 @@ Public Class ThemesTests
         Dim role = "Designers " & Guid.NewGuid().ToString("N")
         admin.Open("Interface/Base/CreateRole.aspx")
         admin.Post("save", "TextBoxRoleName", role, "07405876-e8c2-4b24-a774-4ef57f596384:47", "on", "07405876-e8c2-4b24-a774-4ef57f596384:48", "on")
-        Dim roleId = Regex.Match(admin.Html, "roleid=(\d+)""[^>]*>" & role & "<").Groups(1).Value
+        Dim roleId = ImportsTests.StoredId(Site, "TCAdmin.SDK.Objects.Role", "Name", role)
         Dim name = "designer" & Guid.NewGuid().ToString("N").Substring(0, 8)
         admin.Open("Interface/Base/CreateUser.aspx")
         admin.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name, "DropDownListRole", roleId)
