@@ -1,6 +1,7 @@
 ' Stand-in for the SDK's web session (TCAdmin.SDK.Web.Session): the signed-in user, kept by id in the
 ' ASP.NET session, and sign-in, cookie sign-in and sign-out. The remember-me cookie holds the user
-' id and a random token whose hash is kept with the user, never the password.
+' id and a random token whose hash is kept with the user, never the password. The security settings'
+' allowed IPs and maintenance mode refuse sign-ins, and their login notifications are sent here.
 Imports System.Web
 Imports TCAdmin.SDK.Objects
 
@@ -34,6 +35,31 @@ Namespace TCAdmin.SDK.Web
             If rememberMe Then
                 context.Response.Cookies.Add(New HttpCookie(RememberMeCookieName, user.Id & ":" & user.NewRememberMeToken()) With {.HttpOnly = True, .Expires = Date.Now.AddDays(30)})
             End If
+            SendLoginNotification(user)
+        End Sub
+
+        ''' <summary>
+        ''' Why the security settings keep the user from signing in from this request (an address not
+        ''' allowed, maintenance mode), or Nothing; maintenance mode with a redirect URL sends the
+        ''' browser there instead.
+        ''' </summary>
+        Public Shared Function GetLoginRefusal(user As User) As String
+            Dim settings As SystemSettings = SystemSettings.GetSettings()
+            Dim address As String = HttpContext.Current.Request.UserHostAddress
+            If Not settings.IsAddressAllowed(user, address) Then Return "You are not allowed to log in from " & address & "."
+            If Not settings.IsInMaintenanceFor(user) Then Return Nothing
+            If settings.MaintenanceRedirectUrl IsNot Nothing Then HttpContext.Current.Response.Redirect(settings.MaintenanceRedirectUrl, True)
+            Return settings.MaintenanceMessage
+        End Function
+
+        ''' <summary>Mails an administrator or sub administrator who signs in a login notification, as the security settings say.</summary>
+        Private Shared Sub SendLoginNotification(user As User)
+            If String.IsNullOrEmpty(user.Email) OrElse Not SystemSettings.GetSettings().IsSetFor(user, "LoginNotification") Then Return
+            Try
+                Mail.MailSender.Send(user.Email, "Login notification", String.Format("The user {0} logged in to the control panel from {1} at {2:u}.", user.UserName, HttpContext.Current.Request.UserHostAddress, Date.UtcNow))
+            Catch ex As Exception
+                LogManager.WriteError(ex)
+            End Try
         End Sub
 
         ''' <summary>Signs in the user of a valid remember-me cookie (with a fresh token) and returns it; drops a cookie that is not valid.</summary>
@@ -44,7 +70,7 @@ Namespace TCAdmin.SDK.Web
             Dim id As Integer
             Dim user As User = Nothing
             If parts.Length = 2 AndAlso Integer.TryParse(parts(0), id) Then user = ObjectBase.GetById(Of User)(id)
-            If user Is Nothing OrElse Not user.CheckRememberMeToken(parts(1)) Then
+            If user Is Nothing OrElse Not user.CheckRememberMeToken(parts(1)) OrElse GetLoginRefusal(user) IsNot Nothing Then
                 ExpireRememberMeCookie()
                 Return Nothing
             End If

@@ -56,6 +56,8 @@ Public Class MailTemplatesTests
     <Fact>
     Public Sub MailSentFromAnEditedTemplateCarriesTheEditedText()
         Dim browser = Site.SignIn()
+        browser.Open("Interface/Base/CompanyInfo.aspx")
+        browser.Post("save", "TextBoxControlPanelUrl", "http://panel.example.com/", "TextBoxSignature", "Regards, Acme")
         Dim name = "u" & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Open("Interface/Base/CreateRole.aspx")
         browser.Post("save", "TextBoxRoleName", "Mail " & name)
@@ -77,6 +79,7 @@ Public Class MailTemplatesTests
         Assert.Contains("Edited text for " & name & "@example.com.", mail)
         Assert.DoesNotContain("Old text.", mail)
         Assert.Contains("Cc: copy@example.com", mail)
+        Assert.EndsWith("Regards, Acme", mail.TrimEnd())
 
         ' A disabled template is not offered.
         browser.Open("Interface/Base/EditMailTemplate.aspx?templateid=" & id)

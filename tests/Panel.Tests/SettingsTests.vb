@@ -32,6 +32,25 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub APasswordBreakingThePasswordRulesIsRefused()
+        Dim browser = Site.SignIn()
+        Dim name = "rita" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.Open("Interface/Base/CreateRole.aspx")
+        browser.Post("save", "TextBoxRoleName", "Rules " & name)
+        browser.Open("Interface/Base/SecuritySettings.aspx")
+        Try
+            browser.Post("save", "NumericTextBoxMinPasswordLength", "10", "CheckBoxEnforcePasswordRulesUsers", "on")
+            browser.Open("Interface/Base/CreateUser.aspx")
+            browser.Post("save", "TextBoxLabelUserName", name, "TextBoxPassword", "abc")
+            Assert.EndsWith("/Interface/Base/CreateUser.aspx", browser.Url.AbsolutePath)
+            Assert.Contains("The password must be at least 10 characters long.", browser.Html)
+        Finally
+            browser.Open("Interface/Base/SecuritySettings.aspx")
+            browser.Post("save", "NumericTextBoxMinPasswordLength", "", "CheckBoxEnforcePasswordRulesUsers", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheLicenceIsRefusedWhateverIsEntered()
         Dim browser = Site.SignIn()
         browser.Open("Interface/Base/About.aspx")

@@ -51,6 +51,11 @@ Namespace TCAdmin.SDK.Web.UI
         Protected Overrides Sub OnPreInit(e As EventArgs)
             MyBase.OnPreInit(e)
             Dim user As TCAdmin.SDK.Objects.User = TCAdmin.SDK.Web.Session.GetCurrentUser()
+            If user IsNot Nothing AndAlso TCAdmin.SDK.Objects.SystemSettings.GetSettings().IsInMaintenanceFor(user) Then
+                ' Maintenance mode signs users out: to its redirect URL, else to the login page, which shows its message.
+                TCAdmin.SDK.Web.Session.Logout()
+                Me.Response.Redirect(If(TCAdmin.SDK.Objects.SystemSettings.GetSettings().MaintenanceRedirectUrl, LoginUrl), True)
+            End If
             If Me.RequiresLogin AndAlso user Is Nothing Then
                 Me.Response.Redirect(LoginUrl & "?ReturnUrl=" & HttpUtility.UrlEncode(Me.Request.RawUrl), True)
             ElseIf Me.RequiresLogin AndAlso Not TCAdmin.SDK.Objects.Role.CanOpen(user, Me.ModuleId, Me.PageId) Then

@@ -144,9 +144,11 @@ Namespace TCAdmin.SDK.Objects
             Return True
         End Function
 
-        ''' <summary>A message with both bodies (the mail client chooses which to show), from the sender when one is given.</summary>
+        ''' <summary>A message with both bodies (the mail client chooses which to show), each signed, from the sender when one is given.</summary>
         Public Shared Function NewMessage(fromEmail As String, fromName As String, subject As String, html As String, text As String) As MailMessage
             Dim message As New MailMessage()
+            If html.Length > 0 Then html = Mail.MailSender.Sign(html, True)
+            If text.Length > 0 Then text = Mail.MailSender.Sign(text, False)
             If Not String.IsNullOrWhiteSpace(fromEmail) Then message.From = New MailAddress(fromEmail.Trim(), If(fromName, String.Empty).Trim())
             message.Subject = subject
             message.Body = If(text.Length > 0, text, html)

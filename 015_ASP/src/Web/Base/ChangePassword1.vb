@@ -4,7 +4,7 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the change password control (~/Interface/Base/UserControls/ChangePassword.ascx):
     ''' the tool bar's Save changes the signed-in user's password when the current one is right and
-    ''' the new one was entered the same twice.
+    ''' the new one was entered the same twice and keeps the security settings' password rules.
     ''' </summary>
     Public Class ChangePassword1
         Inherits TCAdmin.SDK.Web.UI.UserControl

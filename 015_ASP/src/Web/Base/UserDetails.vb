@@ -11,7 +11,8 @@ Namespace Web.Base
     ''' of ?userid= or, on a page without one, the signed-in user's own details. The user type of a
     ''' top-level user and the billing rows are for administrators; the role list holds the roles of
     ''' the parent (the system's for a top-level user) that fit the user type; an administrator needs
-    ''' none. A user name already taken is refused.
+    ''' none. A user name already taken, and a password that breaks the security settings' password
+    ''' rules, are refused.
     ''' </summary>
     Public Class UserDetails
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -229,6 +230,11 @@ Namespace Web.Base
             Else
                 user = UserSelection.GetSelectedUser()
                 If user Is Nothing Then Return
+            End If
+            Dim refusal As String = If(Me.TextBoxPassword.Text.Length = 0, Nothing, SystemSettings.GetSettings().CheckPasswordRules(Me.TextBoxPassword.Text, If(Me.DropDownListUserType.Visible, SelectedUserType(), user.UserType)))
+            If refusal IsNot Nothing Then
+                Me.TabToolBar1.ShowError(refusal)
+                Return
             End If
             If Not Me.TextBoxLabelUserName.ReadOnly Then
                 Dim userName As String = Me.TextBoxLabelUserName.Text.Trim()

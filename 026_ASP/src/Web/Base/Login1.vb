@@ -5,9 +5,10 @@ Namespace Web.Base
     ''' <summary>
     ''' Code-behind of the login control (~/Interface/Base/UserControls/Login.ascx): signs a user in
     ''' by user name and password (and the captcha when the settings turn one on), optionally with a
-    ''' remember-me cookie, then goes on to the ReturnUrl or home. It keeps the chosen language and
-    ''' theme in their cookies, and hands a visitor who has a remember-me cookie on to the cookie
-    ''' login page.
+    ''' remember-me cookie, then goes on to the ReturnUrl or home; the security settings' allowed IPs
+    ''' and maintenance mode (whose message it shows) may refuse the sign-in. It keeps the chosen
+    ''' language and theme in their cookies, and hands a visitor who has a remember-me cookie on to
+    ''' the cookie login page.
     ''' </summary>
     Public Class Login1
         Inherits TCAdmin.SDK.Web.UI.UserControl
@@ -42,6 +43,8 @@ Namespace Web.Base
             MyBase.OnLoad(e)
             Captcha.Setup(Me.PlaceHolderBuiltInCaptcha, Me.PlaceHolderReCaptcha, Me.recaptcha)
             If Me.IsPostBack Then Return
+            Dim settings As TCAdmin.SDK.Objects.SystemSettings = TCAdmin.SDK.Objects.SystemSettings.GetSettings()
+            If settings("MaintenanceModeWeb") = "True" Then Me.Message1.ShowInformation(settings.MaintenanceMessage)
             If TCAdmin.SDK.Web.Session.GetCurrentUser() Is Nothing AndAlso Me.Request.Cookies(TCAdmin.SDK.Web.Session.RememberMeCookieName) IsNot Nothing Then
                 Me.Response.Redirect("~/Interface/Base/CookieLogin.aspx" & Me.Request.Url.Query, True)
             End If
@@ -97,6 +100,12 @@ Namespace Web.Base
             ' Suspended users can't log in (the user form says so).
             If account.Status = TCAdmin.SDK.Resources.Objects.UserStatus.Suspended Then
                 Me.Message1.ShowError("Your account is suspended.")
+                Return
+            End If
+            ' The security settings' allowed IPs and maintenance mode.
+            Dim refusal As String = TCAdmin.SDK.Web.Session.GetLoginRefusal(account)
+            If refusal IsNot Nothing Then
+                Me.Message1.ShowError(refusal)
                 Return
             End If
             TCAdmin.SDK.Web.Session.Login(account, Me.CheckBoxRememberMe.Checked)

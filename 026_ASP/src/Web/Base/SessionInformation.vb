@@ -39,12 +39,15 @@ Namespace Web.Base
 
         ''' <summary>
         ''' Changes the user's password when the current one is right and the new one was entered
-        ''' the same twice; returns the reason it was refused, or Nothing once it is changed and saved.
+        ''' the same twice and keeps the password rules; returns the reason it was refused, or Nothing
+        ''' once it is changed and saved.
         ''' </summary>
         Public Shared Function ChangeUserPassword(user As User, currentPassword As String, newPassword As String, verifyPassword As String) As String
             If Not user.CheckPassword(currentPassword) Then Return "Your current password is not valid."
             If String.IsNullOrEmpty(newPassword) Then Return "Your new password is required."
             If newPassword <> verifyPassword Then Return "Both passwords should be identical."
+            Dim refusal As String = SystemSettings.GetSettings().CheckPasswordRules(newPassword, user.UserType)
+            If refusal IsNot Nothing Then Return refusal
             user.SetPassword(newPassword)
             user.Save()
             Return Nothing
