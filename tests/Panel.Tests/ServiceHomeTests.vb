@@ -59,7 +59,7 @@ Public Class ServiceHomeTests
         Dim user = RolesTests.SignInAs(Site, carl)
         user.Open("Interface/GameHosting/ServiceHome.aspx?serviceid=" & carls)
         Assert.Contains("LinkButtonStart", user.Html)
-        For Each action In {"LinkButtonDetachService", "LinkButtonDeleteService", "LinkButtonChangeOwner", "LinkButtonSuspendService", "LinkButtonSetBillingInfo"}
+        For Each action In {"LinkButtonDetachService", "LinkButtonDeleteService", "LinkButtonChangeOwner", "LinkButtonSuspendService", "LinkButtonSetBillingInfo", "TRMoveService"}
             Assert.DoesNotContain(action, user.Html)
         Next
         For Each page In {"Interface/GameHosting/ServiceHome.aspx", "Interface/GameHosting/ServiceConfigFiles.aspx", "Interface/GameHosting/FileManager.aspx", "Public/FileSystem/StreamConsole.aspx"}

@@ -2,7 +2,7 @@
 ' one check box a flag in a table of that many columns: the members of the enum named by FlagType (or by the parent's Init),
 ' or, with no FlagType, the sixteen bits 1 to 32768; Flags is the sum of the checked ones. Given
 ' RequiredPermissions, it shows only to a signed-in user who meets one of its groups "(...)": each
-' "{module,permission,flags[,custom flags]}" of the group asks that the user be of a type the flags
+' "{module,permission[,flags[,custom flags]]}" of the group asks that the user be of a type the flags
 ' name (any type when they name none) and open the module's page of that id (none when 0 or less);
 ' one of no page and no type ({module,0,0}), or with custom flags (no role here gives them), asks
 ' for an administrator.
@@ -83,11 +83,11 @@ Namespace TCAdmin.SDK.Web.UI
             Dim typeFlags As Long = types.Aggregate(0L, Function(all, flag) all Or flag)
             For Each group As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(required, "\(([^)]*)\)")
                 Dim met As Boolean = True
-                For Each permission As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(group.Groups(1).Value, "\{([^,}]*),\s*(-?\d+),\s*(\d+)(?:,\s*(\d+))?[^}]*\}")
-                    Dim flags As Long = CLng(permission.Groups(3).Value) And typeFlags
+                For Each permission As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(group.Groups(1).Value, "\{([^,}]*),\s*(-?\d+)(?:,\s*(\d+))?(?:,\s*(\d+))?[^}]*\}")
+                    Dim flags As Long = CLng("0" & permission.Groups(3).Value) And typeFlags
                     Dim pageId As Integer = CInt(permission.Groups(2).Value)
                     ' No page and no user type ({module,0,0}), or custom flags (which no role here gives): the administrators.
-                    If (pageId = 0 AndAlso CLng(permission.Groups(3).Value) = 0) OrElse CLng("0" & permission.Groups(4).Value) <> 0 Then
+                    If (pageId = 0 AndAlso CLng("0" & permission.Groups(3).Value) = 0) OrElse CLng("0" & permission.Groups(4).Value) <> 0 Then
                         met = met AndAlso user.UserType = TCAdmin.SDK.Objects.UserType.Admin
                         Continue For
                     End If

@@ -57,6 +57,7 @@ Namespace Web.GameHosting
                 _service = TCAdmin.GameHosting.SDK.Objects.Service.GetSelectedService()
             ElseIf Action(Me.Item) IsNot Nothing Then
                 _service = TCAdmin.SDK.Objects.ObjectBase.GetById(Of Service)(Me.Item.ServiceId)
+                If _service IsNot Nothing Then TCAdmin.GameHosting.SDK.Objects.Service.CheckAccess(_service.UserId)
             End If
             Return _service IsNot Nothing AndAlso FindSettings()
         End Function
