@@ -9,10 +9,10 @@ Public Class ServersTests
         Me.Site = site
     End Sub
 
-    ''' <summary>Creates a server (Linux) with the primary IP given; returns its id from the servers list.</summary>
-    Private Shared Function CreateServer(browser As Browser, name As String, ip As String) As String
+    ''' <summary>Creates a server (Linux) with the primary IP given, and other fields given; returns its id from the servers list.</summary>
+    Private Shared Function CreateServer(browser As Browser, name As String, ip As String, ParamArray fields As String()) As String
         browser.Open("Interface/Base/CreateServer.aspx")
-        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "2")
+        browser.Post("save", {"TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "2"}.Concat(fields).ToArray())
         Assert.EndsWith("/Interface/Base/Servers.aspx", browser.Url.AbsolutePath)
         Dim found = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<")
         Assert.True(found.Success, name & " is not in the list")
@@ -48,10 +48,12 @@ Public Class ServersTests
         browser.Post("save", "TextBoxRoleName", "Role of " & user)
         browser.Open("Interface/Base/CreateUser.aspx")
         browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user)
-        Dim id = CreateServer(browser, "Unowned " & user, "127.0.0.1")
+        ' The FTP tab's welcome message is kept with the server, whose own Enabled stays as set.
+        Dim id = CreateServer(browser, "Unowned " & user, "127.0.0.1", "CheckBoxEnabled", Nothing, "TextBoxWelcomeMessage", "Hi " & user)
         browser.Open("Interface/Base/EditServer.aspx?serverid=" & id)
         Assert.Contains("<option selected=""selected"" value=""0""></option>", browser.Html)
         Assert.Matches("<option value=""\d+"">" & user & "<", browser.Html)
+        Assert.Matches("(?s)ServerDetails1\$CheckBoxEnabled"" />.*value=""Hi " & user & """", browser.Html)
 
         browser.Post("delete")
         Site.Restart()
