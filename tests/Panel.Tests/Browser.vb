@@ -33,7 +33,7 @@ Public Class Browser
         Dim values As New Dictionary(Of String, String)
         For Each field In fields
             Dim type = If(field.ContainsKey("type"), field("type").ToLowerInvariant(), "text")
-            If Not field.ContainsKey("name") OrElse {"submit", "button", "image", "reset", "file"}.Contains(type) Then Continue For
+            If Not field.ContainsKey("name") OrElse {"submit", "button", "image", "reset", "file", "empty"}.Contains(type) Then Continue For
             If (type = "checkbox" OrElse type = "radio") AndAlso Not field.ContainsKey("checked") Then Continue For
             values(field("name")) = If(field.ContainsKey("value"), field("value"), If(type = "checkbox", "on", ""))
         Next
@@ -99,9 +99,9 @@ Public Class Browser
             If tag.Value.StartsWith("<select", StringComparison.OrdinalIgnoreCase) Then
                 Dim options = Regex.Matches(tag.Value, "<option\b[^>]*>", RegexOptions.IgnoreCase).Cast(Of Match)().Select(Function(o) Attributes(o.Value)).ToList()
                 Dim chosen = If(options.FirstOrDefault(Function(o) o.ContainsKey("selected")), options.FirstOrDefault())
-                If chosen Is Nothing Then Continue For
-                field("type") = "select"
-                field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
+                ' A list with nothing to choose is found by its ID but posts nothing, as in a browser.
+                field("type") = If(chosen Is Nothing, "empty", "select")
+                If chosen IsNot Nothing Then field("value") = If(chosen.ContainsKey("value"), chosen("value"), "")
             ElseIf tag.Value.StartsWith("<textarea", StringComparison.OrdinalIgnoreCase) Then
                 ' Like a browser, without the one line break that follows the tag.
                 field("value") = WebUtility.HtmlDecode(Regex.Match(tag.Value, "^<(?:[^>""]|""[^""]*"")*>(?:\r?\n)?(.*)</textarea>", RegexOptions.Singleline).Groups(1).Value)

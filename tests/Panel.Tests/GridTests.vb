@@ -38,8 +38,15 @@ Public Class GridTests
             Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
     End Function
 
+    ''' <summary>A list's last page, where its newest objects are (a grid shows ten a page, in the order they were made).</summary>
+    Friend Shared Function LastPage(browser As Browser) As String
+        Dim pages = CInt("0" & Regex.Match(browser.Html, "Page \d+ of (\d+),").Groups(1).Value)
+        If pages > 1 Then PostBack(browser, "Page$" & (pages - 1))
+        Return browser.Html
+    End Function
+
     ''' <summary>Clicks the grid's sort or pager link of this argument: the form goes back with the grid as event target.</summary>
-    Private Shared Sub PostBack(browser As Browser, argument As String)
+    Friend Shared Sub PostBack(browser As Browser, argument As String)
         Dim target = Regex.Match(browser.Html, "__doPostBack\(&#39;([^&]*WebGrid)&#39;").Groups(1).Value
         browser.Post("__VIEWSTATE", "__EVENTTARGET", target, "__EVENTARGUMENT", argument)
     End Sub

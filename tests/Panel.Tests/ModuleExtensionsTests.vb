@@ -91,7 +91,7 @@ Public Class ModuleExtensionsTests
     End Sub
 
     ''' <summary>Adds the chosen action on the server with its settings given as pairs and saves the task; returns the log of its run.</summary>
-    Private Shared Function RunAction(browser As Browser, serverId As String, ParamArray settings As String()) As String
+    Private Function RunAction(browser As Browser, serverId As String, ParamArray settings As String()) As String
         Dim name = "Action " & Guid.NewGuid().ToString("N")
         browser.Post("ButtonApply", {"Servers$AdvancedDropDownList1$AdvancedDropDownList1", serverId}.Concat(settings).ToArray())
         browser.Post("save", "TextBoxName", name)
@@ -99,7 +99,12 @@ Public Class ModuleExtensionsTests
         For attempt = 1 To 30
             browser.Open("Interface/TaskScheduler/TaskManager.aspx")
             Dim run = Regex.Match(browser.Html, "href=""#(\d+)""[^>]*>" & name & "</a>")
-            If run.Success Then Return browser.Open("Interface/TaskScheduler/TaskLog.aspx?taskid=" & run.Groups(1).Value)
+            ' The task is listed before its steps have run: its log once it has ended (completed or failed).
+            If run.Success AndAlso XDocument.Load(IO.Path.Combine(Site.Data, "TCAdmin.TaskScheduler.SDK.Objects.Task.xml")).Root.Elements("Object").
+                    First(Function(o) o.Attribute("Id").Value = run.Groups(1).Value).Elements("Value").
+                    Any(Function(v) v.Attribute("Name").Value = "Status" AndAlso (v.Value = "2" OrElse v.Value = "4")) Then
+                Return browser.Open("Interface/TaskScheduler/TaskLog.aspx?taskid=" & run.Groups(1).Value)
+            End If
             Threading.Thread.Sleep(1000)
         Next
         Throw New Xunit.Sdk.XunitException(name & " did not run")

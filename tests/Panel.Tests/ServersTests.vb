@@ -14,7 +14,7 @@ Public Class ServersTests
         browser.Open("Interface/Base/CreateServer.aspx")
         browser.Post("save", {"TextBoxServerName", name, "TextBoxPrimaryIp", ip, "DropDownListOperatingSystem", "2"}.Concat(fields).ToArray())
         Assert.EndsWith("/Interface/Base/Servers.aspx", browser.Url.AbsolutePath)
-        Dim found = Regex.Match(browser.Html, "serverid=(\d+)""[^>]*>" & name & "<")
+        Dim found = Regex.Match(GridTests.LastPage(browser), "serverid=(\d+)""[^>]*>" & name & "<")
         Assert.True(found.Success, name & " is not in the list")
         Return found.Groups(1).Value
     End Function
@@ -34,7 +34,7 @@ Public Class ServersTests
         Site.Restart()
         browser = Site.SignIn()
         browser.Open("Interface/Base/Servers.aspx")
-        Assert.Contains(">" & name & "<", browser.Html)
+        Assert.Contains(">" & name & "<", GridTests.LastPage(browser))
         browser.Open("Interface/Base/ServerIps.aspx?serverid=" & id)
         Assert.Contains("ipaddress=127.0.0.1""", browser.Html)
         Assert.Contains("ipaddress=127.0.0.2""", browser.Html)

@@ -21,10 +21,10 @@ Public Class UsersTests
         browser.Post("save", {"TextBoxLabelUserName", name, "TextBoxPassword", "Secret-" & name}.Concat(more).ToArray())
     End Sub
 
-    ''' <summary>The id of the user of that name, from its row link in the users list.</summary>
+    ''' <summary>The id of the user of that name, from its row link in the users list (a user just made: on its last page).</summary>
     Private Shared Function UserId(browser As Browser, name As String) As String
         browser.Open("Interface/Base/Users.aspx")
-        Dim found = Regex.Match(browser.Html, "userid=(\d+)""[^>]*>" & name & "<")
+        Dim found = Regex.Match(GridTests.LastPage(browser), "userid=(\d+)""[^>]*>" & name & "<")
         Assert.True(found.Success, name & " is not in the users list")
         Return found.Groups(1).Value
     End Function
