@@ -20,9 +20,14 @@ Namespace TCAdmin.SDK
             Return If(match.Success, New Version(match.Value), New Version(0, 0))
         End Function
 
-        ''' <summary>False unless the system settings in the store turn debugging on.</summary>
+        ''' <summary>False unless the system settings in the store turn debugging on; a store that can't be read
+        ''' leaves it off, so the application still starts and its pages show ErrorHandlerNoDatabase.aspx.</summary>
         Public Shared Function IsDebugEnabled() As Boolean
-            Return Objects.SystemSettings.GetSettings().DebugEnabled
+            Try
+                Return Objects.SystemSettings.GetSettings().DebugEnabled
+            Catch unreadable As Objects.StoreException
+                Return False
+            End Try
         End Function
 
         ''' <summary>The folder of the object store: env PANEL_DATA, else the web root's App_Data.</summary>

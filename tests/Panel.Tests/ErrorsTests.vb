@@ -44,7 +44,8 @@ Public Class ErrorsTests
 
     <Fact>
     Public Sub AnUnreadableStoreShowsTheNoDatabasePage()
-        Dim store = Path.Combine(Site.Data, "TCAdmin.SDK.Objects.Language.xml")
+        ' The system settings too, which the application reads as it starts.
+        Dim store = Path.Combine(Site.Data, "TCAdmin.SDK.Objects.SystemSettings.xml")
         Dim kept As String = Nothing
         Site.Restart(Sub(data)
                          If File.Exists(store) Then kept = File.ReadAllText(store)
@@ -57,6 +58,7 @@ Public Class ErrorsTests
                 Assert.Equal(HttpStatusCode.InternalServerError, response.StatusCode)
                 Assert.Contains("action=""/Interface/Base/ErrorHandlerNoDatabase.aspx""", html)
                 Assert.Contains("An error occurred while processing your request. Data at the root level is invalid.", html)
+                Assert.Equal(HttpStatusCode.OK, client.GetAsync("Interface/Base/ErrorHandlerNoDatabase.aspx").Result.StatusCode)
             End Using
         Finally
             Site.Restart(Sub(data)

@@ -14,12 +14,12 @@ Public Class GameGuideTests
         Dim browser = Site.SignIn()
         Dim name = "Guide" & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.Open("Interface/Base/CreateServer.aspx")
-        ' The server form's game hosting tab keeps the game files path that the guide reads.
-        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2", "TextBoxGameFilesPath", "/games")
+        ' The server form's game hosting tab keeps the game files path that the guide reads: its default, with a drive letter.
+        browser.Post("save", "TextBoxServerName", name, "TextBoxPrimaryIp", "127.0.0.1", "DropDownListOperatingSystem", "2")
         browser.Open("Interface/GameHosting/CreateGameGuide.aspx")
         browser.Post("ButtonNext")
         Dim serverId = Regex.Match(browser.Html, "<option value=""(\d+)"">" & name & "<").Groups(1).Value
-        Dim folder = Path.Combine(Site.Servers, serverId, "games", name)
+        Dim folder = Path.Combine(Site.Servers, serverId, "TCAFiles", "Games", name)
         Directory.CreateDirectory(Path.Combine(folder, "cfg"))
         File.WriteAllText(Path.Combine(folder, "run.sh"), "echo started")
         File.WriteAllText(Path.Combine(folder, "cfg", "server.cfg"), "hostname guide")
@@ -27,7 +27,7 @@ Public Class GameGuideTests
         browser.Post("ButtonNext")
         Assert.Contains("No game folder was found on the selected server.", browser.Html)
         browser.Change("Servers1$AdvancedDropDownList1$AdvancedDropDownList1", serverId)
-        Assert.Contains("<option value=""/games/" & name & """>" & name & "<", browser.Html)
+        Assert.Contains("Games/" & name & """>" & name & "<", browser.Html)
         browser.Post("ButtonNext")
         browser.Post("ButtonNext", "DropDownListExecutable", "run.sh", "TextBoxCommandLine", "+port $[GamePort]")
         browser.Change("DropDownListConfigFile", "cfg/server.cfg")

@@ -90,7 +90,9 @@ Namespace Web.GameHosting
         ''' <summary>Lists the files of the chosen game folder, by their paths in it, as its executables and configuration files.</summary>
         Private Sub ListGameFiles()
             Dim folder As String = Me.DropDownListGameFolder.SelectedValue
-            Dim files = Me.Monitor.FindFiles(folder).Select(Function(f) f.Substring(folder.Length).TrimStart("\"c, "/"c)).OrderBy(Function(f) f, StringComparer.OrdinalIgnoreCase).ToList()
+            ' The monitor may give the files' paths without the drive letter of the folder asked for.
+            Dim withoutDrive = Function(p As String) System.Text.RegularExpressions.Regex.Replace(p, "^[A-Za-z]:", String.Empty)
+            Dim files = Me.Monitor.FindFiles(folder).Select(Function(f) withoutDrive(f).Substring(withoutDrive(folder).Length).TrimStart("\"c, "/"c)).OrderBy(Function(f) f, StringComparer.OrdinalIgnoreCase).ToList()
             For Each list As TCAdmin.SDK.Web.UI.DropDownList In {Me.DropDownListExecutable, Me.DropDownListConfigFile}
                 list.Items.Clear()
                 For Each file As String In files
