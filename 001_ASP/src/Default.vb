@@ -510,7 +510,7 @@ Namespace ASP
             Dim numericTextBox As TCAdmin.SDK.Web.UI.NumericTextBox = CType(ctrl, TCAdmin.SDK.Web.UI.NumericTextBox)
             numericTextBox.CssClass = "TextBox"
             numericTextBox.EmptyMessage = "0"
-            numericTextBox.MaxLength = 5
+            numericTextBox.MaxLength = 6
             ' The range is symmetric, -32767..32767, so -32768 is rejected even though a 16-bit
             ' signed value could hold it.
             numericTextBox.MaxValue = 32767
