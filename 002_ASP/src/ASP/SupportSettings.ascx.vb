@@ -972,7 +972,7 @@ Public Class interface_support_usercontrols_supportsettings_ascx
         __ctrl.ID = "NumericTextBoxMaxUploadSize"
         ' The default of 5120 is in KB, matching the tooltip's 5MB, since 5120 / 1024 = 5.
         __ctrl.Value = CType(5120R,Nullable(Of Double))
-        __ctrl.MinValue = 10R
+        __ctrl.MinValue = 0R
         __ctrl.ToolTip = "The maximum file size in <b>KB</b> that can be uploaded. Set to 0 to have no lim" & _
             "it. Default is 5MB."
         Me.__BuildControl__control6(__ctrl.NumberFormat)
