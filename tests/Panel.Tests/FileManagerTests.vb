@@ -14,7 +14,8 @@ Public Class FileManagerTests
 
     <Fact>
     Public Sub AFileUploadedThroughTheFileManagerLandsInTheServiceFolderAndDownloadsBack()
-        Dim service = CreateService()
+        ' A maximum editable size of 0 disables editing.
+        Dim service = ServiceTasksTests.CreateService(Site, "CheckBoxEnableDownloads", "on", "CheckBoxEnableUploads", "on", "TextBoxEditExtensions", "txt", "NumericTextBoxMaxEditableSize", "0")
         Dim browser = Site.SignIn()
         browser.Open("Interface/GameHosting/FileManager.aspx?serviceid=" & service.Id)
         browser.Post("Upload")
@@ -26,6 +27,7 @@ Public Class FileManagerTests
 
         browser.Open("Interface/GameHosting/FileManager.aspx?serviceid=" & service.Id)
         Assert.Contains(">server.txt<", browser.Html)
+        Assert.DoesNotMatch("name=""[^""]*\$ImageButtonEdit""", browser.Html)
         browser.Post(Nothing, "ImageButtonDownload", "")
         Assert.EndsWith("/Public/FileSystem/Download.aspx", browser.Url.AbsolutePath)
         Assert.Equal(content, browser.Html)

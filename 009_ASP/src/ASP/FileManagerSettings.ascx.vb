@@ -100,7 +100,7 @@ Public Class interface_base_usercontrols_filemanager_filemanagersettings_ascx
         ctrl.SkinID = "NumericTextBoxUInt"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "NumericTextBoxMaxEditableSize"
-        ctrl.MinValue = 10.0R
+        ctrl.MinValue = 0.0R
         ctrl.ToolTip = "The maximum file size in <b>KB</b> that can be edited. Set to 0 to disable editing."
         ' The number format is configured only after the skin has been applied, so these format
         ' settings override any format the skin sets.

@@ -187,13 +187,13 @@ Namespace Web.Base
         Protected Sub LinkButtonClick(sender As Object, e As EventArgs)
         End Sub
 
-        ''' <summary>Whether the settings let the file be edited: its extension among the editable ones, its size within the limit (KB; none: any).</summary>
+        ''' <summary>Whether the settings let the file be edited: its extension among the editable ones, its size within the limit (KB; none: any; 0: no file).</summary>
         Private Function IsEditable(name As String, length As Long) As Boolean
             Dim extension As String = IO.Path.GetExtension(name).TrimStart("."c)
             Dim editable As String() = Me.Setting("EditExtensions").Split({","c, ";"c, " "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(x) x.Trim().TrimStart("*"c, "."c)).ToArray()
             Dim maxSize As Double
-            Double.TryParse(Me.Setting("MaxEditableSize"), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, maxSize)
-            Return editable.Contains(extension, StringComparer.OrdinalIgnoreCase) AndAlso (maxSize <= 0 OrElse length <= maxSize * 1024)
+            Dim limited As Boolean = Double.TryParse(Me.Setting("MaxEditableSize"), System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, maxSize)
+            Return editable.Contains(extension, StringComparer.OrdinalIgnoreCase) AndAlso (Not limited OrElse (maxSize > 0 AndAlso length <= maxSize * 1024))
         End Function
 
         ''' <summary>A row's action button: its file or folder as its argument, shown where the entry and the settings allow it.</summary>
