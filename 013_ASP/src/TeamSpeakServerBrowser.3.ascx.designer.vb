@@ -147,7 +147,7 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         Dim result As Global.System.Web.UI.WebControls.ListItem
         Dim item As New Global.System.Web.UI.WebControls.ListItem()
         item.Value = "1541"
-        item.Text = "venezuela"
+        item.Text = "Mali"
         result = item
         Return result
     End Function
