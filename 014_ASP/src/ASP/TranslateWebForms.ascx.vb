@@ -281,7 +281,7 @@ Public Class interface_base_usercontrols_translatewebforms_ascx
         tab.Text = "Other"
         ' Must equal the ID "PageViewWebFormOther" given to the second page view.
         tab.PageViewID = "PageViewWebFormOther"
-        tab.Selected = True
+        tab.Selected = False
         Return tab
     End Function
 
