@@ -74,7 +74,7 @@ Public Class interface_base_usercontrols_userdelete_ascx
         tabStrip.ApplyStyleSheetSkin(Me.Page)
         tabStrip.ID = "RadTabStripDeleteUser"
         tabStrip.SelectedIndex = 0
-        tabStrip.MultiPageID = "RadMultiPageUserHome"
+        tabStrip.MultiPageID = "RadMultiPageDeleteUser"
         tabStrip.AutoPostBack = True
         __BuildControl__control2(tabStrip.Tabs)
         Return tabStrip
