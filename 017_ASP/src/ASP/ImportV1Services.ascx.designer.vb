@@ -486,8 +486,8 @@ Public Class interface_gamehosting_usercontrols_importv1services_ascx
         Dim __ctrl As Global.Telerik.Web.UI.GridBoundColumn = New Global.Telerik.Web.UI.GridBoundColumn()
         __ctrl.DataField = "SERVICE_ID"
         __ctrl.HeaderText = "Id"
-        __ctrl.UniqueName = "USER_ID"
-        __ctrl.SortExpression = "USER_ID"
+        __ctrl.UniqueName = "SERVICE_ID"
+        __ctrl.SortExpression = "SERVICE_ID"
         __ctrl.Visible = False
         Return __ctrl
     End Function
