@@ -161,7 +161,7 @@ Namespace ASP
         Public Sub __DataBinding__control11(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             Dim target As Global.TCAdmin.SDK.Web.UI.HyperLink = CType(sender, Global.TCAdmin.SDK.Web.UI.HyperLink)
             Dim Container As Global.Telerik.Web.UI.GridItem = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
-            target.Text = Global.System.Convert.ToString(Me.Eval("HomePageUrl"), Global.System.Globalization.CultureInfo.CurrentCulture)
+            target.Text = Global.System.Web.HttpUtility.HtmlEncode(Global.System.Convert.ToString(Me.Eval("HomePageUrl"), Global.System.Globalization.CultureInfo.CurrentCulture))
             target.NavigateUrl = ToWebUrl(Global.System.Convert.ToString(Me.Eval("HomePageUrl"), Global.System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
