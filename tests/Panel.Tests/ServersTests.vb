@@ -48,8 +48,9 @@ Public Class ServersTests
         browser.Post("save", "TextBoxRoleName", "Role of " & user)
         browser.Open("Interface/Base/CreateUser.aspx")
         browser.Post("save", "TextBoxLabelUserName", user, "TextBoxPassword", "Secret-" & user)
-        ' The FTP tab's welcome message is kept with the server, whose own Enabled stays as set.
-        Dim id = CreateServer(browser, "Unowned " & user, "127.0.0.1", "CheckBoxEnabled", Nothing, "TextBoxWelcomeMessage", "Hi " & user)
+        ' The FTP tab's welcome message is kept with the server, whose own Enabled stays as set; its passive ports are compared as numbers.
+        Dim id = CreateServer(browser, "Unowned " & user, "127.0.0.1", "CheckBoxEnabled", Nothing, "TextBoxWelcomeMessage", "Hi " & user,
+                              "NumericTextBoxPassivePortStart", "9000", "NumericTextBoxPassivePortEnd", "10000")
         browser.Open("Interface/Base/EditServer.aspx?serverid=" & id)
         Assert.Contains("<option selected=""selected"" value=""0""></option>", browser.Html)
         Assert.Matches("<option value=""\d+"">" & user & "<", browser.Html)

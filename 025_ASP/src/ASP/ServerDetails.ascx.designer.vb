@@ -265,6 +265,7 @@ Public Class interface_tcadminftp_usercontrols_serverdetails_ascx
         __ctrl.Display = Global.System.Web.UI.WebControls.ValidatorDisplay.Dynamic
         __ctrl.ValidationGroup = "Server"
         __ctrl.Operator = Global.System.Web.UI.WebControls.ValidationCompareOperator.GreaterThan
+        __ctrl.Type = Global.System.Web.UI.WebControls.ValidationDataType.Integer
         __ctrl.ErrorMessage = "Passive port end should be greater than passive port start."
         __ctrl.SetFocusOnError = True
         Return __ctrl
