@@ -3,6 +3,8 @@ Namespace ASP
 Public Class global_asax
     Inherits System.Web.HttpApplication
 
+    Private Shared ReadOnly StatsLock As New Object()
+
     Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
         ' Fires when the application is started
         AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf AssemblyResolveEventHandler
@@ -28,7 +30,7 @@ Public Class global_asax
 
         If Not Application("__CpuMonitor") Is Nothing Then
             Dim t As Type = Type.GetType("TCAdmin.SDK.CpuMonitor, TCAdmin.SDK")
-            t.InvokeMember("Stop", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Public, Nothing, Application("__CpuMonitor"), Nothing)
+            t.InvokeMember("Stop", Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public, Nothing, Application("__CpuMonitor"), Nothing)
             Application("__CpuMonitor") = Nothing
             Application.Remove("__CpuMonitor")
         End If
@@ -39,8 +41,10 @@ Public Class global_asax
     Sub Application_BeginRequest(ByVal sender As Object, ByVal e As EventArgs)
         ' Fires at the beginning of each request
 
-        Monitor.Web.Base.Stats.CurrentRequests += 1
-        Monitor.Web.Base.Stats.TotalRequests += 1
+        SyncLock StatsLock
+            Monitor.Web.Base.Stats.CurrentRequests += 1
+            Monitor.Web.Base.Stats.TotalRequests += 1
+        End SyncLock
 
         Try
             If Not Application("__CpuMonitor") Is Nothing Then
@@ -71,7 +75,7 @@ Public Class global_asax
                         Dim mgr As Xml.XmlNamespaceManager = New Xml.XmlNamespaceManager(xmlDoc.NameTable)
                         xmlDoc.LoadXml(rawXml)
 
-                        Dim envelope As Xml.XmlNode = xmlDoc.ChildNodes(1)
+                        Dim envelope As Xml.XmlNode = xmlDoc.DocumentElement
                         If Not envelope.Attributes("xmlns:soap") Is Nothing Then
                             mgr.AddNamespace("soap", envelope.Attributes("xmlns:soap").Value)
                         End If
@@ -138,7 +142,9 @@ Public Class global_asax
     End Sub
 
     Sub Application_EndRequest(ByVal sender As Object, ByVal e As EventArgs)
-        Monitor.Web.Base.Stats.CurrentRequests -= 1
+        SyncLock StatsLock
+            Monitor.Web.Base.Stats.CurrentRequests -= 1
+        End SyncLock
 
         Try
             If Not Application("__CpuMonitor") Is Nothing Then
