@@ -86,7 +86,7 @@ Public Class interface_base_checkupdates_aspx
         __ctrl.SkinID = "RadTabStrip"
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "RadTabStripCheckUpdates"
-        __ctrl.MultiPageID = "RadMultiPageAbout"
+        __ctrl.MultiPageID = "RadMultiPageUpdate"
         __ctrl.SelectedIndex = 0
         Me.__BuildControl__control2(__ctrl.Tabs)
         Return __ctrl
