@@ -20,7 +20,7 @@ Public Class CssCombine
             Dim requestedTheme As String = context.Request.QueryString("theme")
             ' Each colon-separated segment must be a single folder name, because the segments are
             ' placed into User_Themes and App_Themes paths; anything else is rejected with 400.
-            If requestedTheme IsNot Nothing AndAlso Not Array.TrueForAll(requestedTheme.Split(":"c), AddressOf IsThemeSegment) Then
+            If requestedTheme Is Nothing OrElse Not Array.TrueForAll(requestedTheme.Split(":"c), AddressOf IsThemeSegment) Then
                 Throw New HttpException(400, "Invalid theme.")
             End If
 
@@ -335,14 +335,14 @@ Public Class CssCombine
                             ' encoded forms above that drop it.
                             buffer.Replace("fromcolor=%23", "fromcolor=")
                         End If
-
-                        ' Each file is sent to the client and the temp file as soon as it is
-                        ' built, so the response is written file by file.
-                        Dim fileContents As String = buffer.ToString()
-                        context.Response.Write(fileContents)
-                        cacheFileWriter.Write(fileContents)
-                        cacheFileWriter.Flush()
                     End If
+
+                    ' Each file is sent to the client and the temp file as soon as it is
+                    ' built, so the response is written file by file.
+                    Dim fileContents As String = buffer.ToString()
+                    context.Response.Write(fileContents)
+                    cacheFileWriter.Write(fileContents)
+                    cacheFileWriter.Flush()
                 Next
 
                 cacheFileWriter.Close()
@@ -352,8 +352,15 @@ Public Class CssCombine
             ' already exists. The first request to finish keeps its file and later ones delete
             ' their copy.
             SyncLock LockObject
-                ' Computed only now, after every CSS file has raised lastWriteTime.
-                Dim cacheFileName As String = GetCacheFileName(context, theme, lastWriteTime)
+                ' Named from the two Theme.config timestamps, the same way SendFromCache looks it up.
+                Dim cacheWriteTime As New DateTime(1900, 1, 1)
+                If themeConfig IsNot Nothing Then
+                    cacheWriteTime = File.GetLastWriteTimeUtc(Path.Combine(customThemeFolder.FullName, "Theme.config"))
+                End If
+                If File.GetLastWriteTimeUtc(systemThemeConfigFile) > cacheWriteTime Then
+                    cacheWriteTime = File.GetLastWriteTimeUtc(systemThemeConfigFile)
+                End If
+                Dim cacheFileName As String = GetCacheFileName(context, theme, cacheWriteTime)
 
                 If File.Exists(cacheFileName) Then
                     cacheFile.Delete()
@@ -419,7 +426,7 @@ Public Class CssCombine
 
                 lastWriteTime = themeConfigCustomFile.LastWriteTimeUtc
             Else
-                themeConfigSystemFile = New FileInfo(context.Server.MapPath(String.Format("~/App_Themes/{0}/Theme.config", theme)))
+                themeConfigSystemFile = New FileInfo(context.Server.MapPath("~/App_Themes/Default/Theme.config"))
             End If
         Else
             themeConfigSystemFile = New FileInfo(context.Server.MapPath(String.Format("~/App_Themes/{0}/Theme.config", theme)))

@@ -51,6 +51,7 @@ Public Class ThemesTests
         Assert.Contains("background-color: #ffffff", browser.Open("CssCombine.ashx?theme=Default"))
         Dim refused = Assert.Throws(Of HttpRequestException)(Function() browser.Open("CssCombine.ashx?theme=..%2F..%2Fbin"))
         Assert.StartsWith("400", refused.Message)
+        Assert.StartsWith("400", Assert.Throws(Of HttpRequestException)(Function() browser.Open("CssCombine.ashx")).Message)
     End Sub
 
     <Fact>
