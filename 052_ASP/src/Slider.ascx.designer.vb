@@ -150,7 +150,7 @@ Public Class interface_base_usercontrols_dynamicforms_formviewer_slider_ascx
             __w.Write(vbCrLf & "        <td class=""FieldValue"">" & vbCrLf & "            ")
             parameterContainer.Controls(2).RenderControl(__w)
             parameterContainer.Controls(3).RenderControl(__w)
-            __w.Write(vbCrLf & "    </tr>" & vbCrLf)
+            __w.Write(vbCrLf & "        </td>" & vbCrLf & "    </tr>" & vbCrLf)
         End If
     End Sub
 
