@@ -42,7 +42,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlTabToolBar1() As interface_base_usercontrols_tabtoolbar_ascx
-        Dim result As interface_base_usercontrols_tabtoolbar_ascx
         Dim ctrl As interface_base_usercontrols_tabtoolbar_ascx = New interface_base_usercontrols_tabtoolbar_ascx()
         TabToolBar1 = ctrl
         ctrl.InitializeAsUserControl(Me.Page)
@@ -50,20 +49,17 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         ' The bottom border is suppressed so the toolbar sits directly on top of the grid
         ' container.
         ctrl.DisableBottomBorder = True
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control6() As TCAdmin.SDK.Web.UI.Image
-        Dim result As TCAdmin.SDK.Web.UI.Image
         Dim ctrl As TCAdmin.SDK.Web.UI.Image = New TCAdmin.SDK.Web.UI.Image()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "Icon"
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control6
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control6(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -79,14 +75,12 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control7() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "Name"
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control7
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control7(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -114,7 +108,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control4() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         ' The template builder runs once per grid row, creating a fresh icon and name label for
         ' each row.
@@ -122,20 +115,17 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         column.HeaderText = "Name"
         column.UniqueName = "Name"
         column.SortExpression = "FullName"
-        result = column
-        Return result
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control10() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LabelLength"
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control10
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control10(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -158,7 +148,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control8() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control9), Nothing)
         ' Filtering is off for this column even though a filter list option is set.
@@ -174,20 +163,17 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         column.SortExpression = "LengthBytes"
         ' The Long type applies to the column's data field, not to the sort member.
         column.DataType = GetType(Long)
-        result = column
-        Return result
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control13() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LabelCreationTime"
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control13
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control13(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -211,7 +197,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control11() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control12), Nothing)
         column.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.NoFilter
@@ -222,20 +207,17 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         column.UniqueName = "Created"
         column.SortExpression = "CreationTimeUtc"
         column.DataType = GetType(System.DateTime)
-        result = column
-        Return result
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control16() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         ctrl.TemplateControl = Me
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LabelLastWriteTime"
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control16
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control16(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -259,7 +241,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control14() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control15), Nothing)
         column.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.NoFilter
@@ -270,13 +251,11 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         column.UniqueName = "Modified"
         column.SortExpression = "LastWriteTimeUtc"
         column.DataType = GetType(System.DateTime)
-        result = column
-        Return result
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control19() As TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As TCAdmin.SDK.Web.UI.LinkButton = New TCAdmin.SDK.Web.UI.LinkButton()
         ctrl.TemplateControl = Me
         ctrl.SkinID = "LinkButton"
@@ -294,8 +273,7 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         ' them apart by CommandName, so these names must stay in step with it.
         RemoveHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
         AddHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control19(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -310,7 +288,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control20() As TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As TCAdmin.SDK.Web.UI.LinkButton = New TCAdmin.SDK.Web.UI.LinkButton()
         ctrl.TemplateControl = Me
         ctrl.SkinID = "LinkButton"
@@ -322,8 +299,7 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         AddHandler ctrl.Load, AddressOf Me.GridLinkButtonLoad
         RemoveHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
         AddHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control20(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -336,7 +312,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control21() As TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As TCAdmin.SDK.Web.UI.LinkButton = New TCAdmin.SDK.Web.UI.LinkButton()
         ctrl.TemplateControl = Me
         ctrl.SkinID = "LinkButton"
@@ -348,8 +323,7 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         AddHandler ctrl.Load, AddressOf Me.GridLinkButtonLoad
         RemoveHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
         AddHandler ctrl.Click, AddressOf Me.GridLinkButtonClick
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control21(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -381,13 +355,11 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control17() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control18), Nothing)
         column.HeaderText = "Actions"
         column.UniqueName = "Actions"
-        result = column
-        Return result
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -454,7 +426,6 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlLogFiles() As TCAdmin.SDK.Web.UI.RadGrid
-        Dim result As TCAdmin.SDK.Web.UI.RadGrid
         Dim grid As TCAdmin.SDK.Web.UI.RadGrid = New TCAdmin.SDK.Web.UI.RadGrid()
         ' The field is assigned before the grid is configured, so code that reads LogFiles gets
         ' this same instance.
@@ -469,13 +440,11 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         grid.EnableLinqExpressions = False
         __BuildControl__control2(grid.MasterTableView)
         __BuildControl__control22(grid.ClientSettings)
-        result = grid
-        Return result
+        Return grid
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlPanelContainer() As TCAdmin.SDK.Web.UI.Panel
-        Dim result As TCAdmin.SDK.Web.UI.Panel
         Dim panel As TCAdmin.SDK.Web.UI.Panel = New TCAdmin.SDK.Web.UI.Panel()
         PanelContainer = panel
         panel.SkinID = "Panel"
@@ -494,13 +463,11 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         grid = __BuildControlLogFiles()
         parser.AddParsedSubObject(grid)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    </div>" & vbCrLf))
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlRadScriptBlock1() As Telerik.Web.UI.RadScriptBlock
-        Dim result As Telerik.Web.UI.RadScriptBlock
         Dim scriptBlock As Telerik.Web.UI.RadScriptBlock = New Telerik.Web.UI.RadScriptBlock()
         RadScriptBlock1 = scriptBlock
         scriptBlock.ID = "RadScriptBlock1"
@@ -509,8 +476,7 @@ Public Class interface_gamehosting_usercontrols_servicelogviewer_ascx
         ' that grid's client id. The grid is then resized to the maximum height whenever the
         ' header layout changes.
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "<script type=""text/javascript"">" & vbCrLf & "    function GridCreated(sender, args) {" & vbCrLf & "        TCAdmin.LayoutManager.addHeaderResizeScript(""resizeGridToMaxHeight('"" + sender.get_id() + ""')"");" & vbCrLf & "    }" & vbCrLf & "</script>" & vbCrLf))
-        result = scriptBlock
-        Return result
+        Return scriptBlock
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
