@@ -42,13 +42,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadCodeBlock1() As Global.Telerik.Web.UI.RadCodeBlock
-            Dim result As Global.Telerik.Web.UI.RadCodeBlock
             Dim codeBlock As New Global.Telerik.Web.UI.RadCodeBlock()
             RadCodeBlock1 = codeBlock
             codeBlock.ID = "RadCodeBlock1"
             codeBlock.SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderRadCodeBlock1))
-            result = codeBlock
-            Return result
+            Return codeBlock
         End Function
 
         Private Sub __RenderRadCodeBlock1(ByVal __w As HtmlTextWriter, ByVal parameterContainer As Control)
@@ -67,15 +65,13 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control3() As Global.Telerik.Web.UI.RadTreeNode
-            Dim result As Global.Telerik.Web.UI.RadTreeNode
             Dim node As New Global.Telerik.Web.UI.RadTreeNode()
             node.ApplyStyleSheetSkin(Me.Page)
             node.AllowDrag = False
             node.Selected = True
             node.Text = "New Item"
             node.Value = "__NewItem"
-            result = node
-            Return result
+            Return node
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -86,7 +82,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadTreeViewItems() As Global.Telerik.Web.UI.RadTreeView
-            Dim result As Global.Telerik.Web.UI.RadTreeView
             Dim treeView As New Global.Telerik.Web.UI.RadTreeView()
             RadTreeViewItems = treeView
             treeView.SkinID = "RadTreeView"
@@ -96,13 +91,11 @@ Namespace ASP
             treeView.EnableDragAndDrop = True
             treeView.EnableDragAndDropBetweenNodes = True
             __BuildControl__control2(treeView.Nodes)
-            result = treeView
-            Return result
+            Return treeView
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadPaneLeft() As Global.Telerik.Web.UI.RadPane
-            Dim result As Global.Telerik.Web.UI.RadPane
             Dim pane As New Global.Telerik.Web.UI.RadPane()
             RadPaneLeft = pane
             pane.SkinID = "RadPane"
@@ -117,36 +110,30 @@ Namespace ASP
             treeView = __BuildControlRadTreeViewItems()
             parser.AddParsedSubObject(treeView)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
-            result = pane
-            Return result
+            Return pane
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadSplitBar1() As Global.Telerik.Web.UI.RadSplitBar
-            Dim result As Global.Telerik.Web.UI.RadSplitBar
             Dim splitBar As New Global.Telerik.Web.UI.RadSplitBar()
             RadSplitBar1 = splitBar
             splitBar.ApplyStyleSheetSkin(Me.Page)
             splitBar.ID = "RadSplitBar1"
             splitBar.CollapseMode = Global.Telerik.Web.UI.SplitBarCollapseMode.Backward
-            result = splitBar
-            Return result
+            Return splitBar
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTabToolBar1() As interface_base_usercontrols_tabtoolbar_ascx
-            Dim result As interface_base_usercontrols_tabtoolbar_ascx
             Dim toolBar As New interface_base_usercontrols_tabtoolbar_ascx()
             TabToolBar1 = toolBar
             toolBar.InitializeAsUserControl(Me.Page)
             toolBar.ID = "TabToolBar1"
-            result = toolBar
-            Return result
+            Return toolBar
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelItemType() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelItemType = label
             label.SkinID = "Label"
@@ -154,13 +141,11 @@ Namespace ASP
             label.ID = "LabelItemType"
             label.EnableViewState = False
             label.Text = "Item Type:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListItemType() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListItemType = dropDown
             dropDown.SkinID = "DropDownList"
@@ -170,13 +155,11 @@ Namespace ASP
             dropDown.EnumAssembly = "TCAdmin.SDK"
             dropDown.EnumType = "TCAdmin.SDK.Resources.Objects.DynamicFormItemType"
             dropDown.ToolTip = "Select the type of item you want to create."
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelVariable() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelVariable = label
             label.SkinID = "Label"
@@ -184,13 +167,11 @@ Namespace ASP
             label.ID = "LabelVariable"
             label.EnableViewState = False
             label.Text = "Variable:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListVariable() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListVariable = dropDown
             dropDown.SkinID = "DropDownList"
@@ -198,13 +179,11 @@ Namespace ASP
             dropDown.ID = "DropDownListVariable"
             dropDown.EnableViewState = True
             dropDown.ToolTip = "The variable that will be replaced by this item."
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListRepeaterVariable() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListRepeaterVariable = dropDown
             dropDown.SkinID = "DropDownList"
@@ -213,13 +192,11 @@ Namespace ASP
             dropDown.EnableViewState = True
             dropDown.Visible = False
             dropDown.ToolTip = "The variable that will be replaced by this item."
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxRequired() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxRequired = checkBox
             checkBox.SkinID = "CheckBox"
@@ -227,13 +204,11 @@ Namespace ASP
             checkBox.ID = "CheckBoxRequired"
             checkBox.Text = "Value is required"
             checkBox.ToolTip = "Specify if the value is required."
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelRequiredMessage() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelRequiredMessage = label
             label.SkinID = "Label"
@@ -241,13 +216,11 @@ Namespace ASP
             label.ID = "LabelRequiredMessage"
             label.EnableViewState = False
             label.Text = "Required Message:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxRequiredMessage() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim textBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxRequiredMessage = textBox
             textBox.SkinID = "TextBox"
@@ -256,13 +229,11 @@ Namespace ASP
             textBox.DefaultFocus = True
             textBox.MaxLength = 255
             textBox.ToolTip = "The message shown when the value is required and no value was entered."
-            result = textBox
-            Return result
+            Return textBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderVariableInfo() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As Global.TCAdmin.SDK.Web.UI.PlaceHolder
             Dim placeHolder As New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderVariableInfo = placeHolder
             placeHolder.ID = "PlaceHolderVariableInfo"
@@ -290,13 +261,11 @@ Namespace ASP
             textBoxMessage = __BuildControlTextBoxRequiredMessage()
             parser.AddParsedSubObject(textBoxMessage)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf))
-            result = placeHolder
-            Return result
+            Return placeHolder
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelParentVariable() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelParentVariable = label
             label.SkinID = "Label"
@@ -304,13 +273,11 @@ Namespace ASP
             label.ID = "LabelParentVariable"
             label.EnableViewState = False
             label.Text = "Parent Variable:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListParentVariable() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListParentVariable = dropDown
             dropDown.SkinID = "DropDownList"
@@ -318,13 +285,11 @@ Namespace ASP
             dropDown.ID = "DropDownListParentVariable"
             dropDown.EnableViewState = True
             dropDown.ToolTip = "This item's parent variable."
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelParentVariableValue() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelParentVariableValue = label
             label.SkinID = "Label"
@@ -332,13 +297,11 @@ Namespace ASP
             label.ID = "LabelParentVariableValue"
             label.EnableViewState = False
             label.Text = "Parent Value:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxParentVariableValue() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim textBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxParentVariableValue = textBox
             textBox.SkinID = "TextArea"
@@ -347,13 +310,11 @@ Namespace ASP
             textBox.MaxLength = 255
             textBox.TextMode = TextBoxMode.MultiLine
             textBox.ToolTip = "The value of the parent variable. This item will only be visible if the parent variable has this value."
-            result = textBox
-            Return result
+            Return textBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderParentVariableInfo() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As Global.TCAdmin.SDK.Web.UI.PlaceHolder
             Dim placeHolder As New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderParentVariableInfo = placeHolder
             placeHolder.ID = "PlaceHolderParentVariableInfo"
@@ -375,13 +336,11 @@ Namespace ASP
             textBoxParentValue = __BuildControlTextBoxParentVariableValue()
             parser.AddParsedSubObject(textBoxParentValue)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf))
-            result = placeHolder
-            Return result
+            Return placeHolder
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelItemLabel() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelItemLabel = label
             label.SkinID = "Label"
@@ -389,13 +348,11 @@ Namespace ASP
             label.ID = "LabelItemLabel"
             label.EnableViewState = False
             label.Text = "Label:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxLabel() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim textBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxLabel = textBox
             textBox.SkinID = "TextBox"
@@ -404,13 +361,11 @@ Namespace ASP
             textBox.DefaultFocus = True
             textBox.MaxLength = 255
             textBox.ToolTip = "The text shown as a label for this item."
-            result = textBox
-            Return result
+            Return textBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelDescription() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelDescription = label
             label.SkinID = "Label"
@@ -418,13 +373,11 @@ Namespace ASP
             label.ID = "LabelDescription"
             label.EnableViewState = False
             label.Text = "Description:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxDescription() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim textBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxDescription = textBox
             textBox.SkinID = "TextArea"
@@ -433,13 +386,11 @@ Namespace ASP
             textBox.MaxLength = 255
             textBox.TextMode = TextBoxMode.MultiLine
             textBox.ToolTip = "The text that is shown to the user to describe this item. HTML is allowed."
-            result = textBox
-            Return result
+            Return textBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderLabelAndDescription() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As Global.TCAdmin.SDK.Web.UI.PlaceHolder
             Dim placeHolder As New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderLabelAndDescription = placeHolder
             placeHolder.ID = "PlaceHolderLabelAndDescription"
@@ -461,24 +412,20 @@ Namespace ASP
             textBoxDescriptionControl = __BuildControlTextBoxDescription()
             parser.AddParsedSubObject(textBoxDescriptionControl)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf))
-            result = placeHolder
-            Return result
+            Return placeHolder
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderItemConfig() As Global.TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As Global.TCAdmin.SDK.Web.UI.PlaceHolder
             Dim placeHolder As New Global.TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderItemConfig = placeHolder
             placeHolder.ID = "PlaceHolderItemConfig"
             placeHolder.EnableViewState = False
-            result = placeHolder
-            Return result
+            Return placeHolder
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPanelItemInfo() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim panel As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelItemInfo = panel
             panel.ApplyStyleSheetSkin(Me.Page)
@@ -506,13 +453,11 @@ Namespace ASP
             itemConfig = __BuildControlPlaceHolderItemConfig()
             parser.AddParsedSubObject(itemConfig)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <tr>" & vbCrLf & "                                <td class=""TCAdmin_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    "))
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPanelWrapper() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim panel As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelWrapper = panel
             panel.ApplyStyleSheetSkin(Me.Page)
@@ -523,13 +468,11 @@ Namespace ASP
             itemInfo = __BuildControlPanelItemInfo()
             parser.AddParsedSubObject(itemInfo)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim panel As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelContainer = panel
             panel.SkinID = "Panel"
@@ -546,13 +489,11 @@ Namespace ASP
             wrapper = __BuildControlPanelWrapper()
             parser.AddParsedSubObject(wrapper)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            </div>" & vbCrLf & "        "))
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadPaneRight() As Global.Telerik.Web.UI.RadPane
-            Dim result As Global.Telerik.Web.UI.RadPane
             Dim pane As New Global.Telerik.Web.UI.RadPane()
             RadPaneRight = pane
             pane.SkinID = "RadPane"
@@ -564,13 +505,11 @@ Namespace ASP
             container = __BuildControlPanelContainer()
             parser.AddParsedSubObject(container)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
-            result = pane
-            Return result
+            Return pane
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRadSplitter1() As Global.Telerik.Web.UI.RadSplitter
-            Dim result As Global.Telerik.Web.UI.RadSplitter
             Dim splitter As New Global.Telerik.Web.UI.RadSplitter()
             RadSplitter1 = splitter
             splitter.SkinID = "RadSplitter"
@@ -594,8 +533,7 @@ Namespace ASP
             rightPane = __BuildControlRadPaneRight()
             parser.AddParsedSubObject(rightPane)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf))
-            result = splitter
-            Return result
+            Return splitter
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
