@@ -501,7 +501,6 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDropDownListGlobalCountry() As TCAdmin.SDK.Web.UI.DropDownList
-        Dim result As TCAdmin.SDK.Web.UI.DropDownList
         Dim ctrl As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
         DropDownListGlobalCountry = ctrl
         ctrl.SkinID = "DropDownList"
@@ -510,13 +509,11 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         ctrl.Visible = False
         ctrl.EnableViewState = False
         __BuildControl__control42(ctrl.Items)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServerMessage() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         LabelServerMessage = ctrl
         ctrl.SkinID = "Label"
@@ -524,26 +521,22 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         ctrl.ID = "LabelServerMessage"
         ctrl.EnableViewState = False
         ctrl.Text = "Send Message:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxServerMessage() As TCAdmin.SDK.Web.UI.TextBox
-        Dim result As TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As TCAdmin.SDK.Web.UI.TextBox = New TCAdmin.SDK.Web.UI.TextBox()
         TextBoxServerMessage = ctrl
         ctrl.SkinID = "TextBox"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "TextBoxServerMessage"
         ctrl.MaxLength = 255
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonServerMessage() As TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As TCAdmin.SDK.Web.UI.LinkButton = New TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonServerMessage = ctrl
         ctrl.SkinID = "LinkButton"
@@ -551,13 +544,11 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         ctrl.ID = "LinkButtonServerMessage"
         ctrl.Text = "[ Go ]"
         ctrl.ToolTip = "Send a message to all players connected to this Teamspeak server."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPlaceHolderGlobalTS2Info() As TCAdmin.SDK.Web.UI.PlaceHolder
-        Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
         Dim ctrl As TCAdmin.SDK.Web.UI.PlaceHolder = New TCAdmin.SDK.Web.UI.PlaceHolder()
         PlaceHolderGlobalTS2Info = ctrl
         ctrl.ID = "PlaceHolderGlobalTS2Info"
@@ -603,13 +594,11 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         serverMessageButton = __BuildControlLinkButtonServerMessage()
         parser.AddParsedSubObject(serverMessageButton)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(542, 317, True))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelFileBwidthSent() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         LabelFileBwidthSent = ctrl
         ctrl.SkinID = "Label"
@@ -617,26 +606,22 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         ctrl.ID = "LabelFileBwidthSent"
         ctrl.EnableViewState = False
         ctrl.Text = "File Bandwidth Sent:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelFileBwidthSentDisplay() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         LabelFileBwidthSentDisplay = ctrl
         ctrl.SkinID = "Label"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LabelFileBwidthSentDisplay"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelFileBwidthReceived() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         LabelFileBwidthReceived = ctrl
         ctrl.SkinID = "Label"
@@ -644,26 +629,22 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         ctrl.ID = "LabelFileBwidthReceived"
         ctrl.EnableViewState = False
         ctrl.Text = "File Bandwidth Received:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelFileBwidthReceivedDisplay() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         LabelFileBwidthReceivedDisplay = ctrl
         ctrl.SkinID = "Label"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LabelFileBwidthReceivedDisplay"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPlaceHolderGlobalTS3Info() As TCAdmin.SDK.Web.UI.PlaceHolder
-        Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
         Dim ctrl As TCAdmin.SDK.Web.UI.PlaceHolder = New TCAdmin.SDK.Web.UI.PlaceHolder()
         PlaceHolderGlobalTS3Info = ctrl
         ctrl.ID = "PlaceHolderGlobalTS3Info"
@@ -682,8 +663,7 @@ Partial Public Class interface_gamehosting_usercontrols_teamspeakserverbrowser_a
         receivedDisplay = __BuildControlLabelFileBwidthReceivedDisplay()
         parser.AddParsedSubObject(receivedDisplay)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(859, 317, True))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class

@@ -9,7 +9,6 @@ Namespace ASP
         ''' </summary>
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlGridServiceBans() As interface_base_usercontrols_grid_grid_ascx
-            Dim result As interface_base_usercontrols_grid_grid_ascx
             Dim ctrl As New interface_base_usercontrols_grid_grid_ascx()
             ' The field is assigned before any property is set, so code-behind and the placeholder
             ' that later receives this grid both hold the same instance.
@@ -40,13 +39,11 @@ Namespace ASP
             ' Grouping is off along with sorting, so rows appear in the order the data source
             ' supplies them.
             ctrl.EnableGrouping = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderBans() As TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
             Dim ctrl As New TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderBans = ctrl
             ctrl.ID = "PlaceHolderBans"
@@ -60,39 +57,33 @@ Namespace ASP
             ' its only child. The grid's client IDs will carry the placeholder in their naming
             ' path only if a naming container lies above it.
             parser.AddParsedSubObject(child)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderChannels() As TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
             Dim ctrl As New TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderChannels = ctrl
             ctrl.ID = "PlaceHolderChannels"
             ' This placeholder gets no children here. It renders nothing until children are added
             ' to it and Visible is set to True.
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPlaceHolderChannel() As TCAdmin.SDK.Web.UI.PlaceHolder
-            Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
             Dim ctrl As New TCAdmin.SDK.Web.UI.PlaceHolder()
             PlaceHolderChannel = ctrl
             ctrl.ID = "PlaceHolderChannel"
             ' Like PlaceHolderChannels, this starts hidden and empty. The two have separate IDs
             ' and fields, so each can be shown on its own.
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerId() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerId = ctrl
             ctrl.SkinID = "Label"
@@ -105,13 +96,11 @@ Namespace ASP
             ' postbacks because this builder sets Text again each time the control tree is built.
             ctrl.EnableViewState = False
             ctrl.Text = "Id:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerIdDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerIdDisplay = ctrl
             ctrl.SkinID = "Label"
@@ -121,13 +110,11 @@ Namespace ASP
             ' code-behind writes here must be written again on every request, or the label renders
             ' empty after a postback.
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerNick() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerNick = ctrl
             ctrl.SkinID = "Label"
@@ -135,26 +122,22 @@ Namespace ASP
             ctrl.ID = "LabelPlayerNick"
             ctrl.EnableViewState = False
             ctrl.Text = "Nick:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerNickDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerNickDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerNickDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerDescription() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerDescription = ctrl
             ctrl.SkinID = "Label"
@@ -162,13 +145,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerDescription"
             ctrl.EnableViewState = False
             ctrl.Text = "Description:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control308() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             ' Cells are built as "td", not "th", so the caption column is styled only through its
             ' class, never as a table header.
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
@@ -184,26 +165,22 @@ Namespace ASP
             child = __BuildControlLabelPlayerDescription()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerDescriptionDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerDescriptionDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerDescriptionDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control309() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -212,8 +189,7 @@ Namespace ASP
             child = __BuildControlLabelPlayerDescriptionDisplay()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -228,20 +204,17 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTRPlayerDescription() As System.Web.UI.HtmlControls.HtmlTableRow
-            Dim result As System.Web.UI.HtmlControls.HtmlTableRow
             Dim row As New System.Web.UI.HtmlControls.HtmlTableRow()
             ' The row gets both a field and an ID. Code-behind can then reach the whole row,
             ' caption and value together, instead of each label separately.
             TRPlayerDescription = row
             row.ID = "TRPlayerDescription"
             __BuildControl__control307(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerLogin() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerLogin = ctrl
             ctrl.SkinID = "Label"
@@ -249,13 +222,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerLogin"
             ctrl.EnableViewState = False
             ctrl.Text = "Login:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control311() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -264,26 +235,22 @@ Namespace ASP
             child = __BuildControlLabelPlayerLogin()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerLoginDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerLoginDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerLoginDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control312() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -292,8 +259,7 @@ Namespace ASP
             child = __BuildControlLabelPlayerLoginDisplay()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -306,20 +272,17 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTRPlayerLogin() As System.Web.UI.HtmlControls.HtmlTableRow
-            Dim result As System.Web.UI.HtmlControls.HtmlTableRow
             Dim row As New System.Web.UI.HtmlControls.HtmlTableRow()
             ' As with the description row, the login row is exposed as a whole through its field
             ' and ID.
             TRPlayerLogin = row
             row.ID = "TRPlayerLogin"
             __BuildControl__control310(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerIp() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerIp = ctrl
             ctrl.SkinID = "Label"
@@ -327,13 +290,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerIp"
             ctrl.EnableViewState = False
             ctrl.Text = "Ip Address:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control314() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -342,26 +303,22 @@ Namespace ASP
             child = __BuildControlLabelPlayerIp()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerIpDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerIpDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerIpDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control315() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -370,8 +327,7 @@ Namespace ASP
             child = __BuildControlLabelPlayerIpDisplay()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -384,20 +340,17 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTRPlayerIP() As System.Web.UI.HtmlControls.HtmlTableRow
-            Dim result As System.Web.UI.HtmlControls.HtmlTableRow
             Dim row As New System.Web.UI.HtmlControls.HtmlTableRow()
             ' The field and ID are spelled "TRPlayerIP", while the label inside uses
             ' "LabelPlayerIp". Code that finds controls by ID must match each spelling exactly.
             TRPlayerIP = row
             row.ID = "TRPlayerIP"
             __BuildControl__control313(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerPing() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerPing = ctrl
             ctrl.SkinID = "Label"
@@ -405,13 +358,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerPing"
             ctrl.EnableViewState = False
             ctrl.Text = "Ping:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control317() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -420,26 +371,22 @@ Namespace ASP
             child = __BuildControlLabelPlayerPing()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerPingDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerPingDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerPingDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control318() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim child As TCAdmin.SDK.Web.UI.Label
@@ -448,8 +395,7 @@ Namespace ASP
             child = __BuildControlLabelPlayerPingDisplay()
             parser.AddParsedSubObject(child)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -462,19 +408,16 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTRPlayerPing() As System.Web.UI.HtmlControls.HtmlTableRow
-            Dim result As System.Web.UI.HtmlControls.HtmlTableRow
             Dim row As New System.Web.UI.HtmlControls.HtmlTableRow()
             ' The ping row is also exposed as a whole through its field and ID.
             TRPlayerPing = row
             row.ID = "TRPlayerPing"
             __BuildControl__control316(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerLoginTime() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerLoginTime = ctrl
             ctrl.SkinID = "Label"
@@ -482,13 +425,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerLoginTime"
             ctrl.EnableViewState = False
             ctrl.Text = "Login Time:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerLoginTimeDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             ' The login time and idle time labels are not placed in any row or cell by the
             ' builders shown here. They are only created and assigned to their fields.
@@ -497,13 +438,11 @@ Namespace ASP
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerLoginTimeDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerIdleTime() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerIdleTime = ctrl
             ctrl.SkinID = "Label"
@@ -511,26 +450,22 @@ Namespace ASP
             ctrl.ID = "LabelPlayerIdleTime"
             ctrl.EnableViewState = False
             ctrl.Text = "Idle Time:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerIdleTimeDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerIdleTimeDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelPlayerIdleTimeDisplay"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerChannel() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerChannel = ctrl
             ctrl.SkinID = "Label"
@@ -538,13 +473,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerChannel"
             ctrl.EnableViewState = False
             ctrl.Text = "Channel:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerChannelDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerChannelDisplay = ctrl
             ctrl.SkinID = "Label"
@@ -557,13 +490,11 @@ Namespace ASP
             ' Unlike the other display labels, this one leaves EnableViewState at its default. A
             ' value written to it on one request can therefore still be there after a postback
             ' that does not write it again.
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerMessage() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerMessage = ctrl
             ctrl.SkinID = "Label"
@@ -571,13 +502,11 @@ Namespace ASP
             ctrl.ID = "LabelPlayerMessage"
             ctrl.EnableViewState = False
             ctrl.Text = "Send Message:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxPlayerMessage() As TCAdmin.SDK.Web.UI.TextBox
-            Dim result As TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New TCAdmin.SDK.Web.UI.TextBox()
             TextBoxPlayerMessage = ctrl
             ctrl.SkinID = "TextBox"
@@ -586,13 +515,11 @@ Namespace ASP
             ' MaxLength is rendered as the input's maxlength attribute, so only the browser
             ' applies it. A posted value can still be longer than 255 characters.
             ctrl.MaxLength = 255
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLinkButtonPlayerMessage() As TCAdmin.SDK.Web.UI.LinkButton
-            Dim result As TCAdmin.SDK.Web.UI.LinkButton
             Dim ctrl As New TCAdmin.SDK.Web.UI.LinkButton()
             LinkButtonPlayerMessage = ctrl
             ctrl.SkinID = "LinkButton"
@@ -602,13 +529,11 @@ Namespace ASP
             ' The message to send is taken from TextBoxPlayerMessage, which sits next to this
             ' button.
             ctrl.ToolTip = "Send a message to the player."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelPlayerBan() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New TCAdmin.SDK.Web.UI.Label()
             LabelPlayerBan = ctrl
             ctrl.SkinID = "Label"
@@ -616,8 +541,7 @@ Namespace ASP
             ctrl.ID = "LabelPlayerBan"
             ctrl.EnableViewState = False
             ctrl.Text = "Ban:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         ''' <summary>
@@ -626,7 +550,6 @@ Namespace ASP
         ''' </summary>
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxPlayerBanTime() As TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As New TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxPlayerBanTime = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -635,13 +558,11 @@ Namespace ASP
             ' button's tooltip asks for the number of minutes.
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "NumericTextBoxPlayerBanTime"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLinkButtonPlayerBan() As TCAdmin.SDK.Web.UI.LinkButton
-            Dim result As TCAdmin.SDK.Web.UI.LinkButton
             Dim ctrl As New TCAdmin.SDK.Web.UI.LinkButton()
             LinkButtonPlayerBan = ctrl
             ctrl.SkinID = "LinkButton"
@@ -654,8 +575,7 @@ Namespace ASP
             ' The tooltip gives the ban time unit as minutes. That unit applies to the value in
             ' NumericTextBoxPlayerBanTime.
             ctrl.ToolTip = "Ban the player's IP from the Teamspeak service. Enter the number of minutes for a temporary ban."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
     End Class
