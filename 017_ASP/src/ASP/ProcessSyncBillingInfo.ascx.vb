@@ -33,7 +33,6 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelBillingSoftware() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         ' The field is assigned before the control is configured, so code using
         ' LabelBillingSoftware reaches this same instance.
@@ -47,31 +46,26 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' Label text is set from a constant on every request, so it does not need to be kept in
         ' view state.
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control3() As Global.System.Web.UI.WebControls.ListItem
-        Dim result As Global.System.Web.UI.WebControls.ListItem
         Dim item As New Global.System.Web.UI.WebControls.ListItem()
         item.Value = "WHMCS"
         item.Text = "WHMCS"
         ' A DropDownList allows only one selected item. Marking this one makes WHMCS the default,
         ' so no other item may also set Selected.
         item.Selected = True
-        result = item
-        Return result
+        Return item
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control4() As Global.System.Web.UI.WebControls.ListItem
-        Dim result As Global.System.Web.UI.WebControls.ListItem
         Dim item As New Global.System.Web.UI.WebControls.ListItem()
         item.Value = "OTHER"
         item.Text = "Other/Custom SQL"
-        result = item
-        Return result
+        Return item
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
@@ -85,7 +79,6 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDropDownListBillingSoftware() As Global.TCAdmin.SDK.Web.UI.DropDownList
-        Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.DropDownList()
         DropDownListBillingSoftware = ctrl
         ctrl.SkinID = "DropDownList"
@@ -95,13 +88,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' choice before the other fields are submitted.
         ctrl.AutoPostBack = True
         __BuildControl__control2(ctrl.Items)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelResellerPackage() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelResellerPackage = ctrl
         ctrl.SkinID = "Label"
@@ -109,13 +100,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelResellerPackage"
         ctrl.Text = "Reseller Package:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDropDownListResellerPackage() As Global.TCAdmin.SDK.Web.UI.DropDownList
-        Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.DropDownList()
         ' This list has no items in the markup, so its choices have to be added at run time before
         ' a package can be picked.
@@ -126,13 +115,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' Only services in the selected reseller package are processed, so the choice here limits
         ' the scope of the sync.
         ctrl.ToolTip = "Services belonging to this reseller package will be processed."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelServer() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServer = ctrl
         ctrl.SkinID = "Label"
@@ -140,26 +127,22 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelServer"
         ctrl.Text = "MySQL Server:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxServer() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxServer = ctrl
         ctrl.SkinID = "TextBox"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "TextBoxServer"
         ctrl.ToolTip = "The IP or hostname of the MySQL server used by your billing software."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelUser() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelUser = ctrl
         ctrl.SkinID = "Label"
@@ -167,26 +150,22 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelUser"
         ctrl.Text = "Database User:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxUser() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxUser = ctrl
         ctrl.SkinID = "TextBox"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "TextBoxUser"
         ctrl.ToolTip = "The user used to connect to the database."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelPassword() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelPassword = ctrl
         ctrl.SkinID = "Label"
@@ -194,13 +173,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelPassword"
         ctrl.Text = "Database Password:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxPassword = ctrl
         ctrl.SkinID = "TextBox"
@@ -211,13 +188,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' value has to be entered again.
         ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.Password
         ctrl.ToolTip = "The password used to connect to the database."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelDatabase() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelDatabase = ctrl
         ctrl.SkinID = "Label"
@@ -225,26 +200,22 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelDatabase"
         ctrl.Text = "Database Name:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxDatabase() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxDatabase = ctrl
         ctrl.SkinID = "TextBox"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "TextBoxDatabase"
         ctrl.ToolTip = "The name of your database."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelCustomSql() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelCustomSql = ctrl
         ctrl.SkinID = "Label"
@@ -252,13 +223,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ctrl.ID = "LabelCustomSql"
         ctrl.Text = "Custom SQL:"
         ctrl.EnableViewState = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control6() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         ' The class attribute is set through IAttributeAccessor so it is written out exactly like
         ' a class attribute in markup.
@@ -271,13 +240,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         label = __BuildControlLabelCustomSql()
         parser.AddParsedSubObject(label)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxCustomSql() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxCustomSql = ctrl
         ctrl.SkinID = "TextBox"
@@ -286,13 +253,11 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' The tooltip text is only a hint. What is done with the SQL entered here depends on the
         ' code that reads TextBoxCustomSql.
         ctrl.ToolTip = "Specify the custom SQL command to execute. Can be used to update other billing software."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control7() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim textBox As Global.TCAdmin.SDK.Web.UI.TextBox
@@ -301,8 +266,7 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         textBox = __BuildControlTextBoxCustomSql()
         parser.AddParsedSubObject(textBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "    "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
@@ -315,7 +279,6 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTRCustomSQL() As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As New Global.System.Web.UI.HtmlControls.HtmlTableRow()
         TRCustomSQL = row
         row.ID = "TRCustomSQL"
@@ -324,8 +287,7 @@ Partial Class interface_gamehosting_usercontrols_processsyncbillinginfo_ascx
         ' software.
         row.Visible = False
         __BuildControl__control5(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
