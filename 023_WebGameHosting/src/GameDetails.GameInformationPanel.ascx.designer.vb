@@ -5,7 +5,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelExcludeRules() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelExcludeRules = ctrl
         ctrl.SkinID = "Label"
@@ -13,26 +12,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelExcludeRules"
         ctrl.EnableViewState = False
         ctrl.Text = "Hidden Rules:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxExcludeRules() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxExcludeRules = ctrl
         ctrl.SkinID = "TextBox"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "TextBoxExcludeRules"
         ctrl.ToolTip = "A list of comma separated rules that will be hidden in the current activity page."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRConProtocol() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelRConProtocol = ctrl
         ctrl.SkinID = "Label"
@@ -40,26 +35,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelRConProtocol"
         ctrl.EnableViewState = False
         ctrl.Text = "RCon Protocol:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDropDownListRconProtocol() As Global.TCAdmin.SDK.Web.UI.DropDownList
-        Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.DropDownList = New Global.TCAdmin.SDK.Web.UI.DropDownList()
         DropDownListRconProtocol = ctrl
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "DropDownListRconProtocol"
         ctrl.AutoPostBack = True
         ctrl.ToolTip = "Select the rcon protocol used to execute console commands.<p>If you select 'ConsoleInput' the game server must have a text console. On Windows, General Settings > Interact with Desktop is required. On Linux, Text Console > Control Console's Input is required. Some games are not compatible with this option.</p>"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxServiceNameFromQuery() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxServiceNameFromQuery = ctrl
         ctrl.SkinID = "CheckBox"
@@ -69,24 +60,20 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.AutoPostBack = True
         ctrl.Text = "Get service name from hostname"
         ctrl.ToolTip = "Enable if you want to save the hostname so it can be displayed as the 'Name' column. Query monitoring must be enabled. Enabling this option will disable manual editing."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRecordInformation1() As interface_base_usercontrols_recordinformation_ascx
-        Dim result As interface_base_usercontrols_recordinformation_ascx
         Dim ctrl As interface_base_usercontrols_recordinformation_ascx = New interface_base_usercontrols_recordinformation_ascx()
         RecordInformation1 = CType(ctrl, Global.Web.Base.RecordInformation)
         ctrl.InitializeAsUserControl(Me.Page)
         ctrl.ID = "RecordInformation1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPanelGameContainer() As Global.TCAdmin.SDK.Web.UI.Panel
-        Dim result As Global.TCAdmin.SDK.Web.UI.Panel
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Panel = New Global.TCAdmin.SDK.Web.UI.Panel()
         PanelGameContainer = ctrl
         ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -238,13 +225,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         recordInformationControl = __BuildControlRecordInformation1()
         parser.AddParsedSubObject(recordInformationControl)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    <tr>" & vbCrLf & "                        <td class=""TCAdmin_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPageViewGameInformation() As Global.Telerik.Web.UI.RadPageView
-        Dim result As Global.Telerik.Web.UI.RadPageView
         Dim ctrl As Global.Telerik.Web.UI.RadPageView = New Global.Telerik.Web.UI.RadPageView()
         PageViewGameInformation = ctrl
         ctrl.SkinID = "RadPageView"
@@ -256,13 +241,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         gameContainerPanel = __BuildControlPanelGameContainer()
         parser.AddParsedSubObject(gameContainerPanel)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRelativeExecutable() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelRelativeExecutable = ctrl
         ctrl.SkinID = "Label"
@@ -270,13 +253,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelRelativeExecutable"
         ctrl.EnableViewState = False
         ctrl.Text = "Relative Executable:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control29() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim relativeExecutableLabel As Global.TCAdmin.SDK.Web.UI.Label
@@ -285,13 +266,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         relativeExecutableLabel = __BuildControlLabelRelativeExecutable()
         parser.AddParsedSubObject(relativeExecutableLabel)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxRelativeExecutable() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxRelativeExecutable = ctrl
         ctrl.SkinID = "TextBox"
@@ -300,13 +279,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.MaxLength = 255
         ctrl.ToolTip = "The relative path to the game's executable file. For example bin\game.exe."
         ctrl.Text = "game.exe"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control30() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim relativeExecutableTextBox As Global.TCAdmin.SDK.Web.UI.TextBox
@@ -315,8 +292,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         relativeExecutableTextBox = __BuildControlTextBoxRelativeExecutable()
         parser.AddParsedSubObject(relativeExecutableTextBox)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -329,18 +305,15 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTRRelativeExecutable() As System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As System.Web.UI.HtmlControls.HtmlTableRow = New System.Web.UI.HtmlControls.HtmlTableRow()
         TRRelativeExecutable = row
         row.ID = "TRRelativeExecutable"
         __BuildControl__control28(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRelativeWorkingDir() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelRelativeWorkingDir = ctrl
         ctrl.SkinID = "Label"
@@ -348,13 +321,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelRelativeWorkingDir"
         ctrl.EnableViewState = False
         ctrl.Text = "Relative Working Dir:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control32() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim relativeWorkingDirLabel As Global.TCAdmin.SDK.Web.UI.Label
@@ -363,13 +334,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         relativeWorkingDirLabel = __BuildControlLabelRelativeWorkingDir()
         parser.AddParsedSubObject(relativeWorkingDirLabel)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxRelativeWorkingDir() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxRelativeWorkingDir = ctrl
         ctrl.SkinID = "TextBox"
@@ -377,13 +346,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "TextBoxRelativeWorkingDir"
         ctrl.MaxLength = 255
         ctrl.ToolTip = "The relative path to the game's working directory. This is usually the folder where the game's executable is located. Leave blank to set the game root as the working directory. For example bin."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control33() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As System.Web.UI.HtmlControls.HtmlTableCell = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim relativeWorkingDirTextBox As Global.TCAdmin.SDK.Web.UI.TextBox
@@ -392,8 +359,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         relativeWorkingDirTextBox = __BuildControlTextBoxRelativeWorkingDir()
         parser.AddParsedSubObject(relativeWorkingDirTextBox)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -406,18 +372,15 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTRRelativeWorkingDir() As System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As System.Web.UI.HtmlControls.HtmlTableRow = New System.Web.UI.HtmlControls.HtmlTableRow()
         TRRelativeWorkingDir = row
         row.ID = "TRRelativeWorkingDir"
         __BuildControl__control31(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRelativeSubAdminFiles() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelRelativeSubAdminFiles = ctrl
         ctrl.SkinID = "Label"
@@ -425,13 +388,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelRelativeSubAdminFiles"
         ctrl.EnableViewState = False
         ctrl.Text = "Relative Sub Admin Files:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxRelativeSubAdminFiles() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxRelativeSubAdminFiles = ctrl
         ctrl.SkinID = "TextBox"
@@ -440,13 +401,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.AutoCompleteType = System.Web.UI.WebControls.AutoCompleteType.Disabled
         ctrl.MaxLength = 255
         ctrl.ToolTip = "The relative path to the folder that the sub administrators are given access to read and write files. Leave blank to give access to the game root. For example maps."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRelativeResellerFiles() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelRelativeResellerFiles = ctrl
         ctrl.SkinID = "Label"
@@ -454,8 +413,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelRelativeResellerFiles"
         ctrl.EnableViewState = False
         ctrl.Text = "Relative Reseller Files:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 End Class
 End Namespace

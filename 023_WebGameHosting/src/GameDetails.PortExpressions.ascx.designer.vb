@@ -5,7 +5,6 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxCustomPort7() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxCustomPort7 = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -13,13 +12,11 @@ Namespace Global.ASP
             ctrl.ID = "NumericTextBoxCustomPort7"
             ctrl.EmptyMessage = "0"
             ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort8() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort8 = ctrl
             ctrl.SkinID = "Label"
@@ -27,13 +24,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort8"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 8:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxCustomPort8() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxCustomPort8 = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -41,13 +36,11 @@ Namespace Global.ASP
             ctrl.ID = "NumericTextBoxCustomPort8"
             ctrl.EmptyMessage = "0"
             ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort9() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort9 = ctrl
             ctrl.SkinID = "Label"
@@ -55,13 +48,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort9"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 9:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxCustomPort9() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxCustomPort9 = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -69,13 +60,11 @@ Namespace Global.ASP
             ctrl.ID = "NumericTextBoxCustomPort9"
             ctrl.EmptyMessage = "0"
             ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort10() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort10 = ctrl
             ctrl.SkinID = "Label"
@@ -83,13 +72,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort10"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 10:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxCustomPort10() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxCustomPort10 = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -97,13 +84,11 @@ Namespace Global.ASP
             ctrl.ID = "NumericTextBoxCustomPort10"
             ctrl.EmptyMessage = "0"
             ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelPortIncrement() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelPortIncrement = ctrl
             ctrl.SkinID = "Label"
@@ -111,13 +96,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelPortIncrement"
             ctrl.EnableViewState = False
             ctrl.Text = "Port Increment:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlNumericTextBoxGamePortIncrement() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
             NumericTextBoxGamePortIncrement = ctrl
             ctrl.SkinID = "NumericTextBoxUInt"
@@ -125,13 +108,11 @@ Namespace Global.ASP
             ctrl.ID = "NumericTextBoxGamePortIncrement"
             ctrl.EmptyMessage = "1"
             ctrl.ToolTip = "The value added to the default ports if they are not available."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelPortExpressionVariables() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelPortExpressionVariables = ctrl
             ctrl.SkinID = "Label"
@@ -139,25 +120,21 @@ Namespace Global.ASP
             ctrl.ID = "LabelPortExpressionVariables"
             ctrl.EnableViewState = False
             ctrl.Text = "Variables:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlPortExpressionVariables() As interface_gamehosting_usercontrols_objectselection_variables_ascx
-            Dim result As interface_gamehosting_usercontrols_objectselection_variables_ascx
             Dim ctrl As interface_gamehosting_usercontrols_objectselection_variables_ascx = New interface_gamehosting_usercontrols_objectselection_variables_ascx()
             PortExpressionVariables = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
             ctrl.ID = "PortExpressionVariables"
             ctrl.ToolTip = "Variables that can be used to create the port expressions. Choose a variable and click on Insert. The variable will be inserted into the selected field."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlHyperLinkInsertPortExpressions() As Global.TCAdmin.SDK.Web.UI.HyperLink
-            Dim result As Global.TCAdmin.SDK.Web.UI.HyperLink
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.HyperLink = New Global.TCAdmin.SDK.Web.UI.HyperLink()
             HyperLinkInsertPortExpressions = ctrl
             ctrl.SkinID = "HyperLinkCommand"
@@ -165,13 +142,11 @@ Namespace Global.ASP
             ctrl.ID = "HyperLinkInsertPortExpressions"
             Dim parser As System.Web.UI.IParserAccessor = ctrl
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl("[ Insert ]"))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelQueryPortExpression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelQueryPortExpression = ctrl
             ctrl.SkinID = "Label"
@@ -179,13 +154,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelQueryPortExpression"
             ctrl.EnableViewState = False
             ctrl.Text = "Query Port Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxQueryPortExpression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxQueryPortExpression = ctrl
             ctrl.SkinID = "TextBox"
@@ -194,13 +167,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "An expression used to generate the query port. For example $[Service.GamePort] + 10."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelRConPortExpression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelRConPortExpression = ctrl
             ctrl.SkinID = "Label"
@@ -208,13 +179,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelRConPortExpression"
             ctrl.EnableViewState = False
             ctrl.Text = "RCon Port Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxRConPortExpression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxRConPortExpression = ctrl
             ctrl.SkinID = "TextBox"
@@ -223,13 +192,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "An expression used to generate the rcon port. For example $[Service.GamePort] + 10."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort1Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort1Expression = ctrl
             ctrl.SkinID = "Label"
@@ -237,13 +204,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort1Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 1 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort1Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort1Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -252,13 +217,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort2Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort2Expression = ctrl
             ctrl.SkinID = "Label"
@@ -266,13 +229,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort2Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 2 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort2Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort2Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -281,13 +242,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort3Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort3Expression = ctrl
             ctrl.SkinID = "Label"
@@ -295,13 +254,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort3Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 3 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort3Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort3Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -310,13 +267,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort4Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort4Expression = ctrl
             ctrl.SkinID = "Label"
@@ -324,13 +279,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort4Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 4 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort4Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort4Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -339,13 +292,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort5Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort5Expression = ctrl
             ctrl.SkinID = "Label"
@@ -353,13 +304,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort5Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 5 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort5Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort5Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -368,13 +317,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort6Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort6Expression = ctrl
             ctrl.SkinID = "Label"
@@ -382,13 +329,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort6Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 6 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort6Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort6Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -397,13 +342,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort7Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort7Expression = ctrl
             ctrl.SkinID = "Label"
@@ -411,13 +354,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort7Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 7 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort7Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort7Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -426,13 +367,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort8Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort8Expression = ctrl
             ctrl.SkinID = "Label"
@@ -440,13 +379,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort8Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 8 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort8Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort8Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -455,13 +392,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort9Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort9Expression = ctrl
             ctrl.SkinID = "Label"
@@ -469,13 +404,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort9Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 9 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort9Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort9Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -484,13 +417,11 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomPort10Expression() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomPort10Expression = ctrl
             ctrl.SkinID = "Label"
@@ -498,13 +429,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelCustomPort10Expression"
             ctrl.EnableViewState = False
             ctrl.Text = "Custom Port 10 Expression:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomPort10Expression() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As Global.TCAdmin.SDK.Web.UI.TextBox = New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomPort10Expression = ctrl
             ctrl.SkinID = "TextBox"
@@ -513,8 +442,7 @@ Namespace Global.ASP
             ctrl.MaxLength = 255
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("onfocus", "window.SelectedExpressionField=this.id")
             ctrl.ToolTip = "Use the custom port expressions for any additional ports that require a special formula."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
     End Class
 End Namespace

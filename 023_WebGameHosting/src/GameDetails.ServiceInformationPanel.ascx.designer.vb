@@ -8,18 +8,15 @@ Namespace Global.ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlRecordInformation2() As interface_base_usercontrols_recordinformation_ascx
-            Dim result As interface_base_usercontrols_recordinformation_ascx
             Dim ctrl As interface_base_usercontrols_recordinformation_ascx = New interface_base_usercontrols_recordinformation_ascx()
             RecordInformation2 = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
             ctrl.ID = "RecordInformation2"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPanelServiceContainer() As TCAdmin.SDK.Web.UI.Panel
-            Dim result As TCAdmin.SDK.Web.UI.Panel
             Dim ctrl As TCAdmin.SDK.Web.UI.Panel = New TCAdmin.SDK.Web.UI.Panel()
             PanelServiceContainer = ctrl
             ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -321,13 +318,11 @@ Namespace Global.ASP
             ctlRecordInformation2 = __BuildControlRecordInformation2()
             parser.AddParsedSubObject(ctlRecordInformation2)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        <tr>" & vbCrLf & "                            <td class=""TCAdmin_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                            </td>" & vbCrLf & "                        </tr>" & vbCrLf & "                    </table>" & vbCrLf & "                "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlPageViewServiceInformation() As Telerik.Web.UI.RadPageView
-            Dim result As Telerik.Web.UI.RadPageView
             Dim ctrl As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
             PageViewServiceInformation = ctrl
             ctrl.SkinID = "RadPageView"
@@ -339,13 +334,11 @@ Namespace Global.ASP
             ctlPanelServiceContainer = __BuildControlPanelServiceContainer()
             parser.AddParsedSubObject(ctlPanelServiceContainer)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                " & vbCrLf & "            "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelGameId() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelGameId = ctrl
             ctrl.SkinID = "Label"
@@ -353,26 +346,22 @@ Namespace Global.ASP
             ctrl.ID = "LabelGameId"
             ctrl.EnableViewState = False
             ctrl.Text = "Game Id:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelGameIdDisplay() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelGameIdDisplay = ctrl
             ctrl.SkinID = "Label"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LabelGameIdDisplay"
             ctrl.ToolTip = "The id used to identify the game."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelV1GameId() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelV1GameId = ctrl
             ctrl.SkinID = "Label"
@@ -380,13 +369,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelV1GameId"
             ctrl.EnableViewState = False
             ctrl.Text = "v1 Game Id:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxV1GameId() As TCAdmin.SDK.Web.UI.TextBox
-            Dim result As TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As TCAdmin.SDK.Web.UI.TextBox = New TCAdmin.SDK.Web.UI.TextBox()
             TextBoxV1GameId = ctrl
             ctrl.SkinID = "TextBox"
@@ -394,13 +381,11 @@ Namespace Global.ASP
             ctrl.ID = "TextBoxV1GameId"
             ctrl.MaxLength = 15
             ctrl.ToolTip = "The id of this game in your v1 control panel. This is used by the v1 service import tool."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlLabelGameName() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim ctrl As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelGameName = ctrl
             ctrl.SkinID = "Label"
@@ -408,13 +393,11 @@ Namespace Global.ASP
             ctrl.ID = "LabelGameName"
             ctrl.EnableViewState = False
             ctrl.Text = "Name:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxName() As TCAdmin.SDK.Web.UI.TextBox
-            Dim result As TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As TCAdmin.SDK.Web.UI.TextBox = New TCAdmin.SDK.Web.UI.TextBox()
             TextBoxName = ctrl
             ctrl.SkinID = "TextBox"
@@ -422,8 +405,7 @@ Namespace Global.ASP
             ctrl.ID = "TextBoxName"
             ctrl.MaxLength = 100
             ctrl.ToolTip = "The name used to identify the game."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
     End Class

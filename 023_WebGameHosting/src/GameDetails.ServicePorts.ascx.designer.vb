@@ -11,7 +11,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control8() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim child As Global.TCAdmin.SDK.Web.UI.DropDownList
@@ -20,8 +19,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         child = __BuildControlDropDownListPriority()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -34,18 +32,15 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTRServicePriority() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim ctrl As HtmlTableRow = New HtmlTableRow()
         TRServicePriority = ctrl
         ctrl.ID = "TRServicePriority"
         __BuildControl__control6(ctrl.Cells)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelAffinity() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelAffinity = ctrl
         ctrl.SkinID = "Label"
@@ -53,13 +48,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelAffinity"
         ctrl.EnableViewState = False
         ctrl.Text = "Affinity:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control10() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "FieldName")
         Dim child As Global.TCAdmin.SDK.Web.UI.Label
@@ -68,24 +61,20 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         child = __BuildControlLabelAffinity()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlAffinity() As interface_base_usercontrols_objectselection_serviceaffinity_ascx
-        Dim result As interface_base_usercontrols_objectselection_serviceaffinity_ascx
         Dim ctrl As interface_base_usercontrols_objectselection_serviceaffinity_ascx = New interface_base_usercontrols_objectselection_serviceaffinity_ascx()
         Affinity = ctrl
         ctrl.InitializeAsUserControl(Me.Page)
         ctrl.ID = "Affinity"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control11() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim child As interface_base_usercontrols_objectselection_serviceaffinity_ascx
@@ -94,8 +83,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         child = __BuildControlAffinity()
         parser.AddParsedSubObject(child)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -108,18 +96,15 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTRServiceAffinity() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim ctrl As HtmlTableRow = New HtmlTableRow()
         TRServiceAffinity = ctrl
         ctrl.ID = "TRServiceAffinity"
         __BuildControl__control9(ctrl.Cells)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelSlots() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelSlots = ctrl
         ctrl.SkinID = "Label"
@@ -127,26 +112,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelSlots"
         ctrl.EnableViewState = False
         ctrl.Text = "Slots:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxSlots() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxSlots = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "NumericTextBoxSlots"
         ctrl.ToolTip = "The number of slots allowed for this service."
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadioButtonPublic() As Global.TCAdmin.SDK.Web.UI.RadioButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.RadioButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.RadioButton = New Global.TCAdmin.SDK.Web.UI.RadioButton()
         RadioButtonPublic = ctrl
         ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -154,38 +135,32 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.Text = "Public"
         ctrl.Checked = True
         ctrl.GroupName = "Private"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadioButtonPrivate() As Global.TCAdmin.SDK.Web.UI.RadioButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.RadioButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.RadioButton = New Global.TCAdmin.SDK.Web.UI.RadioButton()
         RadioButtonPrivate = ctrl
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "RadioButtonPrivate"
         ctrl.Text = "Private"
         ctrl.GroupName = "Private"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxBranded() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxBranded = ctrl
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "CheckBoxBranded"
         ctrl.Text = " Branded"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceIP() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceIP = ctrl
         ctrl.SkinID = "Label"
@@ -193,13 +168,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceIP"
         ctrl.EnableViewState = False
         ctrl.Text = "Server IP:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDropDownListServerIps() As Global.TCAdmin.SDK.Web.UI.DropDownList
-        Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.DropDownList = New Global.TCAdmin.SDK.Web.UI.DropDownList()
         DropDownListServerIps = ctrl
         ctrl.SkinID = "DropDownList"
@@ -207,13 +180,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "DropDownListServerIps"
         ctrl.DataTextField = "IpAddress"
         ctrl.DataValueField = "IpAddress"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceGamePort() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceGamePort = ctrl
         ctrl.SkinID = "Label"
@@ -221,8 +192,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceGamePort"
         ctrl.EnableViewState = False
         ctrl.Text = "Game Port:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -232,7 +202,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceGamePort() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceGamePort = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -241,26 +210,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "The game port used by the service."
         __BuildControl__control12(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckGamePort() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckGamePort = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckGamePort"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceQueryPort() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceQueryPort = ctrl
         ctrl.SkinID = "Label"
@@ -268,8 +233,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceQueryPort"
         ctrl.EnableViewState = False
         ctrl.Text = "Query Port:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -279,7 +243,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceQueryPort() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceQueryPort = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -288,26 +251,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "The query port used by the service."
         __BuildControl__control13(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckQueryPort() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckQueryPort = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckQueryPort"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceRconPort() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceRconPort = ctrl
         ctrl.SkinID = "Label"
@@ -315,8 +274,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceRconPort"
         ctrl.EnableViewState = False
         ctrl.Text = "RCon Port:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -326,7 +284,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceRConPort() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceRConPort = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -335,26 +292,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "The rcon port used by the service."
         __BuildControl__control14(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckRConPort() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckRConPort = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckRConPort"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceCustomPort1() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceCustomPort1 = ctrl
         ctrl.SkinID = "Label"
@@ -362,8 +315,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceCustomPort1"
         ctrl.EnableViewState = False
         ctrl.Text = "Custom Port 1:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -373,7 +325,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceCustomPort1() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceCustomPort1 = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -382,26 +333,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
         __BuildControl__control15(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckCustomPort1() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckCustomPort1 = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckCustomPort1"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceCustomPort2() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceCustomPort2 = ctrl
         ctrl.SkinID = "Label"
@@ -409,8 +356,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceCustomPort2"
         ctrl.EnableViewState = False
         ctrl.Text = "Custom Port 2:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -420,7 +366,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceCustomPort2() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceCustomPort2 = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -429,26 +374,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
         __BuildControl__control16(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckCustomPort2() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckCustomPort2 = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckCustomPort2"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceCustomPort3() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceCustomPort3 = ctrl
         ctrl.SkinID = "Label"
@@ -456,8 +397,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceCustomPort3"
         ctrl.EnableViewState = False
         ctrl.Text = "Custom Port 3:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -467,7 +407,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceCustomPort3() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceCustomPort3 = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -476,26 +415,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
         __BuildControl__control17(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckCustomPort3() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckCustomPort3 = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckCustomPort3"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceCustomPort4() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceCustomPort4 = ctrl
         ctrl.SkinID = "Label"
@@ -503,8 +438,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceCustomPort4"
         ctrl.EnableViewState = False
         ctrl.Text = "Custom Port 4:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
@@ -514,7 +448,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlNumericTextBoxServiceCustomPort4() As Global.TCAdmin.SDK.Web.UI.NumericTextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.NumericTextBox
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.NumericTextBox = New Global.TCAdmin.SDK.Web.UI.NumericTextBox()
         NumericTextBoxServiceCustomPort4 = ctrl
         ctrl.SkinID = "NumericTextBoxUInt"
@@ -523,26 +456,22 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.EmptyMessage = "0"
         ctrl.ToolTip = "Use the custom ports for any additional ports you might need."
         __BuildControl__control18(ctrl.NumberFormat)
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLinkButtonCheckCustomPort4() As Global.TCAdmin.SDK.Web.UI.LinkButton
-        Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.LinkButton = New Global.TCAdmin.SDK.Web.UI.LinkButton()
         LinkButtonCheckCustomPort4 = ctrl
         ctrl.SkinID = "LinkButton"
         ctrl.ApplyStyleSheetSkin(Me.Page)
         ctrl.ID = "LinkButtonCheckCustomPort4"
         ctrl.Text = "[ Check ]"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelServiceCustomPort5() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim ctrl As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelServiceCustomPort5 = ctrl
         ctrl.SkinID = "Label"
@@ -550,8 +479,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamedetails_ascx
         ctrl.ID = "LabelServiceCustomPort5"
         ctrl.EnableViewState = False
         ctrl.Text = "Custom Port 5:"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>

@@ -8,7 +8,6 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control75() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -17,8 +16,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListCustomVariablesConfigFilesTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -31,18 +29,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRCustomVariablesConfigFilesTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRCustomVariablesConfigFilesTemplate = newRow
             newRow.ID = "TRCustomVariablesConfigFilesTemplate"
             __BuildControl__control73(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelScriptsTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelScriptsTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -50,13 +45,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelScriptsTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Scripts:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control77() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -65,25 +58,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelScriptsTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListScriptsTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListScriptsTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListScriptsTemplate"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control78() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -92,8 +81,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListScriptsTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -106,18 +94,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRScriptsTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRScriptsTemplate = newRow
             newRow.ID = "TRScriptsTemplate"
             __BuildControl__control76(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelModsTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelModsTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -125,13 +110,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelModsTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Mods:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control80() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -140,25 +123,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelModsTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListModsTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListModsTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListModsTemplate"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control81() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -167,8 +146,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListModsTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -181,18 +159,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRModsTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRModsTemplate = newRow
             newRow.ID = "TRModsTemplate"
             __BuildControl__control79(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelMapPacksTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelMapPacksTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -200,13 +175,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelMapPacksTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Map Packs:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control83() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -215,25 +188,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelMapPacksTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListMapPacksTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListMapPacksTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListMapPacksTemplate"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control84() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -242,8 +211,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListMapPacksTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -256,18 +224,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRMapPacksTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRMapPacksTemplate = newRow
             newRow.ID = "TRMapPacksTemplate"
             __BuildControl__control82(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelUpdatesTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelUpdatesTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -275,13 +240,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelUpdatesTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Updates:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control86() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -290,25 +253,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelUpdatesTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListUpdatesTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListUpdatesTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListUpdatesTemplate"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control87() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -317,8 +276,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListUpdatesTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -331,18 +289,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRUpdatesTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRUpdatesTemplate = newRow
             newRow.ID = "TRUpdatesTemplate"
             __BuildControl__control85(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelKeysTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelKeysTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -350,13 +305,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelKeysTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Keys:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control89() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -365,25 +318,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelKeysTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListKeysTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListKeysTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListKeysTemplate"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control90() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -392,8 +341,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListKeysTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -406,18 +354,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRKeysTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRKeysTemplate = newRow
             newRow.ID = "TRKeysTemplate"
             __BuildControl__control88(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelMailTemplate() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelMailTemplate = newLabel
             newLabel.SkinID = "Label"
@@ -425,13 +370,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelMailTemplate"
             newLabel.EnableViewState = False
             newLabel.Text = "Mail Templates:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control92() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -440,26 +383,22 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelMailTemplate()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListMailTemplate() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListMailTemplate = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListMailTemplate"
             newDropDown.AutoPostBack = True
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control93() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -468,8 +407,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListMailTemplate()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -482,18 +420,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRMailTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRMailTemplate = newRow
             newRow.ID = "TRMailTemplate"
             __BuildControl__control91(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelBukGet() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelBukGet = newLabel
             newLabel.SkinID = "Label"
@@ -501,13 +436,11 @@ Namespace Global.ASP
             newLabel.ID = "LabelBukGet"
             newLabel.EnableViewState = False
             newLabel.Text = "BukGet:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control95() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim newLabel As TCAdmin.SDK.Web.UI.Label
@@ -516,25 +449,21 @@ Namespace Global.ASP
             newLabel = __BuildControlLabelBukGet()
             parser.AddParsedSubObject(newLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListBukGet() As TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As TCAdmin.SDK.Web.UI.DropDownList
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList = New TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListBukGet = newDropDown
             newDropDown.SkinID = "DropDownList"
             newDropDown.ApplyStyleSheetSkin(Me.Page)
             newDropDown.ID = "DropDownListBukGet"
-            result = newDropDown
-            Return result
+            Return newDropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control96() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim newCell As HtmlTableCell = New HtmlTableCell("td")
             DirectCast(newCell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim newDropDown As TCAdmin.SDK.Web.UI.DropDownList
@@ -543,8 +472,7 @@ Namespace Global.ASP
             newDropDown = __BuildControlDropDownListBukGet()
             parser.AddParsedSubObject(newDropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = newCell
-            Return result
+            Return newCell
         End Function
 
         <DebuggerNonUserCode()>
@@ -557,18 +485,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRBukGet() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim newRow As HtmlTableRow = New HtmlTableRow()
             TRBukGet = newRow
             newRow.ID = "TRBukGet"
             __BuildControl__control94(newRow.Cells)
-            result = newRow
-            Return result
+            Return newRow
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelGameTrackerDotCom() As TCAdmin.SDK.Web.UI.Label
-            Dim result As TCAdmin.SDK.Web.UI.Label
             Dim newLabel As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
             LabelGameTrackerDotCom = newLabel
             newLabel.SkinID = "Label"
@@ -576,8 +501,7 @@ Namespace Global.ASP
             newLabel.ID = "LabelGameTrackerDotCom"
             newLabel.EnableViewState = False
             newLabel.Text = "GameTracker.com:"
-            result = newLabel
-            Return result
+            Return newLabel
         End Function
 
     End Class

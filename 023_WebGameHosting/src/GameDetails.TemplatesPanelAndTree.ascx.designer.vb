@@ -12,31 +12,26 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control98() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             CType(cell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelGameTrackerDotCom()
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListGameTrackerDotCom() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListGameTrackerDotCom = dropDown
             dropDown.SkinID = "DropDownList"
             dropDown.ApplyStyleSheetSkin(Me.Page)
             dropDown.ID = "DropDownListGameTrackerDotCom"
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control99() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             CType(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim dropDown As Global.TCAdmin.SDK.Web.UI.DropDownList
@@ -45,8 +40,7 @@ Namespace Global.ASP
             dropDown = __BuildControlDropDownListGameTrackerDotCom()
             parser.AddParsedSubObject(dropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -59,18 +53,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRGameTrackerDotCom() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As New HtmlTableRow()
             TRGameTrackerDotCom = row
             row.ID = "TRGameTrackerDotCom"
             __BuildControl__control97(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelLinksTemplate() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelLinksTemplate = label
             label.SkinID = "Label"
@@ -78,37 +69,31 @@ Namespace Global.ASP
             label.ID = "LabelLinksTemplate"
             label.EnableViewState = False
             label.Text = "Links:"
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control101() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             CType(cell, IAttributeAccessor).SetAttribute("class", "FieldName")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelLinksTemplate()
             Dim parser As IParserAccessor = cell
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListLinksTemplate() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim dropDown As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListLinksTemplate = dropDown
             dropDown.SkinID = "DropDownList"
             dropDown.ApplyStyleSheetSkin(Me.Page)
             dropDown.ID = "DropDownListLinksTemplate"
-            result = dropDown
-            Return result
+            Return dropDown
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control102() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             CType(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim dropDown As Global.TCAdmin.SDK.Web.UI.DropDownList
@@ -117,8 +102,7 @@ Namespace Global.ASP
             dropDown = __BuildControlDropDownListLinksTemplate()
             parser.AddParsedSubObject(dropDown)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -131,18 +115,15 @@ Namespace Global.ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRLinksTemplate() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As New HtmlTableRow()
             TRLinksTemplate = row
             row.ID = "TRLinksTemplate"
             __BuildControl__control100(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlPanelTemplates() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim panel As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelTemplates = panel
             panel.ApplyStyleSheetSkin(Me.Page)
@@ -255,13 +236,11 @@ Namespace Global.ASP
             rowLinks = __BuildControlTRLinksTemplate()
             parser.AddParsedSubObject(rowLinks)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        <tr>" & vbCrLf & "                            <td class=""TCAdmin_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                            </td>" & vbCrLf & "                        </tr>" & vbCrLf & "                    </table>" & vbCrLf & "                "))
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlPageViewTemplates() As RadPageView
-            Dim result As RadPageView
             Dim pageView As New RadPageView()
             PageViewTemplates = pageView
             pageView.SkinID = "RadPageView"
@@ -273,13 +252,11 @@ Namespace Global.ASP
             panel = __BuildControlPanelTemplates()
             parser.AddParsedSubObject(panel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
-            result = pageView
-            Return result
+            Return pageView
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlRadMultiPageGameDetails() As RadMultiPage
-            Dim result As RadMultiPage
             Dim multiPage As New RadMultiPage()
             RadMultiPageGameDetails = multiPage
             multiPage.SkinID = "RadMultiPage"
@@ -337,13 +314,11 @@ Namespace Global.ASP
             viewTemplates = __BuildControlPageViewTemplates()
             parser.AddParsedSubObject(viewTemplates)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = multiPage
-            Return result
+            Return multiPage
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim panel As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelContainer = panel
             panel.SkinID = "Panel"
@@ -364,8 +339,7 @@ Namespace Global.ASP
             multiPage = __BuildControlRadMultiPageGameDetails()
             parser.AddParsedSubObject(multiPage)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf))
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
