@@ -43,18 +43,15 @@ Public Class interface_base_usercontrols_home_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlWidgetContainerHome() As interface_base_usercontrols_widgetcontainer_ascx
-        Dim result As interface_base_usercontrols_widgetcontainer_ascx
         Dim control As New interface_base_usercontrols_widgetcontainer_ascx()
         WidgetContainerHome = control
         control.InitializeAsUserControl(Me.Page)
         control.ID = "WidgetContainerHome"
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlDivDetail() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim control As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         DivDetail = control
         CType(control, System.Web.UI.IAttributeAccessor).SetAttribute("style", "overflow:hidden")
@@ -65,13 +62,11 @@ Public Class interface_base_usercontrols_home_ascx
         widgetContainer = __BuildControlWidgetContainerHome()
         parser.AddParsedSubObject(widgetContainer)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf))
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
-        Dim result As Global.TCAdmin.SDK.Web.UI.Panel
         Dim control As New Global.TCAdmin.SDK.Web.UI.Panel()
         PanelContainer = control
         control.SkinID = "Panel"
@@ -84,8 +79,7 @@ Public Class interface_base_usercontrols_home_ascx
         divDetailControl = __BuildControlDivDetail()
         parser.AddParsedSubObject(divDetailControl)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf))
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>

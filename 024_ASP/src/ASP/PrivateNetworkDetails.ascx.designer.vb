@@ -43,25 +43,21 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadAjaxManager1() As Global.Telerik.Web.UI.RadAjaxManagerProxy
-        Dim result As Global.Telerik.Web.UI.RadAjaxManagerProxy
         Dim control As New Global.Telerik.Web.UI.RadAjaxManagerProxy()
         RadAjaxManager1 = control
         control.ID = "RadAjaxManager1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTabPrivateNetworkInfo() As Global.Telerik.Web.UI.RadTab
-        Dim result As Global.Telerik.Web.UI.RadTab
         Dim control As New Global.Telerik.Web.UI.RadTab()
         TabPrivateNetworkInfo = control
         control.ApplyStyleSheetSkin(Me.Page)
         control.Text = "PrivateNetwork Settings"
         control.PageViewID = "PageViewPrivateNetworkInformation"
         CType(control, System.Web.UI.IAttributeAccessor).SetAttribute("ID", "TabPrivateNetworkInfo")
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
@@ -72,7 +68,6 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadTabStripPrivateNetworkDetails() As Global.Telerik.Web.UI.RadTabStrip
-        Dim result As Global.Telerik.Web.UI.RadTabStrip
         Dim control As New Global.Telerik.Web.UI.RadTabStrip()
         RadTabStripPrivateNetworkDetails = control
         control.SkinID = "RadTabStrip"
@@ -81,24 +76,20 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         control.MultiPageID = "RadMultiPagePrivateNetworkDetails"
         control.SelectedIndex = 0
         __BuildControl__control2(control.Tabs)
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTabToolBar1() As interface_base_usercontrols_tabtoolbar_ascx
-        Dim result As interface_base_usercontrols_tabtoolbar_ascx
         Dim control As New interface_base_usercontrols_tabtoolbar_ascx()
         TabToolBar1 = control
         control.InitializeAsUserControl(Me.Page)
         control.ID = "TabToolBar1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelName() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim control As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelName = control
         control.SkinID = "Label"
@@ -106,26 +97,22 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         control.ID = "LabelName"
         control.Text = "Name:"
         control.EnableViewState = False
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxName() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim control As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxName = control
         control.SkinID = "TextBox"
         control.ApplyStyleSheetSkin(Me.Page)
         control.ID = "TextBoxName"
         control.ToolTip = "The private network's name."
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRequiredFieldValidatorName() As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
-        Dim result As Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator
         Dim control As New Global.TCAdmin.SDK.Web.UI.RequiredFieldValidator()
         RequiredFieldValidatorName = control
         control.ApplyStyleSheetSkin(Me.Page)
@@ -135,24 +122,20 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         control.ValidationGroup = "PrivateNetwork"
         control.ErrorMessage = "The private network's name is required."
         control.SetFocusOnError = True
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRecordInformation1() As interface_base_usercontrols_recordinformation_ascx
-        Dim result As interface_base_usercontrols_recordinformation_ascx
         Dim control As New interface_base_usercontrols_recordinformation_ascx()
         RecordInformation1 = control
         control.InitializeAsUserControl(Me.Page)
         control.ID = "RecordInformation1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPageViewPrivateNetworkInformation() As Global.Telerik.Web.UI.RadPageView
-        Dim result As Global.Telerik.Web.UI.RadPageView
         Dim control As New Global.Telerik.Web.UI.RadPageView()
         PageViewPrivateNetworkInformation = control
         control.SkinID = "RadPageView"
@@ -177,13 +160,11 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         recordInformation = __BuildControlRecordInformation1()
         parser.AddParsedSubObject(recordInformation)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                <tr>" & vbCrLf & "                    <td class=""SolneZa_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                    </td>" & vbCrLf & "                </tr>" & vbCrLf & "            </table>" & vbCrLf & "        "))
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadMultiPagePrivateNetworkDetails() As Global.Telerik.Web.UI.RadMultiPage
-        Dim result As Global.Telerik.Web.UI.RadMultiPage
         Dim control As New Global.Telerik.Web.UI.RadMultiPage()
         RadMultiPagePrivateNetworkDetails = control
         control.SkinID = "RadMultiPage"
@@ -196,13 +177,11 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         pageView = __BuildControlPageViewPrivateNetworkInformation()
         parser.AddParsedSubObject(pageView)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    "))
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPanelContainer() As Global.TCAdmin.SDK.Web.UI.Panel
-        Dim result As Global.TCAdmin.SDK.Web.UI.Panel
         Dim control As New Global.TCAdmin.SDK.Web.UI.Panel()
         PanelContainer = control
         control.SkinID = "Panel"
@@ -223,8 +202,7 @@ Public Class interface_base_usercontrols_privatenetworkdetails_ascx
         multiPage = __BuildControlRadMultiPagePrivateNetworkDetails()
         parser.AddParsedSubObject(multiPage)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "</div>" & vbCrLf))
-        result = control
-        Return result
+        Return control
     End Function
 
     <DebuggerNonUserCode()>
