@@ -50,7 +50,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelUserControls() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             ' The field is assigned before any property is set, so base-class code can reach the
             ' label under this name.
@@ -64,30 +63,25 @@ Namespace ASP
             ' text returns.
             ctrl.EnableViewState = False
             ctrl.Text = "File Source:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control3() As System.Web.UI.WebControls.ListItem
-            Dim result As System.Web.UI.WebControls.ListItem
             Dim item As New System.Web.UI.WebControls.ListItem()
             ' Values are kept as strings. This first item is selected by default when nothing else
             ' is chosen.
             item.Value = "0"
             item.Text = "Files created by previous actions"
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control4() As System.Web.UI.WebControls.ListItem
-            Dim result As System.Web.UI.WebControls.ListItem
             Dim item As New System.Web.UI.WebControls.ListItem()
             item.Value = "1"
             item.Text = "Custom file"
-            result = item
-            Return result
+            Return item
         End Function
 
         <DebuggerNonUserCode()>
@@ -100,7 +94,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDropDownListSource() As Global.TCAdmin.SDK.Web.UI.DropDownList
-            Dim result As Global.TCAdmin.SDK.Web.UI.DropDownList
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.DropDownList()
             DropDownListSource = ctrl
             ctrl.SkinID = "DropDownList"
@@ -111,13 +104,11 @@ Namespace ASP
             ctrl.AutoPostBack = True
             ' Item order fixes the default: "0" comes first.
             __BuildControl__control2(ctrl.Items)
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelCustomFiles() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelCustomFiles = ctrl
             ctrl.SkinID = "Label"
@@ -125,13 +116,11 @@ Namespace ASP
             ctrl.ID = "LabelCustomFiles"
             ctrl.EnableViewState = False
             ctrl.Text = "File to Upload:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control6() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             ' The "FieldName" class matches the name cells written as literal HTML in the tree
             ' below, so both row styles look alike.
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
@@ -139,33 +128,28 @@ Namespace ASP
             Dim label As Global.TCAdmin.SDK.Web.UI.Label = __BuildControlLabelCustomFiles()
             Dim parser As System.Web.UI.IParserAccessor = cell
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxCustomFiles() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxCustomFiles = ctrl
             ctrl.SkinID = "TextBox"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "TextBoxCustomFiles"
             ctrl.ToolTip = "Specify the full path to file to upload. Currently a single file is supported. To upload multiple files compress them first with the Compress Files action."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control7() As System.Web.UI.HtmlControls.HtmlTableCell
-            Dim result As System.Web.UI.HtmlControls.HtmlTableCell
             Dim cell As New System.Web.UI.HtmlControls.HtmlTableCell("td")
             CType(cell, System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim textBox As Global.TCAdmin.SDK.Web.UI.TextBox = __BuildControlTextBoxCustomFiles()
             Dim parser As System.Web.UI.IParserAccessor = cell
             parser.AddParsedSubObject(textBox)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -178,7 +162,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTRSpecificFiles() As System.Web.UI.HtmlControls.HtmlTableRow
-            Dim result As System.Web.UI.HtmlControls.HtmlTableRow
             Dim row As New System.Web.UI.HtmlControls.HtmlTableRow()
             TRSpecificFiles = row
             row.ID = "TRSpecificFiles"
@@ -186,13 +169,11 @@ Namespace ASP
             ' page until server code makes the row visible.
             row.Visible = False
             __BuildControl__control5(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFtpServer() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFtpServer = ctrl
             ctrl.SkinID = "Label"
@@ -200,13 +181,11 @@ Namespace ASP
             ctrl.ID = "LabelFtpServer"
             ctrl.EnableViewState = False
             ctrl.Text = "FTP Server:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxFtpServer() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxFtpServer = ctrl
             ctrl.SkinID = "TextBox"
@@ -215,13 +194,11 @@ Namespace ASP
             ' The tooltip documents the server:port form. The port is part of the same text, not a
             ' separate field.
             ctrl.ToolTip = "Specify the FTP server's IP o hostname. Specify a custom port like this: server:port"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFtpUser() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFtpUser = ctrl
             ctrl.SkinID = "Label"
@@ -229,26 +206,22 @@ Namespace ASP
             ctrl.ID = "LabelFtpUser"
             ctrl.EnableViewState = False
             ctrl.Text = "FTP User:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxFtpUser() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxFtpUser = ctrl
             ctrl.SkinID = "TextBox"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "TextBoxFtpUser"
             ctrl.ToolTip = "Specify the ftp login."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFtpPassword() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFtpPassword = ctrl
             ctrl.SkinID = "Label"
@@ -256,13 +229,11 @@ Namespace ASP
             ctrl.ID = "LabelFtpPassword"
             ctrl.EnableViewState = False
             ctrl.Text = "FTP Password:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxFtpPassword() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxFtpPassword = ctrl
             ctrl.SkinID = "TextBox"
@@ -272,13 +243,11 @@ Namespace ASP
             ' including the source drop-down's, this box is empty again.
             ctrl.TextMode = System.Web.UI.WebControls.TextBoxMode.Password
             ctrl.ToolTip = "Specify the ftp password."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFtpPath() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFtpPath = ctrl
             ctrl.SkinID = "Label"
@@ -286,26 +255,22 @@ Namespace ASP
             ctrl.ID = "LabelFtpPath"
             ctrl.EnableViewState = False
             ctrl.Text = "FTP Path:"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlTextBoxFtpPath() As Global.TCAdmin.SDK.Web.UI.TextBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.TextBox()
             TextBoxFtpPath = ctrl
             ctrl.SkinID = "TextBox"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "TextBoxFtpPath"
             ctrl.ToolTip = "Specify the ftp upload path."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxDeleteFiles() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxDeleteFiles = ctrl
             ctrl.SkinID = "CheckBox"
@@ -315,8 +280,7 @@ Namespace ASP
             ' Unlike the labels, this control keeps view state, so its checked state survives the
             ' postback raised by the source list.
             ctrl.ToolTip = "Specify if you want to delete the file after it has been uploaded."
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>

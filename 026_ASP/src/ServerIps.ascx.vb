@@ -38,7 +38,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlGridServerIps() As interface_base_usercontrols_grid_grid_ascx
-            Dim result As interface_base_usercontrols_grid_grid_ascx
             Dim ctrl As New interface_base_usercontrols_grid_grid_ascx()
             GridServerIps = ctrl
             ctrl.InitializeAsUserControl(Me.Page)
@@ -51,8 +50,7 @@ Namespace ASP
             ' There are two placeholders, filled per row: the server id first, then the IP
             ' address.
             ctrl.OnRowClickUrl = "~/Interface/Base/EditServerIp.aspx?serverid={0}&ipaddress={1}"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>

@@ -38,7 +38,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlGrid1() As interface_base_usercontrols_grid_grid_ascx
-            Dim result As interface_base_usercontrols_grid_grid_ascx
             Dim ctrl As New interface_base_usercontrols_grid_grid_ascx()
             Grid1 = ctrl
             ' InitializeAsUserControl runs before the properties are set, so the nested control is
@@ -54,13 +53,11 @@ Namespace ASP
             ' assembly fails only when the grid loads.
             ctrl.DataSourceClass = "TCAdmin.Web.Theme"
             ctrl.DataSourceAssembly = "TCAdmin.Web"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFile() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFile = ctrl
             ctrl.SkinID = "Label"
@@ -68,38 +65,32 @@ Namespace ASP
             ctrl.ID = "LabelFile"
             ctrl.Text = "File:"
             ctrl.EnableViewState = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlFileUploadTheme() As System.Web.UI.WebControls.FileUpload
-            Dim result As System.Web.UI.WebControls.FileUpload
             Dim ctrl As New System.Web.UI.WebControls.FileUpload()
             FileUploadTheme = ctrl
             ' No SkinID is set, so only the default skin for FileUpload applies.
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "FileUploadTheme"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLinkButtonImport() As Global.TCAdmin.SDK.Web.UI.LinkButton
-            Dim result As Global.TCAdmin.SDK.Web.UI.LinkButton
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.LinkButton()
             LinkButtonImport = ctrl
             ctrl.SkinID = "LinkButton"
             ctrl.ApplyStyleSheetSkin(Me.Page)
             ctrl.ID = "LinkButtonImport"
             ctrl.Text = "[ Import ]"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlHyperLinkCancel() As Global.TCAdmin.SDK.Web.UI.HyperLink
-            Dim result As Global.TCAdmin.SDK.Web.UI.HyperLink
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.HyperLink()
             HyperLinkCancel = ctrl
             ctrl.SkinID = "HyperLinkCommand"
@@ -109,13 +100,11 @@ Namespace ASP
             ' method below, so the two must stay in step.
             ctrl.NavigateUrl = "javascript: void ShowImportDialog();"
             ctrl.Text = "[ Cancel ]"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlPanelImport() As Global.TCAdmin.SDK.Web.UI.Panel
-            Dim result As Global.TCAdmin.SDK.Web.UI.Panel
             Dim ctrl As New Global.TCAdmin.SDK.Web.UI.Panel()
             PanelImport = ctrl
             ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -143,8 +132,7 @@ Namespace ASP
             cancelLink = __BuildControlHyperLinkCancel()
             parser.AddParsedSubObject(cancelLink)
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    </td>" & vbCrLf & "                </tr>" & vbCrLf & "                <tr>" & vbCrLf & "                    <td class=""Centered TCAdmin_VerticalSpacer"" colspan=""2"">" & vbCrLf & "                    </td>" & vbCrLf & "                </tr>" & vbCrLf & "            </table>" & vbCrLf & "    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
