@@ -21,7 +21,6 @@ Public Class interface_base_usercontrols_dynamicforms_formbuilder_checkbox_ascx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelCheckBoxText() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim newLabel As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelCheckBoxText = newLabel
         ' SkinID must be set before ApplyStyleSheetSkin, which applies the page theme's "Label"
@@ -32,13 +31,11 @@ Public Class interface_base_usercontrols_dynamicforms_formbuilder_checkbox_ascx
         newLabel.Text = "Text:"
         ' The caption is fixed, so it is kept out of view state.
         newLabel.EnableViewState = False
-        result = newLabel
-        Return result
+        Return newLabel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxCheckBoxText() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim newTextBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
         ' The field is assigned first so code using TextBoxCheckBoxText sees the same instance
         ' that is added to the tree.
@@ -48,13 +45,11 @@ Public Class interface_base_usercontrols_dynamicforms_formbuilder_checkbox_ascx
         newTextBox.ID = "TextBoxCheckBoxText"
         newTextBox.ToolTip = "The text that will be to the right of the checkbox."
         ' View state stays on so the entered text survives postbacks.
-        result = newTextBox
-        Return result
+        Return newTextBox
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelOnValue() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim newLabel As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelOnValue = newLabel
         newLabel.SkinID = "Label"
@@ -62,26 +57,22 @@ Public Class interface_base_usercontrols_dynamicforms_formbuilder_checkbox_ascx
         newLabel.ID = "LabelOnValue"
         newLabel.EnableViewState = False
         newLabel.Text = "On Value:"
-        result = newLabel
-        Return result
+        Return newLabel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxOnValue() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim newTextBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxOnValue = newTextBox
         newTextBox.SkinID = "TextBox"
         newTextBox.ApplyStyleSheetSkin(Me.Page)
         newTextBox.ID = "TextBoxOnValue"
         newTextBox.ToolTip = "Specify the value used when the checkbox is checked."
-        result = newTextBox
-        Return result
+        Return newTextBox
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelOffValue() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim newLabel As New Global.TCAdmin.SDK.Web.UI.Label()
         LabelOffValue = newLabel
         newLabel.SkinID = "Label"
@@ -89,21 +80,18 @@ Public Class interface_base_usercontrols_dynamicforms_formbuilder_checkbox_ascx
         newLabel.ID = "LabelOffValue"
         newLabel.EnableViewState = False
         newLabel.Text = "Off Value:"
-        result = newLabel
-        Return result
+        Return newLabel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTextBoxOffValue() As Global.TCAdmin.SDK.Web.UI.TextBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.TextBox
         Dim newTextBox As New Global.TCAdmin.SDK.Web.UI.TextBox()
         TextBoxOffValue = newTextBox
         newTextBox.SkinID = "TextBox"
         newTextBox.ApplyStyleSheetSkin(Me.Page)
         newTextBox.ID = "TextBoxOffValue"
         newTextBox.ToolTip = "Specify the value used when the checkbox is not checked."
-        result = newTextBox
-        Return result
+        Return newTextBox
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
