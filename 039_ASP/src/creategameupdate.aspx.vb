@@ -71,7 +71,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlGameUpdateDetails1() As interface_gamehosting_usercontrols_gameupdatedetails_ascx
-            Dim result As interface_gamehosting_usercontrols_gameupdatedetails_ascx
             Dim control As New interface_gamehosting_usercontrols_gameupdatedetails_ascx()
             ' The field is assigned before InitializeAsUserControl, so it points to the control
             ' that joins the tree.
@@ -80,8 +79,7 @@ Namespace ASP
             ' View state and posted values are keyed by this ID, so renaming it breaks that
             ' mapping.
             control.ID = "GameUpdateDetails1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>

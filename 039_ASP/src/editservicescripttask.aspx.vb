@@ -73,7 +73,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlServiceScriptTaskDetails1() As interface_gamehosting_usercontrols_servicescripttaskdetails_ascx
-            Dim result As interface_gamehosting_usercontrols_servicescripttaskdetails_ascx
             Dim control As New interface_gamehosting_usercontrols_servicescripttaskdetails_ascx()
             ' The field gets the control before initialization, so the base class reaches the same
             ' instance placed in the tree.
@@ -81,8 +80,7 @@ Namespace ASP
             control.InitializeAsUserControl(Me.Page)
             ' Posted data and view state are mapped back by this ID, so it must not change.
             control.ID = "ServiceScriptTaskDetails1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>

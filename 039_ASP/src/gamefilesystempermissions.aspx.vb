@@ -72,7 +72,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlGameFileSystemPermissions1() As interface_gamehosting_usercontrols_gamefilesystempermissions_ascx
-            Dim result As interface_gamehosting_usercontrols_gamefilesystempermissions_ascx
             Dim control As New interface_gamehosting_usercontrols_gamefilesystempermissions_ascx()
             ' The field is set before InitializeAsUserControl, so the base class and the tree
             ' share one instance.
@@ -81,8 +80,7 @@ Namespace ASP
             ' View state and posted values for the control are keyed by this ID, so it must stay
             ' stable.
             control.ID = "GameFileSystemPermissions1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>

@@ -70,7 +70,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlGameMaps1() As interface_gamehosting_usercontrols_gamemaps_ascx
-            Dim result As interface_gamehosting_usercontrols_gamemaps_ascx
             Dim control As New interface_gamehosting_usercontrols_gamemaps_ascx()
             ' The field is assigned before initialization, so the base class works with the
             ' instance that joins the tree.
@@ -78,8 +77,7 @@ Namespace ASP
             control.InitializeAsUserControl(Me.Page)
             ' This ID keys view state and posted values, so it must stay fixed.
             control.ID = "GameMaps1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>

@@ -69,7 +69,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlServiceLogViewer1() As interface_gamehosting_usercontrols_servicelogviewer_ascx
-            Dim result As interface_gamehosting_usercontrols_servicelogviewer_ascx
             Dim control As New interface_gamehosting_usercontrols_servicelogviewer_ascx()
             ' The field is assigned before InitializeAsUserControl, so it refers to the control
             ' placed in the tree.
@@ -77,8 +76,7 @@ Namespace ASP
             control.InitializeAsUserControl(Me.Page)
             ' Posted data and view state are keyed by this ID, so it must stay the same.
             control.ID = "ServiceLogViewer1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>

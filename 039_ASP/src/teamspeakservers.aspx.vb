@@ -70,7 +70,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlTeamSpeakServer1() As interface_gamehosting_usercontrols_teamspeakservers_ascx
-            Dim result As interface_gamehosting_usercontrols_teamspeakservers_ascx
             Dim control As New interface_gamehosting_usercontrols_teamspeakservers_ascx()
             ' The field is set before initialization, so the base class and the tree hold the same
             ' instance.
@@ -78,8 +77,7 @@ Namespace ASP
             control.InitializeAsUserControl(Me.Page)
             ' View state and posted values are matched by this ID, so it must not change.
             control.ID = "TeamSpeakServer1"
-            result = control
-            Return result
+            Return control
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
