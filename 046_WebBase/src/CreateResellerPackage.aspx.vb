@@ -49,13 +49,11 @@ Partial Public Class interface_base_createresellerpackage_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlResellerPackageDetails1() As interface_base_usercontrols_resellerpackagedetails_ascx
-        Dim result As interface_base_usercontrols_resellerpackagedetails_ascx
         Dim control As New interface_base_usercontrols_resellerpackagedetails_ascx()
         ResellerPackageDetails1 = control
         control.InitializeAsUserControl(Me.Page)
         control.ID = "ResellerPackageDetails1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -60,13 +60,11 @@ Public Class interface_base_editfileserver_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlFileServerDetails1() As interface_base_usercontrols_fileserverdetails_ascx
-        Dim result As interface_base_usercontrols_fileserverdetails_ascx
         Dim control As interface_base_usercontrols_fileserverdetails_ascx = New interface_base_usercontrols_fileserverdetails_ascx()
         FileServerDetails1 = CType(control, Global.Web.Base.FileServerDetails)
         control.InitializeAsUserControl(Me.Page)
         control.ID = "FileServerDetails1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -46,15 +46,13 @@ Partial Public Class interface_base_editprivatenetwork_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPrivateNetworks1() As interface_base_usercontrols_privatenetworkdetails_ascx
-        Dim result As interface_base_usercontrols_privatenetworkdetails_ascx
         Dim control As New interface_base_usercontrols_privatenetworkdetails_ascx()
         PrivateNetworks1 = control
         ' A user control built in code needs this to initialize against the hosting page before it
         ' is used.
         control.InitializeAsUserControl(Me.Page)
         control.ID = "PrivateNetworks1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -44,12 +44,10 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control3() As HtmlTitle
-        Dim result As HtmlTitle
         Dim title As New HtmlTitle()
         Dim parser As IParserAccessor = title
         parser.AddParsedSubObject(New LiteralControl(" Error"))
-        result = title
-        Return result
+        Return title
     End Function
 
     ''' <summary>
@@ -58,13 +56,11 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control2() As HtmlHead
-        Dim result As HtmlHead
         Dim head As New HtmlHead("head")
         Dim title As HtmlTitle = Me.__BuildControl__control3()
         Dim parser As IParserAccessor = head
         parser.AddParsedSubObject(title)
-        result = head
-        Return result
+        Return head
     End Function
 
     ''' <summary>
@@ -73,43 +69,36 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelErrorMessage() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim label As New TCAdmin.SDK.Web.UI.Label()
         LabelErrorMessage = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "LabelErrorMessage"
         CType(label, IAttributeAccessor).SetAttribute("style", "color:red;font-weight:bold;")
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelExceptionStack() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim label As New TCAdmin.SDK.Web.UI.Label()
         LabelExceptionStack = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "LabelExceptionStack"
         CType(label, IAttributeAccessor).SetAttribute("style", "color:red;font-weight:bold;")
         label.Text = "Exception:"
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlExceptionDetails() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         ' A pre element keeps the line breaks and indentation of multi-line exception text.
         Dim details As New HtmlGenericControl("pre")
         ExceptionDetails = details
         details.ID = "ExceptionDetails"
-        result = details
-        Return result
+        Return details
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPlaceHolderException() As TCAdmin.SDK.Web.UI.PlaceHolder
-        Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
         Dim holder As New TCAdmin.SDK.Web.UI.PlaceHolder()
         PlaceHolderException = holder
         holder.ID = "PlaceHolderException"
@@ -127,36 +116,30 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
         parser.AddParsedSubObject(New LiteralControl("</div>" & vbCrLf & "        "))
         details = Me.__BuildControlExceptionDetails()
         parser.AddParsedSubObject(details)
-        result = holder
-        Return result
+        Return holder
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabelWebExceptionStack() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim label As New TCAdmin.SDK.Web.UI.Label()
         LabelWebExceptionStack = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "LabelWebExceptionStack"
         CType(label, IAttributeAccessor).SetAttribute("style", "color:red;font-weight:bold;")
         label.Text = "Web Exception:"
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlWebExceptionDetails() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim details As New HtmlGenericControl("pre")
         WebExceptionDetails = details
         details.ID = "WebExceptionDetails"
-        result = details
-        Return result
+        Return details
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPlaceHolderWebException() As TCAdmin.SDK.Web.UI.PlaceHolder
-        Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
         Dim holder As New TCAdmin.SDK.Web.UI.PlaceHolder()
         PlaceHolderWebException = holder
         holder.ID = "PlaceHolderWebException"
@@ -171,36 +154,30 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
         parser.AddParsedSubObject(New LiteralControl("</div>" & vbCrLf & "        "))
         details = Me.__BuildControlWebExceptionDetails()
         parser.AddParsedSubObject(details)
-        result = holder
-        Return result
+        Return holder
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel2() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim label As New TCAdmin.SDK.Web.UI.Label()
         Label2 = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "Label2"
         CType(label, IAttributeAccessor).SetAttribute("style", "color:red;font-weight:bold;")
         label.Text = "Environment Information:"
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlVersionDetails() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim details As New HtmlGenericControl("pre")
         VersionDetails = details
         details.ID = "VersionDetails"
-        result = details
-        Return result
+        Return details
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlPlaceHolderVersionInformation() As TCAdmin.SDK.Web.UI.PlaceHolder
-        Dim result As TCAdmin.SDK.Web.UI.PlaceHolder
         Dim holder As New TCAdmin.SDK.Web.UI.PlaceHolder()
         PlaceHolderVersionInformation = holder
         holder.ID = "PlaceHolderVersionInformation"
@@ -216,13 +193,11 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
         parser.AddParsedSubObject(New LiteralControl("</div>" & vbCrLf & "        "))
         details = Me.__BuildControlVersionDetails()
         parser.AddParsedSubObject(details)
-        result = holder
-        Return result
+        Return holder
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlform1() As HtmlForm
-        Dim result As HtmlForm
         Dim form As New HtmlForm()
         form1 = form
         form.ID = "form1"
@@ -246,8 +221,7 @@ Partial Public Class interface_base_errorhandlernodatabase_aspx
         versionHolder = Me.__BuildControlPlaceHolderVersionInformation()
         parser.AddParsedSubObject(versionHolder)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "</div>" & vbCrLf & "    "))
-        result = form
-        Return result
+        Return form
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

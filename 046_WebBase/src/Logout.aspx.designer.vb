@@ -55,39 +55,32 @@ Public Class interface_base_logout_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control3() As System.Web.UI.HtmlControls.HtmlTitle
-        Dim result As System.Web.UI.HtmlControls.HtmlTitle
         Dim title As System.Web.UI.HtmlControls.HtmlTitle = New System.Web.UI.HtmlControls.HtmlTitle()
-        result = title
-        Return result
+        Return title
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control2() As System.Web.UI.HtmlControls.HtmlHead
-        Dim result As System.Web.UI.HtmlControls.HtmlHead
         Dim head As System.Web.UI.HtmlControls.HtmlHead = New System.Web.UI.HtmlControls.HtmlHead("head")
         Dim title As System.Web.UI.HtmlControls.HtmlTitle = Me.__BuildControl__control3()
         Dim accessor As System.Web.UI.IParserAccessor = head
         accessor.AddParsedSubObject(title)
-        result = head
-        Return result
+        Return head
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLabel1() As TCAdmin.SDK.Web.UI.Label
-        Dim result As TCAdmin.SDK.Web.UI.Label
         Dim label As TCAdmin.SDK.Web.UI.Label = New TCAdmin.SDK.Web.UI.Label()
         Label1 = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "Label1"
         Dim accessor As System.Web.UI.IParserAccessor = label
         accessor.AddParsedSubObject(New System.Web.UI.LiteralControl("You have been logged out."))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlHyperLink1() As TCAdmin.SDK.Web.UI.HyperLink
-        Dim result As TCAdmin.SDK.Web.UI.HyperLink
         Dim link As TCAdmin.SDK.Web.UI.HyperLink = New TCAdmin.SDK.Web.UI.HyperLink()
         HyperLink1 = link
         link.ApplyStyleSheetSkin(Me)
@@ -95,13 +88,11 @@ Public Class interface_base_logout_aspx
         link.NavigateUrl = "~/Interface/Base/Login.aspx"
         Dim accessor As System.Web.UI.IParserAccessor = link
         accessor.AddParsedSubObject(New System.Web.UI.LiteralControl("Click here to log in again"))
-        result = link
-        Return result
+        Return link
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDivLogOutSuccess() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         DivLogOutSuccess = div
         div.ID = "DivLogOutSuccess"
@@ -115,26 +106,22 @@ Public Class interface_base_logout_aspx
         link = Me.__BuildControlHyperLink1()
         accessor.AddParsedSubObject(link)
         accessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    " & vbCrLf & "    "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDivLogOutFailure() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         DivLogOutFailure = div
         div.ID = "DivLogOutFailure"
         div.Visible = False
         Dim accessor As System.Web.UI.IParserAccessor = div
         accessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        <script type=""text/javascript"">alert(""To log out correctly please close all your browser windows."");</script>" & vbCrLf & "    "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim form As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
         form1 = form
         form.ID = "form1"
@@ -147,8 +134,7 @@ Public Class interface_base_logout_aspx
         failureDiv = Me.__BuildControlDivLogOutFailure()
         accessor.AddParsedSubObject(failureDiv)
         accessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    "))
-        result = form
-        Return result
+        Return form
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

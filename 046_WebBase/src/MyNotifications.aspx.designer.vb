@@ -60,13 +60,11 @@ Public Class interface_base_mynotifications_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMyNotifications1() As interface_base_usercontrols_mynotifications_ascx
-        Dim result As interface_base_usercontrols_mynotifications_ascx
         Dim control As interface_base_usercontrols_mynotifications_ascx = New interface_base_usercontrols_mynotifications_ascx()
         MyNotifications1 = CType(control, Global.Web.Base.MyNotifications1)
         control.InitializeAsUserControl(Me.Page)
         control.ID = "MyNotifications1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

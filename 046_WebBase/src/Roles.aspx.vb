@@ -46,15 +46,13 @@ Partial Public Class interface_base_roles_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRoles1() As interface_base_usercontrols_roles_ascx
-        Dim result As interface_base_usercontrols_roles_ascx
         Dim control As New interface_base_usercontrols_roles_ascx()
         Roles1 = control
         ' Initializes the control built in code against this page, as declarative user controls
         ' are.
         control.InitializeAsUserControl(Me.Page)
         control.ID = "Roles1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

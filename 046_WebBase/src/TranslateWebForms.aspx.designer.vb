@@ -59,13 +59,11 @@ Public Class interface_base_translatewebforms_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlTranslateWebForms1() As interface_base_usercontrols_translatewebforms_ascx
-        Dim result As interface_base_usercontrols_translatewebforms_ascx
         Dim control As interface_base_usercontrols_translatewebforms_ascx = New interface_base_usercontrols_translatewebforms_ascx()
         TranslateWebForms1 = CType(control, Global.Web.Base.TranslateWebForms1)
         control.InitializeAsUserControl(Me.Page)
         control.ID = "TranslateWebForms1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -62,13 +62,11 @@ Public Class interface_base_virtualservers_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlVirtualServers1() As interface_base_usercontrols_virtualservers_ascx
-        Dim result As interface_base_usercontrols_virtualservers_ascx
         Dim control As interface_base_usercontrols_virtualservers_ascx = New interface_base_usercontrols_virtualservers_ascx()
         VirtualServers1 = CType(control, Global.Web.Base.VirtualServers)
         control.InitializeAsUserControl(Me.Page)
         control.ID = "VirtualServers1"
-        result = control
-        Return result
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
