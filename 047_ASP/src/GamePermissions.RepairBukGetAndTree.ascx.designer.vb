@@ -11,7 +11,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control226() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -21,8 +20,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxLiveBandwidthStatsUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -41,17 +39,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control220() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "LiveBandwidthStats")
         __BuildControl__control221(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelRepair() As Label
-        Dim result As Label
         Dim label As Label = New Label()
         LabelRepair = label
         label.SkinID = "Label"
@@ -59,13 +54,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelRepair"
         Dim parser As IParserAccessor = label
         parser.AddParsedSubObject(New LiteralControl("Repair File Permissions"))
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control229() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim label As Label
@@ -73,25 +66,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
         label = __BuildControlLabelRepair()
         parser.AddParsedSubObject(label)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxRepairSubAdminAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxRepairSubAdminAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxRepairSubAdminAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control230() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -101,25 +90,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxRepairSubAdminAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxRepairResellerAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxRepairResellerAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxRepairResellerAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control231() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -129,25 +114,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxRepairResellerAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxRepairResellerOverride() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxRepairResellerOverride = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxRepairResellerOverride"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control232() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -157,25 +138,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxRepairResellerOverride()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxRepairUserAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxRepairUserAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxRepairUserAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control233() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -185,8 +162,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxRepairUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -205,17 +181,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control227() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "Repair")
         __BuildControl__control228(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelBukGet() As Label
-        Dim result As Label
         Dim label As Label = New Label()
         LabelBukGet = label
         label.SkinID = "Label"
@@ -223,13 +196,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelBukGet"
         Dim parser As IParserAccessor = label
         parser.AddParsedSubObject(New LiteralControl("BukGet"))
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control236() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim label As Label
@@ -237,25 +208,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
         label = __BuildControlLabelBukGet()
         parser.AddParsedSubObject(label)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxBukGetSubAdminAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxBukGetSubAdminAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxBukGetSubAdminAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control237() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -265,25 +232,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxBukGetSubAdminAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxBukGetResellerAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxBukGetResellerAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxBukGetResellerAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control238() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -293,25 +256,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxBukGetResellerAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxBukGetResellerOverride() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxBukGetResellerOverride = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxBukGetResellerOverride"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control239() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -321,25 +280,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxBukGetResellerOverride()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxBukGetUserAccess() As CheckBox
-        Dim result As CheckBox
         Dim checkBox As CheckBox = New CheckBox()
         CheckBoxBukGetUserAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxBukGetUserAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control240() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -349,8 +304,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxBukGetUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -369,12 +323,10 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control234() As HtmlTableRow
-        Dim result As HtmlTableRow
         Dim row As HtmlTableRow = New HtmlTableRow()
         DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "BukGet")
         __BuildControl__control235(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
@@ -451,7 +403,6 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPermissionsTable() As HtmlTable
-        Dim result As HtmlTable
         Dim table As HtmlTable = New HtmlTable()
         PermissionsTable = table
         DirectCast(table, IAttributeAccessor).SetAttribute("class", "Table TableBorder")
@@ -460,8 +411,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         table.Border = 0
         table.ID = "PermissionsTable"
         __BuildControl__control2(table.Rows)
-        result = table
-        Return result
+        Return table
     End Function
 
     <DebuggerNonUserCode()>

@@ -18,17 +18,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control108() As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As Global.System.Web.UI.HtmlControls.HtmlTableRow = New Global.System.Web.UI.HtmlControls.HtmlTableRow()
         CType(row, Global.System.Web.UI.IAttributeAccessor).SetAttribute("PermissionKey", "MapPacks")
         __BuildControl__control109(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelSteamUpdate() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelSteamUpdate = label
         label.SkinID = "Label"
@@ -36,13 +33,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelSteamUpdate"
         Dim parser As Global.System.Web.UI.IParserAccessor = label
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Steam Update"))
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control117() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -50,25 +45,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
         label = __BuildControlLabelSteamUpdate()
         parser.AddParsedSubObject(label)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxSteamUpdateSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxSteamUpdateSubAdminAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxSteamUpdateSubAdminAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control118() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -78,25 +69,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxSteamUpdateSubAdminAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxSteamUpdateResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxSteamUpdateResellerAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxSteamUpdateResellerAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control119() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -106,25 +93,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxSteamUpdateResellerAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxSteamUpdateResellerOverride() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxSteamUpdateResellerOverride = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxSteamUpdateResellerOverride"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control120() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -134,25 +117,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxSteamUpdateResellerOverride()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxSteamUpdateUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxSteamUpdateUserAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxSteamUpdateUserAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control121() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -162,8 +141,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxSteamUpdateUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -182,17 +160,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control115() As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As Global.System.Web.UI.HtmlControls.HtmlTableRow = New Global.System.Web.UI.HtmlControls.HtmlTableRow()
         CType(row, Global.System.Web.UI.IAttributeAccessor).SetAttribute("PermissionKey", "SteamUpdate")
         __BuildControl__control116(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelPunkbusterUpdate() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelPunkbusterUpdate = label
         label.SkinID = "Label"
@@ -200,13 +175,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelPunkbusterUpdate"
         Dim parser As Global.System.Web.UI.IParserAccessor = label
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Punkbuster " & vbCrLf & "            Update"))
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control124() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -214,25 +187,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
         label = __BuildControlLabelPunkbusterUpdate()
         parser.AddParsedSubObject(label)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxPunkbusterUpdateSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxPunkbusterUpdateSubAdminAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxPunkbusterUpdateSubAdminAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control125() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -242,25 +211,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxPunkbusterUpdateSubAdminAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxPunkbusterUpdateResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxPunkbusterUpdateResellerAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxPunkbusterUpdateResellerAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control126() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -270,25 +235,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxPunkbusterUpdateResellerAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxPunkbusterUpdateResellerOverride() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxPunkbusterUpdateResellerOverride = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxPunkbusterUpdateResellerOverride"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control127() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -298,25 +259,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxPunkbusterUpdateResellerOverride()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxPunkbusterUpdateUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxPunkbusterUpdateUserAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxPunkbusterUpdateUserAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control128() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -326,8 +283,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxPunkbusterUpdateUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -346,17 +302,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control122() As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As Global.System.Web.UI.HtmlControls.HtmlTableRow = New Global.System.Web.UI.HtmlControls.HtmlTableRow()
         CType(row, Global.System.Web.UI.IAttributeAccessor).SetAttribute("PermissionKey", "PunkbusterUpdate")
         __BuildControl__control123(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelReinstall() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelReinstall = label
         label.SkinID = "Label"
@@ -364,13 +317,11 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelReinstall"
         Dim parser As Global.System.Web.UI.IParserAccessor = label
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Reinstall"))
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control131() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "FieldValue")
         Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -378,25 +329,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
         label = __BuildControlLabelReinstall()
         parser.AddParsedSubObject(label)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxReinstallSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxReinstallSubAdminAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxReinstallSubAdminAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control132() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -406,25 +353,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxReinstallSubAdminAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxReinstallResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxReinstallResellerAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxReinstallResellerAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control133() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -434,25 +377,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxReinstallResellerAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxReinstallResellerOverrides() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxReinstallResellerOverrides = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxReinstallResellerOverrides"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control134() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -462,25 +401,21 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxReinstallResellerOverrides()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlCheckBoxReinstallUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-        Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
         Dim checkBox As Global.TCAdmin.SDK.Web.UI.CheckBox = New Global.TCAdmin.SDK.Web.UI.CheckBox()
         CheckBoxReinstallUserAccess = checkBox
         checkBox.SkinID = "CheckBox"
         checkBox.ApplyStyleSheetSkin(Me.Page)
         checkBox.ID = "CheckBoxReinstallUserAccess"
-        result = checkBox
-        Return result
+        Return checkBox
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control135() As Global.System.Web.UI.HtmlControls.HtmlTableCell
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim cell As Global.System.Web.UI.HtmlControls.HtmlTableCell = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "Centered")
         CType(cell, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -490,8 +425,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         checkBox = __BuildControlCheckBoxReinstallUserAccess()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -510,17 +444,14 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control129() As Global.System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As Global.System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As Global.System.Web.UI.HtmlControls.HtmlTableRow = New Global.System.Web.UI.HtmlControls.HtmlTableRow()
         CType(row, Global.System.Web.UI.IAttributeAccessor).SetAttribute("PermissionKey", "Reinstall")
         __BuildControl__control130(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabelScheduledReinstall() As Global.TCAdmin.SDK.Web.UI.Label
-        Dim result As Global.TCAdmin.SDK.Web.UI.Label
         Dim label As Global.TCAdmin.SDK.Web.UI.Label = New Global.TCAdmin.SDK.Web.UI.Label()
         LabelScheduledReinstall = label
         label.SkinID = "Label"
@@ -528,8 +459,7 @@ Partial Public Class interface_gamehosting_usercontrols_gamepermissions_ascx
         label.ID = "LabelScheduledReinstall"
         Dim parser As Global.System.Web.UI.IParserAccessor = label
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Scheduled Reinstall"))
-        result = label
-        Return result
+        Return label
     End Function
 
 End Class

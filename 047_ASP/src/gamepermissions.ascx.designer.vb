@@ -10,7 +10,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelConfigFiles() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelConfigFiles = label
             label.SkinID = "Label"
@@ -18,13 +17,11 @@ Namespace ASP
             label.ID = "LabelConfigFiles"
             Dim parser As IParserAccessor = label
             parser.AddParsedSubObject(New LiteralControl("Configuration Files"))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control26() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -32,25 +29,21 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             label = __BuildControlLabelConfigFiles()
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxConfigFilesSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxConfigFilesSubAdminAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxConfigFilesSubAdminAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control27() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -60,25 +53,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxConfigFilesSubAdminAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxConfigFilesResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxConfigFilesResellerAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxConfigFilesResellerAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control28() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -88,25 +77,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxConfigFilesResellerAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxConfigFilesResellerOverride() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxConfigFilesResellerOverride = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxConfigFilesResellerOverride"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control29() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -116,25 +101,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxConfigFilesResellerOverride()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxConfigFilesUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxConfigFilesUserAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxConfigFilesUserAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control30() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -144,8 +125,7 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxConfigFilesUserAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -164,17 +144,14 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control24() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As New HtmlTableRow()
             DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "ConfigFiles")
             __BuildControl__control25(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelRConClient() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelRConClient = label
             label.SkinID = "Label"
@@ -182,13 +159,11 @@ Namespace ASP
             label.ID = "LabelRConClient"
             Dim parser As IParserAccessor = label
             parser.AddParsedSubObject(New LiteralControl("RCon Client"))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control33() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -196,25 +171,21 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             label = __BuildControlLabelRConClient()
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxRConClientSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxRConClientSubAdminAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxRConClientSubAdminAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control34() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -224,25 +195,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxRConClientSubAdminAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxRConClientResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxRConClientResellerAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxRConClientResellerAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control35() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -252,25 +219,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxRConClientResellerAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxRConClientResellerOverride() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxRConClientResellerOverride = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxRConClientResellerOverride"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control36() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -280,25 +243,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxRConClientResellerOverride()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxRConClientUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxRConClientUserAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxRConClientUserAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control37() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -308,8 +267,7 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxRConClientUserAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -328,17 +286,14 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control31() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As New HtmlTableRow()
             DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "RConClient")
             __BuildControl__control32(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFileManagerAccess() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFileManagerAccess = label
             label.SkinID = "Label"
@@ -346,13 +301,11 @@ Namespace ASP
             label.ID = "LabelFileManagerAccess"
             Dim parser As IParserAccessor = label
             parser.AddParsedSubObject(New LiteralControl("File Manager"))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control40() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -360,25 +313,21 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             label = __BuildControlLabelFileManagerAccess()
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxFileManagerSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxFileManagerSubAdminAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxFileManagerSubAdminAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control41() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -388,25 +337,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxFileManagerSubAdminAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxFileManagerResellerAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxFileManagerResellerAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxFileManagerResellerAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control42() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -416,25 +361,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxFileManagerResellerAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxFileManagerResellerOverride() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxFileManagerResellerOverride = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxFileManagerResellerOverride"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control43() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center;display:none;")
@@ -444,25 +385,21 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxFileManagerResellerOverride()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxFileManagerUserAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxFileManagerUserAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxFileManagerUserAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control44() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "Centered")
             DirectCast(cell, IAttributeAccessor).SetAttribute("style", "text-align:center")
@@ -472,8 +409,7 @@ Namespace ASP
             checkBox = __BuildControlCheckBoxFileManagerUserAccess()
             parser.AddParsedSubObject(checkBox)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
@@ -492,17 +428,14 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control38() As HtmlTableRow
-            Dim result As HtmlTableRow
             Dim row As New HtmlTableRow()
             DirectCast(row, IAttributeAccessor).SetAttribute("PermissionKey", "FileManager")
             __BuildControl__control39(row.Cells)
-            result = row
-            Return result
+            Return row
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabelFtpAccess() As Global.TCAdmin.SDK.Web.UI.Label
-            Dim result As Global.TCAdmin.SDK.Web.UI.Label
             Dim label As New Global.TCAdmin.SDK.Web.UI.Label()
             LabelFtpAccess = label
             label.SkinID = "Label"
@@ -510,13 +443,11 @@ Namespace ASP
             label.ID = "LabelFtpAccess"
             Dim parser As IParserAccessor = label
             parser.AddParsedSubObject(New LiteralControl("FTP"))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control47() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As New HtmlTableCell("td")
             DirectCast(cell, IAttributeAccessor).SetAttribute("class", "FieldValue")
             Dim label As Global.TCAdmin.SDK.Web.UI.Label
@@ -524,20 +455,17 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             label = __BuildControlLabelFtpAccess()
             parser.AddParsedSubObject(label)
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlCheckBoxFtpSubAdminAccess() As Global.TCAdmin.SDK.Web.UI.CheckBox
-            Dim result As Global.TCAdmin.SDK.Web.UI.CheckBox
             Dim checkBox As New Global.TCAdmin.SDK.Web.UI.CheckBox()
             CheckBoxFtpSubAdminAccess = checkBox
             checkBox.SkinID = "CheckBox"
             checkBox.ApplyStyleSheetSkin(Me.Page)
             checkBox.ID = "CheckBoxFtpSubAdminAccess"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
     End Class
 End Namespace
