@@ -60,7 +60,7 @@ Public Class global_asax
                     If Not String.IsNullOrEmpty(formData) Then
                         formData &= "&"
                     End If
-                    formData &= String.Format("{0}={1}", Request.Form.Keys(i), Request.Form(i))
+                    formData &= String.Format("{0}={1}", Request.Form.Keys(i), If(InStr(Request.Form.Keys(i), "Password", CompareMethod.Text) = 0, Request.Form(i), "*****"))
                 Next
 
                 If Request.RawUrl.IndexOf(".asmx") <> -1 Then
@@ -160,7 +160,7 @@ Public Class global_asax
                     If Not String.IsNullOrEmpty(formData) Then
                         formData &= "&"
                     End If
-                    formData &= String.Format("{0}={1}", Request.Form.Keys(i), Request.Form(i))
+                    formData &= String.Format("{0}={1}", Request.Form.Keys(i), If(InStr(Request.Form.Keys(i), "Password", CompareMethod.Text) = 0, Request.Form(i), "*****"))
                 Next
 
                 If Not String.IsNullOrEmpty(formData) Then
